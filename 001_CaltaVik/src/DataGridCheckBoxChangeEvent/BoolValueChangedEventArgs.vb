@@ -1,0 +1,47 @@
+Namespace DataGridCheckBoxChangeEvent
+	''' <summary>
+	''' Reports a checkbox cell change: its row, its column and the new value.
+	''' </summary>
+	Public Class BoolValueChangedEventArgs
+		Inherits EventArgs
+		
+		Private _column As Integer
+		Private _row As Integer
+		Private _value As Boolean
+		
+		''' <summary>
+		''' The arguments come in the order row, then column.
+		''' </summary>
+		Public Sub New(ByVal row As Integer, ByVal col As Integer, ByVal val As Boolean) 
+				_row = row
+				_column = col
+				_value = val
+		End Sub
+		
+		Public Property Column() As Integer
+			Get
+				Return _column
+			End Get
+			Set(ByVal Value As Integer)
+			_column = Value
+			End Set
+		End Property
+		Public Property Row() As Integer
+			Get
+				Return _row
+			End Get
+			Set(ByVal Value As Integer)
+			_row = Value
+			End Set
+		End Property
+		
+		Public Property BoolValue() As Boolean
+			Get
+				Return _value
+			End Get
+			Set(ByVal Value As Boolean)
+			_value = Value
+			End Set
+		End Property
+	End Class
+End Namespace

@@ -1,0 +1,2 @@
+Partial Class NuSQLConfigDS
+End Class

@@ -1,0 +1,20 @@
+Imports System.Net
+Imports System.Web.Services.Protocols
+Imports System.Web.Services
+
+Public Class My_Base_WebService : Inherits Base_WebService.IL3sInterfaceSOAPServerservice
+
+    ' Ennek az a lényege, hogy az utf-8 kódolással jön a válasz.
+    Protected Overrides Function GetWebResponse(request As System.Net.WebRequest) As System.Net.WebResponse
+        Dim webResponse As HttpWebResponse = MyBase.GetWebResponse(request)
+
+        ' The match is case-sensitive, so a Content-Type without lower-case "utf-8" in it
+        ' makes the call fail with this exception.
+        If (webResponse.ContentType.IndexOf("utf-8") < 0) Then
+            Throw New WebserviceContenttypeException("Base webservice charset error!")
+        End If
+
+        Return webResponse
+    End Function
+
+End Class

@@ -1,0 +1,51 @@
+Imports ReservationInterface
+Imports System.Data.SqlClient
+Imports System.Collections.Specialized
+
+Public Class WebCashReceiptImporter
+
+    Private Const SQL_SELECT_CASHRECIMPORTSETTINGS As String = "SELECT center_WebCashReceiptReceiveURL, center_WebCashReceiptAnswerURL, center_WebTLS12 FROM istCenterSettings "
+
+    Private conn As SqlConnection
+    Private logger As AgentLogger
+    Private isTLS12 As Boolean
+
+    Public Sub New(ByVal conn As SqlConnection, ByVal logger As AgentLogger)
+        Me.conn = conn
+        Me.logger = logger
+    End Sub
+
+    Public Sub WebCashReceiptImport()
+
+        'Nutra kérdezés
+        Dim tab As DataTable = CaltaVik.Globals.ExecuteReader(SQL_SELECT_CASHRECIMPORTSETTINGS, conn, Nothing, False, Nothing, -1)
+        Dim answerUrl As String
+        ' Settings are read outside the Try, so an empty settings table or a DBNull URL throws
+        ' to the caller instead of being logged below.
+        Dim receiveUrl As String = CStr(tab.Rows(0)("center_WebCashReceiptReceiveURL"))
+        answerUrl = CStr(tab.Rows(0)("center_WebCashReceiptAnswerURL"))
+        isTLS12 = CType(tab.Rows(0)("center_WebTLS12"), Boolean)
+
+        If receiveUrl.Length = 0 Then
+            logger.log("WebCashReceiptReceiveURL empty.", "WebCashReceiptImport", EventLogEntryType.Warning, False)
+            Exit Sub
+        End If
+        ' An empty answer URL only warns. The import still runs, and the empty URL is handed
+        ' to WebCashReceiptControl.
+        If answerUrl.Length = 0 Then
+            logger.log("WebCashReceiptAnswerURL empty.", "WebCashReceiptImport", EventLogEntryType.Warning, False)
+        End If
+
+        Try
+            Dim client As WebClientForXml = Nothing
+            client = New WebClientForXml(receiveUrl, isTLS12)
+            Dim xml As String = client.Receive(New StringDictionary)
+            Dim cashRecControl As New WebCashReceiptControl(xml, conn, answerUrl, logger.eLog, isTLS12)
+            cashRecControl.Import()
+        Catch ex As Exception
+            ' Any failure while receiving or importing is logged with the full exception text
+            ' and does not propagate.
+            ReservationInterface.CashRecLogger.Log(ReservationInterface.ReservationInterfaceEventType.cashRecWebReceiptImportError, Nothing, "WebCashReceiptImport: " & ex.ToString, logger.eLog)
+        End Try
+    End Sub
+End Class
