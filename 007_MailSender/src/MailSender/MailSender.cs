@@ -103,8 +103,15 @@ namespace MailSender
             catch (Exception ex)
             {
                 ret = -1;
-                Logger log = new Logger(new SqlConnection(connectionstring), paramfile.office_TechId, paramfile.user_TechId, paramfile.m_eventtype_success, paramfile.m_eventtype_error, paramfile.m_event_functionname);
-                log.LogError(ex);
+                // Without a readable config there is no database to log to: the run still ends with -1.
+                try
+                {
+                    Logger log = new Logger(new SqlConnection(connectionstring), paramfile.office_TechId, paramfile.user_TechId, paramfile.m_eventtype_success, paramfile.m_eventtype_error, paramfile.m_event_functionname);
+                    log.LogError(ex);
+                }
+                catch (Exception)
+                {
+                }
             }
             finally
             {
