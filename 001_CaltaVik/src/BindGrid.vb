@@ -226,7 +226,7 @@ Public Class DataGridComboBoxColumn
     End Sub
 
 
-    Private Sub ComboBoxValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ComboBoxValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Tells the grid the cell is being edited; any exception from the grid is ignored.
         Me.isEditing = True
         Try
@@ -245,7 +245,7 @@ Public Class DataGridComboBoxColumn
 
     Private _isWritten As Boolean = False
 
-    Private Sub ComboBoxDropDown(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ComboBoxDropDown(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Opening the list switches Commit back to storing SelectedValue.
         _isWritten = False
     End Sub
@@ -414,7 +414,7 @@ Public Class DataGridTimePickerColumn
         End If
     End Sub
 
-    Private Sub TimePickerValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TimePickerValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Marks the cell dirty so Commit writes the picker value.
         Me.isEditing = True
 

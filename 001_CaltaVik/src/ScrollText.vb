@@ -99,7 +99,7 @@ Public Class ScrollText
         FixFontSize()
     End Sub
 
-    Private Sub ScrollText_FontChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Me.FontChanged
+    Private Sub ScrollText_FontChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FontChanged
         FixFontSize()
     End Sub
 
@@ -209,7 +209,7 @@ Public Class ScrollText
         tmrScroll.Enabled = True
     End Sub
 
-    Private Sub tmrScroll_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrScroll.Tick
+    Private Sub tmrScroll_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrScroll.Tick
         Dim Counter As Byte = 0
 
         ' T is a copy of the structure, but Label is a reference, so changes reach the
@@ -279,7 +279,7 @@ Public Class ScrollText
         tmrScroll.Interval = _Delay
     End Sub
 
-    Private Sub ScrollText_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
+    Private Sub ScrollText_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         tmrScroll.Enabled = False
         ' Only the budget changes; existing labels stay until scroll is called.
         MaxLines = Me.Height / 15 + 2 '...fix for displaying extra gap under last line when set to autoresize

@@ -3,7 +3,7 @@ Namespace DataGridCheckBoxChangeEvent
 	''' Reports a checkbox cell change: its row, its column and the new value.
 	''' </summary>
 	Public Class BoolValueChangedEventArgs
-		Inherits EventArgs
+		Inherits System.EventArgs
 		
 		Private _column As Integer
 		Private _row As Integer

@@ -1,0 +1,19 @@
+Namespace My
+
+    ''' <summary>
+    ''' The application settings of the program (My.Settings).
+    ''' </summary>
+    <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
+    Partial Friend NotInheritable Class MySettings
+        Inherits Global.System.Configuration.ApplicationSettingsBase
+
+        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings), MySettings)
+
+        Public Shared ReadOnly Property [Default]() As MySettings
+            Get
+                Return defaultInstance
+            End Get
+        End Property
+    End Class
+
+End Namespace
