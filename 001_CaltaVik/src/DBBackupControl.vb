@@ -35,7 +35,7 @@ Public Class DBBackupControl
       Case "Show"
         ' CallForm must be a MainForm or the cast throws. The view is registered before it is
         ' shown.
-        CType(CallForm, MainForm).FormBirth(View)
+        CType(CallForm, MainForm).FormBirth(View, Nothing)
         Me.View.Show()
       Case "Save"
         ' If Save throws, Commit is never reached.

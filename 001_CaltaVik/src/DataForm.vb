@@ -921,7 +921,7 @@ Public Class DataForm
                     End If
 
 
-                Case NavigatorButtons.CancelBTN
+                Case NavigatorButtons.CancelSaveBTN
 
                     RaiseEvent _Cancel()
 
@@ -1049,7 +1049,7 @@ Public Class DataForm
                             MsgBoxStyle.Information, Me.Name)
                     End If
 
-                Case NavigatorButtons.SearchCancelBTN
+                Case NavigatorButtons.CancelSearchBTN
                     FormState = Enums.FormStates.Browse
                     ID = IdBack
                     RaiseEvent _SearchCanceled()
@@ -1077,9 +1077,9 @@ Public Class DataForm
         RaiseEvent _Print(Me, e)
         If Not e.Cancel Then
             Select Case NavigatorButton
-                Case NavigatorButtons.SaveToFileBTN
+                Case NavigatorButtons.PrintToFileBTN
                     RaiseEvent _Printing(Me, e)
-                Case NavigatorButtons.PrintBTN
+                Case NavigatorButtons.PrintToPrinterBTN
                     RaiseEvent _Printing(Me, e)
                 Case NavigatorButtons.PrintViewBTN
                     RaiseEvent _Printing(Me, e)
@@ -1104,7 +1104,7 @@ Public Class DataForm
             Else
                 Dim e1 As InsertEventArg
                 Select Case NavigatorButton
-                    Case NavigatorButtons.NaviCloseBTN
+                    Case NavigatorButtons.InsertBTN
                         LostFocus_BugFix()
                         e1 = New InsertEventArg(False, ParentTableCM.Current, _AvailGrid, False)
 

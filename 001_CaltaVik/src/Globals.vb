@@ -700,7 +700,7 @@ Public Class Globals
         Dim Age As Integer = CInt(DateDiff(DateInterval.Year, DateOfBirth, Today))
         ' For someone born on 29 February, DateSerial rolls over to 1 March in other years, so the
         ' birthday counts from then.
-        Age -= IIf(Today < DateSerial(Year(Today), Month(DateOfBirth), Day(DateOfBirth)), 1, 0)
+        Age -= IIf(Today < DateSerial(Year(Today), Month(DateOfBirth), DateOfBirth.Day), 1, 0)
         Return Age
     End Function
 

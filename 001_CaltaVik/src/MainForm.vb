@@ -470,7 +470,7 @@ Public Class MainForm
         ' This check reads FormState after the first dispatch. If saving leaves the form in
         ' Search, both calls run.
         If _WhichForm.FormState = FormStates.Search Then
-            Me.e.NavigatorButton = CaltaVik.Enums.NavigatorButtons.SeekBTN
+            Me.e.NavigatorButton = CaltaVik.Enums.NavigatorButtons.SearchRunBTN
             Me.e.NavigatorEventType = NavigatorEventTypes.Search
             _WhichForm.NavigatorEvents(Me.e)
         End If

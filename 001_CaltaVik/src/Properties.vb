@@ -20,7 +20,7 @@ Public Class Properties
     End Property
 
     Public Sub Add(ByVal Item As String, ByVal Key As String)
-        Coll.Add(Item, Key)
+        Coll.Add(Key, Item)
     End Sub
 
     Public Sub Remove(ByVal Key As String)

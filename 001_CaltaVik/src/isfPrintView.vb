@@ -392,9 +392,9 @@ Partial Public Class isfPrintView
             End If
         End If
         Select Case e.NavigatorBTN
-            Case Enums.NavigatorButtons.Print_click
+            Case Enums.NavigatorButtons.PrintToPrinterBTN
                 Print()
-            Case Enums.NavigatorButtons.Save_click
+            Case Enums.NavigatorButtons.PrintToFileBTN
                 Export()
         End Select
     End Sub
@@ -532,8 +532,8 @@ Partial Public Class isfPrintView
                     _inv_tsData = Globals.ExecuteReader("SELECT inv_ts FROM istInvoice WHERE inv_UniId=" & _Inv_UniId.ToString, Connection, Nothing, False, Nothing, -1).Rows(0).Item("inv_Ts")
                     ' Writes the fresh timestamp into the caller's row and accepts it. The row
                     ' then holds the stored value without being marked as modified.
-                    NewDataSet.Tables.Item("istInvoice").Select("inv_UniId=" + _Inv_UniId.ToString).Item(0).Item("inv_ts") = _inv_tsData
-                    NewDataSet.Tables.Item("istInvoice").Select("inv_UniId=" + _Inv_UniId.ToString).Item(0).AcceptChanges()
+                    NewDataSet.Tables.Item("istInvoice").Select("inv_UniId=" + _Inv_UniId.ToString)(0).Item("inv_ts") = _inv_tsData
+                    NewDataSet.Tables.Item("istInvoice").Select("inv_UniId=" + _Inv_UniId.ToString)(0).AcceptChanges()
                 End If
             End If
         Catch ex As Exception
@@ -611,8 +611,8 @@ Partial Public Class isfPrintView
             Next
 
             Dim BlankEmailSender As New BlankEmailSenderForm
-            BlankEmailSender.OfficeTechId = MdiParent.OfficeTechId_View
-            BlankEmailSender.UserTechId = MdiParent.User_View.TechId
+            BlankEmailSender.OfficeTechId = CObj(MdiParent).OfficeTechId_View
+            BlankEmailSender.UserTechId = CObj(MdiParent).User_View.TechId
 
             BlankEmailSender.tbTo.Text = tbTo.Text
             BlankEmailSender.tbSubject.Text = EmailSubject
