@@ -13,11 +13,11 @@ Public Class Globals
     Public Shared ConnectionString As String
     Public Shared Version As Version
     Public Shared VersionInReport As String
-    Private Shared MessageTable As BaseDataSet.istMessageDataTable
-    Private Shared PermissionTable As BaseDataSet.istRuleDataTable
+    Private Shared MessageTable As New BaseDataSet.istMessageDataTable
+    Private Shared PermissionTable As New BaseDataSet.istRuleDataTable
     Public Shared MainForm As Object
     Public Shared emailmsg As String
-    Public Shared MessageTableName As String
+    Public Shared MessageTableName As String = "istMessage"
 
     Public Shared NewUpdate As Boolean
 
