@@ -62,22 +62,22 @@ Namespace EventArgs
     Public Class InsertEventArg
         Inherits System.ComponentModel.CancelEventArgs
 
-        Private _dataRowView As Object
+        Private _dataRowView As DataRowView
         Private _availGrid As AvailGrid
         Private _close As Boolean
 
-        Public Sub New(ByVal Cancel As Boolean, ByVal DataRowView As Object, ByVal AvailGrid As AvailGrid, ByVal Close As Boolean)
+        Public Sub New(ByVal Cancel As Boolean, ByVal DataRowView As DataRowView, ByVal AvailGrid As AvailGrid, ByVal Close As Boolean)
             MyBase.New(Cancel)
             _dataRowView = DataRowView
             _availGrid = AvailGrid
             _close = Close
         End Sub
 
-        Public Property DataRowView() As Object
+        Public Property DataRowView() As DataRowView
             Get
                 Return _dataRowView
             End Get
-            Set(ByVal Value As Object)
+            Set(ByVal Value As DataRowView)
                 _dataRowView = Value
             End Set
         End Property
