@@ -13,11 +13,11 @@ Public Class Globals
     Public Shared ConnectionString As String
     Public Shared Version As Version
     Public Shared VersionInReport As String
-    Private Shared MessageTable As BaseDataSet.istMessageDataTable
-    Private Shared PermissionTable As BaseDataSet.istRuleDataTable
+    Private Shared MessageTable As New BaseDataSet.istMessageDataTable
+    Private Shared PermissionTable As New BaseDataSet.istRuleDataTable
     Public Shared MainForm As Object
     Public Shared emailmsg As String
-    Public Shared MessageTableName As String
+    Public Shared MessageTableName As String = "istMessage"
 
     Public Shared NewUpdate As Boolean
 
@@ -700,7 +700,7 @@ Public Class Globals
         Dim Age As Integer = CInt(DateDiff(DateInterval.Year, DateOfBirth, Today))
         ' For someone born on 29 February, DateSerial rolls over to 1 March in other years, so the
         ' birthday counts from then.
-        Age -= IIf(Today < DateSerial(Year(Today), Month(DateOfBirth), Day(DateOfBirth)), 1, 0)
+        Age -= IIf(Today < DateSerial(Year(Today), Month(DateOfBirth), DateOfBirth.Day), 1, 0)
         Return Age
     End Function
 
