@@ -3,6 +3,7 @@ using System.Text;
 using System.Data;
 using System.Data.SqlClient;
 using NavXmlSender.NavXmlException;
+using NavXmlSender.NavXmlConfigHandler;
 
 namespace NavXmlSender
 {
@@ -102,9 +103,12 @@ namespace NavXmlSender
             SetNavXmlURL();
         }
 
+        /// <summary>
+        /// The NavXmlUrl application setting, when given, stands for both URLs.
+        /// </summary>
         private void SetNavXmlURL()
         {
-            NavXmlURL = IsTest ? NAVXML_URL_TEST : NAVXML_URL_PRODUCTION;
+            NavXmlURL = NavXmlUrlSetting.GetUrl(IsTest ? NAVXML_URL_TEST : NAVXML_URL_PRODUCTION);
         }
 
         /// <summary>
