@@ -56,12 +56,14 @@ namespace C1.Win.C1Input
                 }
                 DateTime date = value is DateTime ? (DateTime)value : Convert.ToDateTime(value);
                 bool wasEmpty = _empty;
+                bool sameDate = base.Value == date;
                 _empty = false;
                 ApplyFormat();
                 _settingValue = true;
                 try { base.Value = date; }
                 finally { _settingValue = false; }
-                if (wasEmpty && base.Value == date) OnValueChanged(EventArgs.Empty);
+                // Filling an empty picker with the date it already held is a change as well.
+                if (wasEmpty && sameDate) OnValueChanged(EventArgs.Empty);
             }
         }
 
