@@ -2,9 +2,11 @@
 // context menu, toolbar and dock that MainForm uses. The toolbar is a WinForms ToolStrip with one
 // button per command link; a click raises the command's Click event.
 using System;
+using System.Collections.Generic;
 using System.Collections.ObjectModel;
 using System.ComponentModel;
 using System.Drawing;
+using System.Linq;
 using System.Windows.Forms;
 
 namespace C1.Win.C1Command
@@ -169,12 +171,13 @@ namespace C1.Win.C1Command
     public class C1ToolBar : ToolStrip
     {
         private C1CommandHolder _holder;
+        private readonly Dictionary<C1CommandLink, ToolStripItem[]> _items = new Dictionary<C1CommandLink, ToolStripItem[]>();
 
         public C1ToolBar()
         {
             CommandLinks = new C1CommandLinks(link =>
             {
-                link.Changed += (s, e) => RebuildItems();
+                link.Changed += LinkChanged;
                 RebuildItems();
             });
             GripStyle = ToolStripGripStyle.Hidden;
@@ -205,15 +208,44 @@ namespace C1.Win.C1Command
 
         private void HolderChanged(object sender, EventArgs e) { RebuildItems(); }
 
+        /// <summary>A change of a command's state shows on its button; other changes rebuild the bar.</summary>
+        private void LinkChanged(object sender, EventArgs e)
+        {
+            var link = (C1CommandLink)sender;
+            ToolStripItem[] items;
+            if (link.Command == null || link.Command is C1ContextMenu || !_items.TryGetValue(link, out items)
+                || (items.Length == 2) != link.Delimiter || items[items.Length - 1].Name != link.Command.Name)
+            {
+                RebuildItems();
+                return;
+            }
+            foreach (ToolStripItem item in items) item.Visible = link.Visible;
+            ApplyState(items[items.Length - 1], link);
+        }
+
         private void RebuildItems()
         {
             SuspendLayout();
+            var old = new List<ToolStripItem>(Items.Cast<ToolStripItem>());
             Items.Clear();
+            foreach (ToolStripItem item in old) item.Dispose();
+            _items.Clear();
+            if (_holder != null && _holder.ImageList != null) ImageScalingSize = _holder.ImageList.ImageSize;
             foreach (C1CommandLink link in CommandLinks)
             {
                 if (link.Command == null) continue;
-                if (link.Delimiter) Items.Add(new ToolStripSeparator { Visible = link.Visible });
-                Items.Add(CreateItem(link));
+                ToolStripItem button = CreateItem(link);
+                if (link.Delimiter)
+                {
+                    var separator = new ToolStripSeparator { Visible = link.Visible };
+                    Items.Add(separator);
+                    _items[link] = new[] { separator, button };
+                }
+                else
+                {
+                    _items[link] = new[] { button };
+                }
+                Items.Add(button);
             }
             ResumeLayout();
         }
@@ -221,7 +253,6 @@ namespace C1.Win.C1Command
         private ToolStripItem CreateItem(C1CommandLink link)
         {
             C1Command command = link.Command;
-            Image image = _holder == null ? null : _holder.GetImage(command.ImageIndex);
             ToolStripItem item;
             var menu = command as C1ContextMenu;
             if (menu != null)
@@ -243,16 +274,24 @@ namespace C1.Win.C1Command
                 item.Click += (s, e) => command.Invoke();
             }
             item.Name = command.Name;
+            ApplyState(item, link);
+            return item;
+        }
+
+        private void ApplyState(ToolStripItem item, C1CommandLink link)
+        {
+            C1Command command = link.Command;
+            Image image = _holder == null ? null : _holder.GetImage(command.ImageIndex);
             item.Image = image;
             item.Text = link.Text;
             item.DisplayStyle = image != null ? ToolStripItemDisplayStyle.Image : ToolStripItemDisplayStyle.Text;
             item.ToolTipText = link.ToolTipText;
             item.Enabled = command.Enabled;
             item.Visible = command.Visible;
-            item.AutoSize = false;
+            item.AutoSize = true;
             Size preferred = item.GetPreferredSize(Size.Empty);
+            item.AutoSize = false;
             item.Size = new Size(Math.Max(preferred.Width, MinButtonSize), Math.Max(preferred.Height, MinButtonSize));
-            return item;
         }
     }
 
