@@ -127,11 +127,12 @@ Namespace Enums
     End Enum
 
     ''' <summary>
-    ''' Ticketing (CRS) systems whose files the agent imports.
+    ''' Ticketing (CRS) systems whose files the agent imports, in the order of FlightTicket's
+    ''' SupportedTickets.
     ''' </summary>
     Public Enum SupportedCRS
-        Amadeus
         Galileo
+        Amadeus
     End Enum
 
     ''' <summary>
