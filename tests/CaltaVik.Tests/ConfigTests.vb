@@ -24,4 +24,25 @@ Public Class ConfigTests
         Assert.Throws(Of iAgentConfig.ConfigfileFormatException)(Sub() cfg.FromString("<konfig/>"))
     End Sub
 
+    <Fact>
+    Public Sub DesktopConfigRoundTripsThroughItsNusqlString()
+        Dim cfg As New NuSQLConfig(New NuSQLConfigDS())
+        cfg.SQLHostname = "127.0.0.1"
+        cfg.SQLPort = 14330
+        cfg.SQLDatabase = "caltavik"
+        cfg.SQLLogin = "caltavik"
+        cfg.SQLPassword = "jelszó"
+        cfg.OfficeID = 7
+        cfg.autologin_Login = "admin"
+
+        Dim back As New NuSQLConfig(New NuSQLConfigDS())
+        back.FromString(cfg.ToString())
+        Assert.Equal("127.0.0.1", back.SQLHostname)
+        Assert.Equal(14330, back.SQLPort)
+        Assert.Equal("caltavik", back.SQLDatabase)
+        Assert.Equal("jelszó", back.GetSQLpassword())
+        Assert.Equal(7, back.OfficeID)
+        Assert.Equal("admin", back.autologin_Login)
+    End Sub
+
 End Class
