@@ -535,10 +535,10 @@ namespace ReservationInterface
         {
             
             datarow["resdet_Name"] = resdetnode["Name"].InnerText;
-            // The dot is swapped for a comma, which assumes a culture whose decimal separator is a
-            // comma; for example "12.50" becomes "12,50".
-            datarow["resdet_PriceGross"] = decimal.Parse(resdetnode["Price"].InnerText.Replace(".", ",")); 
-            datarow["resdet_Brokerage"] = decimal.Parse(resdetnode["Brokerage"].InnerText.Replace(".", ","));
+            // The dot is swapped for a comma and read in the DataSet's comma-decimal locale, so
+            // "12.50" is 12.50 whatever the machine's culture.
+            datarow["resdet_PriceGross"] = decimal.Parse(resdetnode["Price"].InnerText.Replace(".", ","), _resdettable.Locale); 
+            datarow["resdet_Brokerage"] = decimal.Parse(resdetnode["Brokerage"].InnerText.Replace(".", ","), _resdettable.Locale);
             if (resdetnode["Person"].InnerText.Length > 0)
             {
                 datarow["resdet_Person"] = resdetnode["Person"].InnerText;
