@@ -32,37 +32,37 @@ ALTER TABLE IF EXISTS istCenter
 
 CREATE TABLE IF NOT EXISTS istCurrency (
     curr_UniId serial PRIMARY KEY,
-    curr_SysActive boolean NOT NULL DEFAULT true,
+    curr_SysActive sqlbit NOT NULL DEFAULT 1,
     curr_Name varchar(10) NOT NULL
 );
 
 CREATE TABLE IF NOT EXISTS istCountry (
     country_UniId serial PRIMARY KEY,
-    country_SysActive boolean NOT NULL DEFAULT true,
+    country_SysActive sqlbit NOT NULL DEFAULT 1,
     country_Code varchar(10) NOT NULL,
     country_Name varchar(100) NOT NULL DEFAULT ''
 );
 
 CREATE TABLE IF NOT EXISTS istTravelAgency (
     trag_UniId serial PRIMARY KEY,
-    trag_SysActive boolean NOT NULL DEFAULT true,
+    trag_SysActive sqlbit NOT NULL DEFAULT 1,
     trag_UID varchar(20) NOT NULL DEFAULT '',
     trag_Name varchar(100) NOT NULL DEFAULT ''
 );
 
 CREATE TABLE IF NOT EXISTS istClient (
     client_TechId serial PRIMARY KEY,
-    client_SysActive boolean NOT NULL DEFAULT true,
+    client_SysActive sqlbit NOT NULL DEFAULT 1,
     client_trag_UniId integer NOT NULL DEFAULT 0,
-    client_Organizer boolean NOT NULL DEFAULT false,
-    client_Reseller boolean NOT NULL DEFAULT false,
+    client_Organizer sqlbit NOT NULL DEFAULT 0,
+    client_Reseller sqlbit NOT NULL DEFAULT 0,
     client_Name varchar(100) NOT NULL DEFAULT ''
 );
 
 CREATE TABLE IF NOT EXISTS istProgram (
     prog_UniId serial PRIMARY KEY,
-    prog_SysActive boolean NOT NULL DEFAULT true,
-    prog_Active boolean NOT NULL DEFAULT true,
+    prog_SysActive sqlbit NOT NULL DEFAULT 1,
+    prog_Active sqlbit NOT NULL DEFAULT 1,
     prog_catalog_UniId integer NOT NULL DEFAULT 0,
     prog_country_UniId integer NOT NULL DEFAULT 0,
     prog_Name varchar(100) NOT NULL,
@@ -71,8 +71,8 @@ CREATE TABLE IF NOT EXISTS istProgram (
 
 CREATE TABLE IF NOT EXISTS istPositionNumberOption (
     posnumop_UniId integer PRIMARY KEY,
-    posnumop_SysActive boolean NOT NULL DEFAULT true,
-    posnumop_Value boolean NOT NULL DEFAULT true,
+    posnumop_SysActive sqlbit NOT NULL DEFAULT 1,
+    posnumop_Value sqlbit NOT NULL DEFAULT 1,
     posnumop_Number integer NOT NULL DEFAULT 0,
     posnumop_Name varchar(50) NOT NULL DEFAULT ''
 );
@@ -80,24 +80,24 @@ CREATE TABLE IF NOT EXISTS istPositionNumberOption (
 CREATE TABLE IF NOT EXISTS istVAT (
     vat_TechId serial PRIMARY KEY,
     vat_UniId integer NOT NULL DEFAULT 0,
-    vat_SysActive boolean NOT NULL DEFAULT true,
+    vat_SysActive sqlbit NOT NULL DEFAULT 1,
     vat_Multiply numeric(6,4) NOT NULL DEFAULT 0,
     vat_DateFrom timestamp NULL
 );
 
 CREATE TABLE IF NOT EXISTS istPretence (
     pretence_TechId serial PRIMARY KEY,
-    pretence_SysActive boolean NOT NULL DEFAULT true,
-    pretence_Package boolean NOT NULL DEFAULT false,
+    pretence_SysActive sqlbit NOT NULL DEFAULT 1,
+    pretence_Package sqlbit NOT NULL DEFAULT 0,
     pretence_Name varchar(100) NOT NULL DEFAULT ''
 );
 
 CREATE TABLE IF NOT EXISTS istRealizeService (
     realserv_TechId serial PRIMARY KEY,
-    realserv_SysActive boolean NOT NULL DEFAULT true,
-    realserv_Active boolean NOT NULL DEFAULT true,
-    realserv_Service boolean NOT NULL DEFAULT true,
-    realserv_Margin boolean NOT NULL DEFAULT false,
+    realserv_SysActive sqlbit NOT NULL DEFAULT 1,
+    realserv_Active sqlbit NOT NULL DEFAULT 1,
+    realserv_Service sqlbit NOT NULL DEFAULT 1,
+    realserv_Margin sqlbit NOT NULL DEFAULT 0,
     realserv_ServiceTypeCode varchar(10) NOT NULL DEFAULT '',
     realserv_pretence_TechId integer NOT NULL DEFAULT 0,
     realserv_vat_TechId integer NOT NULL DEFAULT 0,
@@ -106,10 +106,10 @@ CREATE TABLE IF NOT EXISTS istRealizeService (
 
 CREATE TABLE IF NOT EXISTS istCashRegister (
     cashreg_UniId serial PRIMARY KEY,
-    cashreg_SysActive boolean NOT NULL DEFAULT true,
+    cashreg_SysActive sqlbit NOT NULL DEFAULT 1,
     cashreg_curr_UniId integer NOT NULL,
-    cashreg_Web boolean NOT NULL DEFAULT false,
-    cashreg_InOut boolean NOT NULL DEFAULT true,
+    cashreg_Web sqlbit NOT NULL DEFAULT 0,
+    cashreg_InOut sqlbit NOT NULL DEFAULT 1,
     cashreg_Name varchar(100) NOT NULL DEFAULT ''
 );
 
@@ -117,10 +117,11 @@ CREATE TABLE IF NOT EXISTS istCashRegister (
 DO $$
 BEGIN
     IF NOT EXISTS (SELECT 1 FROM pg_proc WHERE proname = 'getvattechid') THEN
-        CREATE FUNCTION GetVatTechId(vat_techid_in integer, fulfilmentdate timestamp) RETURNS integer
+        CREATE SCHEMA IF NOT EXISTS dbo;
+        CREATE FUNCTION dbo.GetVatTechId(vat_techid_in integer, fulfilmentdate timestamp) RETURNS integer
         LANGUAGE sql STABLE AS $f$
             SELECT COALESCE((SELECT v.vat_TechId FROM istVAT v
-                             WHERE v.vat_SysActive AND v.vat_UniId = (SELECT o.vat_UniId FROM istVAT o WHERE o.vat_TechId = vat_techid_in)
+                             WHERE v.vat_SysActive = 1 AND v.vat_UniId = (SELECT o.vat_UniId FROM istVAT o WHERE o.vat_TechId = vat_techid_in)
                                AND (v.vat_DateFrom IS NULL OR v.vat_DateFrom <= fulfilmentdate)
                              ORDER BY v.vat_DateFrom DESC NULLS LAST, v.vat_TechId DESC LIMIT 1), vat_techid_in)
         $f$;
@@ -130,7 +131,7 @@ END $$;
 CREATE TABLE IF NOT EXISTS istReservation (
     res_UniId serial PRIMARY KEY,
     res_TechId integer NOT NULL DEFAULT 0,
-    res_SysActive boolean NOT NULL DEFAULT true,
+    res_SysActive sqlbit NOT NULL DEFAULT 1,
     res_client_TechId_TourOperator integer NOT NULL DEFAULT 0,
     res_client_TechId_Sales integer NOT NULL DEFAULT 0,
     res_user_TechId integer NOT NULL DEFAULT 0,
@@ -158,11 +159,11 @@ CREATE TABLE IF NOT EXISTS istReservation (
     res_Margin numeric(12,2) NOT NULL DEFAULT 0,
     res_Brokerage numeric(12,2) NOT NULL DEFAULT 0,
     res_Discount numeric(12,2) NOT NULL DEFAULT 0,
-    res_ContractPrinted boolean NOT NULL DEFAULT false,
-    res_VoucherPrinted boolean NOT NULL DEFAULT false,
-    res_OrderFormPrinted boolean NOT NULL DEFAULT false,
-    res_TravCondPrinted boolean NOT NULL DEFAULT false,
-    res_TravelTicketPrinted boolean NOT NULL DEFAULT false,
+    res_ContractPrinted sqlbit NOT NULL DEFAULT 0,
+    res_VoucherPrinted sqlbit NOT NULL DEFAULT 0,
+    res_OrderFormPrinted sqlbit NOT NULL DEFAULT 0,
+    res_TravCondPrinted sqlbit NOT NULL DEFAULT 0,
+    res_TravelTicketPrinted sqlbit NOT NULL DEFAULT 0,
     res_ClientName varchar(50) NOT NULL DEFAULT '',
     res_ClientPostCode varchar(8) NOT NULL DEFAULT '',
     res_ClientCity varchar(50) NOT NULL DEFAULT '',
@@ -173,17 +174,17 @@ CREATE TABLE IF NOT EXISTS istReservation (
     res_ClientFax varchar(100) NOT NULL DEFAULT '',
     res_ClientMail varchar(100) NOT NULL DEFAULT '',
     res_Program varchar(100) NOT NULL DEFAULT '',
-    res_ConfirmationPrinted boolean NOT NULL DEFAULT false,
+    res_ConfirmationPrinted sqlbit NOT NULL DEFAULT 0,
     res_SubNumber varchar(50) NOT NULL DEFAULT '01',
     res_admin_TechId integer NOT NULL DEFAULT 0,
     res_orgstatus_UniId integer NOT NULL DEFAULT 0,
-    res_Several boolean NOT NULL DEFAULT false,
+    res_Several sqlbit NOT NULL DEFAULT 0,
     res_Accomodation varchar(50) NOT NULL DEFAULT '',
-    res_ResellerAgent boolean NOT NULL DEFAULT false,
-    res_ResellerConsignee boolean NOT NULL DEFAULT false,
+    res_ResellerAgent sqlbit NOT NULL DEFAULT 0,
+    res_ResellerConsignee sqlbit NOT NULL DEFAULT 0,
     res_media_UniId integer NOT NULL DEFAULT 0,
-    res_StornoInsurance boolean NOT NULL DEFAULT false,
-    res_OnlyTransport boolean NOT NULL DEFAULT false,
+    res_StornoInsurance sqlbit NOT NULL DEFAULT 0,
+    res_OnlyTransport sqlbit NOT NULL DEFAULT 0,
     res_StornoDate timestamp NULL,
     res_ta_UniId integer NOT NULL DEFAULT 0,
     res_ClientEInvoiceMail varchar(100) NOT NULL DEFAULT '',
@@ -213,7 +214,7 @@ CREATE INDEX IF NOT EXISTS istReservation_web ON istReservation (res_WebReservat
 
 CREATE TABLE IF NOT EXISTS istReservationDetail (
     resdet_UniId serial PRIMARY KEY,
-    resdet_SysActive boolean NOT NULL DEFAULT true,
+    resdet_SysActive sqlbit NOT NULL DEFAULT 1,
     resdet_res_TechId integer NOT NULL DEFAULT 0,
     resdet_Name varchar(100) NOT NULL DEFAULT '',
     resdet_PriceGross numeric(12,2) NOT NULL DEFAULT 0,
@@ -226,8 +227,8 @@ CREATE TABLE IF NOT EXISTS istReservationDetail (
     resdet_DateTo timestamp NULL,
     resdet_realizeservice_TechId integer NOT NULL DEFAULT 0,
     resdet_client_TechId integer NOT NULL DEFAULT 0,
-    resdet_Invoiceable boolean NOT NULL DEFAULT true,
-    resdet_Insured boolean NOT NULL DEFAULT false,
+    resdet_Invoiceable sqlbit NOT NULL DEFAULT 1,
+    resdet_Insured sqlbit NOT NULL DEFAULT 0,
     resdet_Margin numeric(12,2) NOT NULL DEFAULT 0,
     resdet_resturn_UniId integer NOT NULL DEFAULT 0,
     resdet_PriceSum numeric(12,2) NOT NULL DEFAULT 0,
@@ -236,12 +237,12 @@ CREATE TABLE IF NOT EXISTS istReservationDetail (
 
 CREATE TABLE IF NOT EXISTS istReservationPassenger (
     respass_UniId serial PRIMARY KEY,
-    respass_SysActive boolean NOT NULL DEFAULT true,
+    respass_SysActive sqlbit NOT NULL DEFAULT 1,
     respass_pass_TechId integer NOT NULL DEFAULT 0,
     respass_res_TechId integer NOT NULL DEFAULT 0,
     respass_Name varchar(100) NOT NULL DEFAULT '',
     respass_DateOfBirth timestamp NULL,
-    respass_Main boolean NOT NULL DEFAULT false,
+    respass_Main sqlbit NOT NULL DEFAULT 0,
     respass_WebId varchar(50) NOT NULL DEFAULT ''
 );
 
@@ -251,13 +252,13 @@ CREATE TABLE IF NOT EXISTS istReservationTurn (
     resturn_Name varchar(50) NOT NULL DEFAULT '',
     resturn_DateFrom timestamp NULL,
     resturn_DateTo timestamp NULL,
-    resturn_SysActive boolean NOT NULL DEFAULT true,
+    resturn_SysActive sqlbit NOT NULL DEFAULT 1,
     resturn_HeadCount integer NOT NULL DEFAULT 0
 );
 
 CREATE TABLE IF NOT EXISTS istReservationPassengerTurn (
     respassturn_UniId serial PRIMARY KEY,
-    respassturn_SysActive boolean NOT NULL DEFAULT true,
+    respassturn_SysActive sqlbit NOT NULL DEFAULT 1,
     respassturn_res_TechId integer NOT NULL DEFAULT 0,
     respassturn_respass_UniId integer NOT NULL DEFAULT 0,
     respassturn_resturn_UniId integer NOT NULL DEFAULT 0,
@@ -269,7 +270,7 @@ CREATE TABLE IF NOT EXISTS istReservationPassengerTurn (
 
 CREATE TABLE IF NOT EXISTS istCashReceipt (
     cashrec_UniId serial PRIMARY KEY,
-    cashrec_SysActive boolean NOT NULL DEFAULT true,
+    cashrec_SysActive sqlbit NOT NULL DEFAULT 1,
     cashrec_Number varchar(20) NOT NULL DEFAULT '',
     cashrec_cashreg_UniId integer NOT NULL DEFAULT 0,
     cashrec_office_TechId integer NOT NULL DEFAULT 0,
@@ -281,7 +282,7 @@ CREATE TABLE IF NOT EXISTS istCashReceipt (
     cashrec_BankReceiptNumber varchar(50) NOT NULL DEFAULT '',
     cashrec_BankReceiptDate timestamp NULL,
     cashrec_WebCashReceiptId varchar(50) NOT NULL DEFAULT '',
-    cashrec_WebDelivered boolean NOT NULL DEFAULT false,
+    cashrec_WebDelivered sqlbit NOT NULL DEFAULT 0,
     cashrec_Date timestamp NOT NULL DEFAULT now()
 );
 
@@ -484,8 +485,8 @@ CREATE OR REPLACE FUNCTION mwReservationDetailSP_Insert(
     resdet_DateTo timestamp,
     resdet_realizeservice_TechId integer,
     resdet_client_TechId integer,
-    resdet_Invoiceable boolean,
-    resdet_Insured boolean,
+    resdet_Invoiceable smallint,
+    resdet_Insured smallint,
     resdet_Margin numeric(12,2),
     resdet_resturn_UniId integer,
     resdet_PriceSum numeric(12,2),
@@ -506,8 +507,8 @@ BEGIN
             resdet_DateTo,
             COALESCE(resdet_realizeservice_TechId, 0),
             COALESCE(resdet_client_TechId, 0),
-            COALESCE(resdet_Invoiceable, true),
-            COALESCE(resdet_Insured, false),
+            COALESCE(resdet_Invoiceable, 1),
+            COALESCE(resdet_Insured, 0),
             COALESCE(resdet_Margin, 0),
             COALESCE(resdet_resturn_UniId, 0),
             COALESCE(resdet_PriceSum, 0),
@@ -521,7 +522,7 @@ CREATE OR REPLACE FUNCTION istReservationDetailSP_Delete(
 #variable_conflict use_variable
 DECLARE n integer;
 BEGIN
-    UPDATE istReservationDetail AS t SET resdet_SysActive = false WHERE t.resdet_UniId = Original_resdet_UniId;
+    UPDATE istReservationDetail AS t SET resdet_SysActive = 0 WHERE t.resdet_UniId = Original_resdet_UniId;
     GET DIAGNOSTICS n = ROW_COUNT;
     RETURN n;
 END $$;
@@ -531,7 +532,7 @@ CREATE OR REPLACE FUNCTION mwReservationPassengerSP_Insert(
     respass_res_TechId integer,
     respass_Name varchar(100),
     respass_DateOfBirth timestamp,
-    respass_Main boolean,
+    respass_Main smallint,
     respass_WebId varchar(50)) RETURNS SETOF istReservationPassenger LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
 DECLARE new_id integer;
@@ -541,7 +542,7 @@ BEGIN
             COALESCE(respass_res_TechId, 0),
             COALESCE(respass_Name, ''),
             respass_DateOfBirth,
-            COALESCE(respass_Main, false),
+            COALESCE(respass_Main, 0),
             COALESCE(respass_WebId, ''))
     RETURNING istReservationPassenger.respass_UniId INTO new_id;
     RETURN QUERY SELECT * FROM istReservationPassenger t WHERE t.respass_UniId = new_id;
@@ -553,7 +554,7 @@ CREATE OR REPLACE FUNCTION mwReservationPassengerSP_Update(
     respass_res_TechId integer,
     respass_Name varchar(100),
     respass_DateOfBirth timestamp,
-    respass_Main boolean,
+    respass_Main smallint,
     respass_WebId varchar(50)) RETURNS SETOF istReservationPassenger LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
 BEGIN
@@ -562,7 +563,7 @@ BEGIN
         respass_res_TechId = COALESCE(respass_res_TechId, 0),
         respass_Name = COALESCE(respass_Name, ''),
         respass_DateOfBirth = respass_DateOfBirth,
-        respass_Main = COALESCE(respass_Main, false),
+        respass_Main = COALESCE(respass_Main, 0),
         respass_WebId = COALESCE(respass_WebId, '')
     WHERE t.respass_UniId = Original_respass_UniId;
     RETURN QUERY SELECT * FROM istReservationPassenger t WHERE t.respass_UniId = Original_respass_UniId;
@@ -573,7 +574,7 @@ CREATE OR REPLACE FUNCTION istReservationPassengerSP_Delete(
 #variable_conflict use_variable
 DECLARE n integer;
 BEGIN
-    UPDATE istReservationPassenger AS t SET respass_SysActive = false WHERE t.respass_UniId = Original_respass_UniId;
+    UPDATE istReservationPassenger AS t SET respass_SysActive = 0 WHERE t.respass_UniId = Original_respass_UniId;
     GET DIAGNOSTICS n = ROW_COUNT;
     RETURN n;
 END $$;
@@ -583,7 +584,7 @@ CREATE OR REPLACE FUNCTION istReservationTurnSP_Insert(
     resturn_Name varchar(50),
     resturn_DateFrom timestamp,
     resturn_DateTo timestamp,
-    resturn_SysActive boolean,
+    resturn_SysActive smallint,
     resturn_HeadCount integer) RETURNS SETOF istReservationTurn LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
 DECLARE new_id integer;
@@ -593,7 +594,7 @@ BEGIN
             COALESCE(resturn_Name, ''),
             resturn_DateFrom,
             resturn_DateTo,
-            COALESCE(resturn_SysActive, true),
+            COALESCE(resturn_SysActive, 1),
             COALESCE(resturn_HeadCount, 0))
     RETURNING istReservationTurn.resturn_UniId INTO new_id;
     RETURN QUERY SELECT * FROM istReservationTurn t WHERE t.resturn_UniId = new_id;
@@ -604,13 +605,13 @@ CREATE OR REPLACE FUNCTION istReservationTurnSP_Delete(
 #variable_conflict use_variable
 DECLARE n integer;
 BEGIN
-    UPDATE istReservationTurn AS t SET resturn_SysActive = false WHERE t.resturn_UniId = Original_resturn_UniId;
+    UPDATE istReservationTurn AS t SET resturn_SysActive = 0 WHERE t.resturn_UniId = Original_resturn_UniId;
     GET DIAGNOSTICS n = ROW_COUNT;
     RETURN n;
 END $$;
 
 CREATE OR REPLACE FUNCTION istReservationPassengerTurnSP_Insert(
-    respassturn_SysActive boolean,
+    respassturn_SysActive smallint,
     respassturn_res_TechId integer,
     respassturn_respass_UniId integer,
     respassturn_resturn_UniId integer,
@@ -622,7 +623,7 @@ CREATE OR REPLACE FUNCTION istReservationPassengerTurnSP_Insert(
 DECLARE new_id integer;
 BEGIN
     INSERT INTO istReservationPassengerTurn (respassturn_SysActive, respassturn_res_TechId, respassturn_respass_UniId, respassturn_resturn_UniId, respassturn_accom_UniId, respassturn_roomtype_UniId, respassturn_supply_UniId, respassturn_transtype_UniId)
-    VALUES (COALESCE(respassturn_SysActive, true),
+    VALUES (COALESCE(respassturn_SysActive, 1),
             COALESCE(respassturn_res_TechId, 0),
             COALESCE(respassturn_respass_UniId, 0),
             COALESCE(respassturn_resturn_UniId, 0),
@@ -639,7 +640,7 @@ CREATE OR REPLACE FUNCTION istReservationPassengerTurnSP_Delete(
 #variable_conflict use_variable
 DECLARE n integer;
 BEGIN
-    UPDATE istReservationPassengerTurn AS t SET respassturn_SysActive = false WHERE t.respassturn_UniId = Original_respassturn_UniId;
+    UPDATE istReservationPassengerTurn AS t SET respassturn_SysActive = 0 WHERE t.respassturn_UniId = Original_respassturn_UniId;
     GET DIAGNOSTICS n = ROW_COUNT;
     RETURN n;
 END $$;
@@ -654,12 +655,12 @@ CREATE OR REPLACE FUNCTION mwProgramSP_Insert(
 DECLARE id integer;
 BEGIN
     SELECT p.prog_UniId INTO id FROM istProgram p
-    WHERE p.prog_SysActive AND p.prog_Name = prog_Name AND (COALESCE(prog_Code, '') = '' OR p.prog_Code = prog_Code)
+    WHERE p.prog_SysActive = 1 AND p.prog_Name = prog_Name AND (COALESCE(prog_Code, '') = '' OR p.prog_Code = prog_Code)
     ORDER BY p.prog_UniId LIMIT 1;
     IF id IS NULL THEN
         INSERT INTO istProgram (prog_Name, prog_Code, prog_country_UniId)
         VALUES (prog_Name, COALESCE(prog_Code, ''),
-                COALESCE((SELECT c.country_UniId FROM istCountry c WHERE c.country_SysActive AND c.country_Code = upper(country_Code) LIMIT 1), 0))
+                COALESCE((SELECT c.country_UniId FROM istCountry c WHERE c.country_SysActive = 1 AND c.country_Code = upper(country_Code) LIMIT 1), 0))
         RETURNING istProgram.prog_UniId INTO id;
         UPDATE istProgram AS t SET prog_Code = 'P' || t.prog_UniId WHERE t.prog_UniId = id AND t.prog_Code = '';
     END IF;
@@ -681,7 +682,7 @@ CREATE OR REPLACE FUNCTION mwCashreceiptSP_Insert(
 #variable_conflict use_variable
 DECLARE new_id integer;
 BEGIN
-    IF NOT EXISTS (SELECT 1 FROM istReservation r WHERE r.res_SysActive AND r.res_TechId = cashrec_res_TechId) THEN
+    IF NOT EXISTS (SELECT 1 FROM istReservation r WHERE r.res_SysActive = 1 AND r.res_TechId = cashrec_res_TechId) THEN
         RAISE EXCEPTION 'A befizetés foglalása nem található: Web_CashReceipt_ID %', cashrec_WebCashReceiptId;
     END IF;
     INSERT INTO istCashReceipt (cashrec_cashreg_UniId, cashrec_office_TechId, cashrec_user_TechId, cashrec_res_TechId, cashrec_Name, cashrec_curr_UniId, cashrec_PriceSum, cashrec_BankReceiptNumber, cashrec_BankReceiptDate, cashrec_WebCashReceiptId)
