@@ -3,7 +3,8 @@
 -- with the look-up tables their SQL reads. Loaded after the base schema; tables the base schema or
 -- another part already creates are only created here when missing.
 -- A procedure is a function of the same name whose parameters are the procedure's without "@"; an
--- insert or update returns the written row, so that the data adapter reads back its keys.
+-- insert or update returns the written row, so that the data adapter reads back its keys; a delete
+-- (which only clears the row's SysActive) returns the number of rows it cleared.
 
 -- event types of ReservationInterfaceEventType
 CREATE TABLE IF NOT EXISTS istEventType (
@@ -518,13 +519,13 @@ BEGIN
 END $$;
 
 CREATE OR REPLACE FUNCTION istReservationDetailSP_Delete(
-    Original_resdet_UniId integer) RETURNS integer LANGUAGE plpgsql AS $$
+    Original_resdet_UniId integer) RETURNS TABLE (RowsAffected integer) LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
 DECLARE n integer;
 BEGIN
     UPDATE istReservationDetail AS t SET resdet_SysActive = 0 WHERE t.resdet_UniId = Original_resdet_UniId;
     GET DIAGNOSTICS n = ROW_COUNT;
-    RETURN n;
+    RETURN QUERY SELECT n;
 END $$;
 
 CREATE OR REPLACE FUNCTION mwReservationPassengerSP_Insert(
@@ -570,13 +571,13 @@ BEGIN
 END $$;
 
 CREATE OR REPLACE FUNCTION istReservationPassengerSP_Delete(
-    Original_respass_UniId integer) RETURNS integer LANGUAGE plpgsql AS $$
+    Original_respass_UniId integer) RETURNS TABLE (RowsAffected integer) LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
 DECLARE n integer;
 BEGIN
     UPDATE istReservationPassenger AS t SET respass_SysActive = 0 WHERE t.respass_UniId = Original_respass_UniId;
     GET DIAGNOSTICS n = ROW_COUNT;
-    RETURN n;
+    RETURN QUERY SELECT n;
 END $$;
 
 CREATE OR REPLACE FUNCTION istReservationTurnSP_Insert(
@@ -601,13 +602,13 @@ BEGIN
 END $$;
 
 CREATE OR REPLACE FUNCTION istReservationTurnSP_Delete(
-    Original_resturn_UniId integer) RETURNS integer LANGUAGE plpgsql AS $$
+    Original_resturn_UniId integer) RETURNS TABLE (RowsAffected integer) LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
 DECLARE n integer;
 BEGIN
     UPDATE istReservationTurn AS t SET resturn_SysActive = 0 WHERE t.resturn_UniId = Original_resturn_UniId;
     GET DIAGNOSTICS n = ROW_COUNT;
-    RETURN n;
+    RETURN QUERY SELECT n;
 END $$;
 
 CREATE OR REPLACE FUNCTION istReservationPassengerTurnSP_Insert(
@@ -636,21 +637,22 @@ BEGIN
 END $$;
 
 CREATE OR REPLACE FUNCTION istReservationPassengerTurnSP_Delete(
-    Original_respassturn_UniId integer) RETURNS integer LANGUAGE plpgsql AS $$
+    Original_respassturn_UniId integer) RETURNS TABLE (RowsAffected integer) LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
 DECLARE n integer;
 BEGIN
     UPDATE istReservationPassengerTurn AS t SET respassturn_SysActive = 0 WHERE t.respassturn_UniId = Original_respassturn_UniId;
     GET DIAGNOSTICS n = ROW_COUNT;
-    RETURN n;
+    RETURN QUERY SELECT n;
 END $$;
 
 -- the active program of that name (and code, when one is given), or a new one; a program without a
--- code gets "P" and its id, since the position number is built from the program code
+-- code gets "P" and its id, since the position number is built from the program code; the id comes
+-- back as a one-row result, as ExecuteScalar reads it
 CREATE OR REPLACE FUNCTION mwProgramSP_Insert(
     prog_Name varchar(100),
     prog_Code varchar(20),
-    country_Code varchar(10)) RETURNS integer LANGUAGE plpgsql AS $$
+    country_Code varchar(10)) RETURNS TABLE (prog_UniId integer) LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
 DECLARE id integer;
 BEGIN
@@ -664,7 +666,7 @@ BEGIN
         RETURNING istProgram.prog_UniId INTO id;
         UPDATE istProgram AS t SET prog_Code = 'P' || t.prog_UniId WHERE t.prog_UniId = id AND t.prog_Code = '';
     END IF;
-    RETURN id;
+    RETURN QUERY SELECT id;
 END $$;
 
 -- a web cash receipt belongs to an existing reservation; its number runs per cash register
