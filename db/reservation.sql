@@ -6,6 +6,8 @@
 -- insert or update returns the written row, so that the data adapter reads back its keys; a delete
 -- (which only clears the row's SysActive) returns the number of rows it cleared.
 
+SET search_path = dbo, public;
+
 -- event types of ReservationInterfaceEventType
 CREATE TABLE IF NOT EXISTS istEventType (
     eventtype_UniId integer PRIMARY KEY,
