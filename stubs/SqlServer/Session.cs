@@ -498,13 +498,17 @@ class Session
                     co.BaseColumn = Program.Declared(decl.name) ?? decl.name;
                     co.IsKey = decl.key;
                     if (decl.ident) co.Flags |= 0x10;
-                    // Mono reads a not-null column as fixed length: every column stays nullable
+                    // a NOT NULL column goes as SQL Server sends it: not nullable, a fixed-length type where there is one
+                    // (Mono reads such a column as fixed length), unless an outer join gave it NULLs
+                    if (decl.notNull && rows.All(r => r[i] is not DBNull)) co.Flags &= ~0x01;
                 }
             }
             string lower = name.ToLowerInvariant();
             if (name == "?column?" || (!fromTable && calls.Contains(lower) && !aliases.Contains(lower))) co.Name = "";
-            else co.Name = (queryNames.TryGetValue(lower, out var qn) && qn != lower ? qn : null) ?? Program.Declared(lower) ?? name;
+            else if (aliases.Contains(lower)) co.Name = queryNames[lower];       // an alias comes back as written
+            else co.Name = Program.Declared(lower) ?? (queryNames.TryGetValue(lower, out var qn) ? qn : name);
             co.Type = MapType(clr, fromTable ? decl.type : null, rows, i);
+            if ((co.Flags & 0x01) == 0) co.Type = co.Type.Fixed();
             result.Add(co);
         }
         return result;

@@ -117,12 +117,24 @@ class TdsType
     public static TdsType VarBinary(int len) => new() { Type = 0xA5, MaxLen = len > 8000 ? 0xFFFF : Math.Max(len, 1) };
     public static readonly TdsType Guid = new() { Type = 0x24, MaxLen = 16 };
 
+    /// <summary>The fixed-length type of a not-null column (INT4, BIT, DATETIME, FLT8 ...), else this type.</summary>
+    public TdsType Fixed() => Type switch
+    {
+        0x26 => new TdsType { Type = MaxLen switch { 1 => 0x30, 2 => 0x34, 4 => 0x38, _ => 0x7F }, MaxLen = MaxLen },
+        0x68 => new TdsType { Type = 0x32, MaxLen = 1 },
+        0x6D => new TdsType { Type = (byte)(MaxLen == 4 ? 0x3B : 0x3E), MaxLen = MaxLen },
+        0x6F => new TdsType { Type = 0x3D, MaxLen = 8 },
+        _ => this
+    };
+    static bool IsFixed(byte t) => t is 0x30 or 0x32 or 0x34 or 0x38 or 0x7F or 0x3B or 0x3E or 0x3D;
+
     public bool IsPlp => MaxLen == 0xFFFF && (Type == 0xE7 || Type == 0xA7 || Type == 0xA5 || Type == 0xEF || Type == 0xAF || Type == 0xAD);
     public bool IsChar => Type is 0xE7 or 0xA7 or 0xEF or 0xAF or 0x63 or 0x23;
 
     public void WriteTypeInfo(TokenWriter w)
     {
         w.B(Type);
+        if (IsFixed(Type)) return;
         switch (Type)
         {
             case 0x26: case 0x68: case 0x6D: case 0x6F: case 0x24: case 0x6E:
@@ -140,6 +152,14 @@ class TdsType
     public void WriteValue(TokenWriter w, object v)
     {
         bool isNull = v == null || v is DBNull;
+        if (IsFixed(Type))
+        {
+            // the nullable type's value without its length byte
+            var t = new TokenWriter();
+            new TdsType { Type = Type switch { 0x32 => (byte)0x68, 0x3B or 0x3E => (byte)0x6D, 0x3D => (byte)0x6F, _ => (byte)0x26 }, MaxLen = MaxLen }.WriteValue(t, v);
+            w.Bytes(t.ToArray().AsSpan(1).ToArray());
+            return;
+        }
         switch (Type)
         {
             case 0x26:
