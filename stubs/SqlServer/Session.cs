@@ -466,6 +466,9 @@ class Session
         return ti;
     }
 
+    static readonly HashSet<string> PgTypeNames = new() { "int2", "int4", "int8", "numeric", "varchar", "text", "bpchar", "bool", "float4", "float8",
+        "bytea", "uuid", "date", "timestamp", "timestamptz", "interval", "sqlbit" };
+
     List<ColumnOut> Describe(List<(string name, Type clr, string pgType, uint table, int attnum)> cols, List<object[]> rows, List<Token> query)
     {
         var queryNames = new Dictionary<string, string>();
@@ -504,7 +507,8 @@ class Session
                 }
             }
             string lower = name.ToLowerInvariant();
-            if (name == "?column?" || (!fromTable && calls.Contains(lower) && !aliases.Contains(lower))) co.Name = "";
+            if (name == "?column?" || (!fromTable && calls.Contains(lower) && !aliases.Contains(lower))
+                || (!fromTable && PgTypeNames.Contains(lower) && !queryNames.ContainsKey(lower))) co.Name = "";   // an expression has no name
             else if (aliases.Contains(lower)) co.Name = queryNames[lower];       // an alias comes back as written
             else co.Name = Program.Declared(lower) ?? (queryNames.TryGetValue(lower, out var qn) ? qn : name);
             co.Type = MapType(clr, fromTable ? decl.type : null, rows, i);

@@ -62,6 +62,13 @@ static class TSql
                 while (i < s.Length && (char.IsLetterOrDigit(s[i]) || s[i] == '_' || s[i] == '@' || s[i] == '#' || s[i] == '$')) i++;
                 r.Add(new(Tk.Word, s[st..i]));
             }
+            else if (c == '0' && i + 1 < s.Length && (s[i + 1] == 'x' || s[i + 1] == 'X'))
+            {
+                // binary literal 0x0AFF -> '\x0AFF'::bytea
+                i += 2;
+                while (i < s.Length && Uri.IsHexDigit(s[i])) i++;
+                r.Add(new(Tk.Str, "'\\x" + s[(st + 2)..i] + "'::bytea"));
+            }
             else if (char.IsDigit(c) || (c == '.' && i + 1 < s.Length && char.IsDigit(s[i + 1])))
             {
                 while (i < s.Length && (char.IsDigit(s[i]) || s[i] == '.')) i++;
