@@ -58,6 +58,7 @@ class Session
     NpgsqlConnection _pg;
     int _packetSize = 4096;
     bool _inTx, _fmtOnly, _noCount, _browse;
+    string _user, _password;
     long _txDesc, _nextDesc = 1;
     static readonly bool Trace = Environment.GetEnvironmentVariable("SQLSERVER_STANDIN_TRACE") == "1";
     static readonly HashSet<string> ScriptedDbs = new();
@@ -133,6 +134,7 @@ class Session
         }
         string user = Field(40), pass = Field(44, true), db = Field(68);
         if (string.IsNullOrEmpty(db)) db = user;
+        _user = user; _password = pass;
         try
         {
             var cs = new NpgsqlConnectionStringBuilder
@@ -328,6 +330,17 @@ class Session
             case "PRINT":
                 w.Done(doneTok, 0x01, 0, 0);
                 return;
+            case "BACKUP":
+                {
+                    var ts = st.Tokens.Where(t => t.Kind is not (Tk.Ws or Tk.Comment)).ToList();
+                    int d = ts.FindIndex(t => t.Is("DATABASE")), disk = ts.FindIndex(t => t.Is("DISK"));
+                    if (d < 0 || disk < 0 || disk + 2 >= ts.Count) throw new SqlError(155, "Only BACKUP DATABASE name TO DISK = 'file' is served by the stand-in.");
+                    string path;
+                    using (var c = Command("SELECT " + ts[disk + 2].Text + "::text", ps)) path = Convert.ToString(c.ExecuteScalar());
+                    ServerFiles.Backup(ts[d + 1].Text.Trim('"'), path, _user, _password);
+                    w.Done(doneTok, 0x01, 0, 0);
+                    return;
+                }
             case "DECLARE":
                 throw new SqlError(50000, "T-SQL variables are not served by the stand-in");
         }
@@ -675,6 +688,16 @@ class Session
     {
         try
         {
+            string last = name.Split('.')[^1].Trim('[', ']');
+            if (ServerFiles.Serves(last))
+            {
+                var (cols, rows) = ServerFiles.Run(last, ps.Select(p => p.Value).ToList());
+                WriteResult(w, cols, rows);
+                w.Done(0xFF, 0x11, 0xC1, rows.Count);
+                w.B(0x79); w.I32(0);
+                w.Done(0xFE, 0, 0xE0, 0);
+                return true;
+            }
             var pi = LookupProc(name);
             var args = ps.Select((p, i) => (p.Name, "@__p" + i)).ToList();
             var sql = CallSql(pi, args);
@@ -752,7 +775,6 @@ class Session
         var name = new StringBuilder();
         while (i < ts.Count && (ts[i].Kind is Tk.Word or Tk.QIdent || ts[i].IsP("."))) name.Append(ts[i++].Text);
         if (name.Length == 0 || name.ToString().StartsWith("@")) throw new SqlError(50000, "EXEC of a variable or text is not served by the stand-in");
-        var pi = LookupProc(name.ToString());
         var args = new List<(string, string)>();
         if (i < ts.Count)
             foreach (var a in TSql.Args(ts, i, ts.Count))
@@ -764,6 +786,19 @@ class Session
                     args.Add((at[0].Text[1..], TSql.Join(a.SkipWhile(t => !t.IsP("=")).Skip(1)).Trim()));
                 else args.Add((null, TSql.Join(a).Trim()));
             }
+        string last = name.ToString().Split('.')[^1].Trim('[', ']');
+        if (ServerFiles.Serves(last))
+        {
+            var values = new List<object>();
+            if (args.Count > 0)
+                using (var c = Command("SELECT " + string.Join(", ", args.Select(a => a.Item2 + "::text")), ps))
+                using (var rd = c.ExecuteReader()) { rd.Read(); for (int k = 0; k < rd.FieldCount; k++) values.Add(rd.GetValue(k)); }
+            var (cols, rows) = ServerFiles.Run(last, values);
+            WriteResult(w, cols, rows);
+            w.Done(doneTok, 0x11, 0xC1, rows.Count);
+            return;
+        }
+        var pi = LookupProc(name.ToString());
         using var cmd = Command(CallSql(pi, args), ps);
         if (pi.RetType == "void") Execute(cmd, new Statement { Kind = "EXEC" }, w, doneTok, null, (c, r) => { });
         else { Execute(cmd, new Statement { Kind = "SELECT" }, w, doneTok, null); return; }
