@@ -47,7 +47,7 @@ static class Program
     /// <summary>Keeps every identifier written with capitals, so that a column comes back as declared.</summary>
     public static void LearnNames(string sql)
     {
-        foreach (Match m in Regex.Matches(Regex.Replace(sql, "'(?:[^']|'')*'", "''"), @"\b[A-Za-z_][A-Za-z0-9_]*\b"))
+        foreach (Match m in Regex.Matches(Regex.Replace(Regex.Replace(sql, "--[^\n]*", ""), "'(?:[^']|'')*'", "''"), @"\b[A-Za-z_][A-Za-z0-9_]*\b"))
         {
             var s = m.Value;
             if (s.Any(char.IsUpper) && s.Any(char.IsLower))

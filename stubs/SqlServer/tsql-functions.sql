@@ -10,8 +10,11 @@ DO $$ BEGIN CREATE DOMAIN sqlbit AS smallint CHECK (VALUE IN (0, 1)); EXCEPTION 
 -- string + string
 DO $$ BEGIN CREATE OPERATOR + (LEFTARG = text, RIGHTARG = text, FUNCTION = textcat); EXCEPTION WHEN duplicate_function OR duplicate_object THEN NULL; END $$;
 
-CREATE OR REPLACE FUNCTION getdate() RETURNS timestamp(3) LANGUAGE sql VOLATILE AS $$ SELECT clock_timestamp()::timestamp(3) $$;
-CREATE OR REPLACE FUNCTION getutcdate() RETURNS timestamp(3) LANGUAGE sql VOLATILE AS $$ SELECT (clock_timestamp() AT TIME ZONE 'UTC')::timestamp(3) $$;
+-- datetime keeps 1/300 seconds (.000, .003, .007): a value read back and compared stays equal
+CREATE OR REPLACE FUNCTION tsql_datetime(timestamp) RETURNS timestamp(3) LANGUAGE sql IMMUTABLE AS
+$$ SELECT (date_trunc('second', $1) + make_interval(secs => round(round((date_part('microseconds', $1)::bigint % 1000000) * 0.0003) / 0.3) / 1000.0))::timestamp(3) $$;
+CREATE OR REPLACE FUNCTION getdate() RETURNS timestamp(3) LANGUAGE sql VOLATILE AS $$ SELECT tsql_datetime(clock_timestamp()::timestamp) $$;
+CREATE OR REPLACE FUNCTION getutcdate() RETURNS timestamp(3) LANGUAGE sql VOLATILE AS $$ SELECT tsql_datetime((clock_timestamp() AT TIME ZONE 'UTC')::timestamp) $$;
 CREATE OR REPLACE FUNCTION isnull(anycompatible, anycompatible) RETURNS anycompatible LANGUAGE sql IMMUTABLE AS $$ SELECT COALESCE($1, $2) $$;
 CREATE OR REPLACE FUNCTION len(text) RETURNS integer LANGUAGE sql IMMUTABLE AS $$ SELECT length(rtrim($1)) $$;
 CREATE OR REPLACE FUNCTION charindex(text, text) RETURNS integer LANGUAGE sql IMMUTABLE AS $$ SELECT strpos($2, $1) $$;
