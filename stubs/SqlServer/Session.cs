@@ -565,7 +565,7 @@ class Session
             int len = 4000;
             var m = declared == null ? null : System.Text.RegularExpressions.Regex.Match(declared, @"^character varying\((\d+)\)$");
             if (m != null && m.Success) len = int.Parse(m.Groups[1].Value);
-            else if (declared == "text") len = 4001;
+            else if (declared is "text" or "character varying") len = 4001;   // no length: nvarchar(max)
             int max = rows.Select(r => r[i] is DBNull ? 0 : TdsType.ValueText(r[i]).Length).DefaultIfEmpty(0).Max();
             if (max > 4000) len = 4001;
             return TdsType.NVarChar(len);
