@@ -42,7 +42,9 @@ class ProcInfo
     public int NArgs;
     public bool HasOut => Modes.Any(m => m is "o" or "b");
     public bool IsTable => Modes.Any(m => m == "t") || RetSet || (RetType == "record" && !HasOut);
-    public IEnumerable<string> InNames => ArgNames.Select((n, i) => (n, i)).Where(x => Modes.Length == 0 || Modes[x.i] is "i" or "b" or "v").Select(x => x.n);
+    public string[] ArgTypes = Array.Empty<string>();
+    /// <summary>Indexes of the arguments a caller passes (IN, INOUT, VARIADIC).</summary>
+    public List<int> InArgs => Enumerable.Range(0, ArgTypes.Length).Where(i => Modes.Length == 0 || Modes[i] is "i" or "b" or "v").ToList();
 }
 
 class SqlError : Exception
@@ -655,7 +657,9 @@ class Session
         var parts = name.Split('.').Select(p => p.Trim().Trim('[', ']').Trim('"')).Where(p => p.Length > 0).ToArray();
         string proc = parts[^1].ToLowerInvariant(), schema = parts.Length > 1 ? parts[^2].ToLowerInvariant() : "";
         using var c = new NpgsqlCommand(@"SELECT p.proname, COALESCE(p.proargnames, '{}'), COALESCE(p.proargmodes::text[], '{}'), p.proretset,
-              format_type(p.prorettype, NULL), p.pronargs FROM pg_proc p JOIN pg_namespace n ON n.oid = p.pronamespace
+              format_type(p.prorettype, NULL), p.pronargs,
+              ARRAY(SELECT format_type(t, NULL) FROM unnest(COALESCE(p.proallargtypes, p.proargtypes::oid[])) WITH ORDINALITY u(t, n) ORDER BY n)
+            FROM pg_proc p JOIN pg_namespace n ON n.oid = p.pronamespace
             WHERE p.proname = @p AND (n.nspname = @s OR (@s IN ('', 'dbo', 'master') AND n.nspname = ANY(current_schemas(false))))
             ORDER BY n.nspname = @s DESC, p.pronargs DESC LIMIT 1", _pg);
         c.Parameters.AddWithValue("p", proc);
@@ -665,23 +669,29 @@ class Session
         return new ProcInfo
         {
             Name = rd.GetString(0), ArgNames = rd.GetFieldValue<string[]>(1), Modes = rd.GetFieldValue<string[]>(2),
-            RetSet = rd.GetBoolean(3), RetType = rd.GetString(4), NArgs = rd.GetInt16(5)
+            RetSet = rd.GetBoolean(3), RetType = rd.GetString(4), NArgs = rd.GetInt16(5), ArgTypes = rd.GetFieldValue<string[]>(6)
         };
     }
 
     /// <summary>SQL that calls a procedure (a PostgreSQL function) with the given argument expressions.</summary>
     static string CallSql(ProcInfo pi, List<(string name, string expr)> args)
     {
-        var inNames = pi.InNames.Select(n => n.ToLowerInvariant()).ToHashSet();
+        // each value is cast to the argument's declared type, as SQL Server converts a parameter to the procedure's
+        var ins = pi.InArgs;
         var list = new List<string>();
+        int pos = 0;
         foreach (var (name, expr) in args)
         {
-            if (string.IsNullOrEmpty(name) || pi.ArgNames.Length == 0) list.Add(expr);
-            else if (inNames.Contains(name.ToLowerInvariant())) list.Add($"\"{pi.ArgNames.First(n => n.Equals(name, StringComparison.OrdinalIgnoreCase))}\" => {expr}");
+            int at = string.IsNullOrEmpty(name) || pi.ArgNames.Length == 0
+                ? (pos < ins.Count ? ins[pos++] : -1)
+                : ins.FirstOrDefault(i => i < pi.ArgNames.Length && pi.ArgNames[i].Equals(name, StringComparison.OrdinalIgnoreCase), -1);
+            if (at < 0) { if (string.IsNullOrEmpty(name)) list.Add(expr); continue; }   // a parameter the function does not take
+            string value = $"({expr})::{pi.ArgTypes[at]}";
+            list.Add(string.IsNullOrEmpty(name) || pi.ArgNames.Length == 0 ? value : $"\"{pi.ArgNames[at]}\" => {value}");
         }
         string call = $"\"{pi.Name}\"({string.Join(", ", list)})";
         if (pi.IsTable || pi.HasOut) return "SELECT * FROM " + call;
-        return pi.RetType == "void" ? "SELECT " + call + " IS NULL AS \"\"" : $"SELECT {call} AS \"\"";
+        return pi.RetType == "void" ? $"SELECT {call} IS NULL AS \"?column?\"" : $"SELECT {call} AS \"?column?\"";
     }
 
     bool RpcProc(string name, List<RpcParam> ps, TokenWriter w)
