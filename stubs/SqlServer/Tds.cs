@@ -10,6 +10,8 @@ namespace SqlServerStandIn;
 static class Tds
 {
     public const byte PktBatch = 1, PktRpc = 3, PktReply = 4, PktAttention = 6, PktLogin7 = 16, PktTm = 14, PktPrelogin = 18;
+    /// <summary>The code page of that collation (varchar values).</summary>
+    public static readonly Encoding Ansi = CodePagesEncodingProvider.Instance.GetEncoding(1252);
     // SQL_Latin1_General_CP1_CI_AS
     public static readonly byte[] Collation = { 0x09, 0x04, 0xD0, 0x00, 0x34 };
 
@@ -212,7 +214,7 @@ class TdsType
                     if (!isNull)
                     {
                         if (Type == 0xA5 || Type == 0xAD) data = v as byte[] ?? Encoding.UTF8.GetBytes(v.ToString());
-                        else if (Type == 0xA7 || Type == 0xAF) data = Encoding.Latin1.GetBytes(ValueText(v));
+                        else if (Type == 0xA7 || Type == 0xAF) data = Tds.Ansi.GetBytes(ValueText(v));
                         else data = Encoding.Unicode.GetBytes(ValueText(v));
                     }
                     if (IsPlp)
@@ -401,7 +403,7 @@ class TdsReader
     static object Decode(TdsType t, byte[] data) => t.Type switch
     {
         0xA5 or 0xAD or 0x22 => data,
-        0xA7 or 0xAF or 0x23 => Encoding.Latin1.GetString(data),
+        0xA7 or 0xAF or 0x23 => Tds.Ansi.GetString(data),
         _ => Encoding.Unicode.GetString(data)
     };
 }
