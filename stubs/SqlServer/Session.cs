@@ -317,7 +317,8 @@ class Session
             case "BEGIN":
             case "COMMIT":
             case "ROLLBACK":
-                if (st.Kind == "BEGIN" && !(words.Count > 1 && words[1] is "TRAN" or "TRANSACTION")) break;
+                if (st.Kind == "BEGIN" && !(words.Count > 1 && words[1] is "TRAN" or "TRANSACTION"))
+                    throw new SqlError(50000, "BEGIN ... END blocks are not served by the stand-in");
                 if (_fmtOnly) { w.Done(doneTok, 0x01, 0, 0); return; }
                 Pg(st.Kind == "BEGIN" ? "BEGIN" : st.Kind);
                 _inTx = st.Kind == "BEGIN";
