@@ -42,7 +42,9 @@ class ProcInfo
     public int NArgs;
     public bool HasOut => Modes.Any(m => m is "o" or "b");
     public bool IsTable => Modes.Any(m => m == "t") || RetSet || (RetType == "record" && !HasOut);
-    public IEnumerable<string> InNames => ArgNames.Select((n, i) => (n, i)).Where(x => Modes.Length == 0 || Modes[x.i] is "i" or "b" or "v").Select(x => x.n);
+    public string[] ArgTypes = Array.Empty<string>();
+    /// <summary>Indexes of the arguments a caller passes (IN, INOUT, VARIADIC).</summary>
+    public List<int> InArgs => Enumerable.Range(0, ArgTypes.Length).Where(i => Modes.Length == 0 || Modes[i] is "i" or "b" or "v").ToList();
 }
 
 class SqlError : Exception
@@ -58,6 +60,7 @@ class Session
     NpgsqlConnection _pg;
     int _packetSize = 4096;
     bool _inTx, _fmtOnly, _noCount, _browse;
+    string _user, _password;
     long _txDesc, _nextDesc = 1;
     static readonly bool Trace = Environment.GetEnvironmentVariable("SQLSERVER_STANDIN_TRACE") == "1";
     static readonly HashSet<string> ScriptedDbs = new();
@@ -133,6 +136,7 @@ class Session
         }
         string user = Field(40), pass = Field(44, true), db = Field(68);
         if (string.IsNullOrEmpty(db)) db = user;
+        _user = user; _password = pass;
         try
         {
             var cs = new NpgsqlConnectionStringBuilder
@@ -313,7 +317,8 @@ class Session
             case "BEGIN":
             case "COMMIT":
             case "ROLLBACK":
-                if (st.Kind == "BEGIN" && !(words.Count > 1 && words[1] is "TRAN" or "TRANSACTION")) break;
+                if (st.Kind == "BEGIN" && !(words.Count > 1 && words[1] is "TRAN" or "TRANSACTION"))
+                    throw new SqlError(50000, "BEGIN ... END blocks are not served by the stand-in");
                 if (_fmtOnly) { w.Done(doneTok, 0x01, 0, 0); return; }
                 Pg(st.Kind == "BEGIN" ? "BEGIN" : st.Kind);
                 _inTx = st.Kind == "BEGIN";
@@ -328,6 +333,17 @@ class Session
             case "PRINT":
                 w.Done(doneTok, 0x01, 0, 0);
                 return;
+            case "BACKUP":
+                {
+                    var ts = st.Tokens.Where(t => t.Kind is not (Tk.Ws or Tk.Comment)).ToList();
+                    int d = ts.FindIndex(t => t.Is("DATABASE")), disk = ts.FindIndex(t => t.Is("DISK"));
+                    if (d < 0 || disk < 0 || disk + 2 >= ts.Count) throw new SqlError(155, "Only BACKUP DATABASE name TO DISK = 'file' is served by the stand-in.");
+                    string path;
+                    using (var c = Command("SELECT " + ts[disk + 2].Text + "::text", ps)) path = Convert.ToString(c.ExecuteScalar());
+                    ServerFiles.Backup(ts[d + 1].Text.Trim('"'), path, _user, _password);
+                    w.Done(doneTok, 0x01, 0, 0);
+                    return;
+                }
             case "DECLARE":
                 throw new SqlError(50000, "T-SQL variables are not served by the stand-in");
         }
@@ -552,7 +568,7 @@ class Session
             int len = 4000;
             var m = declared == null ? null : System.Text.RegularExpressions.Regex.Match(declared, @"^character varying\((\d+)\)$");
             if (m != null && m.Success) len = int.Parse(m.Groups[1].Value);
-            else if (declared == "text") len = 4001;
+            else if (declared is "text" or "character varying") len = 4001;   // no length: nvarchar(max)
             int max = rows.Select(r => r[i] is DBNull ? 0 : TdsType.ValueText(r[i]).Length).DefaultIfEmpty(0).Max();
             if (max > 4000) len = 4001;
             return TdsType.NVarChar(len);
@@ -642,7 +658,9 @@ class Session
         var parts = name.Split('.').Select(p => p.Trim().Trim('[', ']').Trim('"')).Where(p => p.Length > 0).ToArray();
         string proc = parts[^1].ToLowerInvariant(), schema = parts.Length > 1 ? parts[^2].ToLowerInvariant() : "";
         using var c = new NpgsqlCommand(@"SELECT p.proname, COALESCE(p.proargnames, '{}'), COALESCE(p.proargmodes::text[], '{}'), p.proretset,
-              format_type(p.prorettype, NULL), p.pronargs FROM pg_proc p JOIN pg_namespace n ON n.oid = p.pronamespace
+              format_type(p.prorettype, NULL), p.pronargs,
+              ARRAY(SELECT format_type(t, NULL) FROM unnest(COALESCE(p.proallargtypes, p.proargtypes::oid[])) WITH ORDINALITY u(t, n) ORDER BY n)
+            FROM pg_proc p JOIN pg_namespace n ON n.oid = p.pronamespace
             WHERE p.proname = @p AND (n.nspname = @s OR (@s IN ('', 'dbo', 'master') AND n.nspname = ANY(current_schemas(false))))
             ORDER BY n.nspname = @s DESC, p.pronargs DESC LIMIT 1", _pg);
         c.Parameters.AddWithValue("p", proc);
@@ -652,29 +670,45 @@ class Session
         return new ProcInfo
         {
             Name = rd.GetString(0), ArgNames = rd.GetFieldValue<string[]>(1), Modes = rd.GetFieldValue<string[]>(2),
-            RetSet = rd.GetBoolean(3), RetType = rd.GetString(4), NArgs = rd.GetInt16(5)
+            RetSet = rd.GetBoolean(3), RetType = rd.GetString(4), NArgs = rd.GetInt16(5), ArgTypes = rd.GetFieldValue<string[]>(6)
         };
     }
 
     /// <summary>SQL that calls a procedure (a PostgreSQL function) with the given argument expressions.</summary>
     static string CallSql(ProcInfo pi, List<(string name, string expr)> args)
     {
-        var inNames = pi.InNames.Select(n => n.ToLowerInvariant()).ToHashSet();
+        // each value is cast to the argument's declared type, as SQL Server converts a parameter to the procedure's
+        var ins = pi.InArgs;
         var list = new List<string>();
+        int pos = 0;
         foreach (var (name, expr) in args)
         {
-            if (string.IsNullOrEmpty(name) || pi.ArgNames.Length == 0) list.Add(expr);
-            else if (inNames.Contains(name.ToLowerInvariant())) list.Add($"\"{pi.ArgNames.First(n => n.Equals(name, StringComparison.OrdinalIgnoreCase))}\" => {expr}");
+            int at = string.IsNullOrEmpty(name) || pi.ArgNames.Length == 0
+                ? (pos < ins.Count ? ins[pos++] : -1)
+                : ins.FirstOrDefault(i => i < pi.ArgNames.Length && pi.ArgNames[i].Equals(name, StringComparison.OrdinalIgnoreCase), -1);
+            if (at < 0) { if (string.IsNullOrEmpty(name)) list.Add(expr); continue; }   // a parameter the function does not take
+            string value = $"({expr})::{pi.ArgTypes[at]}";
+            list.Add(string.IsNullOrEmpty(name) || pi.ArgNames.Length == 0 ? value : $"\"{pi.ArgNames[at]}\" => {value}");
         }
         string call = $"\"{pi.Name}\"({string.Join(", ", list)})";
         if (pi.IsTable || pi.HasOut) return "SELECT * FROM " + call;
-        return pi.RetType == "void" ? "SELECT " + call + " IS NULL AS \"\"" : $"SELECT {call} AS \"\"";
+        return pi.RetType == "void" ? $"SELECT {call} IS NULL AS \"?column?\"" : $"SELECT {call} AS \"?column?\"";
     }
 
     bool RpcProc(string name, List<RpcParam> ps, TokenWriter w)
     {
         try
         {
+            string last = name.Split('.')[^1].Trim('[', ']');
+            if (ServerFiles.Serves(last))
+            {
+                var (cols, rows) = ServerFiles.Run(last, ps.Select(p => p.Value).ToList());
+                WriteResult(w, cols, rows);
+                w.Done(0xFF, 0x11, 0xC1, rows.Count);
+                w.B(0x79); w.I32(0);
+                w.Done(0xFE, 0, 0xE0, 0);
+                return true;
+            }
             var pi = LookupProc(name);
             var args = ps.Select((p, i) => (p.Name, "@__p" + i)).ToList();
             var sql = CallSql(pi, args);
@@ -752,7 +786,6 @@ class Session
         var name = new StringBuilder();
         while (i < ts.Count && (ts[i].Kind is Tk.Word or Tk.QIdent || ts[i].IsP("."))) name.Append(ts[i++].Text);
         if (name.Length == 0 || name.ToString().StartsWith("@")) throw new SqlError(50000, "EXEC of a variable or text is not served by the stand-in");
-        var pi = LookupProc(name.ToString());
         var args = new List<(string, string)>();
         if (i < ts.Count)
             foreach (var a in TSql.Args(ts, i, ts.Count))
@@ -764,6 +797,19 @@ class Session
                     args.Add((at[0].Text[1..], TSql.Join(a.SkipWhile(t => !t.IsP("=")).Skip(1)).Trim()));
                 else args.Add((null, TSql.Join(a).Trim()));
             }
+        string last = name.ToString().Split('.')[^1].Trim('[', ']');
+        if (ServerFiles.Serves(last))
+        {
+            var values = new List<object>();
+            if (args.Count > 0)
+                using (var c = Command("SELECT " + string.Join(", ", args.Select(a => a.Item2 + "::text")), ps))
+                using (var rd = c.ExecuteReader()) { rd.Read(); for (int k = 0; k < rd.FieldCount; k++) values.Add(rd.GetValue(k)); }
+            var (cols, rows) = ServerFiles.Run(last, values);
+            WriteResult(w, cols, rows);
+            w.Done(doneTok, 0x11, 0xC1, rows.Count);
+            return;
+        }
+        var pi = LookupProc(name.ToString());
         using var cmd = Command(CallSql(pi, args), ps);
         if (pi.RetType == "void") Execute(cmd, new Statement { Kind = "EXEC" }, w, doneTok, null, (c, r) => { });
         else { Execute(cmd, new Statement { Kind = "SELECT" }, w, doneTok, null); return; }
