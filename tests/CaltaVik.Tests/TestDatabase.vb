@@ -1,0 +1,44 @@
+Imports System.Data.SqlClient
+
+''' <summary>
+''' The database that .ci/start-db starts (the SQL Server stand-in over PostgreSQL with db/ loaded), set
+''' into Globals (connection, timeout, version, error-mail text) as the program's start sets them.
+''' </summary>
+Public Module TestDatabase
+
+    Public ReadOnly Property ConnectionString As String
+        Get
+            Dim port As String = If(Environment.GetEnvironmentVariable("SQLSERVER_STANDIN_PORT"), "14330")
+            Dim db As String = If(Environment.GetEnvironmentVariable("CALTAVIK_DB"), "caltavik")
+            Dim user As String = If(Environment.GetEnvironmentVariable("CALTAVIK_DB_USER"), "caltavik")
+            Dim password As String = If(Environment.GetEnvironmentVariable("CALTAVIK_DB_PASSWORD"), "caltavik")
+            Return "Data Source=127.0.0.1," & port & ";Initial Catalog=" & db & ";User ID=" & user &
+                   ";Password=" & password & ";Encrypt=False;Persist Security Info=True"
+        End Get
+    End Property
+
+    Public Function Connect() As SqlConnection
+        Globals.ConnectionString = ConnectionString
+        Globals.DataAdapterTimeout = 30
+        Globals.Version = GetType(Globals).Assembly.GetName().Version
+        Globals.emailmsg = ""
+        Return New SqlConnection(ConnectionString)
+    End Function
+
+    ''' <summary>Closes the modal form of type T that the call opens, and hands it to the check first.</summary>
+    Public Sub WhenShown(Of T As Form)(ByVal check As Action(Of T))
+        Dim timer As New Timer() With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If TypeOf f Is T Then
+                                           timer.Stop()
+                                           check(CType(f, T))
+                                           f.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+End Module
