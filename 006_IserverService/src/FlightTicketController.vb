@@ -51,7 +51,7 @@ Public Class FlightTicketController
         Dim importer As TicketParser
         Dim fs As FileStream
         Dim sr As StreamReader
-        Dim supportedCRS As CaltaVik.Enums.SupportedCRS
+        Dim supportedCRS As TicketEnums.SupportedTickets
 
         'read the name of the last complete file
         Dim lastfile As String
@@ -83,7 +83,7 @@ Public Class FlightTicketController
                         If IsNothing(lastfile) OrElse New FileInfo(_fname).Name <= lastfile Then
                             Logger.log("Loading MIR " & _fname & " ...", "ImportTickets", EventLogEntryType.Information, False)
                             importer = New GalileoParser(_fname, CenterGalileoRefundMinus, CenterFlightTicketExchangeTAXChangeReadIn, Logger.eLog, CenterFlightTicketReservationImport)
-                            supportedCRS = Enums.SupportedCRS.Galileo
+                            supportedCRS = TicketEnums.SupportedTickets.Galileo
                         Else
                             'skip incomplete MIR file
                             Logger.log("Incomplete MIR file detected: " & _fname & ", ignored.", "ImportTickets", EventLogEntryType.Warning, False)
@@ -93,7 +93,7 @@ Public Class FlightTicketController
                     If _fname.ToLower.EndsWith(".air") Or _fname.ToLower.EndsWith(".txt") Then
                         Logger.log("Loading AIR " & _fname & " ...", "ImportTickets", EventLogEntryType.Information, False)
                         importer = New AmadeusParser(_fname, AmadeusImportAlwaysHUF)
-                        supportedCRS = Enums.SupportedCRS.Amadeus
+                        supportedCRS = TicketEnums.SupportedTickets.Amadeus
                     End If
 
                     'parse and save
@@ -130,7 +130,7 @@ Public Class FlightTicketController
                                 result = SaveTicketsSQL(tickets, supportedCRS)
                             End If
 
-                            If supportedCRS = Enums.SupportedCRS.Galileo AndAlso _
+                            If supportedCRS = TicketEnums.SupportedTickets.Galileo AndAlso _
                                CenterFlightTicketReservationImport Then
                                 For Each tic As Ticket In tickets
                                     CreateReservationsFromFlightTicket(tic, galileo_hotel_success, galileo_car_success)
@@ -139,9 +139,9 @@ Public Class FlightTicketController
 
                             If result Then
                                 Select Case supportedCRS
-                                    Case CaltaVik.Enums.SupportedCRS.Amadeus
+                                    Case TicketEnums.SupportedTickets.Amadeus
                                         If Not IsNothing(tickets) Then tickets_saved_amadeus += tickets.Length
-                                    Case CaltaVik.Enums.SupportedCRS.Galileo
+                                    Case TicketEnums.SupportedTickets.Galileo
                                         If Not IsNothing(tickets) Then
                                             If importer.IsFapadTicketProcessing Then
                                                 'a fapad file is counted once
@@ -200,11 +200,11 @@ Public Class FlightTicketController
     Private Sub InvoiceCorrection(ByRef my_sqlc As SqlCommand, ByVal inv_UniId As Integer, _
                                   ByVal ft_UniIdOriginal As Integer, ByVal ft_UniIdNew As Integer, _
                                   ByVal ft_PriceFlightTicket As Decimal, ByVal ft_PriceTax As Decimal, _
-                                  ByVal crs As CaltaVik.Enums.SupportedCRS)
+                                  ByVal crs As TicketEnums.SupportedTickets)
         If CBool(CenterRow("center_FlightTicketInvoicing")) Then
             Dim inv_fn = ""
             Dim sql As String
-            If crs = Enums.SupportedCRS.Amadeus Then
+            If crs = TicketEnums.SupportedTickets.Amadeus Then
                 sql = "SELECT inv_curr_UniId FROM istInvoice WHERE inv_UniId=" & inv_UniId.ToString()
                 my_sqlc.CommandText = sql
                 If Not CInt(my_sqlc.ExecuteScalar()) = 1 Then
@@ -233,7 +233,7 @@ Public Class FlightTicketController
     Private Sub InvoiceCorrectionRefund(ByRef my_sqlc As SqlCommand, ByVal ft_row As DataRow, _
                                  ByVal UniIdOriginal As Integer, ByVal UniIdNew As Integer, _
                                  ByVal new_price As Decimal, ByVal new_tax As Decimal, _
-                                 ByVal crs As CaltaVik.Enums.SupportedCRS, ByVal ticket As FlightTicket.Ticket)
+                                 ByVal crs As TicketEnums.SupportedTickets, ByVal ticket As FlightTicket.Globals.Ticket)
         ' THIS IS SLIGHTLY DIFFERENT FROM THE NORMAL CORR INVOICE GENERATION,
         ' BECAUSE IN CASE OF REFUND WE SHOULD NOT INFLUENCE IF THE PRICE ALONE
         ' IS BIGGER THAN THE ORIGINAL INVOICE
@@ -260,7 +260,7 @@ Public Class FlightTicketController
         ElseIf case_tax Then
             new_tax_invoiced += ft_row("ft_RegistrationFee") + ft_row("ft_HandlingFee")
         End If
-        If crs = Enums.SupportedCRS.Galileo AndAlso ticket.mir_tipus = TicketEnums.MIRType.ExchangeMIR Then
+        If crs = TicketEnums.SupportedTickets.Galileo AndAlso ticket.mir_tipus = TicketEnums.MIRType.Exchange Then
             Dim ft_firstexchangeticket As DataRow = GetFirstFlightTicket(ticket.csere_jegyszam, my_sqlc)
             Dim ft_previousexchangeticket As DataRow = GetPreviousFlightTicket(ft_row("ft_ExchangeNumber"), my_sqlc)
             If Not ft_previousexchangeticket Is Nothing Then
@@ -405,13 +405,13 @@ Public Class FlightTicketController
         Dim _ft_HandlingFee As Decimal = 0
 
         'first get the ft_SysActive, ft_Type fields
-        If repjegy.mir_tipus <> TicketEnums.MIRType.NoFare Then
+        If repjegy.mir_tipus <> TicketEnums.MIRType.NonAccountingMir Then
             Select Case repjegy.mir_tipus
-                Case TicketEnums.MIRType.NormalMIR, TicketEnums.MIRType.CancelledExchange, TicketEnums.MIRType.ExchangeMIR, TicketEnums.MIRType.RefundMit
+                Case TicketEnums.MIRType.RegularMir, TicketEnums.MIRType.CancelledExchange, TicketEnums.MIRType.Exchange, TicketEnums.MIRType.DualMir
                     sql_str &= "@ft_SysActive=1, @ft_Type='N', "
-                Case TicketEnums.MIRType.RefundMIR
+                Case TicketEnums.MIRType.Refund
                     sql_str &= "@ft_SysActive=0, @ft_Type='R', "
-                Case TicketEnums.MIRType.VoidMIR, TicketEnums.MIRType.SpoiledMIR
+                Case TicketEnums.MIRType.Void, TicketEnums.MIRType.Spoiled
                     sql_str &= "@ft_SysActive=0, @ft_Type='V', "
                 Case TicketEnums.MIRType.EMD
                     sql_str &= "@ft_SysActive=1, @ft_Type='EMD', "
@@ -468,11 +468,11 @@ Public Class FlightTicketController
         sql_str &= "@ft_paymode_UniId=0, "
         sql_str &= "@ft_NotInvoice=0, "
         Select Case repjegy.csere_tipusa
-            Case TicketEnums.ExchangeType.Fare
+            Case TicketEnums.ExchangeType.AddCollect
                 sql_str &= "@ft_ExchangeType='A', "
-            Case TicketEnums.ExchangeType.Refund
+            Case TicketEnums.ExchangeType.EvenExchange
                 sql_str &= "@ft_ExchangeType='E', "
-            Case TicketEnums.ExchangeType.TAXChange
+            Case TicketEnums.ExchangeType.Refund
                 sql_str &= "@ft_ExchangeType='R', "
             Case Else
                 sql_str &= "@ft_ExchangeType='', "
@@ -628,7 +628,7 @@ Public Class FlightTicketController
                             sql_str &= "3, "
                         Case TicketEnums.FormOfPayment.Cash
                             sql_str &= "4, "
-                        Case TicketEnums.FormOfPayment.Check
+                        Case TicketEnums.FormOfPayment.Cheque
                             sql_str &= "5, "
                         Case TicketEnums.FormOfPayment.DIRECTBILL
                             sql_str &= "6, "
@@ -685,7 +685,7 @@ Public Class FlightTicketController
         End If
     End Function
 
-    Private Function SaveTicketsSQL(ByVal repjegyek() As Ticket, ByVal crs As CaltaVik.Enums.SupportedCRS) As Boolean
+    Private Function SaveTicketsSQL(ByVal repjegyek() As Ticket, ByVal crs As TicketEnums.SupportedTickets) As Boolean
         Dim tickets_saved As Integer = 0
 
         Dim my_sqlc As SqlCommand
@@ -708,7 +708,7 @@ Public Class FlightTicketController
                 For x = 0 To UBound(repjegyek)
                     Try
                         If Not IsNothing(repjegyek(x).repjegy_szama) AndAlso repjegyek(x).repjegy_szama.Length > 0 Then
-                            If repjegyek(x).mir_tipus = TicketEnums.MIRType.RefundMit Then
+                            If repjegyek(x).mir_tipus = TicketEnums.MIRType.DualMir Then
                                 sql_select_str = "SELECT ft_UniId FROM istFlightTicket WHERE ft_Number='" & SqlText(repjegyek(x).repjegy_szama.ToString()) & "'"
                                 my_sqlc.CommandText = sql_select_str
                                 If my_sqlc.ExecuteScalar() <> 0 Then
@@ -722,11 +722,11 @@ Public Class FlightTicketController
                             ActiveTicketExists = False
                             sql_select_str = "SELECT ft_UniId FROM istFlightTicket WHERE ft_Type='"
                             Select Case repjegyek(x).mir_tipus
-                                Case TicketEnums.MIRType.ExchangeMIR
+                                Case TicketEnums.MIRType.Exchange
                                     sql_select_str &= "C"
-                                Case TicketEnums.MIRType.RefundMIR
+                                Case TicketEnums.MIRType.Refund
                                     sql_select_str &= "R"
-                                Case TicketEnums.MIRType.SpoiledMIR, TicketEnums.MIRType.VoidMIR
+                                Case TicketEnums.MIRType.Spoiled, TicketEnums.MIRType.Void
                                     ActiveTicketExists = True
                                 Case TicketEnums.MIRType.CancelledRefund
                                     ActiveTicketExists = True
@@ -742,13 +742,13 @@ Public Class FlightTicketController
                             If ActiveTicketExists Or existing_tickets_count = 0 Then
                                 'no existing ticket record, or ActiveTicket
                                 Select Case repjegyek(x).mir_tipus
-                                    Case TicketEnums.MIRType.ExchangeMIR
+                                    Case TicketEnums.MIRType.Exchange
                                         searcher = SearchForActiveTicket(my_sqlc, repjegyek(x).csere_jegyszam)
                                         If IsNothing(searcher) Then
                                             Logger.log("Exchange MIR received for unavailable ticket number " & repjegyek(x).csere_jegyszam, "SaveTicketSQL", EventLogEntryType.Warning, False)
                                             NusqlLog(90, repjegyek(x), "SaveTicketsSQL()", repjegyek(x).filename, repjegyek(x).repjegy_szama, repjegyek(x).utas_neve, repjegyek(x).csere_tipusa.ToString & " " & repjegyek(x).csere_jegyszam)
                                             Logger.Log2Nutra(58, repjegyek(x).filename & " (" & repjegyek(x).csere_jegyszam & ")")
-                                            If repjegyek(x).csere_tipusa = TicketEnums.ExchangeType.Refund Then
+                                            If repjegyek(x).csere_tipusa = TicketEnums.ExchangeType.EvenExchange Then
                                                 repjegyek(x).ar = 0
                                                 repjegyek(x).repteri_illetek = 0
                                             End If
@@ -760,12 +760,12 @@ Public Class FlightTicketController
                                             my_sqlc.ExecuteNonQuery()
 
                                             'carry over the tax value from the original ticket to the exchange ticket
-                                            If crs = CaltaVik.Enums.SupportedCRS.Galileo AndAlso Not CenterFlightTicketExchangeTAXChangeReadIn Then
+                                            If crs = TicketEnums.SupportedTickets.Galileo AndAlso Not CenterFlightTicketExchangeTAXChangeReadIn Then
                                                 repjegyek(x).repteri_illetek += searcher("ft_TAX")
                                             End If
                                             Dim newFlightTicketUniID As Integer = CreateNewTicketRecord(my_sqlc, repjegyek(x))
                                             Dim price_amadeushuf As Decimal
-                                            If crs = CaltaVik.Enums.SupportedCRS.Amadeus Then
+                                            If crs = TicketEnums.SupportedTickets.Amadeus Then
                                                 sql_select_str = "UPDATE istFlightTicket SET ft_PriceHUF=ft_Price*(" & (CDbl(searcher("ft_PriceHUF")) / CDbl(searcher("ft_Price"))).ToString.Replace(",", ".") & ") WHERE ft_UniId=" & newFlightTicketUniID.ToString
                                                 my_sqlc.CommandText = sql_select_str
                                                 my_sqlc.ExecuteNonQuery()
@@ -774,18 +774,18 @@ Public Class FlightTicketController
                                                 price_amadeushuf = CDec(my_sqlc.ExecuteScalar())
                                             End If
 
-                                            If Not (repjegyek(x).csere_tipusa = TicketEnums.ExchangeType.Refund) And searcher("ft_inv_UniId") > 0 Then
+                                            If Not (repjegyek(x).csere_tipusa = TicketEnums.ExchangeType.EvenExchange) And searcher("ft_inv_UniId") > 0 Then
                                                 Select Case crs
-                                                    Case CaltaVik.Enums.SupportedCRS.Amadeus
+                                                    Case TicketEnums.SupportedTickets.Amadeus
                                                         InvoiceCorrectionRefund(my_sqlc, searcher, searcher("ft_UniId"), newFlightTicketUniID, price_amadeushuf, repjegyek(x).repteri_illetek, crs, repjegyek(x))
-                                                    Case CaltaVik.Enums.SupportedCRS.Galileo
+                                                    Case TicketEnums.SupportedTickets.Galileo
                                                         InvoiceCorrectionRefund(my_sqlc, searcher, searcher("ft_UniId"), newFlightTicketUniID, repjegyek(x).ar, repjegyek(x).repteri_illetek, crs, repjegyek(x))
                                                 End Select
                                             End If
                                         End If
                                         NusqlLog(87, repjegyek(x), "SaveTicketsSQL()", repjegyek(x).filename, repjegyek(x).repjegy_szama, repjegyek(x).utas_neve, _
                                                  repjegyek(x).csere_tipusa.ToString & " " & repjegyek(x).csere_jegyszam)
-                                    Case TicketEnums.MIRType.RefundMIR
+                                    Case TicketEnums.MIRType.Refund
                                         ' Search for an active ticket and not just for *a* ticket.
                                         searcher = SearchForActiveTicket(my_sqlc, repjegyek(x).repjegy_szama, 1, "C")
                                         If IsNothing(searcher) Then
@@ -794,10 +794,10 @@ Public Class FlightTicketController
                                                 Logger.log("Normal ticket record (Type:" + searcher("ft_Type") + ") is found for refund MIR: " + repjegyek(x).repjegy_szama, "SaveTicketsSQL", EventLogEntryType.Information, True)
                                                 Dim _ft_price As Double, _ft_tax As Double
                                                 Select Case crs
-                                                    Case CaltaVik.Enums.SupportedCRS.Amadeus
+                                                    Case TicketEnums.SupportedTickets.Amadeus
                                                         _ft_price = repjegyek(x).ar
                                                         _ft_tax = CDbl(searcher("ft_Tax")) - repjegyek(x).repteri_illetek
-                                                    Case CaltaVik.Enums.SupportedCRS.Galileo
+                                                    Case TicketEnums.SupportedTickets.Galileo
                                                         _ft_price = repjegyek(x).ar
                                                         If CenterGalileoRefundMinus Then
                                                             _ft_tax = repjegyek(x).repteri_illetek
@@ -807,9 +807,9 @@ Public Class FlightTicketController
                                                 End Select
 
                                                 Select Case crs
-                                                    Case CaltaVik.Enums.SupportedCRS.Amadeus
+                                                    Case TicketEnums.SupportedTickets.Amadeus
                                                         sql_select_str = "EXEC istFlightTicketSP_Duplicate " & searcher("ft_UniId").ToString & ", 0, 1, 'ft_ImportDate=GETDATE(), ft_Discount=" & (_ft_price * repjegyek(x).arres_szazalekban / 100).ToString.Replace(",", ".") & ", ft_DiscountPercent=" & repjegyek(x).arres_szazalekban.ToString.Replace(",", ".") & ", ft_ImportFile=''" & SqlText(SqlText(repjegyek(x).filename)) & "'', ft_Price=" & _ft_price.ToString.Replace(",", ".") & ", ft_Tax=" & _ft_tax.ToString.Replace(",", ".") & ", ft_MakeOutDate=''" & CaltaVik.Globals.DateTime2SQL(repjegyek(x).rogzites_datuma) & "'', ft_inv_UniId=0'"
-                                                    Case CaltaVik.Enums.SupportedCRS.Galileo
+                                                    Case TicketEnums.SupportedTickets.Galileo
                                                         sql_select_str = "EXEC istFlightTicketSP_Duplicate " & searcher("ft_UniId").ToString & ", 0, 0, 'ft_ImportDate=GETDATE(), ft_Discount=" & (_ft_price * repjegyek(x).arres_szazalekban / 100).ToString.Replace(",", ".") & ", ft_DiscountPercent=" & repjegyek(x).arres_szazalekban.ToString.Replace(",", ".") & ", ft_ImportFile=''" & SqlText(SqlText(repjegyek(x).filename)) & "'', ft_Price=" & _ft_price.ToString.Replace(",", ".") & ", ft_Tax=" & _ft_tax.ToString.Replace(",", ".") & ", ft_MakeOutDate=''" & CaltaVik.Globals.DateTime2SQL(repjegyek(x).rogzites_datuma) & "'', ft_inv_UniId=0'"
                                                 End Select
 
@@ -820,7 +820,7 @@ Public Class FlightTicketController
                                                 my_sqlc.CommandText = sql_select_str
                                                 my_sqlc.ExecuteNonQuery()
 
-                                                If crs = CaltaVik.Enums.SupportedCRS.Amadeus Then
+                                                If crs = TicketEnums.SupportedTickets.Amadeus Then
                                                     For Each tx As Tax In repjegyek(x).taxok
                                                         sql_select_str = "UPDATE istFlightTicketTax SET fttax_Amount=fttax_Amount-" & tx.amount.ToString.Replace(",", ".") & " WHERE fttax_ft_UniId=" & existing_ft_uniid.ToString & " AND fttax_Type='" & SqlText(tx.type) & "'"
                                                         my_sqlc.CommandText = sql_select_str
@@ -837,9 +837,9 @@ Public Class FlightTicketController
 
                                                 If searcher("ft_inv_UniId") > 0 Then
                                                     Select Case crs
-                                                        Case CaltaVik.Enums.SupportedCRS.Amadeus
+                                                        Case TicketEnums.SupportedTickets.Amadeus
                                                             InvoiceCorrectionRefund(my_sqlc, searcher, searcher("ft_UniId"), existing_ft_uniid, new_ft_priceHUF, _ft_tax, crs, repjegyek(x))
-                                                        Case CaltaVik.Enums.SupportedCRS.Galileo
+                                                        Case TicketEnums.SupportedTickets.Galileo
                                                             InvoiceCorrectionRefund(my_sqlc, searcher, searcher("ft_UniId"), existing_ft_uniid, _ft_price, _ft_tax, crs, repjegyek(x))
                                                     End Select
                                                 End If
@@ -874,13 +874,13 @@ Public Class FlightTicketController
                                             NusqlLog(101, repjegyek(x), "SaveTicketsSQL()", repjegyek(x).filename, repjegyek(x).repjegy_szama, repjegyek(x).utas_neve)
                                             Logger.Log2Nutra(57, repjegyek(x).filename & " (" & repjegyek(x).repjegy_szama & ")")
                                         End If
-                                    Case TicketEnums.MIRType.VoidMIR, TicketEnums.MIRType.SpoiledMIR
+                                    Case TicketEnums.MIRType.Void, TicketEnums.MIRType.Spoiled
                                         searcher = SearchForActiveTicket(my_sqlc, repjegyek(x).repjegy_szama)
                                         If Not IsNothing(searcher) Then
                                             Select Case repjegyek(x).mir_tipus
-                                                Case TicketEnums.MIRType.VoidMIR
+                                                Case TicketEnums.MIRType.Void
                                                     sql_select_str = "UPDATE istFlightTicket SET ft_SysActive=0, ft_Type='V' WHERE ft_UniId=" & searcher("ft_UniId").ToString
-                                                Case TicketEnums.MIRType.SpoiledMIR
+                                                Case TicketEnums.MIRType.Spoiled
                                                     sql_select_str = "UPDATE istFlightTicket SET ft_SysActive=0, ft_Type='S' WHERE ft_UniId=" & searcher("ft_UniId").ToString
                                             End Select
 
@@ -908,17 +908,17 @@ Public Class FlightTicketController
                                             End If
                                         Else
                                             Select Case repjegyek(x).mir_tipus
-                                                Case TicketEnums.MIRType.VoidMIR
+                                                Case TicketEnums.MIRType.Void
                                                     Logger.log("Void MIR received for unavailable ticket number " & repjegyek(x).repjegy_szama, "SaveTicketSQL", EventLogEntryType.Warning, False)
                                                     NusqlLog(99, repjegyek(x), "SaveTicketsSQL()", repjegyek(x).filename, repjegyek(x).repjegy_szama, repjegyek(x).utas_neve)
                                                     Logger.Log2Nutra(52, repjegyek(x).filename & " (" & repjegyek(x).repjegy_szama & ")")
-                                                Case TicketEnums.MIRType.SpoiledMIR
+                                                Case TicketEnums.MIRType.Spoiled
                                                     Logger.log("Spoiled MIR received for unavailable ticket number " & repjegyek(x).repjegy_szama, "SaveTicketSQL", EventLogEntryType.Warning, False)
                                                     NusqlLog(99, repjegyek(x), "SaveTicketsSQL()", repjegyek(x).filename, repjegyek(x).repjegy_szama, repjegyek(x).utas_neve)
                                                     Logger.Log2Nutra(56, repjegyek(x).filename & " (" & repjegyek(x).repjegy_szama & ")")
                                             End Select
                                         End If
-                                    Case TicketEnums.MIRType.UnVoid
+                                    Case TicketEnums.MIRType.Unvoid
                                         searcher = SearchForActiveTicket(my_sqlc, repjegyek(x).repjegy_szama, 0, "V")
                                         If Not IsNothing(searcher) Then
                                             sql_select_str = "EXEC istFlightTicketSP_Duplicate " & searcher("ft_UniId").ToString & ", 1, 1, ''"
@@ -1265,8 +1265,8 @@ Public Class FlightTicketController
     End Sub
 
     Private Sub CreateReservationsFromFlightTicket(ByVal repjegy As Ticket, ByRef galileo_hotel_success As Integer, ByRef galileo_car_success As Integer)
-        CreateReservations(repjegy.hotels, repjegy, galileo_hotel_success, ReservationModelType.BigTableHotel)
-        CreateReservations(repjegy.cars, repjegy, galileo_car_success, ReservationModelType.BigTableCar)
+        CreateReservations(repjegy.hotels, repjegy, galileo_hotel_success, ReservationModelType.Hotel)
+        CreateReservations(repjegy.cars, repjegy, galileo_car_success, ReservationModelType.Car)
     End Sub
 
     Private Sub CreateReservations(ByVal ftreservationdatalist As List(Of FlightTicketReservationData), ByVal repjegy As Ticket, ByRef counter As Integer, ByVal modeltype As ReservationModelType)

@@ -26,6 +26,7 @@ Public Enum MIRType As Byte
     Unvoid
     CancelledRefund
     EMD
+    CancelledExchange
 End Enum
 
 Public Enum TypeOfAir As Byte
@@ -56,5 +57,16 @@ Public Enum FormOfPayment As Byte
     CreditCardDisc
     Manual
     Unknown
+    ''' <summary>
+    ''' The payment modes of the ticket's payment rows (istFlightTicketPayment), a card by its issuer.
+    ''' </summary>
+    ATM
+    AmericanExpress
+    CCACCESS
+    DIRECTBILL
+    DiscoverCard
+    EuroCard
+    MasterCard
+    Visa
 End Enum
 End Namespace
