@@ -544,4 +544,462 @@ Public Class GalileoParser
         Next
     End Sub
 
+    ''' <summary>
+    ''' Reads the MIR into one ticket per passenger (A02 line). Every section is a block of lines
+    ''' between empty lines that starts with its label. The fixed columns read (0-based, width):
+    ''' header line 1: creation date DDMMMYY 20, airline code 32 (2), airline number 34 (3),
+    '''   first travel date 61, booking PCC 68 (4), ticketing PCC 72 (4), record locator 85 (6),
+    '''   booking agent duty and sign 91 (4), ticketing agent sign 95 (2), PNR date 97;
+    ''' header line 2: commission 0 (8), commission rate 8 (8), tour code 16 (15), mileage 31 (5),
+    '''   the indicators T50IN1-T50IN16 from 36: IN2 V void, U unvoid, S spoiled, C cancelled
+    '''   refund, X cancelled exchange; IN3 Y electronic ticket; IN5 N non-accounting, D dual MIR;
+    '''   IN6 document type; IN7 Y satellite printer; IN8 and IN12 are kept only;
+    ''' A02: name 3 (33), transaction number 36 (11, its tenth digit the pricing code, 0 automatic
+    '''   and 1 manual), ticket number 47 (10), passenger type 68 (6), fare item 74 (2);
+    ''' A04: segment 3 (2), airline 5 (2), flight 22 (4), class 26 (2), status 28 (2), date DDMMM
+    '''   30, departure 35 (5), arrival 40 (5), arrival day 45 (1 previous, 2 same, 3 next,
+    '''   4 second next), from 46 (3), to 62 (3), equipment 78 (3), baggage 81 (3), connection 84
+    '''   (1), flight time HHMM 85 (4);
+    ''' A07 (one per fare item): item 3 (2), base fare currency 5 and amount 8 (12), equivalent
+    '''   currency 35 and amount 38 (12), then the taxes Tn: with an 8-character amount and a
+    '''   2-character code; A08: fare item 3, segment 5, fare basis 7 (8);
+    ''' A10: original ticket 5 (13), exchange type 34 (A add collect, E even, R refund), original
+    '''   fare 38 (12); A11: type 3 (2: S cash, CK cheque, CC card, IN invoice), amount 5 (12),
+    '''   card code 18 (2), card number 20 (20), expiry MMYY 40, approval code 44 (8);
+    ''' A23 (refund): its BF: line holds the refunded fare's currency and amount (12) after the
+    '''   label, then its taxes; A14: remarks tagged X-TAG-value (B1-B3 breaks, U1-U3 UDIDs,
+    '''   CC country, PN position number, RC MIS RC).
+    ''' A file without header or passenger returns Nothing with error_message set, and so does a
+    ''' file whose fields can't be read.
+    ''' </summary>
+    Public Overrides Function StartParse() As Globals.Ticket()
+        Dim linenum As Integer
+        Try
+            If Not ReadNextBlock("T5", lines, linenum) OrElse linenum < 2 Then
+                error_message = "No MIR header (T5) in " & filename
+                Return Nothing
+            End If
+            ReadHeader(lines(0), lines(1))
+
+            Dim passengers As List(Of String) = ReadSectionLines("A02")
+            If passengers.Count = 0 Then
+                error_message = "No passenger (A02) in " & filename
+                Return Nothing
+            End If
+
+            ReDim repjegyek(passengers.Count - 1)
+            Dim fare_items(passengers.Count - 1) As String
+            For i As Integer = 0 To passengers.Count - 1
+                repjegyek(i) = CreateTicket(passengers(i))
+                fare_items(i) = Field(passengers(i), 74, 2)
+            Next
+
+            Dim segments As List(Of String) = ReadSectionLines("A04")
+            Dim fare_bases As List(Of String) = ReadSectionLines("A08")
+            Dim fares As List(Of String) = ReadSectionLines("A07")
+            For i As Integer = 0 To UBound(repjegyek)
+                ReadSegments(repjegyek(i), segments, fare_bases, fare_items(i))
+                For Each fare As String In fares
+                    If Field(fare, 3, 2) = fare_items(i) Then ReadFare(repjegyek(i), fare)
+                Next
+            Next
+
+            If ReadNextBlock("A27", lines, linenum) Then
+                For i As Integer = 0 To UBound(repjegyek)
+                    repjegyek(i).jegykdij = ReadA27Fare(fare_items(i), lines, linenum)
+                Next
+            End If
+
+            For Each line As String In ReadSectionLines("A01")
+                A01CPI = line.Substring(3).Trim()
+            Next
+
+            Dim exchanges As List(Of String) = ReadSectionLines("A10")
+            If exchanges.Count > 0 Then ReadExchange(exchanges(0))
+
+            Dim payments As New List(Of Globals.Payment)
+            For Each line As String In ReadSectionLines("A11")
+                payments.Add(ReadPayment(line))
+            Next
+
+            Dim refund As Boolean = ReadNextBlock("A23", lines, linenum)
+            If refund Then ReadRefund(lines, linenum)
+
+            ReadEmailData(0)
+            If ReadNextBlock("A14", lines, linenum) Then ReadRemarks(lines, linenum)
+            If CenterFlightTicketReservationImport AndAlso ReadNextBlock("A16", lines, linenum) Then
+                ReadA16Section(lines, linenum)
+            End If
+
+            Dim mir_type As TicketEnums.MIRType = GetMIRType(refund, exchanges.Count > 0)
+            For Each ticket As Globals.Ticket In repjegyek
+                ticket.mir_tipus = mir_type
+                ticket.csoport_neve = A01CPI
+                ticket.fizetesek = payments.ToArray()
+            Next
+
+            If HasA29Block() AndAlso ReadNextBlock("A29", lines, linenum) Then
+                ReadA29Section(lines, linenum)
+                For Each ticket As Globals.Ticket In repjegyek
+                    ticket.mir_tipus = TicketEnums.MIRType.EMD
+                Next
+            End If
+
+            IsFapadTicketProcessing = IsFapadMIR(segments)
+            Return repjegyek
+        Catch ex As Exception
+            error_message = filename & ": " & ex.Message
+            LogToEventLog(error_message, EventLogEntryType.Warning)
+            Return Nothing
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The lines of the first section with this label that start with the label; continuation
+    ''' lines of an item are left out. An empty list when the MIR has no such section.
+    ''' </summary>
+    Private Function ReadSectionLines(ByVal id As String) As List(Of String)
+        Dim result As New List(Of String)
+        Dim linenum As Integer
+        If ReadNextBlock(id, lines, linenum) Then
+            For i As Integer = 0 To linenum - 1
+                If lines(i).StartsWith(id) Then result.Add(lines(i))
+            Next
+        End If
+        Return result
+    End Function
+
+    ''' <summary>
+    ''' The trimmed text at a fixed column; "" where the line ends before it.
+    ''' </summary>
+    Private Shared Function Field(ByVal line As String, ByVal start As Integer, ByVal length As Integer) As String
+        If line.Length <= start Then Return ""
+        Return line.Substring(start, Math.Min(length, line.Length - start)).Trim()
+    End Function
+
+    ''' <summary>
+    ''' MIR amounts have a point as decimal separator whatever the culture; blank is 0.
+    ''' </summary>
+    Private Shared Function Amount(ByVal text As String) As Double
+        If text.Trim().Length = 0 Then Return 0
+        Return Double.Parse(text.Trim(), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>
+    ''' DDMMMYY, e.g. "05MAR27"; a blank field gives the zero date.
+    ''' </summary>
+    Private Function MIRDate(ByVal text As String) As DateTime
+        If text.Length < 7 Then Return New DateTime
+        Return CreateA16Date(text.Substring(5, 2), text.Substring(2, 3), text.Substring(0, 2))
+    End Function
+
+    Private Sub ReadHeader(ByVal line1 As String, ByVal line2 As String)
+        T50CRE = MIRDate(Field(line1, 20, 7))
+        T50ISS = Field(line1, 32, 2)
+        T50BPC = Field(line1, 68, 4)
+        T50TPC = Field(line1, 72, 4)
+        T50RCL = Field(line1, 85, 6)
+        T50AGS = Field(line1, 91, 4)
+        T50SIN = Field(line1, 95, 2)
+        T50PNR = MIRDate(Field(line1, 97, 7))
+        A04AIR = Field(line1, 34, 3)
+        T50COM = CInt(Amount(Field(line2, 0, 8)))
+        T50RTE = Amount(Field(line2, 8, 8))
+        T50ITC = Field(line2, 16, 15)
+        T50DML = CInt(Amount(Field(line2, 31, 5)))
+        line2 = line2.PadRight(52)
+        T50IN2 = line2(37)
+        T50IN3 = line2(38)
+        T50IN5 = line2(40)
+        T50IN6 = CByte(Amount(line2(41)))
+        T50IN7 = line2(42)
+        T50IN8 = line2(43)
+        T50IN12 = line2(47)
+    End Sub
+
+    Private Function CreateTicket(ByVal line As String) As Globals.Ticket
+        Dim ticket As New Globals.Ticket(TicketEnums.SupportedTickets.Galileo)
+        ticket.filename = filename
+        ticket.rogzites_datuma = T50CRE
+        ticket.pnrdatum = T50PNR
+        ticket.legitars_kodjaCRS = T50ISS
+        ticket.foglalas_kodja = T50RCL
+        ticket.foglalo_iroda_pcc = T50BPC
+        ticket.jegykiallito_iroda_pcc = T50TPC
+        ticket.foglalo_ugynok = T50AGS
+        ticket.jegykiallito_ugynok = T50SIN
+        ticket.tour_code = T50ITC
+        ticket.megtett_tav = T50DML
+        ticket.arres_szazalekban = T50RTE
+        ticket.elektronikus_jegy = (T50IN3 = "Y"c)
+        ticket.stp_kiallitas = (T50IN7 = "Y"c)
+
+        A02NME = Field(line, 3, 33)
+        A02TKT = Field(line, 47, 10)
+        A02PIC = Field(line, 68, 6)
+        ticket.utas_neve = Globals.NormalizePassangerName(A02NME)
+        ticket.tranzakcio_szam = Field(line, 36, 11)
+        If ticket.tranzakcio_szam.Length >= 10 Then
+            ticket.automatikus_arazas = ticket.tranzakcio_szam(9) = "0"c
+            ticket.manualis_arazas = ticket.tranzakcio_szam(9) = "1"c
+        End If
+        If A02TKT.Length > 0 Then ticket.repjegy_szama = A04AIR & A02TKT
+        If A02PIC.StartsWith("INF") Then
+            ticket.utas_tipusa = TicketEnums.PassangerType.Infant
+        ElseIf A02PIC.StartsWith("C") Then
+            ticket.utas_tipusa = TicketEnums.PassangerType.Child
+        Else
+            ticket.utas_tipusa = TicketEnums.PassangerType.Adult
+        End If
+        Return ticket
+    End Function
+
+    ''' <summary>
+    ''' A segment's year is the creation date's, or the next one where the day already passed.
+    ''' The fare basis comes from the A08 line of the passenger's fare item and the segment.
+    ''' </summary>
+    Private Sub ReadSegments(ByVal ticket As Globals.Ticket, ByVal segments As List(Of String), ByVal fare_bases As List(Of String), ByVal fare_item As String)
+        Dim utak As New List(Of Globals.RouteSegment)
+        For Each line As String In segments
+            If Field(line, 46, 3).Length = 0 Then Continue For
+            Dim seg As New Globals.RouteSegment
+            seg.id = CInt(Field(line, 3, 2))
+            seg.legitarsasag = Field(line, 5, 2)
+            seg.jaratszam = Field(line, 22, 4)
+            seg.osztaly = Field(line, 26, 2)
+            seg.honnan = Field(line, 46, 3)
+            seg.hova = Field(line, 62, 3)
+            seg.repulo_tipusa = Field(line, 78, 3)
+            seg.poggyasz = Field(line, 81, 3)
+            seg.csatlakozo = Field(line, 84, 1)
+            Dim flight_time As String = Field(line, 85, 4)
+            If flight_time.Length = 4 Then seg.repulesi_ido = SegmentTime(flight_time)
+
+            Dim day As DateTime = CreateA16Date((T50CRE.Year Mod 100).ToString("00"), Field(line, 32, 3), Field(line, 30, 2))
+            If day < T50CRE.Date Then day = day.AddYears(1)
+            seg.indulas = day.Add(SegmentTime(Field(line, 35, 5)))
+            Dim arrival_day As String = Field(line, 45, 1)
+            seg.erkezes = day.AddDays(If(arrival_day.Length = 1, CInt(arrival_day) - 2, 0)).Add(SegmentTime(Field(line, 40, 5)))
+
+            For Each fare_basis As String In fare_bases
+                If Field(fare_basis, 3, 2) = fare_item AndAlso Field(fare_basis, 5, 2) = Field(line, 3, 2) Then
+                    A08FBC = Field(fare_basis, 7, 8)
+                    seg.arazonosito = A08FBC
+                End If
+            Next
+            utak.Add(seg)
+        Next
+
+        ticket.szegmensek = utak.ToArray()
+        ticket.szegmensek_szama = utak.Count
+        If utak.Count > 0 Then
+            ticket.utvonal = Globals.Utak2Str(ticket.szegmensek, utak.Count)
+            ticket.indulas_datuma = utak(0).indulas
+            ' A trip back to its start has its destination half way, a one-way trip at its end.
+            If utak(utak.Count - 1).hova = utak(0).honnan Then
+                ticket.celorszag = utak((utak.Count - 1) \ 2).hova
+            Else
+                ticket.celorszag = utak(utak.Count - 1).hova
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' HHMM on the 24-hour clock; blank is midnight.
+    ''' </summary>
+    Private Shared Function SegmentTime(ByVal text As String) As TimeSpan
+        If text.Length < 4 Then Return TimeSpan.Zero
+        Return New TimeSpan(CInt(text.Substring(0, 2)), CInt(text.Substring(2, 2)), 0)
+    End Function
+
+    ''' <summary>
+    ''' The fare is the equivalent amount where the base fare is in another currency. The taxes
+    ''' are summed into repteri_illetek.
+    ''' </summary>
+    Private Sub ReadFare(ByVal ticket As Globals.Ticket, ByVal line As String)
+        Dim equivalent As String = Field(line, 38, 12)
+        If equivalent.Length > 0 Then
+            ticket.valuta = Field(line, 35, 3)
+            ticket.ar = Amount(equivalent)
+        Else
+            ticket.valuta = Field(line, 5, 3)
+            ticket.ar = Amount(Field(line, 8, 12))
+        End If
+        If ticket.valuta = "HUF" Then ticket.ar_huf = ticket.ar
+
+        Dim taxes As New List(Of Globals.Tax)
+        For taxid As Integer = 1 To 5
+            Dim t_pos As Integer = line.IndexOf("T" & taxid.ToString() & ":")
+            If t_pos <> -1 Then
+                Dim tax As New Globals.Tax
+                tax.amount = Amount(Field(line, t_pos + 3, 8))
+                tax.type = Field(line, t_pos + 11, 2)
+                taxes.Add(tax)
+            End If
+        Next
+        ticket.taxok = taxes.ToArray()
+        If taxes.Count > 0 Then A07TT1 = taxes(0).amount
+        If taxes.Count > 1 Then A07TT2 = taxes(1).amount
+        If taxes.Count > 2 Then A07TT3 = taxes(2).amount
+        ticket.repteri_illetek = 0
+        For Each tax As Globals.Tax In taxes
+            ticket.repteri_illetek += tax.amount
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The exchange's own taxes are read in only when the centre asks; otherwise they are 0 and
+    ''' the saving carries over the original ticket's taxes.
+    ''' </summary>
+    Private Sub ReadExchange(ByVal line As String)
+        A10TIT = Field(line, 5, 13)
+        A10TYP = CChar(Field(line, 34, 1).PadRight(1))
+        A10OTF = CDec(Amount(Field(line, 38, 12)))
+        For Each ticket As Globals.Ticket In repjegyek
+            ticket.csere_jegyszam = A10TIT
+            ticket.csere_jegyar = A10OTF
+            Select Case A10TYP
+                Case "A"c
+                    ticket.csere_tipusa = TicketEnums.ExchangeType.AddCollect
+                Case "E"c
+                    ticket.csere_tipusa = TicketEnums.ExchangeType.EvenExchange
+                Case "R"c
+                    ticket.csere_tipusa = TicketEnums.ExchangeType.Refund
+            End Select
+            If Not CenterFlightTicketExchangeTAXChangeReadIn Then ticket.repteri_illetek = 0
+        Next
+    End Sub
+
+    Private Function ReadPayment(ByVal line As String) As Globals.Payment
+        Dim payment As New Globals.Payment
+        A11TYP = Field(line, 3, 2)
+        A11AMT = Amount(Field(line, 5, 12))
+        A11CCC = Field(line, 18, 2)
+        A11CCN = Field(line, 20, 20)
+        A11EXP = Field(line, 40, 4)
+        A11APP = Field(line, 44, 8)
+        payment.amount = A11AMT
+        Select Case A11TYP
+            Case "S", "CA"
+                payment.payment_mode = TicketEnums.FormOfPayment.Cash
+            Case "CK"
+                payment.payment_mode = TicketEnums.FormOfPayment.Cheque
+            Case "IN"
+                payment.payment_mode = TicketEnums.FormOfPayment.DIRECTBILL
+            Case "CC"
+                payment.hitelkartya_tipusa = A11CCC
+                payment.hitelkartya_szama = A11CCN
+                payment.hitelkartya_elfogadokod = A11APP
+                If A11EXP.Length = 4 Then payment.hitelkartya_lejarat = New DateTime(2000 + CInt(A11EXP.Substring(2, 2)), CInt(A11EXP.Substring(0, 2)), 1)
+                payment.payment_mode = CardPaymentMode(A11CCC)
+            Case Else
+                payment.payment_mode = TicketEnums.FormOfPayment.Unknown
+        End Select
+        Return payment
+    End Function
+
+    ''' <summary>
+    ''' The card issuer's two-letter code; an issuer without a payment mode of its own is
+    ''' CreditCard.
+    ''' </summary>
+    Friend Shared Function CardPaymentMode(ByVal card_code As String) As TicketEnums.FormOfPayment
+        Select Case card_code
+            Case "AX"
+                Return TicketEnums.FormOfPayment.AmericanExpress
+            Case "VI"
+                Return TicketEnums.FormOfPayment.Visa
+            Case "CA", "MC"
+                Return TicketEnums.FormOfPayment.MasterCard
+            Case "EC"
+                Return TicketEnums.FormOfPayment.EuroCard
+            Case "DS"
+                Return TicketEnums.FormOfPayment.DiscoverCard
+            Case "AC"
+                Return TicketEnums.FormOfPayment.CCACCESS
+            Case Else
+                Return TicketEnums.FormOfPayment.CreditCard
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' The refunded fare and taxes; the centre's GalileoRefundMinus setting stores them negative.
+    ''' </summary>
+    Private Sub ReadRefund(ByVal lines() As String, ByVal linenum As Integer)
+        Dim taxes As Double = GetA23RefundTaxes(lines, linenum)
+        For i As Integer = 0 To linenum - 1
+            If lines(i).StartsWith(A23BF_FIELD) Then
+                A23CRR = Field(lines(i), 3, 3)
+                A23TBF = Field(lines(i), 6, 12)
+            End If
+        Next
+        For Each ticket As Globals.Ticket In repjegyek
+            If Not String.IsNullOrEmpty(A23CRR) Then ticket.valuta = A23CRR
+            ticket.ar = Amount(If(A23TBF, ""))
+            ticket.repteri_illetek = taxes
+            If CenterGalileoRefundMinus Then
+                ticket.ar = -ticket.ar
+                ticket.repteri_illetek = -ticket.repteri_illetek
+            End If
+        Next
+    End Sub
+
+    Private Sub ReadRemarks(ByVal lines() As String, ByVal linenum As Integer)
+        ' Only this block's lines: the shared buffer holds older blocks' lines past linenum.
+        Dim block(linenum - 1) As String
+        Array.Copy(lines, block, linenum)
+        A14Break1 = GetA14TagByName("B1", block)
+        A14Break2 = GetA14TagByName("B2", block)
+        A14Break3 = GetA14TagByName("B3", block)
+        A14UDID1 = GetA14TagByName("U1", block)
+        A14UDID2 = GetA14TagByName("U2", block)
+        A14UDID3 = GetA14TagByName("U3", block)
+        A14CC = GetA14TagByName("CC", block)
+        For Each ticket As Globals.Ticket In repjegyek
+            ticket.Break1 = A14Break1
+            ticket.Break2 = A14Break2
+            ticket.Break3 = A14Break3
+            ticket.UDID1 = A14UDID1
+            ticket.UDID2 = A14UDID2
+            ticket.UDID3 = A14UDID3
+            ticket.A14CountryCode = A14CC
+            ticket.pos_number = GetA14TagByName("PN", block)
+            ticket.mis_rc = GetA14TagByName("RC", block)
+        Next
+    End Sub
+
+    Private Function GetMIRType(ByVal refund As Boolean, ByVal exchange As Boolean) As TicketEnums.MIRType
+        Select Case T50IN2
+            Case "V"c
+                Return TicketEnums.MIRType.Void
+            Case "U"c
+                Return TicketEnums.MIRType.Unvoid
+            Case "S"c
+                Return TicketEnums.MIRType.Spoiled
+            Case "C"c
+                Return TicketEnums.MIRType.CancelledRefund
+            Case "X"c
+                Return TicketEnums.MIRType.CancelledExchange
+        End Select
+        If refund Then Return TicketEnums.MIRType.Refund
+        If T50IN5 = "N"c Then Return TicketEnums.MIRType.NonAccountingMir
+        If T50IN5 = "D"c Then Return TicketEnums.MIRType.DualMir
+        If exchange Then Return TicketEnums.MIRType.Exchange
+        Return TicketEnums.MIRType.RegularMir
+    End Function
+
+    ''' <summary>
+    ''' A low-cost booking: no passenger has a ticket number and every air segment is passive
+    ''' (status GK), as low-cost flights are only noted in the booking.
+    ''' </summary>
+    Private Function IsFapadMIR(ByVal segments As List(Of String)) As Boolean
+        If segments.Count = 0 Then Return False
+        For Each ticket As Globals.Ticket In repjegyek
+            If Not String.IsNullOrEmpty(ticket.repjegy_szama) Then Return False
+        Next
+        For Each line As String In segments
+            If Field(line, 28, 2) <> "GK" Then Return False
+        Next
+        Return True
+    End Function
+
 End Class
