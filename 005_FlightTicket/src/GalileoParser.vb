@@ -711,7 +711,7 @@ Public Class GalileoParser
         T50IN2 = line2(37)
         T50IN3 = line2(38)
         T50IN5 = line2(40)
-        T50IN6 = CByte(Amount(line2(41)))
+        If Char.IsDigit(line2(41)) Then T50IN6 = CByte(Val(line2(41)))
         T50IN7 = line2(42)
         T50IN8 = line2(43)
         T50IN12 = line2(47)

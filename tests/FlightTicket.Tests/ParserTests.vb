@@ -143,6 +143,37 @@ Public Class ParserTests
     End Sub
 
     <Fact>
+    Public Sub ExchangeMirNamesTheOriginalTicketAndLeavesItsTaxesToTheOriginalUnlessTheCentreReadsThemIn()
+        Dim fn As String = WriteFile("0006.mir", Header(" "), Passenger,
+            {"A07" & "01" & "HUF" & "    20000.00" & "HUF" & "    25000.00" & "".PadRight(15) & "T1:" & "    5000" & "YQ"},
+            {"A10" & "01" & "2209999999999" & " " & "01" & "    " & "INV000001" & "A" & "HUF" & "   112000.00"})
+
+        Dim importer As Globals.TicketParser = New GalileoParser(fn, False, False, Nothing, False)
+        Dim t As Globals.Ticket = Assert.Single(importer.StartParse())
+
+        Assert.Equal(TicketEnums.MIRType.Exchange, t.mir_tipus)
+        Assert.Equal(TicketEnums.ExchangeType.AddCollect, t.csere_tipusa)
+        Assert.Equal("2209999999999", t.csere_jegyszam)
+        Assert.Equal(20000.0, t.ar)
+        Assert.Equal(0.0, t.repteri_illetek)
+        Assert.Equal(5000.0, Assert.Single(New GalileoParser(fn, False, True, Nothing, False).StartParse()).repteri_illetek)
+    End Sub
+
+    <Fact>
+    Public Sub MirOfPassiveSegmentsWithoutTicketNumberIsALowCostBooking()
+        Dim unticketed As String = Passenger(0).Substring(0, 47) & "".PadRight(10) & Passenger(0).Substring(57)
+        Dim passive As String = Segment("01", "8301", "15MAR", "0640", "0825", "BUD", "LTN")
+        Dim fn As String = WriteFile("0007.mir", Header(" "), {unticketed}, {passive.Substring(0, 28) & "GK" & passive.Substring(30)})
+
+        Dim importer As Globals.TicketParser = New GalileoParser(fn, False, False, Nothing, False)
+        Dim t As Globals.Ticket = Assert.Single(importer.StartParse())
+
+        Assert.True(importer.IsFapadTicketProcessing)
+        Assert.Equal("ABC123", t.foglalas_kodja)
+        Assert.Equal("BUD->LTN", t.utvonal)
+    End Sub
+
+    <Fact>
     Public Sub A16HotelSectionGivesTheHotelReservation()
         Dim fn As String = WriteFile("0003.mir", Header(" "), Passenger,
             {"A16A" & "01" & "15MAR27" & "001234" & "HI" & "FRA " & "   " & "18" & "MAR" & "003" & "HOLIDAY INN FRA".PadRight(20),
