@@ -10,6 +10,8 @@ namespace SqlServerStandIn;
 static class Tds
 {
     public const byte PktBatch = 1, PktRpc = 3, PktReply = 4, PktAttention = 6, PktLogin7 = 16, PktTm = 14, PktPrelogin = 18;
+    /// <summary>The code page of that collation (varchar values).</summary>
+    public static readonly Encoding Ansi = CodePagesEncodingProvider.Instance.GetEncoding(1252);
     // SQL_Latin1_General_CP1_CI_AS
     public static readonly byte[] Collation = { 0x09, 0x04, 0xD0, 0x00, 0x34 };
 
@@ -117,12 +119,24 @@ class TdsType
     public static TdsType VarBinary(int len) => new() { Type = 0xA5, MaxLen = len > 8000 ? 0xFFFF : Math.Max(len, 1) };
     public static readonly TdsType Guid = new() { Type = 0x24, MaxLen = 16 };
 
+    /// <summary>The fixed-length type of a not-null column (INT4, BIT, DATETIME, FLT8 ...), else this type.</summary>
+    public TdsType Fixed() => Type switch
+    {
+        0x26 => new TdsType { Type = MaxLen switch { 1 => 0x30, 2 => 0x34, 4 => 0x38, _ => 0x7F }, MaxLen = MaxLen },
+        0x68 => new TdsType { Type = 0x32, MaxLen = 1 },
+        0x6D => new TdsType { Type = (byte)(MaxLen == 4 ? 0x3B : 0x3E), MaxLen = MaxLen },
+        0x6F => new TdsType { Type = 0x3D, MaxLen = 8 },
+        _ => this
+    };
+    static bool IsFixed(byte t) => t is 0x30 or 0x32 or 0x34 or 0x38 or 0x7F or 0x3B or 0x3E or 0x3D;
+
     public bool IsPlp => MaxLen == 0xFFFF && (Type == 0xE7 || Type == 0xA7 || Type == 0xA5 || Type == 0xEF || Type == 0xAF || Type == 0xAD);
     public bool IsChar => Type is 0xE7 or 0xA7 or 0xEF or 0xAF or 0x63 or 0x23;
 
     public void WriteTypeInfo(TokenWriter w)
     {
         w.B(Type);
+        if (IsFixed(Type)) return;
         switch (Type)
         {
             case 0x26: case 0x68: case 0x6D: case 0x6F: case 0x24: case 0x6E:
@@ -140,6 +154,14 @@ class TdsType
     public void WriteValue(TokenWriter w, object v)
     {
         bool isNull = v == null || v is DBNull;
+        if (IsFixed(Type))
+        {
+            // the nullable type's value without its length byte
+            var t = new TokenWriter();
+            new TdsType { Type = Type switch { 0x32 => (byte)0x68, 0x3B or 0x3E => (byte)0x6D, 0x3D => (byte)0x6F, _ => (byte)0x26 }, MaxLen = MaxLen }.WriteValue(t, v);
+            w.Bytes(t.ToArray().AsSpan(1).ToArray());
+            return;
+        }
         switch (Type)
         {
             case 0x26:
@@ -192,7 +214,7 @@ class TdsType
                     if (!isNull)
                     {
                         if (Type == 0xA5 || Type == 0xAD) data = v as byte[] ?? Encoding.UTF8.GetBytes(v.ToString());
-                        else if (Type == 0xA7 || Type == 0xAF) data = Encoding.Latin1.GetBytes(ValueText(v));
+                        else if (Type == 0xA7 || Type == 0xAF) data = Tds.Ansi.GetBytes(ValueText(v));
                         else data = Encoding.Unicode.GetBytes(ValueText(v));
                     }
                     if (IsPlp)
@@ -381,7 +403,7 @@ class TdsReader
     static object Decode(TdsType t, byte[] data) => t.Type switch
     {
         0xA5 or 0xAD or 0x22 => data,
-        0xA7 or 0xAF or 0x23 => Encoding.Latin1.GetString(data),
+        0xA7 or 0xAF or 0x23 => Tds.Ansi.GetString(data),
         _ => Encoding.Unicode.GetString(data)
     };
 }
