@@ -40,7 +40,7 @@ Namespace MNBWebService
         '''<remarks/>
         Public Sub New()
             MyBase.New
-            Me.Url = "http://www.mnb.hu/arfolyamok.asmx"
+            Me.Url = Global.CaltaVik.My.MySettings.Default.CaltaVik_MNBWebService_MNBArfolyamService
             ' An http address without an explicit port reports port 80. Such an address never
             ' counts as local here, so the Else branch runs.
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then

@@ -14,6 +14,16 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.mnb.hu/arfolyamok.asmx")>  _
+        Public ReadOnly Property CaltaVik_MNBWebService_MNBArfolyamService() As String
+            Get
+                Return CType(Me("CaltaVik_MNBWebService_MNBArfolyamService"),String)
+            End Get
+        End Property
     End Class
 
 End Namespace
