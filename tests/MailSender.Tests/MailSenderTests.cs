@@ -107,6 +107,30 @@ namespace MailSender.Tests
         }
 
         [Fact]
+        public void AnAgentConfigNamesTheServerWithItsPortInTheHostname()
+        {
+            string folder = NewFolderWithConfig("nusql.cfg");
+            // the agent's config file (iAgentConfig) has no port field
+            System.Data.DataSet ds = new CaltaVik.iAgentConfigDS();
+            var config = new CaltaVik.iAgentConfig(ref ds);
+            config.SQLHostname = "127.0.0.1," + SqlPort;
+            config.SQLDatabase = Database;
+            config.SQLLogin = Login;
+            config.SQLPassword = Password;
+            config.SQLEncryption = false;
+            config.SQLTimeOut = 15;
+            File.WriteAllText(Path.Combine(folder, "iagent.cfg"), config.ToString());
+            string token = Guid.NewGuid().ToString("N");
+            FileParam param = MailData(folder, "Agent " + token, "MailSenderAgentTest");
+            param.configfilename = "iagent.cfg";
+            param.m_configtype = "Agent";
+            param.WriteParamFile();
+
+            Assert.Equal(0, RunMailSender(folder));
+            Assert.Single(Directory.GetFiles(Maildir).Where(f => File.ReadAllText(f).Contains(token)));
+        }
+
+        [Fact]
         public void AConfigFileThatCannotBeReadEndsTheRunWithMinusOne()
         {
             string folder = NewFolderWithConfig("nusql.cfg");
