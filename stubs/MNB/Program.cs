@@ -98,7 +98,7 @@ namespace MNB
             }
             var envelope = new XDocument(new XElement(Soap + "Envelope", new XAttribute(XNamespace.Xmlns + "soap", Soap.NamespaceName),
                 new XElement(Soap + "Body", answer)));
-            byte[] body = Encoding.UTF8.GetBytes(envelope.Declaration + envelope.ToString(SaveOptions.DisableFormatting));
+            byte[] body = Encoding.UTF8.GetBytes(envelope.ToString(SaveOptions.DisableFormatting));
             context.Response.StatusCode = status;
             context.Response.ContentType = "text/xml; charset=utf-8";
             context.Response.ContentLength64 = body.Length;
@@ -111,8 +111,8 @@ namespace MNB
             var list = new List<RateLine>();
             foreach (string line in File.ReadAllLines(ratesfile))
             {
-                string[] f = line.Split(';');
                 if (line.Trim().Length == 0 || line.StartsWith("#")) continue;
+                string[] f = line.Split(';');
                 list.Add(new RateLine
                 {
                     Date = DateTime.ParseExact(f[0].Trim(), "yyyy-MM-dd", CultureInfo.InvariantCulture),
