@@ -74,6 +74,28 @@ Public Class OutsideServicesTests
     End Sub
 
     <Fact>
+    Public Sub TheCentresOwnSmtpServerGoesBeforeTheDefault()
+        Dim conn As SqlConnection = Connect()
+        ' the default points nowhere; the centre's own server (istCenterInsuranceSending) is the one used
+        ' (in this order, so that one of the two always reaches the server for tests running beside this one)
+        Execute(conn, "UPDATE istCenter SET center_SMTPHost = '127.0.0.1', center_SMTPPort = @p0, center_SMTPUser = 'iroda', " & _
+                "center_SMTPPassword = 'jelszo', center_SMTPSSL = 0", CInt(Env("CALTAVIK_SMTP_PORT", "2525")))
+        Execute(conn, "UPDATE istBlankMail SET blankmail_SMTPPort = 1")
+        Dim token As String = Guid.NewGuid().ToString("N")
+        Try
+            Dim mail As New Email()
+            mail.EmailFrom = "iroda@example.com"
+            mail.EmailTo = "biztosito@example.com"
+            mail.EmailSubject = "Sajat szerver " & token
+            EmailSender.Send(mail, conn)
+        Finally
+            Execute(conn, "UPDATE istBlankMail SET blankmail_SMTPPort = @p0", CInt(Env("CALTAVIK_SMTP_PORT", "2525")))
+            Execute(conn, "UPDATE istCenter SET center_SMTPHost = NULL")
+        End Try
+        Assert.Single(Directory.GetFiles(Path.Combine(ServersDir, "maildir", "new")).Where(Function(f) File.ReadAllText(f).Contains(token)))
+    End Sub
+
+    <Fact>
     Public Sub AFileUploadedBySftpIsOnTheServer()
         Dim sftp As String = Path.Combine(ServersDir, "sftp")
         ' the server's host key as WinSCP names it: algorithm, bits, SHA-256 of the key in base64

@@ -131,6 +131,31 @@ namespace MailSender.Tests
         }
 
         [Fact]
+        public void AFailureAfterTheConfigIsReadIsLoggedAsAnError()
+        {
+            string folder = NewFolderWithConfig("nusql.cfg");
+            string function = "MailSenderFailTest " + Guid.NewGuid().ToString("N");
+            FileParam param = MailData(folder, "Hiányzó melléklet", function);
+            param.m_attachmentpath = Path.Combine(folder, "nincs-ilyen.pdf");
+            param.WriteParamFile();
+
+            Assert.Equal(255, RunMailSender(folder));
+            using (var conn = new SqlConnection(ConnectionString))
+            using (var cmd = new SqlCommand("SELECT eventlog_eventtype_UniId, eventlog_Param1 FROM istEventLog WHERE eventlog_Form = @f", conn))
+            {
+                cmd.Parameters.AddWithValue("@f", function);
+                conn.Open();
+                using (SqlDataReader rd = cmd.ExecuteReader())
+                {
+                    Assert.True(rd.Read());
+                    Assert.Equal(902, Convert.ToInt32(rd[0]));
+                    Assert.StartsWith("System.IO.FileNotFoundException", (string)rd[1]);
+                    Assert.False(rd.Read());
+                }
+            }
+        }
+
+        [Fact]
         public void AConfigFileThatCannotBeReadEndsTheRunWithMinusOne()
         {
             string folder = NewFolderWithConfig("nusql.cfg");
