@@ -79,6 +79,7 @@ Public Class AgentLogger
             End If
             ' Reached only after a LogEvent call succeeded.
             nutra.NutraCommOccured()
+            Return True
         Catch ex As Exception
             ' Logged only in debug mode, so exceptions here are otherwise silent.
             log(ex.ToString, "Log2Nutra", EventLogEntryType.Warning, True)

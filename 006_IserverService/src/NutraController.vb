@@ -4,7 +4,7 @@ Imports System.Net.Mail
 Imports System.Data
 Imports System.Data.SqlClient
 Imports System.IO
-Imports IserverService.hu.caltavik
+Imports CaltaVik.hu.caltavik
 Imports CaltaVik
 Imports CaltaVik.Globals
 Imports System.Timers

@@ -1,0 +1,115 @@
+Imports System.Data.SqlClient
+Imports CaltaVik
+Imports System.ServiceProcess
+
+''' <summary>
+''' The agent, run as the Windows service IserverService (mono-service plays the host under Mono).
+''' The update timer keeps the agent in step with Nutra; the job timer runs the background jobs
+''' that the centre's settings switch on.
+''' </summary>
+Public Class AgentService
+    Inherits ServiceBase
+
+    ''' <summary>
+    ''' The iAgent config file (iAgentConfig's NUSQL format) beside the service's exe.
+    ''' </summary>
+    Public Const AGENT_CONFIG_FILE As String = "iAgent.cfg"
+    Private Const FALLBACK_UPDATE_INTERVAL As Integer = 1800 * 1000
+    Private Const JOB_INTERVAL As Integer = 60 * 1000
+    Private Const OBTEVIO_EVENTTYPE As Integer = 142
+
+    Private conn As SqlConnection
+    Private centerRow As DataRow
+    Private logger As AgentLogger
+    Private nutra As NutraController
+    Private updater As AgentUpdater
+    Private WithEvents updateTimer As Timers.Timer
+    Private WithEvents jobTimer As Timers.Timer
+
+    Public Sub New()
+        Me.ServiceName = "IserverService"
+    End Sub
+
+    Public Shared Sub Main()
+        ServiceBase.Run(New AgentService())
+    End Sub
+
+    Protected Overrides Sub OnStart(ByVal args() As String)
+        Dim execPath As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
+        Dim config As New iAgentConfig(New iAgentConfigDS())
+        config.FromString(IO.File.ReadAllText(IO.Path.Combine(execPath, AGENT_CONFIG_FILE)))
+        Dim csb As New SqlConnectionStringBuilder()
+        csb.DataSource = config.SQLHostname
+        csb.InitialCatalog = config.SQLDatabase
+        csb.UserID = config.SQLLogin
+        csb.Password = config.GetSQLpassword()
+        csb.Encrypt = config.SQLEncryption
+        If config.SQLTimeOut > 0 Then csb.ConnectTimeout = config.SQLTimeOut
+        If config.SQLPacketSize > 0 Then csb.PacketSize = config.SQLPacketSize
+        Globals.ConnectionString = csb.ConnectionString
+        conn = New SqlConnection(Globals.ConnectionString)
+
+        Dim centerDS As New CenterDS()
+        Globals.ExecuteReader("SELECT * FROM istCenter WHERE center_SysActive = 1", conn, centerDS.Tables("istCenter"), True)
+        centerRow = centerDS.Tables("istCenter").Rows(0)
+
+        logger = New AgentLogger(config.DebugMode, conn, New EventLog("IserverLog", ".", "IserverSource"), Nothing)
+        updateTimer = New Timers.Timer(FALLBACK_UPDATE_INTERVAL)
+        nutra = New NutraController(CStr(centerRow("center_NUraIP")), centerDS, updateTimer, logger, execPath)
+        logger.NutraControl = nutra
+        updater = New AgentUpdater(conn, Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString(), logger, execPath)
+        jobTimer = New Timers.Timer(JOB_INTERVAL)
+        jobTimer.AutoReset = False
+
+        logger.log("IserverService started.", "OnStart")
+        nutra.InitiateLogin()
+        nutra.DownloadTimer()
+        jobTimer.Start()
+    End Sub
+
+    Protected Overrides Sub OnStop()
+        updateTimer.Stop()
+        jobTimer.Stop()
+        logger.log("IserverService stopped.", "OnStop")
+    End Sub
+
+    ''' <summary>
+    ''' Nutra login and config sync, updates, trunk tables, availability, upload, self-upgrade.
+    ''' </summary>
+    Private Sub updateTimer_Elapsed(ByVal sender As Object, ByVal e As Timers.ElapsedEventArgs) Handles updateTimer.Elapsed
+        Try
+            nutra.DownloadTimer()
+            nutra.SyncCenterConfig()
+            nutra.GetUpdates()
+            nutra.SyncAllTrunkTables()
+            nutra.GetObjAvail()
+            nutra.UploadAllAllowedTable()
+            updater.CheckForUpdates()
+        Catch ex As Exception
+            logger.log(ex.ToString, "UpdateTimer", EventLogEntryType.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Each job runs when the centre's row switches it on or names its address; one failing job
+    ''' does not stop the others.
+    ''' </summary>
+    Private Sub jobTimer_Elapsed(ByVal sender As Object, ByVal e As Timers.ElapsedEventArgs) Handles jobTimer.Elapsed
+        RunJob("FlightTicketImport", centerRow("center_FlightTicketImport").Equals(True), Sub() Call New FlightTicketController(centerRow, conn, jobTimer, logger).ImportTickets())
+        RunJob("BookkeepingSending", centerRow("center_LibraServerNameLive").ToString() & centerRow("center_LibraServerNameTest").ToString() <> "", Sub() Call New BookkeepingSender(conn).SendBookkeeping(logger))
+        RunJob("ObtevioSender", centerRow("center_ObtevioInsuranceSending").Equals(True), Sub() Call New ObtevioSender(centerRow, conn, logger, OBTEVIO_EVENTTYPE, "ObtevioSender").Send())
+        RunJob("WebCashReceiptImport", centerRow("center_WebCashReceiptReceiveURL").ToString() <> "", Sub() Call New WebCashReceiptImporter(conn, logger).WebCashReceiptImport())
+        RunJob("WebCashReceiptExport", centerRow("center_WebCashreceiptSendURL").ToString() <> "", Sub() Call New WebReservationCashSending(conn, logger).WebCashReceiptExport())
+        jobTimer.Start()
+    End Sub
+
+    Private Sub RunJob(ByVal name As String, ByVal enabled As Boolean, ByVal job As Action)
+        If Not enabled Then Return
+        Try
+            job()
+        Catch ex As Exception
+            logger.log(ex.ToString, name, EventLogEntryType.Error)
+        End Try
+    End Sub
+
+End Class
