@@ -18,6 +18,8 @@ Public Class AgentService
     Private Const JOB_INTERVAL As Integer = 60 * 1000
     Private Const OBTEVIO_EVENTTYPE As Integer = 142
 
+    Private logName As String = "IserverLog"
+    Private logSource As String = "IserverSource"
     Private conn As SqlConnection
     Private centerRow As DataRow
     Private logger As AgentLogger
@@ -28,6 +30,12 @@ Public Class AgentService
 
     Public Sub New()
         Me.ServiceName = "IserverService"
+        ' The names the installer used, where the service's config file gives them.
+        If ConfigUtil.IsConfigurationFileExists(Me) Then
+            Me.ServiceName = ConfigUtil.GetConfigurationValue("serviceName", Me)
+            logName = ConfigUtil.GetConfigurationValue("log", Me)
+            logSource = ConfigUtil.GetConfigurationValue("source", Me)
+        End If
     End Sub
 
     Public Shared Sub Main()
@@ -53,7 +61,7 @@ Public Class AgentService
         Globals.ExecuteReader("SELECT * FROM istCenter WHERE center_SysActive = 1", conn, centerDS.Tables("istCenter"), True)
         centerRow = centerDS.Tables("istCenter").Rows(0)
 
-        logger = New AgentLogger(config.DebugMode, conn, New EventLog("IserverLog", ".", "IserverSource"), Nothing)
+        logger = New AgentLogger(config.DebugMode, conn, New EventLog(logName, ".", logSource), Nothing)
         updateTimer = New Timers.Timer(FALLBACK_UPDATE_INTERVAL)
         nutra = New NutraController(CStr(centerRow("center_NUraIP")), centerDS, updateTimer, logger, execPath)
         logger.NutraControl = nutra
