@@ -28,8 +28,7 @@ Public Class ObtevioSender
     Private log_error As StringCollection 'Sikertelen feladott kötvények számai hozzáadogatva ide
 
     Public Sub New(ByVal _centerRow As DataRow, ByVal _sqlConn As SqlClient.SqlConnection, ByVal _logger As AgentLogger, ByVal _eventtypeid As Integer, ByVal _logfunctionname As String)
-        MyBase.New()
-        Me.Initialize(_sqlConn, CaltaVik.Enums.Insurance.Company.OBTEVIO)
+        Initialize(_sqlConn, CaltaVik.Enums.Insurance.Company.OBTEVIO)
         Me.agentlogger = _logger
         Me.eventtype_id = _eventtypeid
         Me.logfunctionname = _logfunctionname
