@@ -233,7 +233,7 @@ Public Class FlightTicketController
     Private Sub InvoiceCorrectionRefund(ByRef my_sqlc As SqlCommand, ByVal ft_row As DataRow, _
                                  ByVal UniIdOriginal As Integer, ByVal UniIdNew As Integer, _
                                  ByVal new_price As Decimal, ByVal new_tax As Decimal, _
-                                 ByVal crs As CaltaVik.Enums.SupportedCRS, ByVal ticket As FlightTicket.Ticket)
+                                 ByVal crs As CaltaVik.Enums.SupportedCRS, ByVal ticket As Ticket)
         ' THIS IS SLIGHTLY DIFFERENT FROM THE NORMAL CORR INVOICE GENERATION,
         ' BECAUSE IN CASE OF REFUND WE SHOULD NOT INFLUENCE IF THE PRICE ALONE
         ' IS BIGGER THAN THE ORIGINAL INVOICE

@@ -153,7 +153,7 @@ Public Class NutraController
         End If
 
         Dim temppath As String = Environment.GetEnvironmentVariable("temp")
-        If temppath.Length = 0 Then
+        If String.IsNullOrEmpty(temppath) Then
             temppath = Environment.CurrentDirectory
         End If
 
