@@ -260,7 +260,7 @@ Public Class FlightTicketController
         ElseIf case_tax Then
             new_tax_invoiced += ft_row("ft_RegistrationFee") + ft_row("ft_HandlingFee")
         End If
-        If crs = Enums.SupportedCRS.Galileo AndAlso ticket.mir_tipus = TicketEnums.MIRType.ExchangeMIR Then
+        If crs = Enums.SupportedCRS.Galileo AndAlso ticket.mir_tipus = TicketEnums.MIRType.Exchange Then
             Dim ft_firstexchangeticket As DataRow = GetFirstFlightTicket(ticket.csere_jegyszam, my_sqlc)
             Dim ft_previousexchangeticket As DataRow = GetPreviousFlightTicket(ft_row("ft_ExchangeNumber"), my_sqlc)
             If Not ft_previousexchangeticket Is Nothing Then
@@ -405,13 +405,13 @@ Public Class FlightTicketController
         Dim _ft_HandlingFee As Decimal = 0
 
         'first get the ft_SysActive, ft_Type fields
-        If repjegy.mir_tipus <> TicketEnums.MIRType.NoFare Then
+        If repjegy.mir_tipus <> TicketEnums.MIRType.NonAccountingMir Then
             Select Case repjegy.mir_tipus
-                Case TicketEnums.MIRType.NormalMIR, TicketEnums.MIRType.CancelledExchange, TicketEnums.MIRType.ExchangeMIR, TicketEnums.MIRType.RefundMit
+                Case TicketEnums.MIRType.RegularMir, TicketEnums.MIRType.CancelledExchange, TicketEnums.MIRType.Exchange, TicketEnums.MIRType.DualMir
                     sql_str &= "@ft_SysActive=1, @ft_Type='N', "
-                Case TicketEnums.MIRType.RefundMIR
+                Case TicketEnums.MIRType.Refund
                     sql_str &= "@ft_SysActive=0, @ft_Type='R', "
-                Case TicketEnums.MIRType.VoidMIR, TicketEnums.MIRType.SpoiledMIR
+                Case TicketEnums.MIRType.[Void], TicketEnums.MIRType.Spoiled
                     sql_str &= "@ft_SysActive=0, @ft_Type='V', "
                 Case TicketEnums.MIRType.EMD
                     sql_str &= "@ft_SysActive=1, @ft_Type='EMD', "
@@ -628,7 +628,7 @@ Public Class FlightTicketController
                             sql_str &= "3, "
                         Case TicketEnums.FormOfPayment.Cash
                             sql_str &= "4, "
-                        Case TicketEnums.FormOfPayment.Check
+                        Case TicketEnums.FormOfPayment.Cheque
                             sql_str &= "5, "
                         Case TicketEnums.FormOfPayment.DIRECTBILL
                             sql_str &= "6, "
@@ -708,7 +708,7 @@ Public Class FlightTicketController
                 For x = 0 To UBound(repjegyek)
                     Try
                         If Not IsNothing(repjegyek(x).repjegy_szama) AndAlso repjegyek(x).repjegy_szama.Length > 0 Then
-                            If repjegyek(x).mir_tipus = TicketEnums.MIRType.RefundMit Then
+                            If repjegyek(x).mir_tipus = TicketEnums.MIRType.DualMir Then
                                 sql_select_str = "SELECT ft_UniId FROM istFlightTicket WHERE ft_Number='" & SqlText(repjegyek(x).repjegy_szama.ToString()) & "'"
                                 my_sqlc.CommandText = sql_select_str
                                 If my_sqlc.ExecuteScalar() <> 0 Then
@@ -722,11 +722,11 @@ Public Class FlightTicketController
                             ActiveTicketExists = False
                             sql_select_str = "SELECT ft_UniId FROM istFlightTicket WHERE ft_Type='"
                             Select Case repjegyek(x).mir_tipus
-                                Case TicketEnums.MIRType.ExchangeMIR
+                                Case TicketEnums.MIRType.Exchange
                                     sql_select_str &= "C"
-                                Case TicketEnums.MIRType.RefundMIR
+                                Case TicketEnums.MIRType.Refund
                                     sql_select_str &= "R"
-                                Case TicketEnums.MIRType.SpoiledMIR, TicketEnums.MIRType.VoidMIR
+                                Case TicketEnums.MIRType.Spoiled, TicketEnums.MIRType.[Void]
                                     ActiveTicketExists = True
                                 Case TicketEnums.MIRType.CancelledRefund
                                     ActiveTicketExists = True
@@ -742,7 +742,7 @@ Public Class FlightTicketController
                             If ActiveTicketExists Or existing_tickets_count = 0 Then
                                 'no existing ticket record, or ActiveTicket
                                 Select Case repjegyek(x).mir_tipus
-                                    Case TicketEnums.MIRType.ExchangeMIR
+                                    Case TicketEnums.MIRType.Exchange
                                         searcher = SearchForActiveTicket(my_sqlc, repjegyek(x).csere_jegyszam)
                                         If IsNothing(searcher) Then
                                             Logger.log("Exchange MIR received for unavailable ticket number " & repjegyek(x).csere_jegyszam, "SaveTicketSQL", EventLogEntryType.Warning, False)
@@ -785,7 +785,7 @@ Public Class FlightTicketController
                                         End If
                                         NusqlLog(87, repjegyek(x), "SaveTicketsSQL()", repjegyek(x).filename, repjegyek(x).repjegy_szama, repjegyek(x).utas_neve, _
                                                  repjegyek(x).csere_tipusa.ToString & " " & repjegyek(x).csere_jegyszam)
-                                    Case TicketEnums.MIRType.RefundMIR
+                                    Case TicketEnums.MIRType.Refund
                                         ' Search for an active ticket and not just for *a* ticket.
                                         searcher = SearchForActiveTicket(my_sqlc, repjegyek(x).repjegy_szama, 1, "C")
                                         If IsNothing(searcher) Then
@@ -874,13 +874,13 @@ Public Class FlightTicketController
                                             NusqlLog(101, repjegyek(x), "SaveTicketsSQL()", repjegyek(x).filename, repjegyek(x).repjegy_szama, repjegyek(x).utas_neve)
                                             Logger.Log2Nutra(57, repjegyek(x).filename & " (" & repjegyek(x).repjegy_szama & ")")
                                         End If
-                                    Case TicketEnums.MIRType.VoidMIR, TicketEnums.MIRType.SpoiledMIR
+                                    Case TicketEnums.MIRType.[Void], TicketEnums.MIRType.Spoiled
                                         searcher = SearchForActiveTicket(my_sqlc, repjegyek(x).repjegy_szama)
                                         If Not IsNothing(searcher) Then
                                             Select Case repjegyek(x).mir_tipus
-                                                Case TicketEnums.MIRType.VoidMIR
+                                                Case TicketEnums.MIRType.[Void]
                                                     sql_select_str = "UPDATE istFlightTicket SET ft_SysActive=0, ft_Type='V' WHERE ft_UniId=" & searcher("ft_UniId").ToString
-                                                Case TicketEnums.MIRType.SpoiledMIR
+                                                Case TicketEnums.MIRType.Spoiled
                                                     sql_select_str = "UPDATE istFlightTicket SET ft_SysActive=0, ft_Type='S' WHERE ft_UniId=" & searcher("ft_UniId").ToString
                                             End Select
 
@@ -908,17 +908,17 @@ Public Class FlightTicketController
                                             End If
                                         Else
                                             Select Case repjegyek(x).mir_tipus
-                                                Case TicketEnums.MIRType.VoidMIR
+                                                Case TicketEnums.MIRType.[Void]
                                                     Logger.log("Void MIR received for unavailable ticket number " & repjegyek(x).repjegy_szama, "SaveTicketSQL", EventLogEntryType.Warning, False)
                                                     NusqlLog(99, repjegyek(x), "SaveTicketsSQL()", repjegyek(x).filename, repjegyek(x).repjegy_szama, repjegyek(x).utas_neve)
                                                     Logger.Log2Nutra(52, repjegyek(x).filename & " (" & repjegyek(x).repjegy_szama & ")")
-                                                Case TicketEnums.MIRType.SpoiledMIR
+                                                Case TicketEnums.MIRType.Spoiled
                                                     Logger.log("Spoiled MIR received for unavailable ticket number " & repjegyek(x).repjegy_szama, "SaveTicketSQL", EventLogEntryType.Warning, False)
                                                     NusqlLog(99, repjegyek(x), "SaveTicketsSQL()", repjegyek(x).filename, repjegyek(x).repjegy_szama, repjegyek(x).utas_neve)
                                                     Logger.Log2Nutra(56, repjegyek(x).filename & " (" & repjegyek(x).repjegy_szama & ")")
                                             End Select
                                         End If
-                                    Case TicketEnums.MIRType.UnVoid
+                                    Case TicketEnums.MIRType.Unvoid
                                         searcher = SearchForActiveTicket(my_sqlc, repjegyek(x).repjegy_szama, 0, "V")
                                         If Not IsNothing(searcher) Then
                                             sql_select_str = "EXEC istFlightTicketSP_Duplicate " & searcher("ft_UniId").ToString & ", 1, 1, ''"
@@ -1265,8 +1265,8 @@ Public Class FlightTicketController
     End Sub
 
     Private Sub CreateReservationsFromFlightTicket(ByVal repjegy As Ticket, ByRef galileo_hotel_success As Integer, ByRef galileo_car_success As Integer)
-        CreateReservations(repjegy.hotels, repjegy, galileo_hotel_success, ReservationModelType.BigTableHotel)
-        CreateReservations(repjegy.cars, repjegy, galileo_car_success, ReservationModelType.BigTableCar)
+        CreateReservations(repjegy.hotels, repjegy, galileo_hotel_success, ReservationModelType.Hotel)
+        CreateReservations(repjegy.cars, repjegy, galileo_car_success, ReservationModelType.Car)
     End Sub
 
     Private Sub CreateReservations(ByVal ftreservationdatalist As List(Of FlightTicketReservationData), ByVal repjegy As Ticket, ByRef counter As Integer, ByVal modeltype As ReservationModelType)

@@ -69,12 +69,12 @@ Public Class FlightTicketReservationController
 
         resrow.res_Comment = reservationdata.citycode
 
-        ' Model types other than Hotel and Rent_A_Car leave these fields unset.
+        ' Model types other than Hotel and Car leave these fields unset.
         If modeltype = FlightTicket.ReservationModelType.Hotel Then
             resrow.res_LongComment = "STDSGL"
             resrow.res_HotelChainCode = reservationdata.hotelchaincode
             resrow.res_HotelPropId = reservationdata.hotelpropid
-        ElseIf modeltype = FlightTicket.ReservationModelType.Rent_A_Car Then
+        ElseIf modeltype = FlightTicket.ReservationModelType.Car Then
             resrow.res_LongComment = reservationdata.carcode
         End If
 
@@ -102,7 +102,7 @@ Public Class FlightTicketReservationController
             ' Hotel stays carry a unit price, and the total is derived from it. For example, 45.50
             ' × 3 units gives 136.50, rounded to two decimals.
             resdetrow.resdet_PriceSum = Math.Round(resdetrow.resdet_PriceGross * resdetrow.resdet_Amount, 2)
-        ElseIf modeltype = FlightTicket.ReservationModelType.Rent_A_Car Then
+        ElseIf modeltype = FlightTicket.ReservationModelType.Car Then
             resdetrow.resdet_unittype_UniId = 7
             resdetrow.resdet_PriceSum = reservationdata.pricesum
             ' Car rentals carry a total, and the unit price is derived from it. For example,

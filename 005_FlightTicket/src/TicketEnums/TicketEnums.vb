@@ -7,6 +7,8 @@ Public Enum ExchangeType As Byte
     AddCollect
     Refund
     EvenExchange
+    Fare
+    TAXChange
 End Enum
 
 Public Enum SupportedTickets As Byte
@@ -26,6 +28,7 @@ Public Enum MIRType As Byte
     Unvoid
     CancelledRefund
     EMD
+    CancelledExchange
 End Enum
 
 Public Enum TypeOfAir As Byte
@@ -56,5 +59,13 @@ Public Enum FormOfPayment As Byte
     CreditCardDisc
     Manual
     Unknown
+    ATM
+    AmericanExpress
+    CCACCESS
+    DIRECTBILL
+    DiscoverCard
+    EuroCard
+    MasterCard
+    Visa
 End Enum
 End Namespace
