@@ -63,7 +63,7 @@ Public Class nu3b2cParser
                             Case "DateTime"
                             Case "String"
                                 dr(SourceTable.Columns(i).ColumnName) = ""
-                            Case "Integer"
+                            Case "Int32"
                                 dr(SourceTable.Columns(i).ColumnName) = 0
                             Case "Boolean"
                                 dr(SourceTable.Columns(i).ColumnName) = False
