@@ -103,12 +103,22 @@ Public Class AgentService
     ''' does not stop the others.
     ''' </summary>
     Private Sub jobTimer_Elapsed(ByVal sender As Object, ByVal e As Timers.ElapsedEventArgs) Handles jobTimer.Elapsed
-        RunJob("FlightTicketImport", centerRow("center_FlightTicketImport").Equals(True), Sub() Call New FlightTicketController(centerRow, conn, jobTimer, logger).ImportTickets())
-        RunJob("BookkeepingSending", centerRow("center_LibraServerNameLive").ToString() & centerRow("center_LibraServerNameTest").ToString() <> "", Sub() Call New BookkeepingSender(conn).SendBookkeeping(logger))
+        RunFlightTicketImport()
+        RunBookkeepingSending()
         RunJob("ObtevioSender", centerRow("center_ObtevioInsuranceSending").Equals(True), Sub() Call New ObtevioSender(centerRow, conn, logger, OBTEVIO_EVENTTYPE, "ObtevioSender").Send())
         RunJob("WebCashReceiptImport", centerRow("center_WebCashReceiptReceiveURL").ToString() <> "", Sub() Call New WebCashReceiptImporter(conn, logger).WebCashReceiptImport())
         RunJob("WebCashReceiptExport", centerRow("center_WebCashreceiptSendURL").ToString() <> "", Sub() Call New WebReservationCashSending(conn, logger).WebCashReceiptExport())
         jobTimer.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Jobs whose classes wait for other parts, in AgentService.*.vb: until such a file is built,
+    ''' its call is left out.
+    ''' </summary>
+    Partial Private Sub RunFlightTicketImport()
+    End Sub
+
+    Partial Private Sub RunBookkeepingSending()
     End Sub
 
     Private Sub RunJob(ByVal name As String, ByVal enabled As Boolean, ByVal job As Action)
