@@ -1,7 +1,7 @@
 Partial Public Class AgentService
 
     Private Sub RunBookkeepingSending()
-        RunJob("BookkeepingSending", centerRow("center_LibraServerNameLive").ToString() & centerRow("center_LibraServerNameTest").ToString() <> "", Sub() Call New BookkeepingSender(conn).SendBookkeeping(logger))
+        RunJob("BookkeepingSending", Function() CaltaVik.Globals.IsLibraBookkeepingEnabledByTravelAgency(), Sub() Call New BookkeepingSender(conn).SendBookkeeping(logger))
     End Sub
 
 End Class

@@ -1,7 +1,7 @@
 Partial Public Class AgentService
 
     Private Sub RunFlightTicketImport()
-        RunJob("FlightTicketImport", centerRow("center_FlightTicketImport").Equals(True), Sub() Call New FlightTicketController(centerRow, conn, jobTimer, logger).ImportTickets())
+        RunJob("FlightTicketImport", Function() centerRow("center_FlightTicketImport").Equals(True), Sub() Call New FlightTicketController(centerRow, conn, jobTimer, logger).ImportTickets())
     End Sub
 
 End Class

@@ -16,8 +16,7 @@ Public Class AgentService
     Public Const AGENT_CONFIG_FILE As String = "iAgent.cfg"
     Private Const FALLBACK_UPDATE_INTERVAL As Integer = 1800 * 1000
     Private Const JOB_INTERVAL As Integer = 60 * 1000
-    Private Const OBTEVIO_EVENTTYPE As Integer = 142
-
+    
     Private logName As String = "IserverLog"
     Private logSource As String = "IserverSource"
     Private conn As SqlConnection
@@ -105,9 +104,9 @@ Public Class AgentService
     Private Sub jobTimer_Elapsed(ByVal sender As Object, ByVal e As Timers.ElapsedEventArgs) Handles jobTimer.Elapsed
         RunFlightTicketImport()
         RunBookkeepingSending()
-        RunJob("ObtevioSender", centerRow("center_ObtevioInsuranceSending").Equals(True), Sub() Call New ObtevioSender(centerRow, conn, logger, OBTEVIO_EVENTTYPE, "ObtevioSender").Send())
-        RunJob("WebCashReceiptImport", centerRow("center_WebCashReceiptReceiveURL").ToString() <> "", Sub() Call New WebCashReceiptImporter(conn, logger).WebCashReceiptImport())
-        RunJob("WebCashReceiptExport", centerRow("center_WebCashreceiptSendURL").ToString() <> "", Sub() Call New WebReservationCashSending(conn, logger).WebCashReceiptExport())
+        RunJob("ObtevioSender", Function() centerRow("center_ObtevioInsuranceSending").Equals(True), Sub() Call New ObtevioSender(centerRow, conn, logger, Globals.EVENTTYPE_UNIID_OBTEVIO, "ObtevioSender").Send())
+        RunJob("WebCashReceiptImport", Function() centerRow("center_WebCashReceiptReceiveURL").ToString() <> "", Sub() Call New WebCashReceiptImporter(conn, logger).WebCashReceiptImport())
+        RunJob("WebCashReceiptExport", Function() centerRow("center_WebCashreceiptSendURL").ToString() <> "", Sub() Call New WebReservationCashSending(conn, logger).WebCashReceiptExport())
         jobTimer.Start()
     End Sub
 
@@ -121,10 +120,9 @@ Public Class AgentService
     Partial Private Sub RunBookkeepingSending()
     End Sub
 
-    Private Sub RunJob(ByVal name As String, ByVal enabled As Boolean, ByVal job As Action)
-        If Not enabled Then Return
+    Private Sub RunJob(ByVal name As String, ByVal enabled As Func(Of Boolean), ByVal job As Action)
         Try
-            job()
+            If enabled() Then job()
         Catch ex As Exception
             logger.log(ex.ToString, name, EventLogEntryType.Error)
         End Try
