@@ -64,7 +64,7 @@ Public Class AgentService
         updateTimer = New Timers.Timer(FALLBACK_UPDATE_INTERVAL)
         nutra = New NutraController(CStr(centerRow("center_NUraIP")), centerDS, updateTimer, logger, execPath)
         logger.NutraControl = nutra
-        updater = New AgentUpdater(conn, Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString(), logger, execPath)
+        updater = New AgentUpdater(New SqlConnection(Globals.ConnectionString), Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString(), logger, execPath)
         jobTimer = New Timers.Timer(JOB_INTERVAL)
         jobTimer.AutoReset = False
 
@@ -102,11 +102,13 @@ Public Class AgentService
     ''' does not stop the others.
     ''' </summary>
     Private Sub jobTimer_Elapsed(ByVal sender As Object, ByVal e As Timers.ElapsedEventArgs) Handles jobTimer.Elapsed
-        RunFlightTicketImport()
-        RunBookkeepingSending()
-        RunJob("ObtevioSender", Function() centerRow("center_ObtevioInsuranceSending").Equals(True), Sub() Call New ObtevioSender(centerRow, conn, logger, Globals.EVENTTYPE_UNIID_OBTEVIO, "ObtevioSender").Send())
-        RunJob("WebCashReceiptImport", Function() centerRow("center_WebCashReceiptReceiveURL").ToString() <> "", Sub() Call New WebCashReceiptImporter(conn, logger).WebCashReceiptImport())
-        RunJob("WebCashReceiptExport", Function() centerRow("center_WebCashreceiptSendURL").ToString() <> "", Sub() Call New WebReservationCashSending(conn, logger).WebCashReceiptExport())
+        ' The jobs share a connection of their own, apart from the logger's and the update timer's.
+        Dim jobConn As New SqlConnection(Globals.ConnectionString)
+        RunFlightTicketImport(jobConn)
+        RunBookkeepingSending(jobConn)
+        RunJob("ObtevioSender", Function() centerRow("center_ObtevioInsuranceSending").Equals(True), Sub() Call New ObtevioSender(centerRow, jobConn, logger, Globals.EVENTTYPE_UNIID_OBTEVIO, "ObtevioSender").Send())
+        RunJob("WebCashReceiptImport", Function() centerRow("center_WebCashReceiptReceiveURL").ToString() <> "", Sub() Call New WebCashReceiptImporter(jobConn, logger).WebCashReceiptImport())
+        RunJob("WebCashReceiptExport", Function() centerRow("center_WebCashreceiptSendURL").ToString() <> "", Sub() Call New WebReservationCashSending(jobConn, logger).WebCashReceiptExport())
         jobTimer.Start()
     End Sub
 
@@ -114,10 +116,10 @@ Public Class AgentService
     ''' Jobs whose classes wait for other parts, in AgentService.*.vb: until such a file is built,
     ''' its call is left out.
     ''' </summary>
-    Partial Private Sub RunFlightTicketImport()
+    Partial Private Sub RunFlightTicketImport(ByVal conn As SqlConnection)
     End Sub
 
-    Partial Private Sub RunBookkeepingSending()
+    Partial Private Sub RunBookkeepingSending(ByVal conn As SqlConnection)
     End Sub
 
     Private Sub RunJob(ByVal name As String, ByVal enabled As Func(Of Boolean), ByVal job As Action)
