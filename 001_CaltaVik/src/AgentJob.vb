@@ -27,7 +27,7 @@ Public Class AgentJob
     End Sub
 
     Public Shared Function GetAgentJobLastRun(ByVal conn As SqlClient.SqlConnection, ByVal jobcode As String) As Date
-        Dim result As Object = Globals.ExecuteScalar(SQL_GET_LASTRUN.Replace("@jobcode", Replace(jobcode, "'", "''")), Nothing, False, -1)
+        Dim result As Object = Globals.ExecuteScalar(SQL_GET_LASTRUN.Replace("@jobcode", Replace(jobcode, "'", "''")), conn, False, -1)
         ' A missing job or NULL last run yields 1900-01-01, earlier than any real run.
         If IsNothing(result) OrElse IsDBNull(result) Then Return New Date(1900, 1, 1)
         Return CDate(result)
@@ -46,7 +46,7 @@ Public Class AgentJob
     End Sub
 
     Public Shared Function GetAgentJobValue(ByVal conn As SqlClient.SqlConnection, ByVal jobcode As String) As Integer
-        Dim result As Object = Globals.ExecuteScalar(SQL_GET_VALUE.Replace("@jobcode", Replace(jobcode, "'", "''")), Nothing, False, -1)
+        Dim result As Object = Globals.ExecuteScalar(SQL_GET_VALUE.Replace("@jobcode", Replace(jobcode, "'", "''")), conn, False, -1)
         ' A missing job or NULL value yields 0.
         If IsNothing(result) OrElse IsDBNull(result) Then Return 0
         Return CInt(result)

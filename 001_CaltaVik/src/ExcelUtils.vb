@@ -18,7 +18,7 @@ Public Class DataSetToExcelWriterCOM
 
             ' The created object is typed as Excel.Application; if the class behind this id is
             ' not Excel, the assignment fails before anything is written.
-            ActiveApplication = Activator.CreateInstance(Type.GetTypeFromCLSID(CLSID))
+            ActiveApplication = CreateObject("Excel.Application")
             ActiveApplication.Visible = False
             ' With alerts off, SaveAs overwrites an existing file without asking, and a hidden
             ' prompt cannot block the process.
@@ -68,6 +68,7 @@ Public Class DataSetToExcelWriterCOM
             ActiveApplication.Quit()
 
             'Release the allocated COM object
+            If Marshal.IsComObject(ActiveApplication) Then
             Marshal.ReleaseComObject(SheetRange)
             ' Released child first, then parent; a remaining reference keeps the Excel process
             ' alive.
@@ -75,6 +76,7 @@ Public Class DataSetToExcelWriterCOM
             Marshal.ReleaseComObject(ActiveWorkbook)
             Marshal.ReleaseComObject(ActiveWorkbooks)
             Marshal.ReleaseComObject(ActiveApplication)
+            End If
             ActiveApplication = Nothing
             ActiveWorkbooks = Nothing
             ActiveWorkbook = Nothing

@@ -295,9 +295,9 @@ Public Class InvoiceClass
                 SqlCom.ExecuteNonQuery()
                 SumCorrected += rowWithResult("invdet_GrossPrice_Corrected")
             Next
-            ' The new invoice carries the difference. Example: corrected 800 against original 1000
-            ' gives −200.
-            SumOrginal = SumCorrected - SumOrginal
+            ' The new invoice carries the difference. The copied original lines are negated, so
+            ' corrected 800 against original 1000 gives 800 + (−1000) = −200.
+            SumOrginal = SumCorrected + SumOrginal
             SqlText = "UPDATE istInvoice SET inv_Price=" + SumOrginal.ToString.Replace(",", ".") + ",inv_PriceHUF=" + (SumOrginal * currencyRate).ToString.Replace(",", ".") + " WHERE inv_UniId=" + NewInvoiceID.ToString
             SqlCom.CommandText = SqlText
             SqlCom.ExecuteNonQuery()

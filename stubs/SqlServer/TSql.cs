@@ -131,7 +131,8 @@ static class TSql
                 if (kind == null) kind = w == "EXECUTE" ? "EXEC" : w;
             }
             else if (t.Kind == Tk.Word && kind == null && t.Is("WITH")) kind = "WITH";
-            else if (t.Kind == Tk.Word && kind == null) kind = t.Text.ToUpperInvariant();
+            // a batch that starts with a qualified name ([dbo].[proc] args) calls that procedure, as T-SQL allows without EXEC
+            else if (t.Kind == Tk.Word && kind == null) kind = list.Count == 0 && Next(toks, i) is int q && q >= 0 && toks[q].IsP(".") ? "EXEC" : t.Text.ToUpperInvariant();
             if (t.Is("VALUES") && depth == 0) sawValues = true;
             if (t.Kind == Tk.Word) prevWord = t;
             cur.Add(t);
