@@ -183,7 +183,7 @@ BEGIN
     IF NOT FOUND THEN RETURN 0; END IF;
     IF coalesce(trim(sets), '') <> '' THEN
         sets := regexp_replace(sets, '\[([A-Za-z0-9_]+)\]', '\1', 'g');
-        sets := regexp_replace(sets, 'convert\s*\(\s*nvarchar\s*,\s*(.+?)\s*,\s*([0-9]+)\s*\)', 'convert_style(\1, \2)', 'gi');
+        sets := regexp_replace(sets, 'convert\s*\(\s*nvarchar\s*,([^,]+),\s*([0-9]+)\s*\)', 'convert_style(\1, \2)', 'gi');
         sets := regexp_replace(sets, '\mas\s+datetime\M', 'as timestamp(3)', 'gi');
         EXECUTE 'UPDATE istInvoice SET ' || sets || ' WHERE inv_UniId = ' || new_id;
     END IF;

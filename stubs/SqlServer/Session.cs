@@ -681,7 +681,7 @@ class Session
         }
         string call = $"\"{pi.Name}\"({string.Join(", ", list)})";
         if (pi.IsTable || pi.HasOut) return "SELECT * FROM " + call;
-        return pi.RetType == "void" ? "SELECT " + call + " IS NULL AS \"\"" : $"SELECT {call} AS \"\"";
+        return pi.RetType == "void" ? "SELECT " + call + " IS NULL AS \"?column?\"" : $"SELECT {call} AS \"?column?\"";
     }
 
     bool RpcProc(string name, List<RpcParam> ps, TokenWriter w)

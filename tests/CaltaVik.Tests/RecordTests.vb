@@ -61,11 +61,11 @@ Public Class RecordTests
         Dim lines As DataTable = Globals.ExecuteReader("SELECT invdet_Name, invdet_NetPrice, invdet_GrossPrice, invdet_GrossPriceHUF FROM istInvoiceDetail WHERE invdet_inv_UniId=" & newId & " ORDER BY invdet_UniId")
         Assert.Equal(2, lines.Rows.Count)
         Assert.Equal("Eredeti tételek:" & Chr(13) & "Szállás", lines.Rows(0)("invdet_Name"))
-        Assert.Equal(-1000D, lines.Rows(0)("invdet_NetPrice"))
-        Assert.Equal(-1270D, lines.Rows(0)("invdet_GrossPrice"))
+        Assert.Equal(-1000D, CDec(lines.Rows(0)("invdet_NetPrice")))
+        Assert.Equal(-1270D, CDec(lines.Rows(0)("invdet_GrossPrice")))
         Assert.Equal("Helyes tételek:" & Chr(13) & "Szállás", lines.Rows(1)("invdet_Name"))
-        Assert.Equal(1016D, lines.Rows(1)("invdet_GrossPrice"))
-        Assert.Equal(304800D, lines.Rows(1)("invdet_GrossPriceHUF"))
+        Assert.Equal(1016D, CDec(lines.Rows(1)("invdet_GrossPrice")))
+        Assert.Equal(304800D, CDec(lines.Rows(1)("invdet_GrossPriceHUF")))
         Assert.Equal(216D, CDec(Scalar("SELECT invvat_VATPrice FROM istInvoiceVAT WHERE invvat_inv_UniId=" & newId)))
     End Sub
 
