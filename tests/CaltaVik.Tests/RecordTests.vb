@@ -30,14 +30,15 @@ Public Class RecordTests
         Return CInt(Scalar("SELECT MAX(" & key & ") FROM " & table))
     End Function
 
-    Private Function Currency(ByVal name As String) As Integer
+    ''' <summary>A currency of the test's own (not the first one, which is HUF), under a name no other test looks up.</summary>
+    Private Function Currency() As Integer
         If CInt(Scalar("SELECT COUNT(*) FROM istCurrency")) = 0 Then Scalar("INSERT INTO istCurrency (curr_Name) VALUES ('HUF')")
-        Return Insert("INSERT INTO istCurrency (curr_Name) VALUES ('" & name & "')", "istCurrency", "curr_UniId")
+        Return Insert("INSERT INTO istCurrency (curr_Name) VALUES ('X" & New Random().Next(100000, 999999) & "')", "istCurrency", "curr_UniId")
     End Function
 
     <Fact>
     Public Sub CorrectionInvoiceHasTheNextNumberAndNegatedOriginalLines()
-        Dim curr As Integer = Currency("EUR")
+        Dim curr As Integer = Currency()
         Scalar("INSERT INTO istCurrencyRate (currrate_curr_UniId, currrate_Amount, currrate_Rate) VALUES (" & curr & ", 1, 300)")
         Dim year As String = Date.Today.Year.ToString
         Dim invId As Integer = Insert("INSERT INTO istInvoice (inv_invtype_UniId, inv_curr_UniId, inv_Number, inv_Name, inv_Price, inv_user_UniId, inv_office_UniId, inv_center_UniId) " &
@@ -71,7 +72,7 @@ Public Class RecordTests
 
     <Fact>
     Public Sub ReservationPaidAndInvoiceableSums()
-        Dim curr As Integer = Currency("HUF")
+        Dim curr As Integer = Currency()
         Dim resId As Integer = Insert("INSERT INTO istReservation (res_restype_UniId, res_curr_UniId, res_Price, res_Brokerage, res_Discount, res_ClientName) " &
                                       "VALUES (1, " & curr & ", 1000, 100, 50, 'Nagy Péter')", "istReservation", "res_UniId")
         Scalar("UPDATE istReservation SET res_TechId = res_UniId WHERE res_UniId=" & resId)
