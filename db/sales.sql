@@ -160,12 +160,12 @@ INSERT INTO istLanguage (lang_UniId, lang_Name)
 SELECT 1, 'Magyar' WHERE NOT EXISTS (SELECT 1 FROM istLanguage WHERE lang_UniId = 1);
 
 -- the next number of an invoice type in a currency and year: "<year>/<serial of six digits>", with "D"
--- before the serial for a foreign currency (any currency but the centre's first, HUF)
-CREATE OR REPLACE FUNCTION dbo.GenerateInvoiceNumber(invtype_uniid integer, makeoutdate timestamp, curr_uniid integer) RETURNS varchar
+-- before the serial for a foreign currency (any but HUF)
+CREATE OR REPLACE FUNCTION dbo.GenerateInvoiceNumber(p_invtype integer, p_date timestamp, p_curr integer) RETURNS varchar
 LANGUAGE sql VOLATILE AS $$
     SELECT p.prefix || lpad((COALESCE(max(substr(i.inv_Number, length(p.prefix) + 1)::integer), 0) + 1)::text, 6, '0')
-    FROM (SELECT extract(year FROM makeoutdate)::text || '/' || CASE WHEN curr_uniid = (SELECT min(curr_UniId) FROM istCurrency) THEN '' ELSE 'D' END AS prefix) p
-    LEFT JOIN istInvoice i ON i.inv_invtype_UniId = invtype_uniid AND i.inv_curr_UniId = curr_uniid
+    FROM (SELECT extract(year FROM p_date)::text || '/' || CASE WHEN (SELECT c.curr_Name FROM istCurrency c WHERE c.curr_UniId = p_curr) = 'HUF' THEN '' ELSE 'D' END AS prefix) p
+    LEFT JOIN istInvoice i ON i.inv_invtype_UniId = p_invtype AND i.inv_curr_UniId = p_curr
         AND i.inv_Number ~ ('^' || p.prefix || '[0-9]+$')
     GROUP BY p.prefix
 $$;

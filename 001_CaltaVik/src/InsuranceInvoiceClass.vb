@@ -63,7 +63,7 @@ Public Class InsuranceInvoiceClass
     End Sub
 
     Public Overrides Sub RefreshFromDatabase()
-        Me.MyDataTable = Globals.ExecuteReader("SELECT * FROM istInsuranceInvoice WHERE insinv_UniId=" + Me.MyID.ToString, Nothing, Nothing, False, Nothing, -1)
+        Me.MyDataTable = Globals.ExecuteReader("SELECT * FROM istInsuranceInvoice WHERE insinv_UniId=" + Me.MyID.ToString, Me.SqlConn, Nothing, False, Nothing, -1)
     End Sub
 
     ''' <summary>

@@ -113,7 +113,7 @@ Public Class InvoiceClass
             "AND cashrec_cashreg_UniId=cashreg_UniId AND cashrec_curr_UniId=curr_UniId " & _
             "AND (cashrec_inv_UniId=" + Me.MyID.ToString + " OR inv_inv_UniId_Advance=" + Me.MyID.ToString + ")"
         sql += " ORDER BY cashrec_Date"
-        Return Globals.ExecuteReader(sql, Nothing, Nothing, False, Nothing, -1)
+        Return Globals.ExecuteReader(sql, Me.SqlConn, Nothing, False, Nothing, -1)
     End Function
 
     ''' <summary>

@@ -30,9 +30,8 @@ Public Class RecordTests
         Return CInt(Scalar("SELECT MAX(" & key & ") FROM " & table))
     End Function
 
-    ''' <summary>A currency of the test's own (not the first one, which is HUF), under a name no other test looks up.</summary>
+    ''' <summary>A foreign currency of the test's own, under a name no other test looks up.</summary>
     Private Function Currency() As Integer
-        If CInt(Scalar("SELECT COUNT(*) FROM istCurrency")) = 0 Then Scalar("INSERT INTO istCurrency (curr_Name) VALUES ('HUF')")
         Return Insert("INSERT INTO istCurrency (curr_Name) VALUES ('X" & New Random().Next(100000, 999999) & "')", "istCurrency", "curr_UniId")
     End Function
 
