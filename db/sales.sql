@@ -191,17 +191,21 @@ BEGIN
 END $$;
 
 -- the lines of one invoice copied to another with their prices negated (the "original" lines of a
--- correction); condition is a T-SQL " AND ..." tail on the lines of the first invoice
+-- correction): the lines the T-SQL condition names (" AND invdet_UniId=n AND invdet_UniId=m"), or all
+-- of them when it names none
 CREATE OR REPLACE FUNCTION istInvoiceDetailSP_Duplicate(inv_uniid_from integer, inv_uniid_to integer, condition text) RETURNS integer
 LANGUAGE plpgsql AS $$
-DECLARE n integer;
+DECLARE
+    ids integer[] := ARRAY(SELECT m[1]::integer FROM regexp_matches(coalesce(condition, ''), 'invdet_UniId\s*=\s*([0-9]+)', 'gi') AS m);
+    n integer;
 BEGIN
-    EXECUTE 'INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_stock_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_ft_UniId,'
-        || ' invdet_Name, invdet_Amount, invdet_NetPrice, invdet_NetPriceHUF, invdet_GrossPrice, invdet_GrossPriceHUF)'
-        || ' SELECT $1, invdet_stock_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_ft_UniId, invdet_Name, invdet_Amount,'
-        || ' -invdet_NetPrice, -invdet_NetPriceHUF, -invdet_GrossPrice, -invdet_GrossPriceHUF'
-        || ' FROM istInvoiceDetail WHERE invdet_inv_UniId = $2 ' || coalesce(condition, '') || ' ORDER BY invdet_UniId'
-        USING inv_uniid_to, inv_uniid_from;
+    INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_stock_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_ft_UniId,
+        invdet_Name, invdet_Amount, invdet_NetPrice, invdet_NetPriceHUF, invdet_GrossPrice, invdet_GrossPriceHUF)
+    SELECT inv_uniid_to, d.invdet_stock_UniId, d.invdet_realserv_UniId, d.invdet_vat_UniId, d.invdet_ft_UniId, d.invdet_Name, d.invdet_Amount,
+        -d.invdet_NetPrice, -d.invdet_NetPriceHUF, -d.invdet_GrossPrice, -d.invdet_GrossPriceHUF
+    FROM istInvoiceDetail d
+    WHERE d.invdet_inv_UniId = inv_uniid_from AND (cardinality(ids) = 0 OR d.invdet_UniId = ANY (ids))
+    ORDER BY d.invdet_UniId;
     GET DIAGNOSTICS n = ROW_COUNT;
     RETURN n;
 END $$;

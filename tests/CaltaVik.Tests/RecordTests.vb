@@ -41,9 +41,10 @@ Public Class RecordTests
         Scalar("INSERT INTO istCurrencyRate (currrate_curr_UniId, currrate_Amount, currrate_Rate) VALUES (" & curr & ", 1, 300)")
         Dim year As String = Date.Today.Year.ToString
         Dim invId As Integer = Insert("INSERT INTO istInvoice (inv_invtype_UniId, inv_curr_UniId, inv_Number, inv_Name, inv_Price, inv_user_UniId, inv_office_UniId, inv_center_UniId) " &
-                                      "VALUES (1, " & curr & ", '" & year & "/D000007', 'Kovács Anna', 1270, 1, 1, 1)", "istInvoice", "inv_UniId")
+                                      "VALUES (1, " & curr & ", '" & year & "/D000007', 'Kovács Anna', 1397, 1, 1, 1)", "istInvoice", "inv_UniId")
         Dim lineId As Integer = Insert("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_vat_UniId, invdet_Name, invdet_NetPrice, invdet_GrossPrice) " &
                                        "VALUES (" & invId & ", 1, 'Szállás', 1000, 1270)", "istInvoiceDetail", "invdet_UniId")
+        Scalar("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_vat_UniId, invdet_Name, invdet_NetPrice, invdet_GrossPrice) VALUES (" & invId & ", 1, 'Transzfer', 100, 127)")
 
         Dim invoice As New InvoiceClass(invId, New SqlConnection(ConnectionString))
         Dim corrections As DataTable = Globals.ExecuteReader("SELECT * FROM istInvoiceDetail WHERE invdet_UniId=" & lineId)
