@@ -66,7 +66,7 @@ RETURNS TABLE (vat_Multiply numeric, vat_NavType varchar, vat_NavCode varchar, v
     ORDER BY v.vat_DateFrom DESC NULLS LAST, v.vat_TechId DESC LIMIT 1
 $$;
 
--- active invoices (payment requests are no invoices) without a reported status; a storno (or correction)
+-- issued active invoices (payment requests are no invoices) without a reported status; a storno (or correction)
 -- names its original, the original's status and version, and whether it will never be sent (inactive)
 CREATE OR REPLACE VIEW isvNavXmlInvoiceSend AS
 SELECT i.inv_UniId,
@@ -111,7 +111,7 @@ LEFT JOIN istCurrency cu ON cu.curr_UniId = i.inv_curr_UniId
 LEFT JOIN istInvoice o ON o.inv_UniId = COALESCE(NULLIF(i.inv_inv_UniId_Correction, 0),
                                                  CASE WHEN i.inv_inv_UniId_Storno < i.inv_UniId THEN NULLIF(i.inv_inv_UniId_Storno, 0) END)
 LEFT JOIN istNavXmlInvoice os ON os.navinv_inv_UniId = o.inv_UniId
-WHERE i.inv_SysActive = 1 AND i.inv_invtype_UniId <> 3
+WHERE i.inv_SysActive = 1 AND i.inv_invtype_UniId <> 3 AND i.inv_Number <> '' AND i.inv_MakeOutDate IS NOT NULL
   AND NOT EXISTS (SELECT 1 FROM istNavXmlInvoice s WHERE s.navinv_inv_UniId = i.inv_UniId);
 
 -- the lines: istInvoiceDetail holds line totals, the unit price is the net total over the amount

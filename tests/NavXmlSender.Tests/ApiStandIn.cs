@@ -24,9 +24,14 @@ namespace NavXmlSender.Tests
 
         public string Url { get; }
 
+        /// <summary>
+        /// The stand-in's data folder: users.txt and the accepted requests under transactions/.
+        /// </summary>
+        public string Folder { get; }
+
         public ApiStandIn()
         {
-            string folder = Path.Combine(Path.GetTempPath(), "navstandin-" + Guid.NewGuid().ToString("N"));
+            string folder = Folder = Path.Combine(Path.GetTempPath(), "navstandin-" + Guid.NewGuid().ToString("N"));
             Directory.CreateDirectory(folder);
             File.WriteAllText(Path.Combine(folder, "users.txt"),
                 string.Join("\t", Login, Password, TaxNumber, SignKey, ChangeKey) + "\n");
