@@ -55,22 +55,27 @@ namespace NavXmlSender.Tests
         }
 
         /// <summary>
-        /// An issued invoice to a domestic company: one line of 2 × 5000 net at 27% VAT and its VAT row.
+        /// An issued invoice to a domestic company: one line of 2 × 5000 net at 27% VAT and its VAT row;
+        /// a storno (of original) has the amounts negated.
         /// </summary>
-        public int AddInvoice(string number)
+        public int AddInvoice(string number, int original = 0)
         {
+            int sign = original == 0 ? 1 : -1;
             int currency = Scalar("SELECT MIN(curr_UniId) FROM istCurrency WHERE curr_Name = 'HUF'");
             Exec("INSERT INTO istInvoice (inv_Number, inv_Name, inv_MakeOutDate, inv_FulFilmentDate, inv_Price, inv_PriceHUF, inv_curr_UniId, "
-                 + "inv_paymode_UniId, inv_ClientTaxNumber, inv_ClientPostCode, inv_ClientCity, inv_ClientAddress) "
-                 + "VALUES (@number, 'Vevő Kft.', @date, @date, 12700, 12700, @curr, 2, '23456789-2-13', '9021', 'Győr', 'Kis utca 2.')",
-                 new SqlParameter("@number", number), new SqlParameter("@date", DateTime.Today), new SqlParameter("@curr", currency));
+                 + "inv_paymode_UniId, inv_ClientTaxNumber, inv_ClientPostCode, inv_ClientCity, inv_ClientAddress, inv_inv_UniId_Storno) "
+                 + "VALUES (@number, 'Vevő Kft.', @date, @date, @gross, @gross, @curr, 2, '23456789-2-13', '9021', 'Győr', 'Kis utca 2.', @original)",
+                 new SqlParameter("@number", number), new SqlParameter("@date", DateTime.Today), new SqlParameter("@gross", sign * 12700),
+                 new SqlParameter("@curr", currency), new SqlParameter("@original", original));
             int id = Scalar("SELECT MAX(inv_UniId) FROM istInvoice WHERE inv_Number = @number", new SqlParameter("@number", number));
             Exec("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_vat_UniId, invdet_Name, invdet_Amount, invdet_NetPrice, "
-                 + "invdet_NetPriceHUF, invdet_GrossPrice, invdet_GrossPriceHUF) VALUES (@id, @vat, 'Társasutazás', 2, 10000, 10000, 12700, 12700)",
-                 new SqlParameter("@id", id), new SqlParameter("@vat", VatUniId));
+                 + "invdet_NetPriceHUF, invdet_GrossPrice, invdet_GrossPriceHUF) VALUES (@id, @vat, 'Társasutazás', 2, @net, @net, @gross, @gross)",
+                 new SqlParameter("@id", id), new SqlParameter("@vat", VatUniId),
+                 new SqlParameter("@net", sign * 10000), new SqlParameter("@gross", sign * 12700));
             Exec("INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_NetPriceHUF, invvat_VATPrice, "
-                 + "invvat_VatPriceHUF) VALUES (@id, @vat, 10000, 10000, 2700, 2700)",
-                 new SqlParameter("@id", id), new SqlParameter("@vat", VatUniId));
+                 + "invvat_VatPriceHUF) VALUES (@id, @vat, @net, @net, @vatprice, @vatprice)",
+                 new SqlParameter("@id", id), new SqlParameter("@vat", VatUniId),
+                 new SqlParameter("@net", sign * 10000), new SqlParameter("@vatprice", sign * 2700));
             return id;
         }
 

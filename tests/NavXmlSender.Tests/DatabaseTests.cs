@@ -65,6 +65,31 @@ namespace NavXmlSender.Tests
         }
 
         [Fact]
+        public void StornoWaitsInTheQueueUntilItsOriginalIsDone()
+        {
+            string number = NewNumber(), stornonumber = NewNumber();
+            int original = db.AddInvoice(number);
+            host.SendInvoices(db.ConnectionString);
+            int storno = db.AddInvoice(stornonumber, original);
+
+            host.SendInvoices(db.ConnectionString);
+            Assert.Equal(1, db.Scalar("SELECT COUNT(*) FROM istNavXmlLog WHERE navlog_DataId = @id AND navlog_Operation = @op",
+                                      new SqlParameter("@id", storno), new SqlParameter("@op", "Számla küldés stornó várakoztatás")));
+            Assert.Equal(1, db.Scalar("SELECT COUNT(*) FROM isvNavXmlInvoiceSend WHERE inv_UniId = @id", new SqlParameter("@id", storno)));
+
+            // the original's final status, as the transaction status query records it
+            db.Exec("UPDATE istNavXmlInvoice SET navinv_NavStatus = 'DONE' WHERE navinv_inv_UniId = @id", new SqlParameter("@id", original));
+            host.SendInvoices(db.ConnectionString);
+
+            string transactionid = Convert.ToString(db.Rows("SELECT navlog_NavTransactionId FROM istNavXmlLog WHERE navlog_DataId = @id AND navlog_NavStatus = 'SENT'",
+                                                            new SqlParameter("@id", storno)).Rows[0][0]);
+            XElement operation = XElement.Load(Path.Combine(api.Folder, "transactions", transactionid + ".xml")).Elements("operation")
+                .Single(op => Encoding.UTF8.GetString(Convert.FromBase64String(op.Value)).Contains(stornonumber));
+            Assert.Equal("STORNO", (string)operation.Attribute("type"));
+            Assert.Contains("<originalInvoiceNumber>" + number + "</originalInvoiceNumber>", Encoding.UTF8.GetString(Convert.FromBase64String(operation.Value)));
+        }
+
+        [Fact]
         public void PurgeRemovesOldLogRowsOnly()
         {
             string marker = NewNumber();
