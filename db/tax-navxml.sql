@@ -67,13 +67,16 @@ RETURNS TABLE (vat_Multiply numeric, vat_NavType varchar, vat_NavCode varchar, v
 $$;
 
 -- issued active invoices (payment requests are no invoices) without a reported status; a storno (or correction)
--- names its original, the original's status and version, and whether it will never be sent (inactive)
+-- names its original (an earlier invoice), the original's status and version, and whether the original will
+-- never be sent (it is no such invoice and has no status)
 CREATE OR REPLACE VIEW isvNavXmlInvoiceSend AS
 SELECT i.inv_UniId,
        i.inv_Number AS invoiceNumber,
        i.inv_MakeOutDate AS invoiceIssueDate,
        COALESCE(o.inv_Number, '') AS navStornozottInvoiceNumber,
-       CAST(CASE WHEN o.inv_UniId IS NOT NULL AND os.navinv_NavStatus IS NULL AND o.inv_SysActive = 0 THEN 1 ELSE 0 END AS sqlbit) AS navStornozottNotSent,
+       CAST(CASE WHEN o.inv_UniId IS NOT NULL AND os.navinv_NavStatus IS NULL
+                  AND NOT (o.inv_SysActive = 1 AND o.inv_invtype_UniId <> 3 AND o.inv_Number <> '' AND o.inv_MakeOutDate IS NOT NULL)
+                 THEN 1 ELSE 0 END AS sqlbit) AS navStornozottNotSent,
        COALESCE(os.navinv_NavStatus, '') AS navStornozottNavStatus,
        COALESCE(os.navinv_NavVersion, '') AS navStornozottNavVersion,
        (SELECT COUNT(*)::integer FROM istInvoiceVAT ov WHERE ov.invvat_inv_UniId = o.inv_UniId) AS navStornozottInvoiceVatRowCount,
@@ -108,8 +111,8 @@ SELECT i.inv_UniId,
 FROM istInvoice i
 CROSS JOIN (SELECT * FROM istCenter WHERE center_SysActive = 1 ORDER BY center_UniId LIMIT 1) c
 LEFT JOIN istCurrency cu ON cu.curr_UniId = i.inv_curr_UniId
-LEFT JOIN istInvoice o ON o.inv_UniId = COALESCE(NULLIF(i.inv_inv_UniId_Correction, 0),
-                                                 CASE WHEN i.inv_inv_UniId_Storno < i.inv_UniId THEN NULLIF(i.inv_inv_UniId_Storno, 0) END)
+LEFT JOIN istInvoice o ON o.inv_UniId = COALESCE(CASE WHEN i.inv_inv_UniId_Correction BETWEEN 1 AND i.inv_UniId - 1 THEN i.inv_inv_UniId_Correction END,
+                                                 CASE WHEN i.inv_inv_UniId_Storno BETWEEN 1 AND i.inv_UniId - 1 THEN i.inv_inv_UniId_Storno END)
 LEFT JOIN istNavXmlInvoice os ON os.navinv_inv_UniId = o.inv_UniId
 WHERE i.inv_SysActive = 1 AND i.inv_invtype_UniId <> 3 AND i.inv_Number <> '' AND i.inv_MakeOutDate IS NOT NULL
   AND NOT EXISTS (SELECT 1 FROM istNavXmlInvoice s WHERE s.navinv_inv_UniId = i.inv_UniId);

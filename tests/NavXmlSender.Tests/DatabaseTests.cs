@@ -39,7 +39,7 @@ namespace NavXmlSender.Tests
         public void TwoInvoicesAreSentAndTheLogHasTheirTransactionId()
         {
             string[] numbers = { NewNumber(), NewNumber() };
-            int[] ids = numbers.Select(db.AddInvoice).ToArray();
+            int[] ids = numbers.Select(n => db.AddInvoice(n)).ToArray();
 
             host.SendInvoices(db.ConnectionString);
 
