@@ -37,6 +37,32 @@ Public Class MainForm
         End Set
     End Property
 
+    ''' <summary>
+    ''' The user logged in at the start, as Globals.WriteToLog and the print view read it.
+    ''' </summary>
+    Public Class UserView
+        Public ReadOnly Property TechId() As Integer
+            Get
+                Return Globals.UserTechIdLogged
+            End Get
+        End Property
+    End Class
+    Public ReadOnly User_View As New UserView
+
+    ''' <summary>
+    ''' The office of this workstation (the config's OfficeID), read as both names.
+    ''' </summary>
+    Public ReadOnly Property OfficeTechID_Client() As Integer
+        Get
+            Return Globals.OfficeTechID_Client
+        End Get
+    End Property
+    Public ReadOnly Property OfficeTechId_View() As Integer
+        Get
+            Return Globals.OfficeTechID_Client
+        End Get
+    End Property
+
     Public Property WhichForm() As DataForm
         Get
             Return _WhichForm
@@ -54,7 +80,7 @@ Public Class MainForm
             ' Form types not listed here, such as PrintForm and ShowForm, keep the _Allow flags
             ' left by the previous active form.
             Select Case Value.FormType
-                Case FormTypes.FilterForm, FormTypes.InsertForm, FormTypes.SubForm, FormTypes.NormalForm
+                Case FormTypes.DataFrom, FormTypes.FilterForm, FormTypes.InsertForm, FormTypes.SubForm, FormTypes.NormalForm
                     _AllowSteping = True
                     _AllowAddingNew = True
                     _AllowModifying = True
@@ -229,9 +255,10 @@ Public Class MainForm
             ' A limit of 0 means no limit. Otherwise a form opens only while fewer children are
             ' open, e.g. with a limit of 3 and 3 children open the new form is closed at once.
             ' Form types not listed here, other than SearchResultForm matched by type name, are
-            ' closed as well.
+            ' closed as well. DataFrom is every screen's own type (DataForm's default).
             If (Me.MultiFormHandling = 0 OrElse Me.MdiChildren.Length < Me._MultiFormHandling) AndAlso _
-                    (WhichForm.FormType = FormTypes.InsertForm OrElse _
+                    (WhichForm.FormType = FormTypes.DataFrom OrElse _
+                    WhichForm.FormType = FormTypes.InsertForm OrElse _
                     WhichForm.FormType = FormTypes.ShowForm OrElse _
                     WhichForm.FormType = FormTypes.SubForm OrElse _
                     WhichForm.GetType.Name = "SearchResultForm" OrElse _
