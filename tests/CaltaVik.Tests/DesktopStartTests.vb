@@ -251,4 +251,17 @@ Public Class DesktopStartTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SearchWithSeveralMatchesOpensTheResultListOnTheFirst()
+        OnCenterScreen(
+            Sub(main, screen, prefix)
+                Click(main, "Bottom_Command")
+                Click(main, "Search_Command")
+                screen.c_center_Name.Text = "a"
+                Click(main, "Ok_Command")
+                Assert.Contains(main.MdiChildren, Function(f) TypeOf f Is SearchResultForm)
+                Assert.Equal(prefix & " Alfa", screen.CurrentName)
+            End Sub)
+    End Sub
+
 End Class
