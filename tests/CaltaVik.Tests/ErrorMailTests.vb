@@ -170,8 +170,11 @@ Public Class ErrorMailTests
                 Dim menu As ContextMenu = centers.ContextMenu
                 Click(main, "Modify_Command")
 
+                ' the live ones: every listed centre but 1 and 20 (other tests' centres may be listed too)
+                Dim live As String = String.Join(",", centers.Items.Cast(Of DataRow).Select(Function(r) CInt(r("center_UniId"))).Where(Function(i) i <> 1 AndAlso i <> 20).OrderBy(Function(i) i))
                 menu.MenuItems(0).PerformClick()
-                Assert.Equal("2,3,4", Ticked(centers))
+                Assert.StartsWith("2,3,4", live)
+                Assert.Equal(live, Ticked(centers))
                 menu.MenuItems(1).PerformClick()
                 Assert.Equal("20", Ticked(centers))
 
