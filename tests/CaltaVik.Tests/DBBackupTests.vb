@@ -48,6 +48,7 @@ Public Class DBBackupTests
     Public Sub ABackupIntoANewFileMakesANonEmptyFileAndARecordOfIt()
         TestDatabase.Connect()
         IO.File.Delete(BackupFile)
+        Scalar("DELETE FROM istBackupModel")
         Const Logged As String = "SELECT COUNT(*) FROM istEventLog WHERE eventlog_eventtype_UniId = 127 AND eventlog_Form = 'isfDBBackup' AND eventlog_Param1 LIKE 'DB backup succesfully created!%'"
         Dim loggedBefore As Integer = CInt(Scalar(Logged))
         WithScreen(Of isfDBBackup)("isfDBBackup",
@@ -59,7 +60,8 @@ Public Class DBBackupTests
                 Assert.StartsWith("Az adatbázis sikeresen mentve", shown(1))
                 Assert.True(New IO.FileInfo(BackupFile).Length > 0)
                 Dim serverPath As String = "C:\Backup\" & IO.Path.GetFileName(BackupFile)
-                Assert.Equal(serverPath, CStr(Scalar("SELECT backup_FileName FROM istBackupModel ORDER BY backup_UniId DESC")))
+                Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istBackupModel")))
+                Assert.Equal(serverPath, CStr(Scalar("SELECT backup_FileName FROM istBackupModel")))
                 Assert.Equal(serverPath, Find(Of TextBox)(screen, "tbPrevBackup").Text)
                 Assert.Equal(loggedBefore + 1, CInt(Scalar(Logged)))
             End Sub)
