@@ -162,6 +162,24 @@ Public Class ErrorMailTests
     End Sub
 
     <Fact>
+    Public Sub ASenderThatIsNoEMailAddressIsNotSaved()
+        TestDatabase.Connect()
+        WithScreen(Of nufErrorMailSettings)("nufErrorMailSettings",
+            Sub(main, screen)
+                Dim sender As TextBox = Find(Of TextBox)(screen, "tbName")
+                Click(main, "Modify_Command")
+                sender.Focus()
+                sender.Text = "nem-cim"
+                Click(main, "Ok_Command")
+
+                Assert.Equal(Enums.FormStates.Modify, main.NavigatorState)
+                Assert.Equal("A beírt e-mail cím formátuma helytelen.", screen.ErrorProvider.GetError(sender))
+                Assert.Equal("hiba@example.com", CStr(Scalar("SELECT ems_name FROM nutErrorMailSettings WHERE ems_UniId = 1")))
+                Click(main, "Cancel_Command")
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ThePresetsTickTheLiveCentresOrTheTestCentre()
         TestDatabase.Connect()
         WithScreen(Of nufErrorMailSettings)("nufErrorMailSettings",
