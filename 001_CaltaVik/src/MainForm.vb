@@ -239,9 +239,11 @@ Public Class MainForm
 #End Region
 
     ''' <summary>
-    ''' Closing the main window ends the whole application, not just this form.
+    ''' Closing the main window ends the whole application, not just this form. It runs once the
+    ''' window is closed: Mono's Application.Exit closes the open forms again, and from Closing that
+    ''' recursed until the stack overflowed.
     ''' </summary>
-    Private Sub MainForm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub MainForm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
         Application.Exit()
     End Sub
 

@@ -10,6 +10,8 @@ Public Module Program
 
     Public Sub Main(ByVal args() As String)
         Application.EnableVisualStyles()
+        ' an exception no screen catches is shown in the error form, as the screens' own are
+        AddHandler Application.ThreadException, Sub(sender, e) Globals.Log(e.Exception)
         Dim main As MainForm = Start(args)
         If main Is Nothing Then Return
         Application.Run(main)
@@ -107,7 +109,11 @@ Public Module Program
         End Select
         Dim args As New Hashtable()
         args.Add("Cmd", "Show")
-        control.DoCommand(main, args)
+        Try
+            control.DoCommand(main, args)
+        Catch ex As Exception
+            Globals.Log(ex, "A képernyő nem nyitható meg: " & screen, screen)
+        End Try
     End Sub
 
     ''' <summary>
