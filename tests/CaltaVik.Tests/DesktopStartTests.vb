@@ -114,13 +114,15 @@ Public Class DesktopStartTests
         Inherits DataForm
 
         Private ReadOnly prefix As String
+        Private ReadOnly pageSize As Byte
         Private ReadOnly table As New DataTable("nutCenter")
         Private ReadOnly adapter As New SqlDataAdapter()
         Public ReadOnly c_center_Name As New TextBox()
 
-        Public Sub New(ByVal prefix As String)
+        Public Sub New(ByVal prefix As String, ByVal pageSize As Byte)
             MyBase.New(Nothing, Enums.FormTypes.DataFrom)
             Me.prefix = prefix
+            Me.pageSize = pageSize
             Name = "CenterScreen"
             Log = True
             LogFields = "center_Name"
@@ -136,6 +138,11 @@ Public Class DesktopStartTests
             ' the form's own connection, on which DataForm begins the save's transaction
             Dim connection As SqlConnection = Me.Connection
             adapter.SelectCommand = New SqlCommand("SELECT center_UniId, center_SysActive, center_Name FROM nutCenter WHERE center_SysActive = 1 AND center_Name LIKE '" & prefix & "%' ORDER BY center_UniId", connection)
+            If pageSize > 0 Then
+                adapter.SelectCommand.CommandText &= " OFFSET (@CurrentPage * @MaxRowsInPage) ROWS FETCH NEXT @MaxRowsInPage ROWS ONLY"
+                adapter.SelectCommand.Parameters.Add("@CurrentPage", SqlDbType.Int)
+                adapter.SelectCommand.Parameters.Add("@MaxRowsInPage", SqlDbType.Int)
+            End If
             adapter.InsertCommand = New SqlCommand("INSERT INTO nutCenter (center_SysActive, center_Name) VALUES (1, @center_Name); SELECT center_UniId, center_SysActive, center_Name FROM nutCenter WHERE center_UniId = SCOPE_IDENTITY()", connection)
             adapter.InsertCommand.Parameters.Add("@center_Name", SqlDbType.VarChar, 0, "center_Name")
             adapter.UpdateCommand = New SqlCommand("UPDATE nutCenter SET center_Name = @center_Name WHERE center_UniId = @center_UniId", connection)
@@ -151,6 +158,7 @@ Public Class DesktopStartTests
         Private Sub Screen_InitializeDataForm() Handles MyBase._InitializeDataForm
             ParentView.Table = table
             SetParentDataSource(adapter, "", "center_Name LIKE '" & prefix & "%'")
+            SetPageing(pageSize)
             SetNaviButtons(True, True, True, True, True, False)
             InitSearch(New String() {"Név"}, New String() {"center_Name"}, New Short() {200})
             c_center_Name.DataBindings.Add("Text", ParentView, "center_Name")
@@ -169,7 +177,7 @@ Public Class DesktopStartTests
         End Property
     End Class
 
-    Private Shared Sub OnCenterScreen(ByVal test As Action(Of MainForm, CenterScreen, String))
+    Private Shared Sub OnCenterScreen(ByVal test As Action(Of MainForm, CenterScreen, String), Optional ByVal pageSize As Byte = 0)
         Dim prefix As String = "TST" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Globals.ConnectionString = ConnectionString
         For Each suffix As String In New String() {" Alfa", " Béta", " Gamma"}
@@ -178,7 +186,7 @@ Public Class DesktopStartTests
         Try
             WithStart(Nothing,
                 Sub(main)
-                    Dim screen As New CenterScreen(prefix)
+                    Dim screen As New CenterScreen(prefix, pageSize)
                     main.FormBirth(screen, Nothing)
                     Application.DoEvents()
                     test(main, screen, prefix)
@@ -261,6 +269,47 @@ Public Class DesktopStartTests
                 Click(main, "Ok_Command")
                 Assert.Contains(main.MdiChildren, Function(f) TypeOf f Is SearchResultForm)
                 Assert.Equal(prefix & " Alfa", screen.CurrentName)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PagingLoadsTheNextPage()
+        OnCenterScreen(
+            Sub(main, screen, prefix)
+                Click(main, "Down_Command")
+                Assert.Equal(prefix & " Béta", screen.CurrentName)
+                Click(main, "Down_Command")
+                Assert.Equal(prefix & " Gamma", screen.CurrentName)
+                Assert.Equal(0, screen.Position)
+                Click(main, "Up_Command")
+                Assert.Equal(prefix & " Béta", screen.CurrentName)
+            End Sub, 2)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesTheRowAndLogsIt()
+        OnCenterScreen(
+            Sub(main, screen, prefix)
+                Click(main, "Down_Command")
+                Click(main, "Delete_Command")
+                Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM nutCenter WHERE center_Name = @p0", prefix & " Béta")))
+                Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istEventLog WHERE eventlog_eventtype_UniId = 40 AND eventlog_Param2 = @p0", prefix & " Béta")))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ShortcutKeysMoveAndCloseTheScreen()
+        OnCenterScreen(
+            Sub(main, screen, prefix)
+                Dim press = Sub(key As Keys) GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(screen, New Object() {New KeyEventArgs(key)})
+                press(Keys.End)
+                Assert.Equal(2, screen.Position)
+                press(Keys.PageUp)
+                Assert.Equal(1, screen.Position)
+                press(Keys.Escape)
+                Application.DoEvents()
+                Assert.Empty(main.MdiChildren)
+                Assert.False(main.Navigator.Enabled)
             End Sub)
     End Sub
 
