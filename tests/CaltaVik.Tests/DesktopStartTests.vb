@@ -313,4 +313,36 @@ Public Class DesktopStartTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AFailedSaveReachesTheErrorForm()
+        OnCenterScreen(
+            Sub(main, screen, prefix)
+                Click(main, "Modify_Command")
+                ' the row goes behind the screen's back, so its update finds nothing to change
+                Scalar("DELETE FROM nutCenter WHERE center_Name = @p0", prefix & " Alfa")
+                screen.c_center_Name.Focus()
+                screen.c_center_Name.Text = prefix & " Más"
+                Dim shown As String = Nothing
+                Dim details As String = Nothing
+                Dim closer As New Timer With {.Interval = 200}
+                AddHandler closer.Tick,
+                    Sub()
+                        For Each f As Form In Application.OpenForms
+                            If TypeOf f Is ErrorForm Then
+                                closer.Stop()
+                                shown = CType(f, ErrorForm).MsgL.Text
+                                details = CType(f, ErrorForm).DetailTB.Text
+                                f.Close()
+                                Exit For
+                            End If
+                        Next
+                    End Sub
+                closer.Start()
+                Click(main, "Ok_Command")
+                closer.Stop()
+                Assert.Equal("Váratlan hiba történt!", shown)
+                Assert.Contains("Concurrency", details)
+            End Sub)
+    End Sub
+
 End Class
