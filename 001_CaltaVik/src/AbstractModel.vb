@@ -487,7 +487,7 @@ Public MustInherit Class AbstractModel
             Me.FilterDataAdapter.Fill(Me.Table)
             Me.dv.Table = Me.Table
         Catch ex As SqlException
-            If Not Me.Transaction.Connection Is Nothing Then
+            If Not Me.Transaction Is Nothing AndAlso Not Me.Transaction.Connection Is Nothing Then
                 Me.Transaction.Rollback()
             End If
             Throw
