@@ -18,10 +18,10 @@ Public Module TestDatabase
     End Property
 
     Public Function Connect() As SqlConnection
-        Globals.ConnectionString = ConnectionString
-        Globals.DataAdapterTimeout = 30
-        Globals.Version = GetType(Globals).Assembly.GetName().Version
-        Globals.emailmsg = ""
+        CaltaVik.Globals.ConnectionString = ConnectionString
+        CaltaVik.Globals.DataAdapterTimeout = 30
+        CaltaVik.Globals.Version = GetType(CaltaVik.Globals).Assembly.GetName().Version
+        CaltaVik.Globals.emailmsg = ""
         Return New SqlConnection(ConnectionString)
     End Function
 
