@@ -38,7 +38,7 @@ Public Class RecordTests
     <Fact>
     Public Sub CorrectionInvoiceHasTheNextNumberAndNegatedOriginalLines()
         Dim curr As Integer = Currency()
-        Scalar("INSERT INTO istCurrencyRate (currrate_curr_UniId, currrate_Amount, currrate_Rate) VALUES (" & curr & ", 1, 300)")
+        Scalar("INSERT INTO istCurrencyRate (currrate_curr_UniId, currrate_Amount, currrate_Rate, currrate_Date) VALUES (" & curr & ", 1, 300, GETDATE())")
         Dim year As String = Date.Today.Year.ToString
         Dim invId As Integer = Insert("INSERT INTO istInvoice (inv_invtype_UniId, inv_curr_UniId, inv_Number, inv_Name, inv_Price, inv_user_UniId, inv_office_UniId, inv_center_UniId) " &
                                       "VALUES (1, " & curr & ", '" & year & "/D000007', 'Kovács Anna', 1397, 1, 1, 1)", "istInvoice", "inv_UniId")
