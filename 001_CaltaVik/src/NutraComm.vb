@@ -110,9 +110,8 @@ Public Class NutraComm
         Application.DoEvents()
         Dim ds As DataSet
         If Not IsNothing(NutraService) Then
-            ' Callers must store the XML under exactly this key, "ResevationXML".
             ds = CType(NutraService.ReservationSending(CType(args("trag_UniId"), Integer),
-                                               CType(args("ResevationXML"), String)), DataSet)
+                                               CType(args("ReservationXML"), String)), DataSet)
         End If
         Me.NutraCommForm.Hide()
         Return ds

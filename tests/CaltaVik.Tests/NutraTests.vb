@@ -1,0 +1,99 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Text
+
+''' <summary>
+''' NutraComm against the Nutra central server's stand-in (stubs/Nutra), which each test runs on a free
+''' port with a store of its own; the active centre's center_NUraIP points at it.
+''' </summary>
+Public Class NutraTests
+
+    Private Const Login As String = "nutra-iroda"
+    Private Const Password As String = "titkos-jelszó"
+
+    Private Shared Sub Execute(ByVal conn As SqlConnection, ByVal sql As String, ParamArray values() As Object)
+        Using cmd As New SqlCommand(sql, conn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            conn.Open()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                conn.Close()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>A store with centre 1's login and a catalogue of two programmes, one of them withdrawn.</summary>
+    Private Shared Function NewStore() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "nutra-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        File.WriteAllLines(Path.Combine(folder, "centers.txt"), New String() {"# centerId;login;password", "1;" & Login & ";" & Password})
+        Dim catalog As New DataSet("NutraCatalog")
+        Dim programs As DataTable = catalog.Tables.Add("nutProgram")
+        programs.Columns.Add("program_UniId", GetType(Integer))
+        programs.Columns.Add("program_Name", GetType(String))
+        programs.Columns.Add("program_SysActive", GetType(Boolean))
+        programs.Rows.Add(11, "Balatoni hétvége", True)
+        programs.Rows.Add(12, "Téli Tátra", False)
+        catalog.WriteXml(Path.Combine(folder, "catalog.xml"), XmlWriteMode.WriteSchema)
+        Return folder
+    End Function
+
+    ''' <summary>Starts the stand-in on a free port and points the active centre at it with the given password.</summary>
+    Private Shared Function StartNutra(ByVal store As String, ByVal centrePassword As String) As Nutra.NutraServer
+        Dim probe As New TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
+        probe.Stop()
+        Dim server As New Nutra.NutraServer(port, store)
+        server.Start()
+        Dim conn As SqlConnection = TestDatabase.Connect()
+        Execute(conn, "UPDATE istCenter SET center_NUraIP = @p0, center_NALogin = @p1, center_NAPassword = @p2, " &
+                "center_ProxyHost = '', center_ProxyPort = 0 WHERE center_SysActive = 1",
+                server.Url, Encoding.Unicode.GetBytes(Login), Encoding.Unicode.GetBytes(centrePassword))
+        Return server
+    End Function
+
+    <Fact>
+    Public Sub NutraCommLogsInReadsTheCatalogueAndSendsAReservationThatTheServerKeeps()
+        Dim store As String = NewStore()
+        Using StartNutra(store, Password)
+            Dim nutra As New NutraComm()
+            Assert.True(nutra.Login())
+
+            Dim programs As DataTable = nutra.GetCatalogProgram().Tables("nutProgram")
+            Assert.Equal(1, programs.Rows.Count)
+            Assert.Equal(11, CInt(programs.Rows(0)("program_UniId")))
+            Assert.Equal("Balatoni hétvége", programs.Rows(0)("program_Name"))
+
+            Dim reservation As New DataSet("ReservationXML")
+            Dim res As DataTable = reservation.Tables.Add("istReservation")
+            res.Columns.Add("res_program_UniId", GetType(Integer))
+            res.Columns.Add("res_ClientName", GetType(String))
+            res.Rows.Add(11, "Kovács Anna")
+            Dim args As New Hashtable()
+            args("trag_UniId") = 1
+            args("ReservationXML") = reservation.GetXml()
+            Dim answer As DataRow = nutra.ReservationSending(args).Tables("nutReservation").Rows(0)
+            Assert.True(CBool(answer("res_Success")))
+
+            Dim kept As New DataSet()
+            kept.ReadXml(Path.Combine(store, "received", "reservations", answer("res_UniId").ToString() & ".xml"))
+            Assert.Equal("Kovács Anna", kept.Tables("istReservation").Rows(0)("res_ClientName"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AWrongPasswordIsRefusedAndNothingIsRead()
+        Using StartNutra(NewStore(), "rossz-jelszó")
+            Dim nutra As New NutraComm()
+            Assert.False(nutra.Login())
+            Assert.Null(nutra.GetCatalogProgram())
+        End Using
+    End Sub
+
+End Class
