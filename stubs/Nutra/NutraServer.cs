@@ -198,11 +198,12 @@ namespace Nutra
                     .Select(p => new XmlReflectionMember { MemberName = p.Name, MemberType = p.ParameterType }).ToArray();
                 XmlReflectionMember[] outs = method.ReturnType == typeof(void) ? new XmlReflectionMember[0]
                     : new[] { new XmlReflectionMember { MemberName = method.Name + "Result", MemberType = method.ReturnType } };
-                pair = XmlSerializer.FromMappings(new XmlMapping[]
+                // one mapping a call: a type on both sides (DataSet) may stand in one set of mappings only once
+                pair = new[]
                 {
-                    importer.ImportMembersMapping(method.Name, Namespace, ins, true),
-                    importer.ImportMembersMapping(method.Name + "Response", Namespace, outs, true)
-                });
+                    XmlSerializer.FromMappings(new XmlMapping[] { importer.ImportMembersMapping(method.Name, Namespace, ins, true) })[0],
+                    XmlSerializer.FromMappings(new XmlMapping[] { importer.ImportMembersMapping(method.Name + "Response", Namespace, outs, true) })[0]
+                };
                 serializers[method.Name] = pair;
             }
             return pair;
