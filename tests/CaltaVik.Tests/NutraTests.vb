@@ -88,6 +88,54 @@ Public Class NutraTests
     End Sub
 
     <Fact>
+    Public Sub TheServiceStageAndContingentQueriesPassTheirArgumentsFromTheHashtable()
+        Dim store As String = NewStore()
+        Dim catalog As New DataSet()
+        catalog.ReadXml(Path.Combine(store, "catalog.xml"), XmlReadMode.ReadSchema)
+        Dim services As DataTable = catalog.Tables.Add("nutService")
+        services.Columns.Add("service_UniId", GetType(Integer))
+        services.Columns.Add("service_program_UniId", GetType(Integer))
+        services.Columns.Add("service_Type", GetType(Short))
+        services.Columns.Add("service_DateFrom", GetType(Date))
+        services.Columns.Add("service_DateTo", GetType(Date))
+        services.Rows.Add(21, 11, 1, New Date(2027, 6, 5), New Date(2027, 6, 12))
+        services.Rows.Add(22, 12, 1, New Date(2027, 6, 5), New Date(2027, 6, 12))
+        services.Rows.Add(23, 11, 1, New Date(2027, 5, 29), New Date(2027, 6, 5))
+        Dim stages As DataTable = catalog.Tables.Add("nutTransportStage")
+        stages.Columns.Add("stage_UniId", GetType(Integer))
+        stages.Columns.Add("stage_TurnTransGroupId", GetType(String))
+        stages.Columns.Add("stage_Transport", GetType(Boolean))
+        stages.Rows.Add(31, "BUS-1", True)
+        stages.Rows.Add(32, "BUS-1", False)
+        stages.Rows.Add(33, "BUS-2", True)
+        Dim contingents As DataTable = catalog.Tables.Add("nutAccomCont")
+        contingents.Columns.Add("accomcont_UniId", GetType(Integer))
+        contingents.Columns.Add("accomcont_accomroomtype_UniId", GetType(Integer))
+        contingents.Columns.Add("accomcont_Date", GetType(Date))
+        contingents.Rows.Add(41, 4, New Date(2027, 6, 6))
+        contingents.Rows.Add(42, 5, New Date(2027, 6, 6))
+        catalog.WriteXml(Path.Combine(store, "catalog.xml"), XmlWriteMode.WriteSchema)
+
+        Using StartNutra(store, Password)
+            Dim nutra As New NutraComm()
+            Assert.True(nutra.Login())
+            Dim args As New Hashtable()
+            args("trag_UniId") = 1
+            args("DateFrom") = New Date(2027, 6, 1)
+            args("DateTo") = New Date(2027, 6, 7)
+            args("program_UniId") = 11
+            ' no ServiceFilterType or DateFilterType: they go as 0, all types starting between the dates
+            Assert.Equal(New Integer() {21}, nutra.GetServices(args).Tables("nutService").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("service_UniId"))).ToArray())
+            args("TurnTransGroupId") = New String() {"BUS-1"}
+            args("OnlyTransport") = True
+            args("ReservationDS") = New DataSet()
+            Assert.Equal(New Integer() {31}, nutra.GetTransportStages(args).Tables("nutTransportStage").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("stage_UniId"))).ToArray())
+            args("accomroomtype_UniId") = 4
+            Assert.Equal(New Integer() {41}, nutra.GetAccomCont(args).Tables("nutAccomCont").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("accomcont_UniId"))).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AWrongPasswordIsRefusedAndNothingIsRead()
         Using StartNutra(NewStore(), "rossz-jelszó")
             Dim nutra As New NutraComm()
