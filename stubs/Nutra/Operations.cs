@@ -105,7 +105,10 @@ namespace Nutra
                     : (DateTime)r["service_DateFrom"] <= DateTo && (DateTime)r["service_DateTo"] >= DateFrom));
         }
 
-        /// <summary>The stages of the given transport groups; OnlyTransport leaves out those that are no transport.</summary>
+        /// <summary>
+        /// The stages of the given transport groups; OnlyTransport leaves out those that are no transport. The
+        /// reservation being made (ReservationDS) is taken but does not narrow the answer.
+        /// </summary>
         public DataSet GetTransportStages(int trag_UniId, string[] TurnTransGroupId, bool OnlyTransport, DataSet ReservationDS)
         {
             if (session == null)
