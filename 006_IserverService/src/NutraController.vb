@@ -4,7 +4,7 @@ Imports System.Net.Mail
 Imports System.Data
 Imports System.Data.SqlClient
 Imports System.IO
-Imports IserverService.hu.caltavik
+Imports CaltaVik.hu.caltavik
 Imports CaltaVik
 Imports CaltaVik.Globals
 Imports System.Timers
@@ -153,7 +153,7 @@ Public Class NutraController
         End If
 
         Dim temppath As String = Environment.GetEnvironmentVariable("temp")
-        If temppath.Length = 0 Then
+        If String.IsNullOrEmpty(temppath) Then
             temppath = Environment.CurrentDirectory
         End If
 
