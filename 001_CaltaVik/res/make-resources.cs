@@ -105,5 +105,6 @@ Write("CaltaVik.SearchResultForm", "$this.Icon", AppIcon(), "ImageList.ImageStre
 Write("CaltaVik.isfDBBackup", "ImageList.ImageStream", List(nav));
 Write("CaltaVik.nufErrorMailSettings", "ImageList.ImageStream", List(nav));
 Write("CaltaVik.ErrorForm", "ImageList1.ImageStream", List("down", "up"), "OkButton.Image", Glyph("ok", Color.ForestGreen), "PictureBox1.Image", new Bitmap(Glyph("info", Color.Firebrick), 32, 32), "QuitButton.Image", Glyph("close", Color.Firebrick));
+Write("CaltaVik.NutraCommForm", "ImageList1.ImageStream", List("info"));
 }
 }
