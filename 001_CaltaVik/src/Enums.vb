@@ -145,10 +145,11 @@ Namespace Enums
     Namespace Insurance
 
         ''' <summary>
-        ''' Insurance companies; the values are insco_TechId of istInsuranceCompany.
+        ''' Insurance companies; the values are insco_TechId of istInsuranceCompany (Obtevio's is the 46
+        ''' that ObtevioPolicyBuilder reads its products by).
         ''' </summary>
         Public Enum Company
-            OBTEVIO = 1
+            OBTEVIO = 46
         End Enum
 
         ''' <summary>

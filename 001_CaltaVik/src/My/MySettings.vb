@@ -24,6 +24,16 @@ Namespace My
                 Return CType(Me("CaltaVik_MNBWebService_MNBArfolyamService"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://insurance.vendor.example/NuObtevioService.asmx")>  _
+        Public ReadOnly Property CaltaVik_NuObtevioService_NuObtevioService() As String
+            Get
+                Return CType(Me("CaltaVik_NuObtevioService_NuObtevioService"),String)
+            End Get
+        End Property
     End Class
 
 End Namespace

@@ -41,7 +41,7 @@ Namespace NuObtevioService
         '''<remarks/>
         Public Sub New()
             MyBase.New
-            Me.Url = "http://insurance.vendor.example/NuObtevioService.asmx"
+            Me.Url = Global.CaltaVik.My.MySettings.Default.CaltaVik_NuObtevioService_NuObtevioService
             ' The default address has no explicit port and so reports port 80, below 1024. It
             ' never counts as local, and the Else branch runs.
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
