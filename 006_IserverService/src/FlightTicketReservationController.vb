@@ -69,7 +69,7 @@ Public Class FlightTicketReservationController
 
         resrow.res_Comment = reservationdata.citycode
 
-        ' Model types other than Hotel and Rent_A_Car leave these fields unset.
+        ' Model types other than Hotel and Car leave these fields unset.
         If modeltype = FlightTicket.ReservationModelType.Hotel Then
             resrow.res_LongComment = "STDSGL"
             resrow.res_HotelChainCode = reservationdata.hotelchaincode
