@@ -256,4 +256,72 @@ Public Class ObtevioTests
         Assert.Single(Directory.GetFiles(Path.Combine(ServersDir, "maildir", "new")).Where(Function(f) File.ReadAllText(f).Contains("filename=" & Path.GetFileName(local))))
     End Sub
 
+    ''' <summary>A reservation with a cancellation insurance and its passengers; its number and TechId are new.</summary>
+    Private Shared Function Reservation(ByVal conn As SqlConnection, ByVal countryId As Integer, ByVal price As Decimal, ParamArray passengers() As String) As String
+        Dim number As String = "S" & Guid.NewGuid().ToString("N").Substring(0, 9).ToUpperInvariant()
+        Dim id As Integer = CInt(Execute(conn, "INSERT INTO istReservation (res_Number, res_StornoInsurance, res_ClientName, res_ClientPostCode, " & _
+            "res_ClientCity, res_ClientAddress, res_ClientCountry_UniId, res_ClientMail, res_DateFrom, res_DateTo, res_BookingDate, res_Price) " & _
+            "VALUES (@p0, 1, @p1, '1051', 'Budapest', 'Fő utca 1.', @p2, 'anna@example.com', @p3, @p4, @p5, @p6); SELECT @@IDENTITY", _
+            number, If(passengers.Length > 0, passengers(0), "Kovács Anna"), countryId, New Date(2027, 7, 1), New Date(2027, 7, 10), New Date(2027, 3, 1), price))
+        Execute(conn, "UPDATE istReservation SET res_TechId = res_UniId WHERE res_UniId = @p0", id)
+        For i As Integer = 0 To passengers.Length - 1
+            Execute(conn, "INSERT INTO istReservationPassenger (respass_res_TechId, respass_Name, respass_DateOfBirth, respass_Main) VALUES (@p0, @p1, @p2, @p3)", _
+                    id, passengers(i), New Date(1980, 5, 6), If(i = 0, 1, 0))
+        Next
+        Return number
+    End Function
+
+    ''' <summary>The text of a mail the SMTP server keeps, its body decoded (the mails' text is base64).</summary>
+    Private Shared Function MailText(ByVal file As String) As String
+        Dim raw As String = IO.File.ReadAllText(file).Replace(vbCrLf, vbLf)
+        Dim split As Integer = raw.IndexOf(vbLf & vbLf)
+        Dim head As String = raw.Substring(0, split)
+        Dim body As String = raw.Substring(split).Trim()
+        If head.IndexOf("Content-Transfer-Encoding: base64", StringComparison.OrdinalIgnoreCase) >= 0 Then
+            body = Encoding.UTF8.GetString(Convert.FromBase64String(body.Replace(vbLf, "")))
+        End If
+        Return head & vbLf & vbLf & body
+    End Function
+
+    <Fact>
+    Public Sub TheAgentSendsTheCancellationInsurancesWritesTheirNumbersAndMailsASummary()
+        Dim conn As SqlConnection = TestDatabase.Connect()
+        Dim data As String = StartInsurer(conn)
+        Dim countryId As Integer = Country(conn)
+        Dim token As String = Guid.NewGuid().ToString("N")
+        Execute(conn, "UPDATE istBlankMail SET blankmail_SMTPServer = '127.0.0.1', blankmail_SMTPPort = @p0", CInt(Env("CALTAVIK_SMTP_PORT", "2525")))
+        Execute(conn, "UPDATE istCenter SET center_ObtevioFrom = 'iroda@example.com', center_ObtevioTo = 'foglalo@example.com', " & _
+                "center_ObtevioSubject = @p0, center_ObtevioInsuranceSending = 1", "Obtevio " & token)
+        Dim first As String = Reservation(conn, countryId, 240000D, "Kovács Anna", "Kovács Péter")
+        Dim second As String = Reservation(conn, countryId, 100000D, "Szabó Éva")
+        ' no passenger: the insurer refuses a policy without insured persons
+        Dim refused As String = Reservation(conn, countryId, 50000D)
+
+        ' the job as the agent service runs it, with the centre's row
+        Dim centerDS As New CenterDS()
+        Globals.ExecuteReader("SELECT * FROM istCenter WHERE center_SysActive = 1", conn, centerDS.Tables("istCenter"), True)
+        Dim logger As New IserverService.AgentLogger(False, conn, New EventLog("IserverLog", ".", "IserverSource"), Nothing)
+        Try
+            Call New IserverService.ObtevioSender(centerDS.Tables("istCenter").Rows(0), conn, logger, Globals.EVENTTYPE_UNIID_OBTEVIO, "ObtevioSender").Send()
+        Finally
+            Execute(conn, "UPDATE istReservation SET res_SysActive = 0 WHERE res_Number = @p0", refused)
+        End Try
+
+        Dim numbers As New Dictionary(Of String, String)
+        For Each res As String In New String() {first, second, refused}
+            numbers(res) = CStr(Execute(conn, "SELECT res_InsuranceNumber FROM istReservation WHERE res_Number = @p0", res))
+        Next
+        Dim issued() As String = File.ReadAllLines(Path.Combine(data, "policies.txt")).Select(Function(l) l.Split(";"c)(0)).ToArray()
+        Assert.Equal(New String() {numbers(first), numbers(second)}.OrderBy(Function(n) n), issued.OrderBy(Function(n) n))
+        Assert.Equal("", numbers(refused))
+
+        Dim mail As String = Directory.GetFiles(Path.Combine(ServersDir, "maildir", "new")).Select(Function(f) MailText(f)).Single(Function(t) t.Contains(token))
+        Assert.Contains("foglalo@example.com", mail)
+        Assert.Contains("Foglalásszám: " & first & " - Obtevio kötvényszám: " & numbers(first), mail)
+        Assert.Contains("Foglalásszám: " & second & " - Obtevio kötvényszám: " & numbers(second), mail)
+        Dim failures As String = mail.Substring(mail.IndexOf("Feladás sikertelen:"))
+        Assert.Contains("Foglalásszám: " & refused & " - Hiba: Hiba a kötvényesítés során: HIBA: A biztosítottak száma (0) nem egyezik a listával (0)", failures)
+        Assert.DoesNotContain(first, failures)
+    End Sub
+
 End Class
