@@ -104,22 +104,12 @@ Public Class AgentService
     Private Sub jobTimer_Elapsed(ByVal sender As Object, ByVal e As Timers.ElapsedEventArgs) Handles jobTimer.Elapsed
         ' The jobs share a connection of their own, apart from the logger's and the update timer's.
         Dim jobConn As New SqlConnection(Globals.ConnectionString)
-        RunFlightTicketImport(jobConn)
-        RunBookkeepingSending(jobConn)
+        RunJob("FlightTicketImport", Function() centerRow("center_FlightTicketImport").Equals(True), Sub() Call New FlightTicketController(centerRow, jobConn, jobTimer, logger).ImportTickets())
+        RunJob("BookkeepingSending", Function() CaltaVik.Globals.IsLibraBookkeepingEnabledByTravelAgency(), Sub() Call New BookkeepingSender(jobConn).SendBookkeeping(logger))
         RunJob("ObtevioSender", Function() centerRow("center_ObtevioInsuranceSending").Equals(True), Sub() Call New ObtevioSender(centerRow, jobConn, logger, Globals.EVENTTYPE_UNIID_OBTEVIO, "ObtevioSender").Send())
         RunJob("WebCashReceiptImport", Function() centerRow("center_WebCashReceiptReceiveURL").ToString() <> "", Sub() Call New WebCashReceiptImporter(jobConn, logger).WebCashReceiptImport())
         RunJob("WebCashReceiptExport", Function() centerRow("center_WebCashreceiptSendURL").ToString() <> "", Sub() Call New WebReservationCashSending(jobConn, logger).WebCashReceiptExport())
         jobTimer.Start()
-    End Sub
-
-    ''' <summary>
-    ''' Jobs whose classes wait for other parts, in AgentService.*.vb: until such a file is built,
-    ''' its call is left out.
-    ''' </summary>
-    Partial Private Sub RunFlightTicketImport(ByVal conn As SqlConnection)
-    End Sub
-
-    Partial Private Sub RunBookkeepingSending(ByVal conn As SqlConnection)
     End Sub
 
     Private Sub RunJob(ByVal name As String, ByVal enabled As Func(Of Boolean), ByVal job As Action)
