@@ -57,7 +57,7 @@ Public Class AgentService
         conn = New SqlConnection(Globals.ConnectionString)
 
         Dim centerDS As New CenterDS()
-        Globals.ExecuteReader("SELECT * FROM istCenter WHERE center_SysActive = 1", conn, centerDS.Tables("istCenter"), True)
+        Globals.ExecuteReader("SELECT * FROM istCenter, istCenterSettings WHERE center_SysActive = 1", conn, centerDS.Tables("istCenter"), True)
         centerRow = centerDS.Tables("istCenter").Rows(0)
 
         logger = New AgentLogger(config.DebugMode, conn, New EventLog(logName, ".", logSource), Nothing)
@@ -108,6 +108,7 @@ Public Class AgentService
         RunJob("BookkeepingSending", Function() CaltaVik.Globals.IsLibraBookkeepingEnabledByTravelAgency(), Sub() Call New BookkeepingSender(jobConn).SendBookkeeping(logger))
         RunJob("ObtevioSender", Function() centerRow("center_ObtevioInsuranceSending").Equals(True), Sub() Call New ObtevioSender(centerRow, jobConn, logger, Globals.EVENTTYPE_UNIID_OBTEVIO, "ObtevioSender").Send())
         RunJob("WebCashReceiptImport", Function() centerRow("center_WebCashReceiptReceiveURL").ToString() <> "", Sub() Call New WebCashReceiptImporter(jobConn, logger).WebCashReceiptImport())
+        RunJob("WebReservationImport", Function() Globals.IsWebReservationImportAllowed() AndAlso centerRow("center_WebReservationReceiveURL").ToString() <> "", Sub() Call New WebCashReceiptImporter(jobConn, logger).WebReservationImport())
         RunJob("WebCashReceiptExport", Function() centerRow("center_WebCashreceiptSendURL").ToString() <> "", Sub() Call New WebReservationCashSending(jobConn, logger).WebCashReceiptExport())
         jobTimer.Start()
     End Sub

@@ -6,6 +6,11 @@ Public Class WebCashReceiptImporter
 
     Private Const SQL_SELECT_CASHRECIMPORTSETTINGS As String = "SELECT center_WebCashReceiptReceiveURL, center_WebCashReceiptAnswerURL, center_WebTLS12 FROM istCenterSettings "
 
+    Private Const SQL_SELECT_RESIMPORTSETTINGS As String = "SELECT center_WebReservationReceiveURL, center_WebReservationAnswerURL, center_WebTLS12 FROM istCenterSettings "
+
+    ' The web id of the last reservation imported; the portal is asked for the later ones only.
+    Private Shared lastid As Integer = 0
+
     Private conn As SqlConnection
     Private logger As AgentLogger
     Private isTLS12 As Boolean
@@ -46,6 +51,23 @@ Public Class WebCashReceiptImporter
             ' Any failure while receiving or importing is logged with the full exception text
             ' and does not propagate.
             ReservationInterface.CashRecLogger.Log(ReservationInterface.ReservationInterfaceEventType.cashRecWebReceiptImportError, Nothing, "WebCashReceiptImport: " & ex.ToString, logger.eLog)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The web reservations, fetched and imported as the cash receipts are; WebReservationControl
+    ''' answers each to the reservation answer URL.
+    ''' </summary>
+    Public Sub WebReservationImport()
+        Dim settings As DataRow = CaltaVik.Globals.ExecuteReader(SQL_SELECT_RESIMPORTSETTINGS, conn, Nothing, False, Nothing, -1).Rows(0)
+        isTLS12 = CType(settings("center_WebTLS12"), Boolean)
+        Try
+            Dim urlParam As New StringDictionary
+            urlParam.Add("lastid", lastid.ToString())
+            Dim xml As String = New WebClientForXml(CStr(settings("center_WebReservationReceiveURL")), isTLS12).Receive(urlParam)
+            Call New WebReservationControl(xml, conn, settings("center_WebReservationAnswerURL").ToString(), logger.eLog, isTLS12).Import(lastid)
+        Catch ex As Exception
+            ReservationInterface.ResLogger.Log(ReservationInterface.ReservationInterfaceEventType.ReservationError, Nothing, "WebReservationImport: " & ex.ToString, logger.eLog)
         End Try
     End Sub
 End Class
