@@ -105,5 +105,26 @@ Write("CaltaVik.SearchResultForm", "$this.Icon", AppIcon(), "ImageList.ImageStre
 Write("CaltaVik.isfDBBackup", "ImageList.ImageStream", List(nav));
 Write("CaltaVik.nufErrorMailSettings", "ImageList.ImageStream", List(nav));
 Write("CaltaVik.ErrorForm", "ImageList1.ImageStream", List("down", "up"), "OkButton.Image", Glyph("ok", Color.ForestGreen), "PictureBox1.Image", new Bitmap(Glyph("info", Color.Firebrick), 32, 32), "QuitButton.Image", Glyph("close", Color.Firebrick));
+// the print view is laid out from its resources: the e-mail line on top, the report viewer filling the rest
+var printView = new System.Collections.Generic.List<object> {
+    "$this.Enabled", true, "$this.Icon", AppIcon(), "$this.ClientSize", new Size(800, 600), "$this.AutoScaleBaseSize", new Size(5, 13),
+    "$this.Text", "Nyomtatási kép", "$this.ToolTip", "", "ImageList.ImageStream", List(nav),
+    "SaveFileDialog.Title", "Mentés fájlba",
+    "BlankPanel.Dock", DockStyle.Fill, "ReportViewer.Dock", DockStyle.Fill, "EmailPanel.Dock", DockStyle.Top, "EmailPanel.Size", new Size(800, 32),
+    "lbTo.Location", new Point(8, 9), "lbTo.Size", new Size(60, 16), "lbTo.Text", "Címzett:",
+    "tbTo.Location", new Point(70, 6), "tbTo.Size", new Size(320, 20), "tbTo.MaxLength", 32767,
+    "cbMeToo.Location", new Point(400, 6), "cbMeToo.Size", new Size(120, 20), "cbMeToo.Text", "Nekem is",
+    "btSend.Location", new Point(530, 4), "btSend.Size", new Size(90, 24), "btSend.Text", "Küldés",
+    "cbMeToo.CheckAlign", ContentAlignment.MiddleLeft, "cbMeToo.FlatStyle", FlatStyle.Standard, "btSend.FlatStyle", FlatStyle.Standard,
+    "btSend.TextAlign", ContentAlignment.MiddleCenter, "cbMeToo.TextAlign", ContentAlignment.MiddleLeft, "lbTo.TextAlign", ContentAlignment.MiddleLeft,
+};
+foreach (var c in new[] { "ReportViewer", "EmailPanel", "BlankPanel", "btSend", "cbMeToo", "lbTo", "tbTo" })
+    printView.AddRange(new object[] { c + ".Enabled", true, c + ".Visible", true, c + ".Error", "", c + ".ToolTip", "", c + ".Anchor", AnchorStyles.Top | AnchorStyles.Left });
+foreach (var c in new[] { "btSend", "cbMeToo", "lbTo" })
+    printView.AddRange(new object[] { c + ".ImageAlign", ContentAlignment.MiddleCenter, c + ".ImageIndex", -1 });
+foreach (var v in new[] { "DisplayBackgroundEdge", "DisplayToolbar", "EnableDrillDown", "ShowCloseButton", "ShowExportButton", "ShowGotoPageButton",
+                          "ShowPageNavigateButtons", "ShowPrintButton", "ShowRefreshButton", "ShowTextSearchButton", "ShowZoomButton" })
+    printView.AddRange(new object[] { "ReportViewer." + v, true });
+Write("CaltaVik.isfPrintView", printView.ToArray());
 }
 }

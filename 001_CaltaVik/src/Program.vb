@@ -24,7 +24,8 @@ Public Module Program
     ''' </summary>
     Public Function Start(ByVal args() As String) As MainForm
         Globals.MyParams = args
-        Globals.MyDir = AppDomain.CurrentDomain.BaseDirectory
+        ' the code joins MyDir and a name directly (MyDir & "Reports\..."), so it ends with the separator
+        Globals.MyDir = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
         Globals.Version = GetType(Program).Assembly.GetName().Version
         Globals.VersionInReport = Globals.Version.ToString()
         Globals.ConfigFileName = If(args.Length > 0, args(0), IO.Path.Combine(Globals.MyDir, CONFIG_FILE))

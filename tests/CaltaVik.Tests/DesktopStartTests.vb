@@ -345,4 +345,25 @@ Public Class DesktopStartTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ZoomOnAPrintViewSetsTheViewersZoom()
+        WithStart(Nothing,
+            Sub(main)
+                Dim reports As String = IO.Path.Combine(Globals.MyDir, "Reports")
+                IO.Directory.CreateDirectory(reports)
+                IO.File.WriteAllText(IO.Path.Combine(reports, "zoomtest.rpt"), "report")
+                Dim view As New isfPrintView("zoomtest.rpt", New DataSet(), "", New String() {}, New String() {}, "")
+                main.FormBirth(view, Nothing)
+                Application.DoEvents()
+                Assert.Same(view, main.WhichForm)
+                Dim viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer =
+                    GetType(isfPrintView).GetProperty("ReportViewer", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(view)
+                Dim zooms As New List(Of Integer)
+                AddHandler viewer.ViewZoom, Sub(source, e) zooms.Add(e.NewZoomFactor)
+                Click(main, "PageWith_Command")
+                Click(main, "ZoomFactor150_Command")
+                Assert.Equal(New Integer() {1, 150}, zooms.ToArray())
+            End Sub)
+    End Sub
+
 End Class
