@@ -3,28 +3,20 @@ Imports System.Windows.Forms
 
 ''' <summary>
 ''' The desktop start (Program.Start) and the toolbar jobs from MainForm through DataForm.NavigatorEvents,
-''' against the database that .ci/start-db starts (SQLSERVER_STANDIN_PORT, CALTAVIK_DB, CALTAVIK_DB_USER,
-''' CALTAVIK_DB_PASSWORD, with its defaults). The sample user TESZT/teszt comes from db/desktop.sql.
+''' against the database that .ci/start-db starts (TestDatabase). The user TESZT/teszt comes from db/desktop.sql.
 ''' </summary>
 Public Class DesktopStartTests
 
-    Private Shared Function Env(ByVal name As String, ByVal fallback As String) As String
-        Dim value As String = Environment.GetEnvironmentVariable(name)
-        Return If(String.IsNullOrEmpty(value), fallback, value)
-    End Function
-
-    Private Shared ReadOnly Port As Integer = CInt(Env("SQLSERVER_STANDIN_PORT", "14330"))
-    Private Shared ReadOnly ConnectionString As String = "Data Source=127.0.0.1," & Port & ";Initial Catalog=" & Env("CALTAVIK_DB", "caltavik") &
-        ";User ID=" & Env("CALTAVIK_DB_USER", "caltavik") & ";Password=" & Env("CALTAVIK_DB_PASSWORD", "caltavik") & ";Encrypt=False"
+    Private Shared ReadOnly Database As New SqlConnectionStringBuilder(TestDatabase.ConnectionString)
 
     Private Shared Function ConfigFile() As String
         Dim ds As DataSet = New NuSQLConfigDS()
         Dim config As New NuSQLConfig(ds)
-        config.SQLHostname = "127.0.0.1"
-        config.SQLPort = Port
-        config.SQLDatabase = Env("CALTAVIK_DB", "caltavik")
-        config.SQLLogin = Env("CALTAVIK_DB_USER", "caltavik")
-        config.SQLPassword = Env("CALTAVIK_DB_PASSWORD", "caltavik")
+        config.SQLHostname = Database.DataSource.Split(","c)(0)
+        config.SQLPort = CInt(Database.DataSource.Split(","c)(1))
+        config.SQLDatabase = Database.InitialCatalog
+        config.SQLLogin = Database.UserID
+        config.SQLPassword = Database.Password
         config.SQLEncryption = False
         config.OfficeID = 1
         config.MultiForm = 0
@@ -36,7 +28,7 @@ Public Class DesktopStartTests
     End Function
 
     Private Shared Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
-        Using connection As New SqlConnection(ConnectionString)
+        Using connection As New SqlConnection(TestDatabase.ConnectionString)
             connection.Open()
             Dim cmd As New SqlCommand(sql, connection)
             For i As Integer = 0 To values.Length - 1
@@ -88,14 +80,14 @@ Public Class DesktopStartTests
 
     <Fact>
     Public Sub AWrongPasswordIsRefused()
-        Dim connection As New SqlConnection(ConnectionString)
+        Dim connection As New SqlConnection(TestDatabase.ConnectionString)
         Assert.Equal(0, Program.CheckLogin("TESZT", "rossz", connection))
         Assert.Equal(2, Program.CheckLogin("TESZT", "teszt", connection))
     End Sub
 
     <Fact>
     Public Sub ALoginBeyondTheSessionLimitIsRefused()
-        Globals.ConnectionString = ConnectionString
+        Globals.ConnectionString = TestDatabase.ConnectionString
         Dim limit As Integer = SessionSettings.GetInstance().MaxSession
         Dim firstUser As Integer = 90000 + New Random().Next(1000) * 10
         Try
@@ -103,7 +95,7 @@ Public Class DesktopStartTests
             For i As Integer = 1 To limit
                 Scalar("INSERT INTO istSession (session_user_TechId, session_TimeStamp) VALUES (@p0, GETDATE())", firstUser + i)
             Next
-            Assert.False(New SessionControl(New SqlConnection(ConnectionString), firstUser).AllowToLogin())
+            Assert.False(New SessionControl(New SqlConnection(TestDatabase.ConnectionString), firstUser).AllowToLogin())
         Finally
             Scalar("DELETE FROM istSession WHERE session_user_TechId >= @p0 AND session_user_TechId <= @p1", firstUser, firstUser + limit)
         End Try
@@ -179,7 +171,7 @@ Public Class DesktopStartTests
 
     Private Shared Sub OnCenterScreen(ByVal test As Action(Of MainForm, CenterScreen, String), Optional ByVal pageSize As Byte = 0)
         Dim prefix As String = "TST" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Globals.ConnectionString = ConnectionString
+        Globals.ConnectionString = TestDatabase.ConnectionString
         For Each suffix As String In New String() {" Alfa", " Béta", " Gamma"}
             Scalar("INSERT INTO nutCenter (center_SysActive, center_Name) VALUES (1, @p0)", prefix & suffix)
         Next
@@ -324,22 +316,11 @@ Public Class DesktopStartTests
                 screen.c_center_Name.Text = prefix & " Más"
                 Dim shown As String = Nothing
                 Dim details As String = Nothing
-                Dim closer As New Timer With {.Interval = 200}
-                AddHandler closer.Tick,
-                    Sub()
-                        For Each f As Form In Application.OpenForms
-                            If TypeOf f Is ErrorForm Then
-                                closer.Stop()
-                                shown = CType(f, ErrorForm).MsgL.Text
-                                details = CType(f, ErrorForm).DetailTB.Text
-                                f.Close()
-                                Exit For
-                            End If
-                        Next
-                    End Sub
-                closer.Start()
+                TestDatabase.WhenShown(Of ErrorForm)(Sub(f)
+                                                         shown = f.MsgL.Text
+                                                         details = f.DetailTB.Text
+                                                     End Sub)
                 Click(main, "Ok_Command")
-                closer.Stop()
                 Assert.Equal("Váratlan hiba történt!", shown)
                 Assert.Contains("Concurrency", details)
             End Sub)
