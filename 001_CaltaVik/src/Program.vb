@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 ''' <summary>
 ''' The desktop program's start: CaltaVik.exe [config file] [screen]. Reads the NUSQL config file (or
 ''' makes one), logs the user in, starts the session and shows MainForm with the named screen.
