@@ -105,6 +105,7 @@ Write("CaltaVik.SearchResultForm", "$this.Icon", AppIcon(), "ImageList.ImageStre
 Write("CaltaVik.isfDBBackup", "ImageList.ImageStream", List(nav));
 Write("CaltaVik.nufErrorMailSettings", "ImageList.ImageStream", List(nav));
 Write("CaltaVik.ErrorForm", "ImageList1.ImageStream", List("down", "up"), "OkButton.Image", Glyph("ok", Color.ForestGreen), "PictureBox1.Image", new Bitmap(Glyph("info", Color.Firebrick), 32, 32), "QuitButton.Image", Glyph("close", Color.Firebrick));
+Write("CaltaVik.NutraCommForm", "ImageList1.ImageStream", List("info"));
 // the print view is laid out from its resources: the e-mail line on top, the report viewer filling the rest
 var printView = new System.Collections.Generic.List<object> {
     "$this.Enabled", true, "$this.Icon", AppIcon(), "$this.ClientSize", new Size(800, 600), "$this.AutoScaleBaseSize", new Size(5, 13),
