@@ -65,6 +65,7 @@ Public Class BookkeepingTests
         If Not server.HasExited Then server.Kill()
         server.WaitForExit()
         conn.Dispose()
+        Directory.Delete(data, True)
     End Sub
 
     <Fact>
