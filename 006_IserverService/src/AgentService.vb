@@ -43,7 +43,7 @@ Public Class AgentService
 
     Protected Overrides Sub OnStart(ByVal args() As String)
         Dim execPath As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
-        Dim config As New iAgentConfig(New iAgentConfigDS())
+        Dim config As New CaltaVik.iAgentConfig(New iAgentConfigDS())
         config.FromString(IO.File.ReadAllText(IO.Path.Combine(execPath, AGENT_CONFIG_FILE)))
         Dim csb As New SqlConnectionStringBuilder()
         csb.DataSource = config.SQLHostname
