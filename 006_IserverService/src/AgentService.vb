@@ -69,7 +69,12 @@ Public Class AgentService
         jobTimer.AutoReset = False
 
         logger.log("IserverService started.", "OnStart")
-        nutra.InitiateLogin()
+        ' Nutra out of reach does not stop the start: the timers log in again on their next run.
+        Try
+            nutra.InitiateLogin()
+        Catch ex As Exception
+            logger.log(ex.ToString, "OnStart", EventLogEntryType.Warning)
+        End Try
         nutra.DownloadTimer()
         jobTimer.Start()
     End Sub

@@ -125,7 +125,7 @@ Public Class AgentTests
     End Sub
 
     <Fact>
-    Public Sub TheConfigSyncDownloadsTheTableNutraHoldsIntoTheDatabase()
+    Public Sub TheConfigAndAvailabilitySyncsDownloadTheTablesNutraHoldsIntoTheDatabase()
         Dim store As String = NewStore()
         Execute("DELETE FROM istCenterConfig")
         Execute("INSERT INTO istCenterConfig (centerconfig_UniId, centerconfig_Name, centerconfig_Value, centerconfig_SysActive) VALUES (502, 'Nyitva', '8-16', 1)")
@@ -139,11 +139,33 @@ Public Class AgentTests
         t.Rows.Add(501, "Pénznem", "HUF", True, New Date(2027, 1, 10))
         t.Rows.Add(502, "Nyitva", "9-17", True, New Date(2027, 1, 11))
         nut.WriteXml(Path.Combine(store, "tables", "nutCenterConfig.xml"), XmlWriteMode.WriteSchema)
+        ' an availability of Nutra's partner 42, as BaseDataSet's objAvail holds it
+        Execute("DELETE FROM objAvail")
+        Dim avails As New DataSet("SyncDS")
+        Dim a As DataTable = avails.Tables.Add("objAvail")
+        Dim flags As String() = {"Spam", "Home", "Work", "Invoice", "Post", "Mobile", "Fax", "WebPage", "Mail", "EInvoiceMail"}
+        For Each c As String In "UniId,AvailType,ForeignTable,ForeignId,PostCode,City,Address,Country,Prefix,Number,Internet,Spam,Home,Work,Invoice,Post,Mobile,Fax,WebPage,Mail,Contact,EInvoiceMail,ts".Split(","c)
+            Dim type As Type = If(flags.Contains(c), GetType(Boolean), GetType(String))
+            If c = "UniId" OrElse c = "ForeignId" OrElse c = "Country" Then type = GetType(Integer)
+            If c = "AvailType" Then type = GetType(Byte)
+            If c = "ts" Then type = GetType(Date)
+            a.Columns.Add("avail_" & c, type)
+        Next
+        a.Rows.Add(9001, 1, "nutPartner", 42, "1051", "Budapest", "Fő utca 1.", 36, "+36", "1 555 0199", "", False, False, True, True, True, False, False, False, False, "Kiss Éva", True, New Date(2027, 1, 12))
+        avails.WriteXml(Path.Combine(store, "tables", "objAvail.xml"), XmlWriteMode.WriteSchema)
 
         Using StartNutra(store, NewFolder("agent-updates"))
             Dim logger As AgentLogger = Nothing
-            Assert.True(LoggedIn(NewFolder("agent-exe"), logger).SyncCenterConfig())
+            Dim nutra As NutraController = LoggedIn(NewFolder("agent-exe"), logger)
+            Assert.True(nutra.SyncCenterConfig())
+            Assert.True(nutra.GetObjAvail())
         End Using
+
+        Dim avail As DataRow = CaltaVik.Globals.ExecuteReader("SELECT avail_ForeignTable, avail_City, avail_Work, avail_Contact FROM objAvail WHERE avail_ForeignId = 42", TestDatabase.Connect(), Nothing, True).Rows(0)
+        Assert.Equal("istPartner", avail("avail_ForeignTable"))
+        Assert.Equal("Budapest", avail("avail_City"))
+        Assert.True(CBool(avail("avail_Work")))
+        Assert.Equal("Kiss Éva", avail("avail_Contact"))
 
         Dim rows As DataTable = CaltaVik.Globals.ExecuteReader("SELECT centerconfig_UniId, centerconfig_Value FROM istCenterConfig ORDER BY centerconfig_UniId", TestDatabase.Connect(), Nothing, True)
         Assert.Equal(New String() {"501=HUF", "502=9-17"}, rows.Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString() & "=" & r(1).ToString()).ToArray())
