@@ -24,6 +24,7 @@ Public Class AgentService
     Private logger As AgentLogger
     Private nutra As NutraController
     Private updater As AgentUpdater
+    Private tickets As FlightTicketController
     Private WithEvents updateTimer As Timers.Timer
     Private WithEvents jobTimer As Timers.Timer
 
@@ -104,11 +105,15 @@ Public Class AgentService
     Private Sub jobTimer_Elapsed(ByVal sender As Object, ByVal e As Timers.ElapsedEventArgs) Handles jobTimer.Elapsed
         ' The jobs share a connection of their own, apart from the logger's and the update timer's.
         Dim jobConn As New SqlConnection(Globals.ConnectionString)
-        RunJob("FlightTicketImport", Function() centerRow("center_FlightTicketImport").Equals(True), Sub() Call New FlightTicketController(centerRow, jobConn, jobTimer, logger).ImportTickets())
         RunJob("BookkeepingSending", Function() CaltaVik.Globals.IsLibraBookkeepingEnabledByTravelAgency(), Sub() Call New BookkeepingSender(jobConn).SendBookkeeping(logger))
         RunJob("ObtevioSender", Function() centerRow("center_ObtevioInsuranceSending").Equals(True), Sub() Call New ObtevioSender(centerRow, jobConn, logger, Globals.EVENTTYPE_UNIID_OBTEVIO, "ObtevioSender").Send())
         RunJob("WebCashReceiptImport", Function() centerRow("center_WebCashReceiptReceiveURL").ToString() <> "", Sub() Call New WebCashReceiptImporter(jobConn, logger).WebCashReceiptImport())
         RunJob("WebCashReceiptExport", Function() centerRow("center_WebCashreceiptSendURL").ToString() <> "", Sub() Call New WebReservationCashSending(jobConn, logger).WebCashReceiptExport())
+        ' Last: ImportTickets turns the timer back on as it ends; one controller counts each file's failures from run to run.
+        RunJob("FlightTicketImport", Function() centerRow("center_FlightTicketImport").Equals(True), Sub()
+                                                                                                    If tickets Is Nothing Then tickets = New FlightTicketController(centerRow, New SqlConnection(Globals.ConnectionString), jobTimer, logger)
+                                                                                                    tickets.ImportTickets()
+                                                                                                End Sub)
         jobTimer.Start()
     End Sub
 

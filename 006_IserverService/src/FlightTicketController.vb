@@ -118,6 +118,7 @@ Public Class FlightTicketController
                         If Not IsNothing(tickets) Then
                             savetickets = True
                         Else
+                            result = False
                             Logger.log("No ticket returned from the parser: " & importer.error_message, "ImportTickets", EventLogEntryType.Warning, False)
                             Logger.NusqlLog(91, 0, 0, "ImportTickets()", _fname, importer.error_message, "", "", Nothing)
                             Logger.Log2Nutra(91, importer.error_message)
