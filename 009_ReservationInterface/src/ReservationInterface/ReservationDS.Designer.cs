@@ -1486,6 +1486,7 @@ namespace ReservationInterface {
             this.column_res_NU3_Record_ID.DefaultValue = "";
             this.column_Reservation_System_ID.DefaultValue = "";
             this.column_res_ProgramCountryCode.DefaultValue = "";
+            this.column_res_TO_tragUniId.DefaultValue = 0;
             this.column_Position_Number.DefaultValue = "";
             this.columnres_Break1.DefaultValue = "";
             this.columnres_Break2.DefaultValue = "";
