@@ -543,3 +543,75 @@ BEGIN
     DELETE FROM istFlightTicket t WHERE t.ft_UniId = $1;
     RETURN 0;
 END $$;
+
+-- the storno of an invoice (a void or spoiled ticket that was its only item): a copy under the next number of its
+-- type with its lines and VAT rows negated, the two linked through inv_inv_UniId_Storno; the user, office and centre
+-- of the storno where given (not 0), generated as the last argument says; gives the storno's id (0: none made)
+CREATE OR REPLACE FUNCTION istInvoiceSP_Delete(inv_uniid_src integer, user_uniid integer, office_uniid integer, center_uniid integer,
+    generated sqlbit) RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE
+    src istInvoice%ROWTYPE;
+    new_id integer;
+BEGIN
+    SELECT * INTO src FROM istInvoice i WHERE i.inv_UniId = inv_uniid_src;
+    IF NOT FOUND OR src.inv_inv_UniId_Storno <> 0 THEN RETURN 0; END IF;
+    new_id := istInvoiceSP_Duplicate(inv_uniid_src,
+        'inv_Number=GenerateInvoiceNumber(' || src.inv_invtype_UniId || ', GETDATE(), ' || src.inv_curr_UniId || '), '
+        || 'inv_MakeOutDate=GetDateOnly(GETDATE()), inv_inv_UniId_Storno=' || inv_uniid_src || ', '
+        || 'inv_Price=-inv_Price, inv_PriceHUF=-inv_PriceHUF, inv_Printed=0, inv_PrintCount=0, inv_StornoDate=GETDATE(), '
+        || 'inv_Delivered=0, inv_DeliveredDate=NULL, inv_Report=NULL, inv_Generated=' || coalesce(generated, 0)
+        || CASE WHEN user_uniid <> 0 THEN ', inv_user_UniId=' || user_uniid ELSE '' END
+        || CASE WHEN office_uniid <> 0 THEN ', inv_office_UniId=' || office_uniid ELSE '' END
+        || CASE WHEN center_uniid <> 0 THEN ', inv_center_UniId=' || center_uniid ELSE '' END);
+    PERFORM istInvoiceDetailSP_Duplicate(inv_uniid_src, new_id, '');
+    INSERT INTO istInvoiceVAT (invvat_inv_UniId, invvat_vat_UniId, invvat_NetPrice, invvat_NetPriceHUF, invvat_VATPrice, invvat_VatPriceHUF)
+    SELECT new_id, v.invvat_vat_UniId, -v.invvat_NetPrice, -v.invvat_NetPriceHUF, -v.invvat_VATPrice, -v.invvat_VatPriceHUF
+    FROM istInvoiceVAT v WHERE v.invvat_inv_UniId = inv_uniid_src ORDER BY v.invvat_UniId;
+    UPDATE istInvoice SET inv_inv_UniId_Storno = new_id, inv_StornoDate = getdate() WHERE inv_UniId = inv_uniid_src;
+    RETURN new_id;
+END $$;
+
+-- the correction invoice of a ticket's invoice when the ticket is exchanged, refunded or voided: the original
+-- ticket's lines (invdet_ft_UniId) negated, then the new ticket's fare and tax (when not 0) on lines like the
+-- original's first and second, the two invoices linked through inv_inv_UniId_Correction and the new ticket
+-- pointed at the correction; gives the correction's number
+CREATE OR REPLACE FUNCTION istInvoiceFlightTicketSP_Delete(inv_uniid_src integer, ft_uniid_original integer, ft_uniid_new integer,
+    price numeric, tax numeric) RETURNS varchar
+LANGUAGE plpgsql AS $$
+DECLARE
+    src istInvoice%ROWTYPE;
+    new_id integer;
+    lines integer[];
+    result varchar;
+BEGIN
+    SELECT * INTO src FROM istInvoice i WHERE i.inv_UniId = inv_uniid_src;
+    lines := ARRAY(SELECT d.invdet_UniId FROM istInvoiceDetail d
+                   WHERE d.invdet_inv_UniId = inv_uniid_src AND d.invdet_ft_UniId = ft_uniid_original ORDER BY d.invdet_UniId);
+    IF NOT FOUND OR cardinality(lines) = 0 THEN
+        RAISE EXCEPTION 'CorrectionNullStringError: invoice % has no line of ticket %', inv_uniid_src, ft_uniid_original;
+    END IF;
+    new_id := istInvoiceSP_Duplicate(inv_uniid_src,
+        'inv_Number=GenerateInvoiceNumber(' || src.inv_invtype_UniId || ', GETDATE(), ' || src.inv_curr_UniId || '), '
+        || 'inv_MakeOutDate=GetDateOnly(GETDATE()), inv_FulFilmentDate=GetDateOnly(GETDATE()), inv_inv_UniId_Correction=' || inv_uniid_src || ', '
+        || 'inv_Price=0, inv_PriceHUF=0, inv_CommentHeader='''', inv_CommentFooter=' || quote_literal('Helyesbített számla sorszáma: ' || src.inv_Number) || ', '
+        || 'inv_Printed=0, inv_PrintCount=0, inv_StornoDate=NULL, inv_Delivered=0, inv_DeliveredDate=NULL, inv_Generated=1, inv_Report=NULL');
+    UPDATE istInvoice SET inv_inv_UniId_Correction = new_id WHERE inv_UniId = inv_uniid_src;
+    PERFORM istInvoiceDetailSP_Duplicate(inv_uniid_src, new_id, (SELECT string_agg(' AND invdet_UniId=' || l, '') FROM unnest(lines) l));
+    INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_stock_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_ft_UniId, invdet_Name,
+        invdet_Amount, invdet_NetPrice, invdet_NetPriceHUF, invdet_GrossPrice, invdet_GrossPriceHUF)
+    SELECT new_id, d.invdet_stock_UniId, d.invdet_realserv_UniId, d.invdet_vat_UniId, ft_uniid_new, d.invdet_Name, 1, v.amount, v.amount, v.amount, v.amount
+    FROM (VALUES (1, price), (2, tax)) AS v(n, amount)
+    JOIN istInvoiceDetail d ON d.invdet_UniId = lines[least(v.n, cardinality(lines))]
+    WHERE coalesce(v.amount, 0) <> 0
+    ORDER BY v.n;
+    UPDATE istInvoice SET inv_Price = t.gross, inv_PriceHUF = t.grosshuf
+    FROM (SELECT coalesce(sum(invdet_GrossPrice * invdet_Amount), 0) AS gross, coalesce(sum(invdet_GrossPriceHUF * invdet_Amount), 0) AS grosshuf
+          FROM istInvoiceDetail WHERE invdet_inv_UniId = new_id) t
+    WHERE inv_UniId = new_id;
+    IF ft_uniid_new <> ft_uniid_original THEN
+        UPDATE istFlightTicket SET ft_inv_UniId = new_id WHERE ft_UniId = ft_uniid_new;
+    END IF;
+    SELECT inv_Number INTO result FROM istInvoice WHERE inv_UniId = new_id;
+    RETURN result;
+END $$;

@@ -20,6 +20,11 @@ CREATE OR REPLACE FUNCTION len(text) RETURNS integer LANGUAGE sql IMMUTABLE AS $
 CREATE OR REPLACE FUNCTION charindex(text, text) RETURNS integer LANGUAGE sql IMMUTABLE AS $$ SELECT strpos($2, $1) $$;
 CREATE OR REPLACE FUNCTION charindex(text, text, integer) RETURNS integer LANGUAGE sql IMMUTABLE AS
 $$ SELECT CASE WHEN strpos(substr($2, greatest($3, 1)), $1) = 0 THEN 0 ELSE strpos(substr($2, greatest($3, 1)), $1) + greatest($3, 1) - 1 END $$;
+-- PATINDEX('pattern', text): where a LIKE pattern (%, _) first matches, 1-based, 0 when it does not
+CREATE OR REPLACE FUNCTION patindex(text, text) RETURNS integer LANGUAGE sql IMMUTABLE AS
+$$ SELECT coalesce(regexp_instr($2, (CASE WHEN left($1, 1) = '%' THEN '' ELSE '^' END)
+       || replace(replace(regexp_replace(trim(BOTH '%' FROM $1), '([.+*?^$(){}|\\])', '\\\1', 'g'), '%', '.*'), '_', '.')
+       || (CASE WHEN right($1, 1) = '%' THEN '' ELSE '$' END)), 0) $$;
 CREATE OR REPLACE FUNCTION space(integer) RETURNS text LANGUAGE sql IMMUTABLE AS $$ SELECT repeat(' ', $1) $$;
 CREATE OR REPLACE FUNCTION replicate(text, integer) RETURNS text LANGUAGE sql IMMUTABLE AS $$ SELECT repeat($1, $2) $$;
 CREATE OR REPLACE FUNCTION isnumeric(text) RETURNS integer LANGUAGE sql IMMUTABLE AS
