@@ -66,17 +66,22 @@ Public Class FlightTicketTests
 
     ' A Galileo MIR file and mirfile.txt naming it as the last complete one.
     Private Function WriteMir(ByVal name As String, ByVal ParamArray sections()() As String) As String
-        Dim all As New List(Of String())({Header(), Passenger()})
+        Return WriteMirOfKind(name, " ", sections)
+    End Function
+
+    ' indicator: the MIR's kind in its header (" " a ticket, "V" a void).
+    Private Function WriteMirOfKind(ByVal name As String, ByVal indicator As String, ByVal sections()() As String) As String
+        Dim all As New List(Of String())({Header(indicator), Passenger()})
         all.AddRange(sections)
         Dim fn As String = WriteFile(name, all.ToArray())
         File.WriteAllText(Path.Combine(folder, "mirfile.txt"), name & vbCrLf)
         Return fn
     End Function
 
-    Private Shared Function Header() As String()
+    Private Shared Function Header(ByVal indicator As String) As String()
         Return {"T51G773392" & "00000" & "00001" & "10MAR27" & "1230 " & "LH" & "220" & "LUFTHANSA".PadRight(24) &
                     "15MAR27" & "7AB1" & "7AB2" & "123456789" & "ABC123" & "SUAA" & "AA" & "01MAR27",
-                "    0.00" & "    5.00" & "TOURX".PadRight(15) & " 1200" & " " & " " & "Y  7N".PadRight(14)}
+                "    0.00" & "    5.00" & "TOURX".PadRight(15) & " 1200" & " " & indicator & "Y  7N".PadRight(14)}
     End Function
 
     Private Function Passenger() As String()
@@ -194,6 +199,32 @@ Public Class FlightTicketTests
         Assert.Equal(-7000D, CDec(rows.Rows(1)("ft_TAX")))
         AssertImported(ticketFile)
         AssertImported(refundFile)
+    End Sub
+
+    <Fact>
+    Public Sub VoidMirOfATicketInvoicedAloneStornosItsInvoice()
+        centerRow("center_FlightTicketInvoicing") = True
+        WriteRegularMir("0001.mir")
+        controller.ImportTickets()
+        Dim ft As String = Tickets().Rows(0)("ft_UniId").ToString()
+        Exec("INSERT INTO istInvoice (inv_curr_UniId, inv_Number, inv_Price, inv_PriceHUF, inv_MakeOutDate, inv_FulFilmentDate) " &
+             "SELECT curr_UniId, 'FT-" & number & "', 135000, 135000, GETDATE(), GETDATE() FROM istCurrency WHERE curr_Name='HUF'")
+        Dim inv As String = Table("SELECT inv_UniId FROM istInvoice WHERE inv_Number='FT-" & number & "'").Rows(0)(0).ToString()
+        Exec("INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_ft_UniId, invdet_Name, invdet_NetPrice, invdet_NetPriceHUF, invdet_GrossPrice, invdet_GrossPriceHUF) VALUES " &
+             "(" & inv & ", " & ft & ", '220" & number & " BUD-FRA-BUD', 112000, 112000, 112000, 112000), (" & inv & ", " & ft & ", '220" & number & " TAX', 23000, 23000, 23000, 23000)")
+        Exec("UPDATE istFlightTicket SET ft_inv_UniId=" & inv & " WHERE ft_UniId=" & ft)
+        Dim voidFile As String = WriteMirOfKind("0002.mir", "V", {})
+
+        controller.ImportTickets()
+
+        Dim t As DataRow = Assert.Single(Tickets().Rows)
+        Assert.Equal("V", t("ft_Type"))
+        Assert.False(CBool(t("ft_SysActive")))
+        Dim storno As DataRow = Assert.Single(Table("SELECT * FROM istInvoice WHERE inv_inv_UniId_Storno=" & inv).Rows)
+        Assert.Equal(-135000D, CDec(storno("inv_Price")))
+        Assert.Equal(-135000D, CDec(Table("SELECT SUM(invdet_GrossPrice) FROM istInvoiceDetail WHERE invdet_inv_UniId=" & storno("inv_UniId").ToString()).Rows(0)(0)))
+        Assert.Equal(storno("inv_UniId"), Table("SELECT inv_inv_UniId_Storno FROM istInvoice WHERE inv_UniId=" & inv).Rows(0)(0))
+        AssertImported(voidFile)
     End Sub
 
     ' What a reservation of the import reads: the centre's travel agency as a client, its import user, the
