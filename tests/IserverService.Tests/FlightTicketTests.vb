@@ -234,13 +234,18 @@ Public Class FlightTicketTests
         Exec("INSERT INTO istClient (client_trag_UniId, client_Organizer, client_Reseller, client_Name) SELECT trag_UniId, 1, 1, trag_Name FROM istTravelAgency WHERE trag_UID='FT1' AND NOT EXISTS (SELECT 1 FROM istClient WHERE client_Name='Jegyiroda')")
         Exec("INSERT INTO istCurrency (curr_Name) SELECT 'EUR' WHERE NOT EXISTS (SELECT 1 FROM istCurrency WHERE curr_Name='EUR')")
         Exec("INSERT INTO istPositionNumberOption (posnumop_UniId, posnumop_Number) SELECT * FROM (VALUES (1, 1), (3, 2), (6, 3), (7, 4)) o WHERE NOT EXISTS (SELECT 1 FROM istPositionNumberOption)")
-        Exec("INSERT INTO istVAT (vat_UniId, vat_Multiply) SELECT 1, 0.27 WHERE NOT EXISTS (SELECT 1 FROM istVAT)")
-        Exec("INSERT INTO istPretence (pretence_Package, pretence_Name) SELECT 0, 'Szállás' WHERE NOT EXISTS (SELECT 1 FROM istPretence WHERE pretence_Name='Szállás')")
-        Exec("INSERT INTO istRealizeService (realserv_ServiceTypeCode, realserv_pretence_TechId, realserv_vat_TechId, realserv_Name) SELECT '9', pretence_TechId, (SELECT MIN(vat_TechId) FROM istVAT), 'Szállás' FROM istPretence WHERE pretence_Name='Szállás' AND NOT EXISTS (SELECT 1 FROM istRealizeService WHERE realserv_Name='Szállás')")
+        ' The VAT key and realizing services as the web reservation import's tests make them, where missing; a hotel is "Egyéb".
+        If Table("SELECT 1 FROM istRealizeService WHERE realserv_ServiceTypeCode='2'").Rows.Count = 0 Then
+            Exec("INSERT INTO istVAT (vat_UniId, vat_Multiply) VALUES (1, 0.27)")
+            Exec("INSERT INTO istPretence (pretence_Package, pretence_Name) VALUES (1, 'Csomag'), (0, 'Szolgáltatás')")
+            Exec("INSERT INTO istRealizeService (realserv_ServiceTypeCode, realserv_pretence_TechId, realserv_vat_TechId, realserv_Margin, realserv_Name) " &
+                 "SELECT c.code, p.pretence_TechId, (SELECT MAX(vat_TechId) FROM istVAT), c.margin, c.name FROM (VALUES ('2', 1, 0, 'Belföldi csomag'), ('9', 0, 0, 'Egyéb'), ('', 0, 1, 'Árrés')) c(code, package, margin, name) " &
+                 "JOIN istPretence p ON p.pretence_Package=c.package AND p.pretence_TechId=(SELECT MAX(pretence_TechId) FROM istPretence WHERE pretence_Package=c.package)")
+        End If
         Exec("INSERT INTO istProgram (prog_Name, prog_Code) SELECT 'Szállás', 'HOT' WHERE NOT EXISTS (SELECT 1 FROM istProgram WHERE prog_Code='HOT')")
         Exec("UPDATE istCenter SET center_trag_UniId=(SELECT trag_UniId FROM istTravelAgency WHERE trag_UID='FT1'), center_ImportUser_TechId=1, center_IndividualCatalogCode='IND', " &
              "center_AdvancementPercent=30, center_AdvancementDateDifference=30, center_GeneralProfit=10, " &
-             "center_realserv_TechId_Hotel=(SELECT realserv_TechId FROM istRealizeService WHERE realserv_Name='Szállás'), " &
+             "center_realserv_TechId_Hotel=(SELECT MAX(realserv_TechId) FROM istRealizeService WHERE realserv_ServiceTypeCode='9'), " &
              "center_program_UniId_Hotel=(SELECT prog_UniId FROM istProgram WHERE prog_Code='HOT') WHERE center_SysActive=1")
     End Sub
 
