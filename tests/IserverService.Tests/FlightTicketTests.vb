@@ -202,6 +202,24 @@ Public Class FlightTicketTests
     End Sub
 
     <Fact>
+    Public Sub MirOfPassiveSegmentsWithoutTicketNumberIsStoredAsALowCostBooking()
+        Dim passive As String = Segment("01", "8301", "15MAR", "0640", "0825", "BUD", "FRA")
+        Dim fn As String = WriteFile("0005.mir", Header(" "), {Passenger()(0).Substring(0, 47) & "".PadRight(10) & Passenger()(0).Substring(57)},
+                                     {passive.Substring(0, 28) & "GK" & passive.Substring(30)})
+
+        controller.ImportTickets()
+
+        Assert.Equal(0, Tickets().Rows.Count)
+        Dim fp As DataRow = Assert.Single(Table("SELECT * FROM istFapadTicket WHERE fp_ImportFile='" & fn.Replace("'", "''") & "'").Rows)
+        Assert.Equal("ABC123", fp("fp_RecordLocator"))
+        Assert.Equal("BUD->FRA", fp("fp_Route"))
+        Dim id As String = fp("fp_UniId").ToString()
+        Assert.Equal("8301", Assert.Single(Table("SELECT fpseg_Plane FROM istFapadTicketSegment WHERE fpseg_fp_UniId=" & id).Rows)(0).ToString().Trim())
+        Assert.Equal("Doe John, Mr.", Assert.Single(Table("SELECT fppass_Name FROM istFapadTicketPassenger WHERE fppass_fp_UniId=" & id).Rows)(0))
+        AssertImported(fn)
+    End Sub
+
+    <Fact>
     Public Sub VoidMirOfATicketInvoicedAloneStornosItsInvoice()
         centerRow("center_FlightTicketInvoicing") = True
         WriteRegularMir("0001.mir")
