@@ -119,12 +119,14 @@ Public Class AttachmentUserControl
         Dim ctrlList As New ArrayList
         ' Every child of the grid except its scroll bars is removed, so scrolling still works.
         For Each ctrls In AttachmentDataGrid.Controls
-            If ctrls.GetType Is GetType(System.Windows.Forms.VScrollBar) Or ctrls.GetType Is GetType(HScrollBar) Then
+            If Not (ctrls.GetType Is GetType(System.Windows.Forms.VScrollBar) Or ctrls.GetType Is GetType(HScrollBar)) Then
                 ctrlList.Add(ctrls)
             End If
         Next
-        Me.AttachmentDataGrid.Controls.Clear()
-        Me.AttachmentDataGrid.Controls.AddRange(CType(ctrlList.ToArray(GetType(Control)), System.Windows.Forms.Control()))
+        ' Removed one by one: Mono's Clear never ends on a grid, whose scroll bars it cannot remove.
+        For Each ctrls In ctrlList
+            Me.AttachmentDataGrid.Controls.Remove(ctrls)
+        Next
     End Sub
     Private Sub AttachmentUserControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         InitDataGridForRowSelect()

@@ -1,0 +1,233 @@
+Imports System.Data.SqlClient
+Imports System.Globalization
+Imports System.IO
+
+''' <summary>001's dialogs and controls as the screens call them, over the database that .ci/start-db starts.</summary>
+Public Class DialogTests
+
+    Private ReadOnly conn As SqlConnection = TestDatabase.Connect()
+
+    Private Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
+        Using c As New SqlConnection(TestDatabase.ConnectionString)
+            c.Open()
+            Dim cmd As New SqlCommand(sql, c)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Answers the next form whose type is named typeName (Mono's message box and file dialog are internal).</summary>
+    Private Shared Sub WhenShownNamed(ByVal typeName As String, ByVal answer As Action(Of Form))
+        Dim timer As New Timer() With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.GetType().Name = typeName AndAlso f.Visible Then
+                                           timer.Stop()
+                                           answer(f)
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(ByVal parent As Control, ByVal fits As Func(Of T, Boolean)) As T
+        For Each c As Control In parent.Controls
+            If TypeOf c Is T AndAlso fits(CType(c, T)) Then Return CType(c, T)
+            Dim inner As T = Find(Of T)(c, fits)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>A designer field of a form (Friend in 001), read as the form's own code reads it.</summary>
+    Private Shared Function Part(Of T)(ByVal owner As Object, ByVal name As String) As T
+        Return CType(owner.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(owner, Nothing), T)
+    End Function
+
+    Private Shared Sub Choose(ByVal list As ListBox, ByVal value As Integer)
+        For i As Integer = 0 To list.Items.Count - 1
+            list.SelectedIndex = i
+            If CInt(list.SelectedValue) = value Then Exit Sub
+        Next
+        Throw New Xunit.Sdk.XunitException("no row " & value)
+    End Sub
+
+    <Fact>
+    Public Sub ClientDialogReturnsTheChosenClientAndItsReservationDetail()
+        Dim resTechId As Integer = New Random().Next(100000, 900000)
+        Dim supplier As Integer = CInt(Scalar("INSERT INTO istClient (client_Name) VALUES (@p0) RETURNING client_TechId", "Busz Kft." & vbCrLf))
+        Dim hotelier As Integer = CInt(Scalar("INSERT INTO istClient (client_Name) VALUES ('Hotel Zrt.') RETURNING client_TechId"))
+        Dim accom As Integer = CInt(Scalar("INSERT INTO istAccomodation (accom_Name, accom_client_TechId) VALUES ('Hotel', @p0) RETURNING accom_UniId", hotelier))
+        Dim bus As Integer = CInt(Scalar("INSERT INTO istProgramService (progserv_Name, progserv_client_TechId) VALUES ('Busz', @p0) RETURNING progserv_UniId", supplier))
+        Dim room As Integer = CInt(Scalar("INSERT INTO istProgramService (progserv_Name, progserv_accom_UniId) VALUES ('Szoba', @p0) RETURNING progserv_UniId", accom))
+        Scalar("INSERT INTO istReservation (res_TechId, res_Several) VALUES (@p0, 0)", resTechId)
+        Scalar("INSERT INTO istReservationDetail (resdet_res_TechId, resdet_progserv_UniId) VALUES (@p0, @p1)", resTechId, bus)
+        Dim roomDetail As Integer = CInt(Scalar("INSERT INTO istReservationDetail (resdet_res_TechId, resdet_progserv_UniId) VALUES (@p0, @p1) RETURNING resdet_UniId", resTechId, room))
+
+        Dim dialog As New ClientDialog(resTechId)
+        Dim names As New List(Of String)
+        TestDatabase.WhenShown(Of ClientDialog)(
+            Sub(d)
+                For Each item As DataRowView In Part(Of ListBox)(d, "ClientLB").Items
+                    names.Add(CStr(item("client_Name")))
+                Next
+                Choose(Part(Of ListBox)(d, "ClientLB"), hotelier)
+                Part(Of Button)(d, "OKBTN").PerformClick()
+            End Sub)
+        Assert.Equal(DialogResult.OK, dialog.ShowDialog())
+        Assert.Equal(New String() {"Busz Kft.", "Hotel Zrt.", "Résztvevők"}, names.ToArray())
+        Assert.Equal(hotelier, dialog.Client_TechId)
+        Assert.Equal(roomDetail, dialog.Resdet_UniId)
+    End Sub
+
+    <Fact>
+    Public Sub TravelConditionDialogReturnsTheChosenCondition()
+        Dim id As Integer = CInt(Scalar("INSERT INTO istTravelCondition (travcond_Name) VALUES (@p0) RETURNING travcond_UniId", "Feltétel " & Guid.NewGuid().ToString("N")))
+        Dim dialog As New TravelConditionDialog(conn)
+        TestDatabase.WhenShown(Of TravelConditionDialog)(
+            Sub(d)
+                Choose(Part(Of ListBox)(d, "lbTravelConditions"), id)
+                Part(Of Button)(d, "btOK").PerformClick()
+            End Sub)
+        Assert.Equal(DialogResult.OK, dialog.ShowDialog())
+        Assert.Equal(id, dialog.Travcond_UniId)
+    End Sub
+
+    <Fact>
+    Public Sub InputDialogReturnsTheTextOnlyWhenConfirmed()
+        TestDatabase.WhenShown(Of InputDialog)(
+            Sub(d)
+                Assert.True(Part(Of Button)(d, "btnOk").Enabled)
+                Part(Of Windows.Forms.TextBox)(d, "tbxInputText").Text = "Kovács Béla"
+                Part(Of Button)(d, "btnOk").PerformClick()
+            End Sub)
+        Assert.Equal("Kovács Béla", InputDialog.ShowInputDialog("Név:", "Utas", "Kovács", Nothing))
+
+        TestDatabase.WhenShown(Of InputDialog)(
+            Sub(d)
+                Part(Of Windows.Forms.TextBox)(d, "tbxInputText").Text = ""
+                Assert.False(Part(Of Button)(d, "btnOk").Enabled)
+                Part(Of Button)(d, "btnCancel").PerformClick()
+            End Sub)
+        Assert.Equal("", InputDialog.ShowInputDialog("Név:", "Utas", "Kovács", Nothing))
+    End Sub
+
+    ''' <summary>Enters the box, types the keys that it lets through and leaves it, as a user does.</summary>
+    Private Shared Function Typed(ByVal box As Controls.TextBox, ByVal keys As String) As String
+        Dim raise = Sub(name As String, e As System.EventArgs) GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, New Object() {e})
+        raise("OnEnter", System.EventArgs.Empty)
+        For Each ch As Char In keys
+            Dim e As New KeyPressEventArgs(ch)
+            raise("OnKeyPress", e)
+            If Not e.Handled Then box.SelectedText = ch
+        Next
+        raise("OnLeave", System.EventArgs.Empty)
+        Return box.Text
+    End Function
+
+    <Fact>
+    Public Sub TextBoxFormatsItsValueAndRefusesALetterInAnIntegerBox()
+        Dim culture As CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("hu-HU")
+        Try
+            Dim money As New Controls.TextBox() With {.FormatType = TextBoxTypes.Money, .DecimalPlaces = 2}
+            money.Value = "1234567,5"
+            Assert.Equal("1 234 567,50", money.Text)
+            Assert.Equal("1234567,5", money.Value)
+            money.Value = "-1500"
+            Assert.Equal("- 1 500,00", money.Text)
+
+            Dim amount As New Controls.TextBox() With {.FormatType = TextBoxTypes.Decimal, .DecimalPlaces = 1}
+            amount.Value = ""
+            Assert.Equal("0,0", amount.Text)
+            Assert.Equal("12,5", Typed(amount, "12,5,7"))
+
+            Dim count As New Controls.TextBox() With {.FormatType = TextBoxTypes.Integer, .IntegerPlaces = 3}
+            count.Value = "7"
+            Assert.Equal("007", count.Text)
+            count.Value = ""
+            Assert.Equal("042", Typed(count, "4x2"))
+            Assert.Equal("42", count.Value)
+
+            Dim name As New Controls.TextBox()
+            name.Value = "  Kovács  "
+            Assert.Equal("Kovács", name.Value)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AttachmentIsUploadedListedAndDeleted()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "caltavik-att-" & Guid.NewGuid().ToString("N"))
+        Dim source As String = Path.Combine(Path.GetTempPath(), "szerzodes-" & Guid.NewGuid().ToString("N") & ".txt")
+        File.WriteAllText(source, "szerződés")
+        Dim logNumber As String = "R-" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim host As New Form()
+        Dim attachments As New AttachmentUserControl() With {.Dock = DockStyle.Fill}
+        host.Controls.Add(attachments)
+        host.Show()
+        Try
+            attachments.FullPath = folder
+            attachments.LogNumber = logNumber
+            WhenShownNamed("DialogForm",
+                Sub(f)
+                    Dim dialog As OpenFileDialog = Part(Of OpenFileDialog)(attachments, "OpenFileDialog")
+                    Dim field = Function(name As String) GetType(FileDialog).GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialog)
+                    CType(field("fileNameComboBox"), ComboBox).Text = source
+                    CType(field("openSaveButton"), Button).PerformClick()
+                End Sub)
+            Part(Of Button)(attachments, "UploadFile").PerformClick()
+            Dim copy As String = Path.Combine(folder, Path.GetFileName(source))
+            Assert.Equal("szerződés", File.ReadAllText(copy))
+            Assert.Equal(1, Part(Of DataView)(attachments, "AttachmentDataView").Count)
+            Assert.Equal(Path.GetFileName(source), Part(Of DataView)(attachments, "AttachmentDataView")(0)("filename"))
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM istEventLog WHERE eventlog_eventtype_UniId = 138 AND eventlog_Param2 = @p0 AND eventlog_Param3 = @p1", logNumber, Path.GetFileName(source))))
+
+            WhenShownNamed("MessageBoxForm",
+                Sub(f) f.DialogResult = DialogResult.Yes)
+            Part(Of Button)(attachments, "btn_delete").PerformClick()
+            Assert.False(File.Exists(copy))
+            Assert.Equal(0, Part(Of DataView)(attachments, "AttachmentDataView").Count)
+        Finally
+            host.Close()
+            File.Delete(source)
+            If Directory.Exists(folder) Then Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    ''' <summary>A screen's control that keeps the commands its form sends.</summary>
+    Private Class RecordingControl
+        Inherits AbstractControl
+        Public ReadOnly Received As New List(Of Hashtable)
+        Public Sub New()
+            MyBase.New(Nothing)
+        End Sub
+        Protected Overrides Function BeforeDoCommand(ByVal sender As Object, ByVal args As Hashtable) As Boolean
+            Received.Add(CType(args.Clone(), Hashtable))
+            Return True
+        End Function
+    End Class
+
+    <Fact>
+    Public Sub DbButtonSendsItsCommandAndArgumentsToTheFormsControl()
+        Dim control As New RecordingControl()
+        Dim form As New AbstractForm(control, Nothing, Enums.FormTypes.DataFrom)
+        Dim button As New DbButton() With {.Command = "Invoice"}
+        button.Args.Add("res_TechId", 42)
+        form.Controls.Add(button)
+        button.DbButton_Click(button, System.EventArgs.Empty)
+        button.Command = "Voucher"
+        button.DbButton_Click(button, System.EventArgs.Empty)
+
+        Assert.Equal(2, control.Received.Count)
+        Assert.Equal("Invoice", control.Received(0)("Cmd"))
+        Assert.Equal(42, control.Received(0)("res_TechId"))
+        Assert.Equal("Voucher", control.Received(1)("Cmd"))
+        Assert.Equal(2, control.Received(1).Count)
+    End Sub
+
+End Class
