@@ -230,4 +230,114 @@ Public Class DialogTests
         Assert.Equal(2, control.Received(1).Count)
     End Sub
 
+    ''' <summary>A screen over the nutCenter rows whose names start with the test's prefix, as the program's screens are built.</summary>
+    Private Class CenterScreen
+        Inherits DataForm
+
+        Private ReadOnly table As New DataTable("nutCenter")
+        Private ReadOnly adapter As New SqlDataAdapter()
+        Private ReadOnly prefix As String
+
+        Public Sub New(ByVal prefix As String)
+            MyBase.New(Nothing, Enums.FormTypes.ShowForm)
+            Me.prefix = prefix
+            table.Columns.Add("center_UniId", GetType(Integer))
+            table.Columns.Add("center_SysActive", GetType(Boolean))
+            table.Columns.Add("center_Name", GetType(String))
+            adapter.SelectCommand = New SqlCommand("SELECT center_UniId, center_SysActive, center_Name FROM nutCenter WHERE center_SysActive = 1 AND center_Name LIKE '" & prefix & "%' ORDER BY center_UniId", Connection)
+        End Sub
+
+        Private Sub Screen_InitializeDataForm() Handles MyBase._InitializeDataForm
+            ParentView.Table = table
+            SetParentDataSource(adapter, "", "center_Name LIKE '" & prefix & "%'")
+            SetNaviButtons(True, False, False, False, True, False)
+            InitSearch(New String() {"Név"}, New String() {"center_Name"}, New Short() {200})
+        End Sub
+
+        Public ReadOnly Property CurrentId() As Integer
+            Get
+                Return CInt(ParentTableCM.Current("center_UniId"))
+            End Get
+        End Property
+    End Class
+
+    Private Sub OnCenterScreen(ByVal test As Action(Of MainForm, CenterScreen, Integer()))
+        Dim prefix As String = "DLG" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim ids As New List(Of Integer)
+        For Each suffix As String In New String() {" Alfa", " Béta", " Gamma"}
+            ids.Add(CInt(Scalar("INSERT INTO nutCenter (center_SysActive, center_Name) VALUES (1, @p0); SELECT center_UniId FROM nutCenter WHERE center_Name = @p0", prefix & suffix)))
+        Next
+        Dim runTime As Boolean = Globals.RunTime
+        Globals.RunTime = True
+        Dim main As New MainForm()
+        Dim failures As New List(Of Exception)
+        ' Mono paints a button whose ImageIndex its (empty, see README) image list lacks with an exception; it
+        ' would end the program through MainForm's closing, so the test takes it here and leaves it.
+        Dim record As Threading.ThreadExceptionEventHandler = Sub(sender, e) If Not TypeOf e.Exception Is ArgumentOutOfRangeException Then failures.Add(e.Exception)
+        AddHandler Application.ThreadException, record
+        TestDatabase.WhenShown(Of ErrorForm)(Sub(f) failures.Add(New Exception(f.DetailTB.Text)))
+        Try
+            main.Show()
+            Dim screen As New CenterScreen(prefix)
+            main.FormBirth(screen, Nothing)
+            Application.DoEvents()
+            test(main, screen, ids.ToArray())
+            Assert.Empty(failures)
+        Finally
+            RemoveHandler Application.ThreadException, record
+            For Each child As Form In main.MdiChildren
+                child.Dispose()
+            Next
+            main.Dispose()
+            Globals.RunTime = runTime
+            Scalar("DELETE FROM nutCenter WHERE center_Name LIKE @p0", prefix & "%")
+        End Try
+    End Sub
+
+    Private Shared Function Duplicates(ByVal ParamArray ids() As Integer) As DataTable
+        Dim table As DataTable = New BaseDataSet().DuplicationCheck
+        For Each id As Integer In ids
+            Dim row As DataRow = table.NewRow()
+            row("ID") = id
+            row("Name") = "Kovács " & id
+            table.Rows.Add(row)
+        Next
+        Return table
+    End Function
+
+    <Fact>
+    Public Sub DuplicationCheckFormJumpsToTheChosenMatchOrAnswersIgnoreAndCancel()
+        OnCenterScreen(
+            Sub(main, screen, ids)
+                Dim table As DataTable = Duplicates(0, ids(0), ids(2))
+                Dim check As New DuplicationCheckForm(screen, table)
+                Dim answers As New List(Of DialogResult)
+                TestDatabase.WhenShown(Of DuplicationCheckForm)(
+                    Sub(d)
+                        Assert.Equal(2, Part(Of DataView)(d, "MatchesView").Count)
+                        d.BindingContext(Part(Of DataView)(d, "MatchesView")).Position = 1
+                        Part(Of Button)(d, "ChooseBTN").PerformClick()
+                    End Sub)
+                Assert.Equal(DialogResult.OK, check.ShowDialog())
+                Assert.Equal(ids(2), screen.CurrentId)
+                check.Dispose()
+
+                WhenShownNamed("DuplicationCheckForm",
+                    Sub(d)
+                        GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Part(Of Button)(d, "SaveBTN"), New Object() {System.EventArgs.Empty})
+                        answers.Add(d.DialogResult)
+                        d.Close()
+                    End Sub)
+                Using again As New DuplicationCheckForm(screen, table)
+                    again.ShowDialog()
+                End Using
+                TestDatabase.WhenShown(Of DuplicationCheckForm)(Sub(d) Part(Of Button)(d, "CancelBTN").PerformClick())
+                Using again As New DuplicationCheckForm(screen, table)
+                    answers.Add(again.ShowDialog())
+                End Using
+                Assert.Equal(New DialogResult() {DialogResult.Ignore, DialogResult.Cancel}, answers.ToArray())
+                Assert.Equal(ids(2), screen.CurrentId)
+            End Sub)
+    End Sub
+
 End Class
