@@ -3,7 +3,6 @@
 // Run from this folder: mcs -r:System.Drawing -r:System.Windows.Forms make-resources.cs && mono make-resources.exe
 using System;
 using System.Drawing;
-using System.Drawing.Drawing2D;
 using System.Resources;
 using System.Windows.Forms;
 using System.IO;
@@ -12,33 +11,9 @@ using System.Runtime.Serialization.Formatters.Binary;
 
 static class MakeResources {
 
+// The images themselves are not in the repository: each is a blank placeholder of its size.
 static Bitmap Glyph(string what, Color color) {
-    var b = new Bitmap(16, 16);
-    using (var g = Graphics.FromImage(b)) {
-        g.SmoothingMode = SmoothingMode.AntiAlias;
-        var br = new SolidBrush(color); var pen = new Pen(color, 2);
-        switch (what) {
-            case "first": g.FillRectangle(br, 2, 3, 2, 10); g.FillPolygon(br, new[] { new Point(13, 3), new Point(13, 13), new Point(5, 8) }); break;
-            case "prev": g.FillPolygon(br, new[] { new Point(11, 3), new Point(11, 13), new Point(4, 8) }); break;
-            case "next": g.FillPolygon(br, new[] { new Point(5, 3), new Point(5, 13), new Point(12, 8) }); break;
-            case "last": g.FillPolygon(br, new[] { new Point(3, 3), new Point(3, 13), new Point(11, 8) }); g.FillRectangle(br, 12, 3, 2, 10); break;
-            case "search": g.DrawEllipse(pen, 2, 2, 8, 8); g.DrawLine(pen, 9, 9, 14, 14); break;
-            case "add": g.FillRectangle(br, 7, 2, 2, 12); g.FillRectangle(br, 2, 7, 12, 2); break;
-            case "modify": g.DrawLine(new Pen(color, 3), 3, 13, 13, 3); g.FillPolygon(br, new[] { new Point(2, 14), new Point(2, 11), new Point(5, 14) }); break;
-            case "delete": case "cancel": g.DrawLine(pen, 3, 3, 13, 13); g.DrawLine(pen, 13, 3, 3, 13); break;
-            case "ok": g.DrawLines(pen, new[] { new Point(2, 8), new Point(6, 12), new Point(14, 3) }); break;
-            case "paste": g.DrawRectangle(pen, 3, 2, 10, 12); g.FillRectangle(br, 6, 6, 4, 2); break;
-            case "print": g.DrawRectangle(pen, 2, 6, 12, 6); g.DrawRectangle(new Pen(color, 1), 4, 2, 8, 4); break;
-            case "view": g.DrawRectangle(pen, 3, 2, 10, 12); g.DrawLine(new Pen(color, 1), 5, 6, 11, 6); g.DrawLine(new Pen(color, 1), 5, 9, 11, 9); break;
-            case "save": g.DrawRectangle(pen, 2, 2, 12, 12); g.FillRectangle(br, 5, 2, 6, 4); break;
-            case "close": g.DrawRectangle(new Pen(color, 1), 2, 2, 12, 12); g.DrawLine(pen, 5, 5, 11, 11); g.DrawLine(pen, 11, 5, 5, 11); break;
-            case "form": g.DrawRectangle(new Pen(color, 1), 2, 3, 12, 10); g.FillRectangle(br, 2, 3, 12, 3); break;
-            case "info": g.FillEllipse(br, 1, 1, 14, 14); g.FillRectangle(Brushes.White, 7, 7, 2, 6); g.FillRectangle(Brushes.White, 7, 3, 2, 2); break;
-            case "down": g.FillPolygon(br, new[] { new Point(3, 5), new Point(13, 5), new Point(8, 12) }); break;
-            case "up": g.FillPolygon(br, new[] { new Point(3, 11), new Point(13, 11), new Point(8, 4) }); break;
-        }
-    }
-    return b;
+    return new Bitmap(16, 16);
 }
 // An image list's stream as ImageListStreamer reads it: "MSFt", then run-length pairs (count, byte) of the
 // image list header, a BMP holding the images one under the other on a magenta ground, and its mask (a BMP).
@@ -106,6 +81,8 @@ Write("CaltaVik.isfDBBackup", "ImageList.ImageStream", List(nav));
 Write("CaltaVik.nufErrorMailSettings", "ImageList.ImageStream", List(nav));
 Write("CaltaVik.ErrorForm", "ImageList1.ImageStream", List("down", "up"), "OkButton.Image", Glyph("ok", Color.ForestGreen), "PictureBox1.Image", new Bitmap(Glyph("info", Color.Firebrick), 32, 32), "QuitButton.Image", Glyph("close", Color.Firebrick));
 Write("CaltaVik.NutraCommForm", "ImageList1.ImageStream", List("info"));
+Write("CaltaVik.DuplicationCheckForm", "$this.Icon", AppIcon(), "_ImageList.ImageStream", List("save", "cancel", "ok"));
+Write("CaltaVik.MessageForm", "ImageList1.ImageStream", List("down", "up"));
 // the print view is laid out from its resources: the e-mail line on top, the report viewer filling the rest
 var printView = new System.Collections.Generic.List<object> {
     "$this.Enabled", true, "$this.Icon", AppIcon(), "$this.ClientSize", new Size(800, 600), "$this.AutoScaleBaseSize", new Size(5, 13),

@@ -271,9 +271,7 @@ Public Class DialogTests
         Globals.RunTime = True
         Dim main As New MainForm()
         Dim failures As New List(Of Exception)
-        ' Mono paints a button whose ImageIndex its (empty, see README) image list lacks with an exception; it
-        ' would end the program through MainForm's closing, so the test takes it here and leaves it.
-        Dim record As Threading.ThreadExceptionEventHandler = Sub(sender, e) If Not TypeOf e.Exception Is ArgumentOutOfRangeException Then failures.Add(e.Exception)
+        Dim record As Threading.ThreadExceptionEventHandler = Sub(sender, e) failures.Add(e.Exception)
         AddHandler Application.ThreadException, record
         TestDatabase.WhenShown(Of ErrorForm)(Sub(f) failures.Add(New Exception(f.DetailTB.Text)))
         Try
