@@ -197,7 +197,7 @@ Partial Public Class isfPrintView
         _SQLUpdateStr = SQLUpdateStr
         _FileNameForSave = FileNameForSave
         Me.ReportParameters = ReportParameters
-        ReportID = reportId
+        Me.ReportID = reportId
         InitializeComponent()
         Initialize()
         SetMargins(TopMargin, BottomMargin, LeftMargin, RightMargin)

@@ -39,7 +39,7 @@ Public Class DesktopStartTests
     End Function
 
     ''' <summary>Runs Start and, after the test, ends the session and drops the forms.</summary>
-    Private Shared Sub WithStart(ByVal screen As String, ByVal test As Action(Of MainForm))
+    Friend Shared Sub WithStart(ByVal screen As String, ByVal test As Action(Of MainForm))
         Dim args() As String = If(screen Is Nothing, New String() {ConfigFile()}, New String() {ConfigFile(), screen})
         Dim main As MainForm = Program.Start(args)
         Try
@@ -58,7 +58,7 @@ Public Class DesktopStartTests
         End Try
     End Sub
 
-    Private Shared Sub Click(ByVal main As MainForm, ByVal command As String)
+    Friend Shared Sub Click(ByVal main As MainForm, ByVal command As String)
         CType(GetType(MainForm).GetProperty(command, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(main), C1.Win.C1Command.C1Command).Invoke()
         Application.DoEvents()
     End Sub

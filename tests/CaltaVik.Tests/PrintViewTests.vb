@@ -1,0 +1,195 @@
+Imports System.Collections.Specialized
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Windows.Forms
+
+''' <summary>
+''' The report preview (isfPrintView) on the Crystal Reports stand-in, opened in the desktop start's
+''' MainForm (DesktopStartTests.WithStart) over the screen that opens it (the toolbar keeps that screen's
+''' allowed commands for a print view): paging from the toolbar, export, sending the PDF through
+''' BlankEmailSenderForm to the SMTP server of .ci/start-mail-servers, and the invoice's concurrency check.
+''' </summary>
+Public Class PrintViewTests
+
+    Private Shared Function Env(ByVal name As String, ByVal fallback As String) As String
+        Dim value As String = Environment.GetEnvironmentVariable(name)
+        Return If(String.IsNullOrEmpty(value), fallback, value)
+    End Function
+
+    Private Shared Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
+        Using connection As New SqlConnection(TestDatabase.ConnectionString)
+            connection.Open()
+            Dim cmd As New SqlCommand(sql, connection)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
+        For Each c As Control In parent.Controls
+            If TypeOf c Is T AndAlso (name Is Nothing OrElse c.Name = name) Then Return CType(c, T)
+            Dim found As T = Find(Of T)(c, name)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>The page the viewer shows, ending with "page / pages".</summary>
+    Private Shared Function PageText(ByVal view As isfPrintView) As String
+        Return Find(Of TextBox)(Find(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(view, "ReportViewer"), Nothing).Text.TrimEnd()
+    End Function
+
+    ''' <summary>Closes each message box the action shows and gives back their texts.</summary>
+    Private Shared Function Answering(ByVal action As Action) As List(Of String)
+        Dim shown As New List(Of String)
+        Dim timer As New Timer() With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                                           Dim text As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                           shown.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                                           f.DialogResult = DialogResult.OK
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+        End Try
+        Return shown
+    End Function
+
+    ''' <summary>An invoice as the invoice screens hand it to the report: its row and its lines.</summary>
+    Private Shared Function InvoiceData(ByVal id As Integer, ByVal lines As Integer) As DataSet
+        Dim ds As New DataSet()
+        Dim inv As DataTable = ds.Tables.Add("istInvoice")
+        inv.Columns.Add("inv_UniId", GetType(Integer))
+        inv.Columns.Add("inv_Number", GetType(String))
+        inv.Columns.Add("inv_Package", GetType(Boolean))
+        inv.Columns.Add("inv_ts", GetType(Byte()))
+        inv.Rows.Add(id, "SZ-" & id, True)
+        Dim det As DataTable = ds.Tables.Add("istInvoiceDetail")
+        det.Columns.Add("invdet_inv_UniId", GetType(Integer))
+        det.Columns.Add("invdet_Name", GetType(String))
+        For i As Integer = 1 To lines
+            det.Rows.Add(id, "Tétel " & i)
+        Next
+        Return ds
+    End Function
+
+    <Fact>
+    Public Sub APreviewPagesForwardAndBackFromTheToolbar()
+        DesktopStartTests.WithStart("nufErrorMailSettings",
+            Sub(main)
+                Dim view As New isfPrintView("Szamla.rpt", InvoiceData(5, 130), "{istInvoice.inv_UniId}=5", New String() {"Nyelv"}, New String() {"HU"}, "")
+                main.FormBirth(view, Nothing)
+                Application.DoEvents()
+                Assert.Contains("Parameter Szamlaelemek.rpt/Csomagos: True", PageText(view))
+                Assert.EndsWith("1 / 3", PageText(view))
+                DesktopStartTests.Click(main, "Down_Command")
+                DesktopStartTests.Click(main, "Down_Command")
+                Assert.EndsWith("3 / 3", PageText(view))
+                DesktopStartTests.Click(main, "Up_Command")
+                Assert.EndsWith("2 / 3", PageText(view))
+                DesktopStartTests.Click(main, "Top_Command")
+                Assert.EndsWith("1 / 3", PageText(view))
+                DesktopStartTests.Click(main, "Bottom_Command")
+                Assert.EndsWith("3 / 3", PageText(view))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesEachFormatWithTheSortAndParameters()
+        DesktopStartTests.WithStart("nufErrorMailSettings",
+            Sub(main)
+                File.WriteAllText(Path.Combine(Globals.MyDir, "Reports", "utaslista.rpt"), "")
+                Dim ds As New DataSet()
+                Dim t As DataTable = ds.Tables.Add("Utasok")
+                t.Columns.Add("utas_Name", GetType(String))
+                t.Rows.Add("Zoltán")
+                t.Rows.Add("Aladár")
+                Dim token As String = Guid.NewGuid().ToString("N")
+                Dim view As New isfPrintView("utaslista.rpt", ds, New String() {}, New String() {}, New String() {"utas_Name"}, New String() {"Növekvő"}, New String() {"Utasok"},
+                                             "", New NameValueCollection() From {{"Cim", "Utaslista"}}, "utaslista-" & token, "R12", 720)
+                main.FormBirth(view, Nothing)
+                Application.DoEvents()
+                Dim dir As String = Path.GetTempPath()
+                For Each ext As String In New String() {"pdf", "doc", "xls", "rtf"}
+                    Dim info As New ExportFileInfo() With {.DirectoryName = dir, .Extension = "." & ext}
+                    view.Export(info)
+                    Dim file As String = Path.Combine(dir, "utaslista-" & token & "." & ext)
+                    Dim text As String = IO.File.ReadAllText(file)
+                    IO.File.Delete(file)
+                    Assert.Equal(1, info.ExportedCount)
+                    Assert.Contains("Parameter Cim: Utaslista", text)
+                    Assert.Contains("(ID:R12)", text)
+                    Assert.Contains("top 720,", text)
+                    Assert.True(text.IndexOf("Aladár") < text.IndexOf("Zoltán"))
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SendMailsThePdfToTheSmtpServer()
+        TestDatabase.Connect()
+        Scalar("UPDATE istBlankMail SET blankmail_SMTPServer = '127.0.0.1', blankmail_SMTPPort = @p0", CInt(Env("CALTAVIK_SMTP_PORT", "2525")))
+        Dim token As String = Guid.NewGuid().ToString("N")
+        DesktopStartTests.WithStart("nufErrorMailSettings",
+            Sub(main)
+                Dim view As New isfPrintView("Szamla.rpt", InvoiceData(7, 3), "{istInvoice.inv_UniId}=7", New String() {}, New String() {}, "", 7, "szamla-" & token)
+                view.ShowEmailPanel = True
+                view.EmailSubject = "Szamla " & token
+                view.EmailText = "A számla mellékelve."
+                Dim sent As Boolean = False
+                view.RefreshAfterMailSent = Sub() sent = True
+                main.FormBirth(view, Nothing)
+                Application.DoEvents()
+                view.tbTo.Text = "utas@example.com"
+                Find(Of CheckBox)(view, "cbMeToo").Checked = True
+                Dim shown As List(Of String) = Nothing
+                TestDatabase.WhenShown(Of BlankEmailSenderForm)(Sub(f) shown = Answering(Sub() Find(Of Button)(f, "btSend").PerformClick()))
+                Find(Of Button)(view, "btSend").PerformClick()
+                Assert.Equal(New String() {"Emailküldés sikeres!"}, shown.ToArray())
+                Assert.True(sent)
+                Assert.False(File.Exists(Path.Combine(Path.GetTempPath(), "szamla-" & token & ".pdf")))
+            End Sub)
+        Dim received As String = Directory.GetFiles(Path.Combine(Env("CALTAVIK_SERVERS_DIR", "/tmp/caltavik-servers"), "maildir", "new")).
+            Select(Function(f) File.ReadAllText(f)).Single(Function(m) m.Contains(token))
+        Assert.Contains("From: kozpont@example.com", received)
+        Assert.Contains("X-RcptTo: utas@example.com, kozpont@example.com, teszt@example.com", received)
+        Assert.Contains("filename=szamla-" & token & ".pdf", received)
+    End Sub
+
+    <Fact>
+    Public Sub PrintingAnInvoiceChangedByOthersIsRefused()
+        TestDatabase.Connect()
+        Dim number As String = "P" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Scalar("INSERT INTO istInvoice (inv_Number, inv_Name) VALUES (@p0, 'Teszt')", number)
+        Dim id As Integer = CInt(Scalar("SELECT inv_UniId FROM istInvoice WHERE inv_Number = @p0", number))
+        Dim ts As Byte() = CType(Scalar("SELECT inv_ts FROM istInvoice WHERE inv_UniId = @p0", id), Byte())
+        ' someone else changes the invoice after it was read
+        Scalar("UPDATE istInvoice SET inv_Name = 'Más' WHERE inv_UniId = @p0", id)
+        DesktopStartTests.WithStart("nufErrorMailSettings",
+            Sub(main)
+                Dim view As New isfPrintView("Szamla.rpt", InvoiceData(id, 3), "{istInvoice.inv_UniId}=" & id, New String() {}, New String() {},
+                                             "UPDATE istInvoice SET inv_Printed = 1 WHERE inv_UniId = " & id, id, "szamla")
+                view.Set_isInvoice = True
+                view.Set_inv_UniIdData = id
+                view.Set_inv_tsData = ts
+                view.RefreshAfterPrintFunc = Function() InvoiceData(id, 3)
+                main.FormBirth(view, Nothing)
+                Application.DoEvents()
+                Dim shown As List(Of String) = Answering(Sub() DesktopStartTests.Click(main, "Print_Command"))
+                Assert.Equal(New String() {"A számlát időközben más módosította!" & vbCrLf & "Kérem, nyissa meg újra a számlát!"}, shown.ToArray())
+                Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is PrintDialog)
+            End Sub)
+        Assert.Equal(0, CInt(Scalar("SELECT inv_Printed FROM istInvoice WHERE inv_UniId = @p0", id)))
+        Assert.True(IsDBNull(Scalar("SELECT inv_Report FROM istInvoice WHERE inv_UniId = @p0", id)))
+    End Sub
+
+End Class
