@@ -465,7 +465,7 @@ Partial Public Class isfPrintView
                     If _isInvoice Then
                         ' The timestamp is re-read after the refresh callback, so the next
                         ' concurrency check compares against the current row version.
-                        _inv_tsData = Globals.ExecuteReader("SELECT inv_ts FROM istInvoice WHERE inv_UniId=" & _Inv_UniId.ToString, Connection, Nothing, False, Nothing, -1).Rows(0).Item("inv_Ts")
+                        _inv_tsData = Globals.ExecuteReader("SELECT inv_ts FROM istInvoice WHERE inv_UniId=" & _inv_UniIdData.ToString, Connection, Nothing, False, Nothing, -1).Rows(0).Item("inv_Ts")
                     End If
                 End If
                 ' The success message appears only for interactive saves, so batch exports run

@@ -82,6 +82,13 @@ Public Class PrintViewTests
         Return ds
     End Function
 
+    ''' <summary>A new invoice row of the test's own.</summary>
+    Private Shared Function NewInvoice() As Integer
+        Dim number As String = "P" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Scalar("INSERT INTO istInvoice (inv_Number, inv_Name) VALUES (@p0, 'Teszt')", number)
+        Return CInt(Scalar("SELECT inv_UniId FROM istInvoice WHERE inv_Number = @p0", number))
+    End Function
+
     <Fact>
     Public Sub APreviewPagesForwardAndBackFromTheToolbar()
         DesktopStartTests.WithStart("nufErrorMailSettings",
@@ -166,11 +173,43 @@ Public Class PrintViewTests
     End Sub
 
     <Fact>
+    Public Sub PrintingAnInvoiceRunsTheUpdateAndSavesTheReportIntoIstInvoice()
+        TestDatabase.Connect()
+        Dim id As Integer = NewInvoice()
+        Dim ts As Byte() = CType(Scalar("SELECT inv_ts FROM istInvoice WHERE inv_UniId = @p0", id), Byte())
+        Dim fresh As DataSet = Nothing
+        DesktopStartTests.WithStart("nufErrorMailSettings",
+            Sub(main)
+                Dim view As New isfPrintView("Szamla.rpt", InvoiceData(id, 3), "{istInvoice.inv_UniId}=" & id, New String() {}, New String() {},
+                                             "UPDATE istInvoice SET inv_Printed = 1 WHERE inv_UniId = " & id, id, "szamla")
+                view.Set_isInvoice = True
+                view.Set_inv_UniIdData = id
+                view.Set_inv_tsData = ts
+                view.RefreshAfterPrintFunc = Function()
+                                                 fresh = InvoiceData(id, 3)
+                                                 Return fresh
+                                             End Function
+                main.FormBirth(view, Nothing)
+                Application.DoEvents()
+                ' two copies on the printer of .ci/start-printer
+                TestDatabase.WhenShown(Of PrintDialog)(Sub(f)
+                                                           Find(Of NumericUpDown)(f, "Issues").Value = 2
+                                                           Find(Of Button)(f, "OKBTN").PerformClick()
+                                                       End Sub)
+                DesktopStartTests.Click(main, "Print_Command")
+            End Sub)
+        Assert.True(CBool(Scalar("SELECT inv_Printed FROM istInvoice WHERE inv_UniId = @p0", id)))
+        Dim report As String = Text.Encoding.UTF8.GetString(CType(Scalar("SELECT inv_Report FROM istInvoice WHERE inv_UniId = @p0", id), Byte()))
+        Assert.StartsWith("Report listing: Szamla.rpt", report)
+        Assert.Contains("Tétel 3", report)
+        ' the caller's fresh row holds the invoice's row version after both updates
+        Assert.Equal(CType(Scalar("SELECT inv_ts FROM istInvoice WHERE inv_UniId = @p0", id), Byte()), CType(fresh.Tables("istInvoice").Rows(0)("inv_ts"), Byte()))
+    End Sub
+
+    <Fact>
     Public Sub PrintingAnInvoiceChangedByOthersIsRefused()
         TestDatabase.Connect()
-        Dim number As String = "P" & Guid.NewGuid().ToString("N").Substring(0, 12)
-        Scalar("INSERT INTO istInvoice (inv_Number, inv_Name) VALUES (@p0, 'Teszt')", number)
-        Dim id As Integer = CInt(Scalar("SELECT inv_UniId FROM istInvoice WHERE inv_Number = @p0", number))
+        Dim id As Integer = NewInvoice()
         Dim ts As Byte() = CType(Scalar("SELECT inv_ts FROM istInvoice WHERE inv_UniId = @p0", id), Byte())
         ' someone else changes the invoice after it was read
         Scalar("UPDATE istInvoice SET inv_Name = 'Más' WHERE inv_UniId = @p0", id)
