@@ -25,3 +25,8 @@ CREATE TRIGGER istInvoice_ts BEFORE UPDATE ON istInvoice FOR EACH ROW EXECUTE FU
 INSERT INTO istMessage (mess_UniId, mess_Form, mess_NameHun, mess_NameGer, mess_NameEng)
 SELECT 323, 'isfPrintView', 'A számlát időközben más módosította!', 'Die Rechnung wurde inzwischen geändert!', 'The invoice has been modified by someone else!'
 WHERE NOT EXISTS (SELECT 1 FROM istMessage WHERE mess_UniId = 323);
+
+-- the events BlankEmailSenderForm logs: the print view's PDF sent by e-mail, or its failure
+INSERT INTO istEventType (eventtype_UniId, eventtype_Name)
+SELECT v.id, v.name FROM (VALUES (136, 'Nyomtatvány e-mail elküldve'), (137, 'Nyomtatvány e-mail küldése sikertelen')) AS v(id, name)
+WHERE NOT EXISTS (SELECT 1 FROM istEventType e WHERE e.eventtype_UniId = v.id);

@@ -173,6 +173,35 @@ Public Class PrintViewTests
     End Sub
 
     <Fact>
+    Public Sub AFailedSendIsToldAndLoggedAsEvent137()
+        TestDatabase.Connect()
+        Const Logged As String = "SELECT COUNT(*) FROM istEventLog WHERE eventlog_eventtype_UniId = 137 AND eventlog_Form = 'BlankEmailSender' AND eventlog_user_TechId = 2"
+        Dim loggedBefore As Integer = CInt(Scalar(Logged))
+        ' no SMTP server listens on port 1
+        Scalar("UPDATE istBlankMail SET blankmail_SMTPServer = '127.0.0.1', blankmail_SMTPPort = 1")
+        Try
+            DesktopStartTests.WithStart("nufErrorMailSettings",
+                Sub(main)
+                    Dim view As New isfPrintView("Szamla.rpt", InvoiceData(8, 3), "{istInvoice.inv_UniId}=8", New String() {}, New String() {}, "", 8, "szamla-hiba")
+                    view.ShowEmailPanel = True
+                    Dim sent As Boolean = False
+                    view.RefreshAfterMailSent = Sub() sent = True
+                    main.FormBirth(view, Nothing)
+                    Application.DoEvents()
+                    view.tbTo.Text = "utas@example.com"
+                    Dim shown As List(Of String) = Nothing
+                    TestDatabase.WhenShown(Of BlankEmailSenderForm)(Sub(f) shown = Answering(Sub() Find(Of Button)(f, "btSend").PerformClick()))
+                    Find(Of Button)(view, "btSend").PerformClick()
+                    Assert.Equal(New String() {"Email küldés sikertelen! " & vbCrLf & " További információkat az eseménynaplóban talál."}, shown.ToArray())
+                    Assert.False(sent)
+                End Sub)
+        Finally
+            Scalar("UPDATE istBlankMail SET blankmail_SMTPPort = @p0", CInt(Env("CALTAVIK_SMTP_PORT", "2525")))
+        End Try
+        Assert.Equal(loggedBefore + 1, CInt(Scalar(Logged)))
+    End Sub
+
+    <Fact>
     Public Sub PrintingAnInvoiceRunsTheUpdateAndSavesTheReportIntoIstInvoice()
         TestDatabase.Connect()
         Dim id As Integer = NewInvoice()
