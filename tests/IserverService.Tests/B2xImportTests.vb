@@ -1,0 +1,199 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Text
+
+''' <summary>
+''' The web shops' reservations: nu3b2cParser and nu3b2bParser make a ReservationXML of their XML and
+''' b2xReservationImport saves it, or tells Nutra (its stand-in, stubs/Nutra) that it failed.
+''' </summary>
+Public Class B2xImportTests
+
+    Private Shared Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
+        Using conn As SqlConnection = TestDatabase.Connect(), cmd As New SqlCommand(sql, conn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            conn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>A travel agency with its client; returns the agency's id.</summary>
+    Private Shared Function NewPartner(ByVal name As String) As Integer
+        Dim trag As Integer = CInt(Scalar("INSERT INTO istTravelAgency (trag_UID, trag_Name) VALUES (@p0, @p0) RETURNING trag_UniId", name))
+        Scalar("INSERT INTO istClient (client_trag_UniId, client_Name) VALUES (@p0, @p1)", trag, name)
+        Return trag
+    End Function
+
+    ''' <summary>
+    ''' The centre's own agency and client, the B2C user, position numbers of programme code and start
+    ''' date, and a programme whose double room (rooms of three nights in a contingent) costs 50000 a head.
+    ''' Returns the service price's id.
+    ''' </summary>
+    Private Shared Function NewProgramme(ByVal code As String) As Integer
+        Scalar("INSERT INTO istTravelAgency (trag_UniId, trag_UID, trag_Name) SELECT 1, 'MINTA', 'Minta' WHERE NOT EXISTS (SELECT 1 FROM istTravelAgency WHERE trag_UniId = 1)")
+        Scalar("SELECT setval(pg_get_serial_sequence('istTravelAgency', 'trag_uniid'), (SELECT MAX(trag_UniId) FROM istTravelAgency))")
+        Scalar("INSERT INTO istClient (client_trag_UniId, client_Name) SELECT 1, 'Minta' WHERE NOT EXISTS (SELECT 1 FROM istClient WHERE client_trag_UniId = 1)")
+        Scalar("UPDATE istCenter SET center_user_TechId_B2C = 1, center_user_TechId_B2B = 1, center_InvoiceWithoutInsurance = 0 WHERE center_SysActive = 1")
+        Scalar("INSERT INTO istPositionNumberOption (posnumop_UniId, posnumop_Number, posnumop_Name) SELECT v, v, 'opt' || v FROM (VALUES (3), (6)) o(v) " &
+               "WHERE NOT EXISTS (SELECT 1 FROM istPositionNumberOption WHERE posnumop_UniId = v)")
+        Scalar("INSERT INTO istServiceRule (servrule_UniId, servrule_Name) SELECT 1, 'Szállás' WHERE NOT EXISTS (SELECT 1 FROM istServiceRule WHERE servrule_UniId = 1)")
+        Scalar("INSERT INTO istUnitType (unittype_UniId, unittype_Name, unittype_Person) SELECT 1, 'fő', 1 WHERE NOT EXISTS (SELECT 1 FROM istUnitType WHERE unittype_UniId = 1)")
+        Dim catalog As Object = Scalar("INSERT INTO istCatalog (catalog_Code, catalog_Name) VALUES ('K27', 'Nyár') RETURNING catalog_UniId")
+        Dim prog As Object = Scalar("INSERT INTO istProgram (prog_catalog_UniId, prog_Name, prog_Code) VALUES (@p0, @p1, @p1) RETURNING prog_UniId", catalog, code)
+        Dim accom As Object = Scalar("INSERT INTO istAccomodation (accom_Code, accom_Name) VALUES ('H1', 'Hotel Tópart') RETURNING accom_UniId")
+        Dim room As Object = Scalar("INSERT INTO istAccomodationRoomType (accomroomtype_accom_UniId, accomroomtype_Bed, accomroomtype_DateHandler) VALUES (@p0, 2, 1) RETURNING accomroomtype_UniId", accom)
+        For night As Integer = 0 To 2
+            Scalar("INSERT INTO istAccomodationCont (accomcont_accomroomtype_UniId, accomcont_Date, accomcont_Amount) VALUES (@p0, @p1, 5)", room, New Date(2027, 7, 1).AddDays(night))
+        Next
+        Dim service As Object = Scalar("INSERT INTO istProgramService (progserv_prog_UniId, progserv_Name, progserv_servrule_UniId, progserv_unittype_UniId, progserv_servtype_UniId, " &
+                                       "progserv_accom_UniId, progserv_accomroomtype_UniId) VALUES (@p0, 'Kétágyas szoba', 1, 1, 1, @p1, @p2) RETURNING progserv_UniId", prog, accom, room)
+        Return CInt(Scalar("INSERT INTO istServicePrice (servprice_progserv_UniId, servprice_DateFrom, servprice_DateTo, servprice_PriceGross, servprice_PriceVAT, servprice_pricecurr_UniId) " &
+                           "VALUES (@p0, '2027-07-01', '2027-07-04', 50000, 0, 1) RETURNING servprice_UniId", service))
+    End Function
+
+    Private Shared Function B2CXml(ByVal servprice As Integer, ByVal mail As String) As String
+        Dim progserv As Object = Scalar("SELECT servprice_progserv_UniId FROM istServicePrice WHERE servprice_UniId = @p0", servprice)
+        Return "<B2CXML><istReservation><res_DateFrom>2027-07-01</res_DateFrom><res_DateTo>2027-07-04</res_DateTo><res_BookingDate>2027-05-10</res_BookingDate>" &
+               "<res_Adult>2</res_Adult><res_Child>0</res_Child><res_Infant>0</res_Infant><res_Price>100000</res_Price><res_ClientName>Kiss Péter</res_ClientName>" &
+               "<res_ClientPostCode>8600</res_ClientPostCode><res_ClientCity>Siófok</res_ClientCity><res_ClientAddress>Fő utca 2.</res_ClientAddress>" &
+               "<res_ClientCountry_UniId>1</res_ClientCountry_UniId><res_ClientPhone>+36 84 555 010</res_ClientPhone><res_ClientMobile>+36 30 555 0101</res_ClientMobile>" &
+               "<res_ClientFax>-</res_ClientFax><res_ClientMail>" & mail & "</res_ClientMail><res_B2C>true</res_B2C><res_ta_UniId>1</res_ta_UniId>" &
+               "<res_CancInsPrice>0</res_CancInsPrice><res_ClientComment>Tóra néző szobát kérünk </res_ClientComment><loggedtrag_UniId>1</loggedtrag_UniId>" &
+               "<res_PaymentMode>átutalás</res_PaymentMode></istReservation>" &
+               "<istReservationDetail><resdet_progserv_UniId>" & progserv.ToString() & "</resdet_progserv_UniId><resdet_servprice_UniId>" & servprice.ToString() &
+               "</resdet_servprice_UniId><resdet_accom_UniId>0</resdet_accom_UniId><resdet_transcont_UniId>0</resdet_transcont_UniId>" &
+               "<resdet_transcontback_UniId>0</resdet_transcontback_UniId><resdet_client_TechId>0</resdet_client_TechId><resdet_unittype_UniId>1</resdet_unittype_UniId>" &
+               "<resdet_Room>1</resdet_Room><resdet_DateFrom>2027-07-01</resdet_DateFrom><resdet_DateTo>2027-07-04</resdet_DateTo><resdet_Price>50000</resdet_Price>" &
+               "<resdet_PriceSum>100000</resdet_PriceSum><resdet_Amount>1</resdet_Amount><resdet_Person>2</resdet_Person><resdet_Name>Kétágyas szoba</resdet_Name>" &
+               "<servrule_UniId>1</servrule_UniId></istReservationDetail>" &
+               "<istGuest><istguest_Name>Kiss Péter</istguest_Name><istguest_Birth>1980-02-03</istguest_Birth></istGuest>" &
+               "<istGuest><istguest_Name>Kiss Anna</istguest_Name><istguest_Birth>1982-04-05</istguest_Birth></istGuest></B2CXML>"
+    End Function
+
+    ''' <summary>
+    ''' A B2B shop's ReservationXML: one reservation of the programme (partners as agency ids), a passenger,
+    ''' a turn, a service holding a room of the given contingent for a night.
+    ''' </summary>
+    Private Shared Function B2BXml(ByVal tourOperatorTrag As Integer, ByVal salesTrag As Integer, ByVal program As Integer, ByVal accomcont As Integer, ByVal mail As String) As String
+        Dim ds As New ReservationXML()
+        For Each table As DataTable In New DataTable() {ds.istReservation, ds.istReservationPassenger, ds.istReservationTurn,
+                                                        ds.istReservationPassengerTurn, ds.istReservationDetail, ds.istReservationDetailCont}
+            Dim row As DataRow = table.NewRow()
+            For Each col As DataColumn In table.Columns
+                If col.AutoIncrement Then Continue For
+                Select Case Type.GetTypeCode(col.DataType)
+                    Case TypeCode.String : row(col) = ""
+                    Case TypeCode.Boolean : row(col) = False
+                    Case TypeCode.DateTime : row(col) = New Date(2027, 7, 1)
+                    Case Else : row(col) = 0
+                End Select
+            Next
+            table.Rows.Add(row)
+        Next
+        Dim res As ReservationXML.istReservationRow = ds.istReservation(0)
+        res.res_client_TechId_TourOperator = tourOperatorTrag
+        res.res_client_TechId_Sales = salesTrag
+        res.res_program_UniId = program
+        res.res_Number = "B2B-" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        res.res_ClientName = "Nagy Éva"
+        res.res_ClientMail = mail
+        res.res_DateTo = New Date(2027, 7, 2)
+        res.res_Adult = 1
+        res.res_TechId = res.res_UniId
+        ds.istReservationPassenger(0).respass_Name = "Nagy Éva"
+        ds.istReservationPassenger(0).respass_res_TechId = res.res_UniId
+        ds.istReservationTurn(0).resturn_Name = "1. turnus"
+        ds.istReservationTurn(0).resturn_res_TechId = res.res_UniId
+        ds.istReservationPassengerTurn(0).respassturn_res_TechId = res.res_UniId
+        ds.istReservationPassengerTurn(0).respassturn_respass_UniId = ds.istReservationPassenger(0).respass_UniId
+        ds.istReservationPassengerTurn(0).respassturn_resturn_UniId = ds.istReservationTurn(0).resturn_UniId
+        ds.istReservationDetail(0).resdet_Name = "Egyágyas szoba"
+        ds.istReservationDetail(0).resdet_res_TechId = res.res_UniId
+        ds.istReservationDetail(0).resdet_resturn_UniId = ds.istReservationTurn(0).resturn_UniId
+        ds.istReservationDetail(0).resdet_Person = 1
+        ds.istReservationDetail(0).resdet_Amount = 1
+        ds.istReservationDetailCont(0).resdetcont_resdet_UniId = ds.istReservationDetail(0).resdet_UniId
+        ds.istReservationDetailCont(0).resdetcont_accomcont_UniId = accomcont
+        ds.istReservationDetailCont(0).resdetcont_Amount = 1
+        For Each table As DataTable In ds.Tables
+            For Each col As DataColumn In table.Columns
+                If col.ColumnName.EndsWith("_RowState") AndAlso table.Rows.Count > 0 Then table.Rows(0)(col) = DataRowState.Added
+            Next
+        Next
+        Return ds.GetXml()
+    End Function
+
+    <Fact>
+    Public Sub AB2CReservationWithTwoPassengersIsSavedWithItsTurnDetailsAndXml()
+        Dim conn As SqlConnection = TestDatabase.Connect()
+        Dim xml As String = B2CXml(NewProgramme("BAL" & Guid.NewGuid().ToString("N").Substring(0, 4)), "kiss.peter@example.com")
+
+        Dim ds As DataSet = New nu3b2cParser(xml, conn).StartParse()
+        Dim before As Integer = CInt(Scalar("SELECT COALESCE(MAX(res_TechId), 0) FROM istReservation"))
+        Assert.Equal(0, New b2xReservationImport(ds, conn, Nothing).Save())
+
+        Dim resId As Integer = CInt(Scalar("SELECT MAX(res_TechId) FROM istReservation"))
+        Assert.True(resId > before)
+        Assert.Equal(3, CInt(Scalar("SELECT res_restype_UniId FROM istReservation WHERE res_TechId = @p0", resId)))
+        Assert.Equal(100000D, CDec(Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", resId)))
+        Assert.Equal("Kiss Péter", Scalar("SELECT respass_Name FROM istReservationPassenger WHERE respass_res_TechId = @p0 AND respass_Main = 1", resId))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istReservationPassenger WHERE respass_res_TechId = @p0", resId)))
+        Dim turn As Integer = CInt(Scalar("SELECT resturn_UniId FROM istReservationTurn WHERE resturn_res_TechId = @p0", resId))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istReservationPassengerTurn WHERE respassturn_res_TechId = @p0 AND respassturn_resturn_UniId = @p1", resId, turn)))
+        Dim detail As Integer = CInt(Scalar("SELECT resdet_UniId FROM istReservationDetail WHERE resdet_res_TechId = @p0 AND resdet_resturn_UniId = @p1 AND resdet_Person = 2", resId, turn))
+        ' one room held in each of the three nights' contingents
+        Assert.Equal(3, CInt(Scalar("SELECT COUNT(*) FROM istReservationDetailCont JOIN istAccomodationCont ON accomcont_UniId = resdetcont_accomcont_UniId " &
+                                    "WHERE resdetcont_resdet_UniId = @p0 AND accomcont_Booked = 1", detail)))
+        Assert.Equal(xml, Scalar("SELECT impresxml_String FROM istImportedReservationXML WHERE impresxml_res_TechId = @p0", resId))
+    End Sub
+
+    <Fact>
+    Public Sub AB2BReservationMapsItsPartnerIdsToClientIds()
+        TestDatabase.Connect()
+        Dim organizer As Integer = NewPartner("Utazásszervező")
+        Dim seller As Integer = NewPartner("Viszonteladó")
+
+        Dim ds As DataSet = New nu3b2bParser(B2BXml(organizer, seller, 0, 0, "nagy.eva@example.com")).StartParse()
+
+        Dim res As DataRow = ds.Tables("istReservation").Rows(0)
+        Assert.Equal(Scalar("SELECT client_TechId FROM istClient WHERE client_trag_UniId = @p0", organizer), res("res_client_TechId_TourOperator"))
+        Assert.Equal(Scalar("SELECT client_TechId FROM istClient WHERE client_trag_UniId = @p0", seller), res("res_client_TechId_Sales"))
+        Assert.Equal(res("res_Number"), res("res_NumberSales"))
+    End Sub
+
+    <Fact>
+    Public Sub AReservationOfAnUnknownProgrammeIsNotSavedAndNutraIsTold()
+        Dim conn As SqlConnection = TestDatabase.Connect()
+        Dim store As String = Path.Combine(Path.GetTempPath(), "nutra-b2x-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(store)
+        File.WriteAllLines(Path.Combine(store, "centers.txt"), New String() {"1;b2x-iroda;b2x-jelszó"})
+        Dim probe As New TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
+        probe.Stop()
+        Environment.SetEnvironmentVariable("MONO_EVENTLOG_TYPE", "local:" & Path.Combine(store, "eventlog"))
+        Using server As New Nutra.NutraServer(port, store)
+            server.Start()
+            Scalar("UPDATE istCenter SET center_NALogin = @p0, center_NAPassword = @p1 WHERE center_SysActive = 1",
+                   Encoding.Unicode.GetBytes("b2x-iroda"), Encoding.Unicode.GetBytes("b2x-jelszó"))
+            Dim centerDS As New CenterDS()
+            CaltaVik.Globals.ExecuteReader("SELECT * FROM istCenter WHERE center_SysActive = 1", conn, centerDS.Tables("istCenter"), True)
+            Dim logger As New AgentLogger(False, conn, New EventLog("IserverLog", ".", "IserverSource"), Nothing)
+            Dim nutra As New NutraController(server.Url, centerDS, New Timers.Timer(), logger, store)
+            Assert.True(nutra.InitiateLogin())
+
+            ' the programme is not in the database, nor the room contingent its service holds
+            Dim organizer As Integer = NewPartner("Idegen szervező")
+            Dim xml As String = B2BXml(organizer, organizer, 987654, 987654, "hiba.bejelentes@example.com")
+            Dim ds As DataSet = New nu3b2bParser(xml).StartParse()
+            Assert.Equal(1, New b2xReservationImport(ds, conn, nutra).Save())
+
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM istReservation WHERE res_NumberSales = @p0", ds.Tables("istReservation").Rows(0)("res_NumberSales"))))
+            Assert.Contains("hiba.bejelentes@example.com", File.ReadAllText(Path.Combine(store, "received", "notifications.txt")))
+        End Using
+    End Sub
+
+End Class
