@@ -54,14 +54,15 @@ Public Class B2xImportTests
                            "VALUES (@p0, '2027-07-01', '2027-07-04', 50000, 0, 1) RETURNING servprice_UniId", service))
     End Function
 
-    Private Shared Function B2CXml(ByVal servprice As Integer, ByVal mail As String) As String
+    ''' <summary>The shop's order; a partner's (B2B) order names the partner's agency.</summary>
+    Private Shared Function B2CXml(ByVal servprice As Integer, ByVal mail As String, Optional ByVal partnerTrag As Integer = 0) As String
         Dim progserv As Object = Scalar("SELECT servprice_progserv_UniId FROM istServicePrice WHERE servprice_UniId = @p0", servprice)
         Return "<B2CXML><istReservation><res_DateFrom>2027-07-01</res_DateFrom><res_DateTo>2027-07-04</res_DateTo><res_BookingDate>2027-05-10</res_BookingDate>" &
                "<res_Adult>2</res_Adult><res_Child>0</res_Child><res_Infant>0</res_Infant><res_Price>100000</res_Price><res_ClientName>Kiss Péter</res_ClientName>" &
                "<res_ClientPostCode>8600</res_ClientPostCode><res_ClientCity>Siófok</res_ClientCity><res_ClientAddress>Fő utca 2.</res_ClientAddress>" &
                "<res_ClientCountry_UniId>1</res_ClientCountry_UniId><res_ClientPhone>+36 84 555 010</res_ClientPhone><res_ClientMobile>+36 30 555 0101</res_ClientMobile>" &
-               "<res_ClientFax>-</res_ClientFax><res_ClientMail>" & mail & "</res_ClientMail><res_B2C>true</res_B2C><res_ta_UniId>1</res_ta_UniId>" &
-               "<res_CancInsPrice>0</res_CancInsPrice><res_ClientComment>Tóra néző szobát kérünk </res_ClientComment><loggedtrag_UniId>1</loggedtrag_UniId>" &
+               "<res_ClientFax>-</res_ClientFax><res_ClientMail>" & mail & "</res_ClientMail><res_B2C>" & (partnerTrag = 0).ToString() & "</res_B2C><res_ta_UniId>1</res_ta_UniId>" &
+               "<res_CancInsPrice>0</res_CancInsPrice><res_ClientComment>Tóra néző szobát kérünk </res_ClientComment><loggedtrag_UniId>" & partnerTrag.ToString() & "</loggedtrag_UniId>" &
                "<res_PaymentMode>átutalás</res_PaymentMode></istReservation>" &
                "<istReservationDetail><resdet_progserv_UniId>" & progserv.ToString() & "</resdet_progserv_UniId><resdet_servprice_UniId>" & servprice.ToString() &
                "</resdet_servprice_UniId><resdet_accom_UniId>0</resdet_accom_UniId><resdet_transcont_UniId>0</resdet_transcont_UniId>" &
@@ -162,6 +163,25 @@ Public Class B2xImportTests
         Assert.Equal(Scalar("SELECT client_TechId FROM istClient WHERE client_trag_UniId = @p0", organizer), res("res_client_TechId_TourOperator"))
         Assert.Equal(Scalar("SELECT client_TechId FROM istClient WHERE client_trag_UniId = @p0", seller), res("res_client_TechId_Sales"))
         Assert.Equal(res("res_Number"), res("res_NumberSales"))
+    End Sub
+
+    <Fact>
+    Public Sub APartnersOrderFromTheShopGetsTheCommissionOfItsZone()
+        Dim conn As SqlConnection = TestDatabase.Connect()
+        Dim servprice As Integer = NewProgramme("JUT" & Guid.NewGuid().ToString("N").Substring(0, 4))
+        Dim partner As Integer = NewPartner("Partner iroda")
+        Scalar("UPDATE istServicePrice SET servprice_brokzonename_UniId = 7 WHERE servprice_UniId = @p0", servprice)
+        Scalar("INSERT INTO istBrokerageZone (brokzone_client_TechId, brokzone_brokzonename_UniId, brokzone_Comission) " &
+               "SELECT client_TechId, 7, 10 FROM istClient WHERE client_trag_UniId = @p0", partner)
+
+        Dim ds As DataSet = New nu3b2cParser(B2CXml(servprice, "partner@example.com", partner), conn).StartParse()
+
+        Dim res As DataRow = ds.Tables("istReservation").Rows(0)
+        Assert.Equal(4, CInt(res("res_restype_UniId")))
+        Assert.Equal(Scalar("SELECT client_TechId FROM istClient WHERE client_trag_UniId = @p0", partner), res("res_client_TechId_Sales"))
+        ' 10 % of the 50000 a head, for two
+        Assert.Equal(5000D, CDec(ds.Tables("istReservationDetail").Rows(0)("resdet_Brokerage")))
+        Assert.Equal(10000D, CDec(res("res_Brokerage")))
     End Sub
 
     <Fact>
