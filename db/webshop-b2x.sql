@@ -64,7 +64,7 @@ CREATE TABLE IF NOT EXISTS istHeadCountCont (
     headcont_Booked integer NOT NULL DEFAULT 0
 );
 
--- transport: types, lines, their stations and stages, and the seats of a line's departure
+-- transport: types, lines, their stations and stages, and the seats of a line's departure (on each stage)
 CREATE TABLE IF NOT EXISTS istTransportType (
     transtype_UniId serial PRIMARY KEY,
     transtype_SysActive sqlbit NOT NULL DEFAULT 1,
@@ -99,8 +99,7 @@ CREATE TABLE IF NOT EXISTS istTransportCont (
     transcont_transline_UniId integer NOT NULL DEFAULT 0,
     transcont_DateTimeFrom timestamp NULL,
     transcont_DateTimeTo timestamp NULL,
-    transcont_Amount integer NOT NULL DEFAULT 0,
-    transcont_Booked integer NOT NULL DEFAULT 0
+    transcont_Amount integer NOT NULL DEFAULT 0
 );
 
 -- a programme's services, their rules, units and prices
@@ -395,7 +394,7 @@ CREATE OR REPLACE FUNCTION istReservationTransportStageGroupSP_Insert(
     RETURNING restransstagegroup_UniId;
 $$;
 
--- a service's hold on a contingent (rooms of a night, head-count places or seats of a departure). With
+-- a service's hold on a contingent (rooms of a night, head-count places, seats of a departure on a stage). With
 -- CheckCont set, a contingent that has not enough free (or no row at all) is not booked and the row comes
 -- back with the status 'Nincs elég konti'; otherwise the contingent is booked and the status is 'OK'.
 CREATE OR REPLACE FUNCTION istReservationDetailContSP_Insert(
@@ -417,8 +416,12 @@ BEGIN
                 WHERE c.headcont_UniId = resdetcont_headcont_UniId AND c.headcont_SysActive = 1), 0) >= COALESCE(resdetcont_HeadCount, 0);
         END IF;
         IF COALESCE(resdetcont_transcont_UniId, 0) <> 0 THEN
-            enough := enough AND COALESCE((SELECT c.transcont_Amount - c.transcont_Booked FROM istTransportCont c
-                WHERE c.transcont_UniId = resdetcont_transcont_UniId AND c.transcont_SysActive = 1), 0) >= COALESCE(resdetcont_HeadCount, 0);
+            -- the seats of the departure on this stage, less those already held on it
+            enough := enough AND COALESCE((SELECT c.transcont_Amount FROM istTransportCont c
+                WHERE c.transcont_UniId = resdetcont_transcont_UniId AND c.transcont_SysActive = 1), 0)
+                - (SELECT COALESCE(SUM(h.resdetcont_HeadCount), 0) FROM istReservationDetailCont h
+                   WHERE h.resdetcont_SysActive = 1 AND h.resdetcont_Status = 'OK' AND h.resdetcont_transcont_UniId = resdetcont_transcont_UniId
+                     AND h.resdetcont_transstage_UniId = resdetcont_transstage_UniId) >= COALESCE(resdetcont_HeadCount, 0);
         END IF;
     END IF;
     IF enough THEN
@@ -426,8 +429,6 @@ BEGIN
             WHERE c.accomcont_UniId = resdetcont_accomcont_UniId;
         UPDATE istHeadCountCont AS c SET headcont_Booked = c.headcont_Booked + COALESCE(resdetcont_HeadCount, 0)
             WHERE c.headcont_UniId = resdetcont_headcont_UniId;
-        UPDATE istTransportCont AS c SET transcont_Booked = c.transcont_Booked + COALESCE(resdetcont_HeadCount, 0)
-            WHERE c.transcont_UniId = resdetcont_transcont_UniId;
     END IF;
     INSERT INTO istReservationDetailCont (resdetcont_SysActive, resdetcont_resdet_UniId, resdetcont_transcont_UniId,
         resdetcont_transstage_UniId, resdetcont_HeadCount, resdetcont_accomcont_UniId, resdetcont_Amount,

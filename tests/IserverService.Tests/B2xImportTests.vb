@@ -55,7 +55,7 @@ Public Class B2xImportTests
     End Function
 
     ''' <summary>The shop's order; a partner's (B2B) order names the partner's agency.</summary>
-    Private Shared Function B2CXml(ByVal servprice As Integer, ByVal mail As String, Optional ByVal partnerTrag As Integer = 0) As String
+    Private Shared Function B2CXml(ByVal servprice As Integer, ByVal mail As String, Optional ByVal partnerTrag As Integer = 0, Optional ByVal bus As String = "") As String
         Dim progserv As Object = Scalar("SELECT servprice_progserv_UniId FROM istServicePrice WHERE servprice_UniId = @p0", servprice)
         Return "<B2CXML><istReservation><res_DateFrom>2027-07-01</res_DateFrom><res_DateTo>2027-07-04</res_DateTo><res_BookingDate>2027-05-10</res_BookingDate>" &
                "<res_Adult>2</res_Adult><res_Child>0</res_Child><res_Infant>0</res_Infant><res_Price>100000</res_Price><res_ClientName>Kiss Péter</res_ClientName>" &
@@ -69,9 +69,34 @@ Public Class B2xImportTests
                "<resdet_transcontback_UniId>0</resdet_transcontback_UniId><resdet_client_TechId>0</resdet_client_TechId><resdet_unittype_UniId>1</resdet_unittype_UniId>" &
                "<resdet_Room>1</resdet_Room><resdet_DateFrom>2027-07-01</resdet_DateFrom><resdet_DateTo>2027-07-04</resdet_DateTo><resdet_Price>50000</resdet_Price>" &
                "<resdet_PriceSum>100000</resdet_PriceSum><resdet_Amount>1</resdet_Amount><resdet_Person>2</resdet_Person><resdet_Name>Kétágyas szoba</resdet_Name>" &
-               "<servrule_UniId>1</servrule_UniId></istReservationDetail>" &
+               "<servrule_UniId>1</servrule_UniId></istReservationDetail>" & bus &
                "<istGuest><istguest_Name>Kiss Péter</istguest_Name><istguest_Birth>1980-02-03</istguest_Birth></istGuest>" &
                "<istGuest><istguest_Name>Kiss Anna</istguest_Name><istguest_Birth>1982-04-05</istguest_Birth></istGuest></B2CXML>"
+    End Function
+
+    ''' <summary>
+    ''' A bus service of the programme of the given price (servtype 2) and a departure of its line with 40 seats
+    ''' over two stages; returns the shop's detail element that books it for two.
+    ''' </summary>
+    Private Shared Function BusDetail(ByVal servprice As Integer, ByRef transcont As Integer) As String
+        Dim type As Object = Scalar("INSERT INTO istTransportType (transtype_Name) VALUES ('Busz') RETURNING transtype_UniId")
+        Dim line As Object = Scalar("INSERT INTO istTransportLine (transline_transtype_UniId, transline_Number) VALUES (@p0, 'B1') RETURNING transline_UniId", type)
+        For stage As Integer = 1 To 2
+            Dim station As Object = Scalar("INSERT INTO istTransportStation (transstation_transline_UniId, transstation_Name) VALUES (@p0, 'Megálló') RETURNING transstation_UniId", line)
+            Scalar("INSERT INTO istTransportStage (transstage_transstation_UniId_Departure, transstage_Number) VALUES (@p0, @p1)", station, stage)
+        Next
+        transcont = CInt(Scalar("INSERT INTO istTransportCont (transcont_transline_UniId, transcont_DateTimeFrom, transcont_Amount) VALUES (@p0, '2027-07-01 07:00', 40) RETURNING transcont_UniId", line))
+        Dim busService As Object = Scalar("INSERT INTO istProgramService (progserv_prog_UniId, progserv_Name, progserv_servrule_UniId, progserv_unittype_UniId, progserv_servtype_UniId) " &
+                                          "SELECT progserv_prog_UniId, 'Buszos utazás', 1, 1, 2 FROM istProgramService JOIN istServicePrice ON servprice_progserv_UniId = progserv_UniId " &
+                                          "WHERE servprice_UniId = @p0 RETURNING progserv_UniId", servprice)
+        Dim busPrice As Object = Scalar("INSERT INTO istServicePrice (servprice_progserv_UniId, servprice_DateFrom, servprice_DateTo, servprice_PriceGross, servprice_pricecurr_UniId) " &
+                                        "VALUES (@p0, '2027-07-01', '2027-07-04', 8000, 1) RETURNING servprice_UniId", busService)
+        Return "<istReservationDetail><resdet_progserv_UniId>" & busService.ToString() & "</resdet_progserv_UniId><resdet_servprice_UniId>" & busPrice.ToString() &
+               "</resdet_servprice_UniId><resdet_accom_UniId>0</resdet_accom_UniId><resdet_transcont_UniId>" & transcont.ToString() & "</resdet_transcont_UniId>" &
+               "<resdet_transcontback_UniId>0</resdet_transcontback_UniId><resdet_client_TechId>0</resdet_client_TechId><resdet_unittype_UniId>1</resdet_unittype_UniId>" &
+               "<resdet_Room>0</resdet_Room><resdet_DateFrom>2027-07-01</resdet_DateFrom><resdet_DateTo>2027-07-04</resdet_DateTo><resdet_Price>8000</resdet_Price>" &
+               "<resdet_PriceSum>16000</resdet_PriceSum><resdet_Amount>1</resdet_Amount><resdet_Person>2</resdet_Person><resdet_Name>Buszos utazás</resdet_Name>" &
+               "<servrule_UniId>1</servrule_UniId></istReservationDetail>"
     End Function
 
     ''' <summary>
@@ -163,6 +188,25 @@ Public Class B2xImportTests
         Assert.Equal(Scalar("SELECT client_TechId FROM istClient WHERE client_trag_UniId = @p0", organizer), res("res_client_TechId_TourOperator"))
         Assert.Equal(Scalar("SELECT client_TechId FROM istClient WHERE client_trag_UniId = @p0", seller), res("res_client_TechId_Sales"))
         Assert.Equal(res("res_Number"), res("res_NumberSales"))
+    End Sub
+
+    <Fact>
+    Public Sub ABusJourneyTakesItsSeatsOnEachStageAndKeepsTheStageGroups()
+        Dim conn As SqlConnection = TestDatabase.Connect()
+        Dim servprice As Integer = NewProgramme("BUS" & Guid.NewGuid().ToString("N").Substring(0, 4))
+        Dim transcont As Integer
+        Dim bus As String = BusDetail(servprice, transcont)
+
+        Dim ds As DataSet = New nu3b2cParser(B2CXml(servprice, "kiss.peter@example.com", 0, bus), conn).StartParse()
+        Assert.Equal(0, New b2xReservationImport(ds, conn, Nothing).Save())
+
+        Dim resId As Integer = CInt(Scalar("SELECT MAX(res_TechId) FROM istReservation"))
+        Assert.Equal(116000D, CDec(Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", resId)))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istReservationTransportStageGroup WHERE restransstagegroup_res_TechId = @p0 " &
+                                    "AND restransstagegroup_transcont_UniId = @p1 AND restransstagegroup_HeadCount = 2", resId, transcont)))
+        ' two seats held on each of the two stages
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(DISTINCT resdetcont_transstage_UniId) FROM istReservationDetailCont " &
+                                    "WHERE resdetcont_transcont_UniId = @p0 AND resdetcont_HeadCount = 2 AND resdetcont_Status = 'OK'", transcont)))
     End Sub
 
     <Fact>
