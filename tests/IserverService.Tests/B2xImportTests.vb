@@ -28,17 +28,15 @@ Public Class B2xImportTests
     End Function
 
     ''' <summary>
-    ''' The centre's own agency and client, the B2C user, position numbers of programme code and start
-    ''' date, and a programme whose double room (rooms of three nights in a contingent) costs 50000 a head.
+    ''' The centre's own agency and client, the B2C user, position numbers (agency, programme code, dates),
+    ''' and a programme whose double room (rooms of three nights in a contingent) costs 50000 a head.
     ''' Returns the service price's id.
     ''' </summary>
     Private Shared Function NewProgramme(ByVal code As String) As Integer
-        Scalar("INSERT INTO istTravelAgency (trag_UniId, trag_UID, trag_Name) SELECT 1, 'MINTA', 'Minta' WHERE NOT EXISTS (SELECT 1 FROM istTravelAgency WHERE trag_UniId = 1)")
-        Scalar("SELECT setval(pg_get_serial_sequence('istTravelAgency', 'trag_uniid'), (SELECT MAX(trag_UniId) FROM istTravelAgency))")
-        Scalar("INSERT INTO istClient (client_trag_UniId, client_Name) SELECT 1, 'Minta' WHERE NOT EXISTS (SELECT 1 FROM istClient WHERE client_trag_UniId = 1)")
+        Scalar("UPDATE istCenter SET center_trag_UniId = @p0 WHERE center_SysActive = 1", NewPartner("SAJAT"))
         Scalar("UPDATE istCenter SET center_user_TechId_B2C = 1, center_user_TechId_B2B = 1, center_InvoiceWithoutInsurance = 0 WHERE center_SysActive = 1")
-        Scalar("INSERT INTO istPositionNumberOption (posnumop_UniId, posnumop_Number, posnumop_Name) SELECT v, v, 'opt' || v FROM (VALUES (3), (6)) o(v) " &
-               "WHERE NOT EXISTS (SELECT 1 FROM istPositionNumberOption WHERE posnumop_UniId = v)")
+        Scalar("INSERT INTO istPositionNumberOption (posnumop_UniId, posnumop_Number) SELECT * FROM (VALUES (1, 1), (3, 2), (6, 3), (7, 4)) o " &
+               "WHERE NOT EXISTS (SELECT 1 FROM istPositionNumberOption)")
         Scalar("INSERT INTO istServiceRule (servrule_UniId, servrule_Name) SELECT 1, 'Szállás' WHERE NOT EXISTS (SELECT 1 FROM istServiceRule WHERE servrule_UniId = 1)")
         Scalar("INSERT INTO istUnitType (unittype_UniId, unittype_Name, unittype_Person) SELECT 1, 'fő', 1 WHERE NOT EXISTS (SELECT 1 FROM istUnitType WHERE unittype_UniId = 1)")
         Dim catalog As Object = Scalar("INSERT INTO istCatalog (catalog_Code, catalog_Name) VALUES ('K27', 'Nyár') RETURNING catalog_UniId")
@@ -155,7 +153,8 @@ Public Class B2xImportTests
     <Fact>
     Public Sub AB2CReservationWithTwoPassengersIsSavedWithItsTurnDetailsAndXml()
         Dim conn As SqlConnection = TestDatabase.Connect()
-        Dim xml As String = B2CXml(NewProgramme("BAL" & Guid.NewGuid().ToString("N").Substring(0, 4)), "kiss.peter@example.com")
+        Dim code As String = "BAL" & Guid.NewGuid().ToString("N").Substring(0, 4)
+        Dim xml As String = B2CXml(NewProgramme(code), "kiss.peter@example.com")
 
         Dim ds As DataSet = New nu3b2cParser(xml, conn).StartParse()
         Dim before As Integer = CInt(Scalar("SELECT COALESCE(MAX(res_TechId), 0) FROM istReservation"))
@@ -165,6 +164,7 @@ Public Class B2xImportTests
         Assert.True(resId > before)
         Assert.Equal(3, CInt(Scalar("SELECT res_restype_UniId FROM istReservation WHERE res_TechId = @p0", resId)))
         Assert.Equal(100000D, CDec(Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", resId)))
+        Assert.Equal("SAJAT-" & code & "-270701-270704", Scalar("SELECT res_PositionNumber FROM istReservation WHERE res_TechId = @p0", resId))
         Assert.Equal("Kiss Péter", Scalar("SELECT respass_Name FROM istReservationPassenger WHERE respass_res_TechId = @p0 AND respass_Main = 1", resId))
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istReservationPassenger WHERE respass_res_TechId = @p0", resId)))
         Dim turn As Integer = CInt(Scalar("SELECT resturn_UniId FROM istReservationTurn WHERE resturn_res_TechId = @p0", resId))
@@ -229,7 +229,7 @@ Public Class B2xImportTests
     End Sub
 
     <Fact>
-    Public Sub AReservationOfAnUnknownProgrammeIsNotSavedAndNutraIsTold()
+    Public Sub AReservationOfAnUnknownProgrammeFindsNoContingentSoItIsNotSavedAndNutraIsTold()
         Dim conn As SqlConnection = TestDatabase.Connect()
         Dim store As String = Path.Combine(Path.GetTempPath(), "nutra-b2x-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(store)
@@ -249,7 +249,7 @@ Public Class B2xImportTests
             Dim nutra As New NutraController(server.Url, centerDS, New Timers.Timer(), logger, store)
             Assert.True(nutra.InitiateLogin())
 
-            ' the programme is not in the database, nor the room contingent its service holds
+            ' neither the programme nor the room contingent its service holds is in the database: the hold fails
             Dim organizer As Integer = NewPartner("Idegen szervező")
             Dim xml As String = B2BXml(organizer, organizer, 987654, 987654, "hiba.bejelentes@example.com")
             Dim ds As DataSet = New nu3b2bParser(xml).StartParse()
