@@ -22,6 +22,7 @@ Public Class AgentService
     Private conn As SqlConnection
     Private centerRow As DataRow
     Private logger As AgentLogger
+    Private agentLog As EventLog
     Private nutra As NutraController
     Private updater As AgentUpdater
     Private tickets As FlightTicketController
@@ -61,7 +62,8 @@ Public Class AgentService
         Globals.ExecuteReader("SELECT * FROM istCenter, istCenterSettings WHERE center_SysActive = 1", conn, centerDS.Tables("istCenter"), True)
         centerRow = centerDS.Tables("istCenter").Rows(0)
 
-        logger = New AgentLogger(config.DebugMode, conn, New EventLog(logName, ".", logSource), Nothing)
+        agentLog = New EventLog(logName, ".", logSource)
+        logger = New AgentLogger(config.DebugMode, conn, agentLog, Nothing)
         updateTimer = New Timers.Timer(FALLBACK_UPDATE_INTERVAL)
         nutra = New NutraController(CStr(centerRow("center_NUraIP")), centerDS, updateTimer, logger, execPath)
         logger.NutraControl = nutra
@@ -115,6 +117,9 @@ Public Class AgentService
         RunJob("WebCashReceiptImport", Function() centerRow("center_WebCashReceiptReceiveURL").ToString() <> "", Sub() Call New WebCashReceiptImporter(jobConn, logger).WebCashReceiptImport())
         RunJob("WebReservationImport", Function() Globals.IsWebReservationImportAllowed() AndAlso centerRow("center_WebReservationReceiveURL").ToString() <> "", Sub() Call New WebCashReceiptImporter(jobConn, logger).WebReservationImport())
         RunJob("WebCashReceiptExport", Function() centerRow("center_WebCashreceiptSendURL").ToString() <> "", Sub() Call New WebReservationCashSending(jobConn, logger).WebCashReceiptExport())
+        ' The invoices go to the tax authority where the centre has its technical user; the log is thinned out with them.
+        RunJob("NavXmlInvoiceSending", Function() Not IsDBNull(centerRow("center_NavXmlLogin")), Sub() Call New NavXmlSender.NavXmlControllers.NavXmlManageInvoiceController(jobConn, agentLog).ProcessManageInvoice())
+        RunJob("NavXmlLogPurge", Function() Not IsDBNull(centerRow("center_NavXmlLogin")), Sub() Call New NavXmlSender.NavXmlLog.NavXmlLogPurger(jobConn).PurgeLog())
         ' Last: ImportTickets turns the timer back on as it ends; one controller counts each file's failures from run to run.
         RunJob("FlightTicketImport", Function() centerRow("center_FlightTicketImport").Equals(True), Sub()
                                                                                                     If tickets Is Nothing Then tickets = New FlightTicketController(centerRow, New SqlConnection(Globals.ConnectionString), jobTimer, logger)
