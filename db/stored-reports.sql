@@ -7,10 +7,10 @@ ALTER TABLE istInvoice ADD COLUMN IF NOT EXISTS inv_Report bytea NULL;
 ALTER TABLE istInvoice ADD COLUMN IF NOT EXISTS inv_Package sqlbit NOT NULL DEFAULT 0;
 ALTER TABLE istInsuranceInvoice ADD COLUMN IF NOT EXISTS insinv_Report bytea NULL;
 
--- rowversion: 8 bytes, a new value from one database-wide counter at every insert and update
-CREATE SEQUENCE IF NOT EXISTS rowversion_seq;
-CREATE OR REPLACE FUNCTION next_rowversion() RETURNS bytea LANGUAGE sql AS
-$$ SELECT int8send(nextval('rowversion_seq')) $$;
+-- rowversion: 8 bytes, a new value at every insert and update (the clock in microseconds; no sequence, so
+-- that @@IDENTITY, the session's last sequence value, stays the inserted row's id)
+CREATE OR REPLACE FUNCTION next_rowversion() RETURNS bytea LANGUAGE sql VOLATILE AS
+$$ SELECT int8send((extract(epoch FROM clock_timestamp()) * 1000000)::bigint) $$;
 ALTER TABLE istInvoice ADD COLUMN IF NOT EXISTS inv_ts bytea NOT NULL DEFAULT next_rowversion();
 
 CREATE OR REPLACE FUNCTION istInvoice_rowversion() RETURNS trigger LANGUAGE plpgsql AS $$

@@ -53,6 +53,15 @@ CREATE TABLE IF NOT EXISTS istReservationDetailCont (
 
 ALTER TABLE istReservationDetail ADD COLUMN IF NOT EXISTS resdet_progserv_UniId integer NOT NULL DEFAULT 0;
 
+-- where the web-shop tables (webshop-b2x.sql) made these tables first, the dialogs' columns are added to them
+ALTER TABLE istProgramService ADD COLUMN IF NOT EXISTS progserv_client_TechId integer NOT NULL DEFAULT 0,
+    ADD COLUMN IF NOT EXISTS progserv_accom_UniId integer NOT NULL DEFAULT 0;
+ALTER TABLE istAccomodation ADD COLUMN IF NOT EXISTS accom_client_TechId integer NOT NULL DEFAULT 0;
+ALTER TABLE istTransportLine ADD COLUMN IF NOT EXISTS transline_Name varchar(100) NOT NULL DEFAULT '',
+    ADD COLUMN IF NOT EXISTS transline_client_TechId integer NOT NULL DEFAULT 0;
+ALTER TABLE istReservationDetailCont ADD COLUMN IF NOT EXISTS resdetcont_transcont_UniId integer NOT NULL DEFAULT 0,
+    ADD COLUMN IF NOT EXISTS resdetcont_HeadCount integer NOT NULL DEFAULT 0;
+
 -- the fixed entry ClientDialog always lists ("résztvevők": the participants themselves)
 INSERT INTO istClient (client_TechId, client_SysActive, client_Name)
 SELECT -10, 1, 'Résztvevők' WHERE NOT EXISTS (SELECT 1 FROM istClient WHERE client_TechId = -10);

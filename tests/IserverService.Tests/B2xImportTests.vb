@@ -157,11 +157,10 @@ Public Class B2xImportTests
         Dim xml As String = B2CXml(NewProgramme(code), "kiss.peter@example.com")
 
         Dim ds As DataSet = New nu3b2cParser(xml, conn).StartParse()
-        Dim before As Integer = CInt(Scalar("SELECT COALESCE(MAX(res_TechId), 0) FROM istReservation"))
         Assert.Equal(0, New b2xReservationImport(ds, conn, Nothing).Save())
 
-        Dim resId As Integer = CInt(Scalar("SELECT MAX(res_TechId) FROM istReservation"))
-        Assert.True(resId > before)
+        ' other tests write reservations into the same database: this one is found by its programme's code
+        Dim resId As Integer = CInt(Scalar("SELECT res_TechId FROM istReservation WHERE res_PositionNumber LIKE @p0", "%-" & code & "-%"))
         Assert.Equal(3, CInt(Scalar("SELECT res_restype_UniId FROM istReservation WHERE res_TechId = @p0", resId)))
         Assert.Equal(100000D, CDec(Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", resId)))
         Assert.Equal("SAJAT-" & code & "-270701-270704", Scalar("SELECT res_PositionNumber FROM istReservation WHERE res_TechId = @p0", resId))
@@ -193,14 +192,15 @@ Public Class B2xImportTests
     <Fact>
     Public Sub ABusJourneyTakesItsSeatsOnEachStageAndKeepsTheStageGroups()
         Dim conn As SqlConnection = TestDatabase.Connect()
-        Dim servprice As Integer = NewProgramme("BUS" & Guid.NewGuid().ToString("N").Substring(0, 4))
+        Dim code As String = "BUS" & Guid.NewGuid().ToString("N").Substring(0, 4)
+        Dim servprice As Integer = NewProgramme(code)
         Dim transcont As Integer
         Dim bus As String = BusDetail(servprice, transcont)
 
         Dim ds As DataSet = New nu3b2cParser(B2CXml(servprice, "kiss.peter@example.com", 0, bus), conn).StartParse()
         Assert.Equal(0, New b2xReservationImport(ds, conn, Nothing).Save())
 
-        Dim resId As Integer = CInt(Scalar("SELECT MAX(res_TechId) FROM istReservation"))
+        Dim resId As Integer = CInt(Scalar("SELECT res_TechId FROM istReservation WHERE res_PositionNumber LIKE @p0", "%-" & code & "-%"))
         Assert.Equal(116000D, CDec(Scalar("SELECT res_Price FROM istReservation WHERE res_TechId = @p0", resId)))
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM istReservationTransportStageGroup WHERE restransstagegroup_res_TechId = @p0 " &
                                     "AND restransstagegroup_transcont_UniId = @p1 AND restransstagegroup_HeadCount = 2", resId, transcont)))
