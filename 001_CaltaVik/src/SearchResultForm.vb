@@ -20,8 +20,12 @@ Partial Public NotInheritable Class SearchResultForm
 
     Private Sub SearchResult__InitializeDataForm() Handles MyBase._InitializeDataForm
         SetNaviButtons(True, False, False, False, False, False, True)
+        ' The grid is bound again after the table is set: Mono's DataGrid, bound while the table
+        ' changes, is left refusing every later change of its current row.
+        SearchResultGrid.DataSource = Nothing
         Me.ParentView.Table = Me.ParentDataForm.SearchResult
         Me.ParentView.Sort = Me.ParentDataForm.ParentTableSort
+        SearchResultGrid.DataSource = Me.ParentView
 
     End Sub
 

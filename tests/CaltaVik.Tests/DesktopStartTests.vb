@@ -102,7 +102,7 @@ Public Class DesktopStartTests
     End Sub
 
     ''' <summary>A screen over nutCenter rows whose names start with the test's own prefix.</summary>
-    Private Class CenterScreen
+    Friend Class CenterScreen
         Inherits DataForm
 
         Private ReadOnly prefix As String
@@ -169,7 +169,7 @@ Public Class DesktopStartTests
         End Property
     End Class
 
-    Private Shared Sub OnCenterScreen(ByVal test As Action(Of MainForm, CenterScreen, String), Optional ByVal pageSize As Byte = 0)
+    Friend Shared Sub OnCenterScreen(ByVal test As Action(Of MainForm, CenterScreen, String), Optional ByVal pageSize As Byte = 0)
         Dim prefix As String = "TST" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Globals.ConnectionString = TestDatabase.ConnectionString
         For Each suffix As String In New String() {" Alfa", " Béta", " Gamma"}

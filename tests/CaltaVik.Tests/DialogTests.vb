@@ -338,4 +338,27 @@ Public Class DialogTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SearchResultFormMovesTheScreenToTheChosenRow()
+        DesktopStartTests.OnCenterScreen(
+            Sub(main, screen, prefix)
+                DesktopStartTests.Click(main, "Search_Command")
+                screen.c_center_Name.Text = "a"
+                DesktopStartTests.Click(main, "Ok_Command")
+                Dim results As SearchResultForm = main.MdiChildren.OfType(Of SearchResultForm)().Single()
+                Dim grid As DataGrid = Part(Of DataGrid)(results, "SearchResultGrid")
+                Assert.Equal(prefix & " Alfa", screen.CurrentName)
+                ' the user clicks the second row and double-clicks it
+                Dim cell As Rectangle = grid.GetCellBounds(1, 0)
+                Dim down As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 2, cell.Y + 2, 0)
+                GetType(DataGrid).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {down})
+                Application.DoEvents()
+                Assert.Equal(prefix & " Béta", screen.CurrentName)
+                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {System.EventArgs.Empty})
+                Application.DoEvents()
+                Assert.DoesNotContain(main.MdiChildren, Function(f) TypeOf f Is SearchResultForm)
+                Assert.Equal(prefix & " Béta", screen.CurrentName)
+            End Sub)
+    End Sub
+
 End Class
