@@ -361,4 +361,62 @@ Public Class DialogTests
             End Sub)
     End Sub
 
+    ''' <summary>A blank form's control as a screen makes one: the print view of a passenger list, counting the refreshes after export.</summary>
+    Private Class PassengerBlankControl
+        Inherits BlankControl
+
+        Private ReadOnly fileName As String
+        Public Refreshed As Integer
+
+        Public Sub New(ByVal callForm As Form, ByVal fileName As String)
+            MyBase.New(callForm)
+            Me.fileName = fileName
+        End Sub
+
+        Protected Overrides Sub PrepareToPrint()
+            Dim ds As New DataSet()
+            ds.Tables.Add("Utasok").Columns.Add("utas_Name", GetType(String))
+            ds.Tables(0).Rows.Add("Kovács Anna")
+            printView = New isfPrintView("utaslap.rpt", ds, "", New String() {}, New String() {}, "", FileNameForSave:=fileName)
+        End Sub
+
+        Protected Overrides Sub SetRefreshAfterPrintDelegate()
+            printView.RefreshAfterExport = Sub() Refreshed += 1
+        End Sub
+
+        Public ReadOnly Property SaveDialog() As SaveFileDialog
+            Get
+                Return Part(Of SaveFileDialog)(printView, "SaveFileDialog")
+            End Get
+        End Property
+    End Class
+
+    <Fact>
+    Public Sub BlankControlExportWritesTheBlankFormsFile()
+        DesktopStartTests.WithStart(Nothing,
+            Sub(main)
+                File.WriteAllText(Path.Combine(Globals.MyDir, "Reports", "utaslap.rpt"), "")
+                Dim name As String = "utaslap-" & Guid.NewGuid().ToString("N")
+                Dim target As String = Path.Combine(Path.GetTempPath(), name & ".pdf")
+                Dim control As New PassengerBlankControl(main, name)
+                Dim saved As String = Nothing
+                WhenShownNamed("DialogForm",
+                    Sub(f)
+                        Dim field = Function(fieldName As String) GetType(FileDialog).GetField(fieldName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(control.SaveDialog)
+                        saved = CType(field("fileNameComboBox"), ComboBox).Text
+                        CType(field("fileNameComboBox"), ComboBox).Text = target
+                        CType(field("openSaveButton"), Button).PerformClick()
+                    End Sub)
+                WhenShownNamed("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+                Try
+                    control.Export()
+                    Assert.Equal(name, saved)
+                    Assert.Contains("Kovács Anna", File.ReadAllText(target))
+                    Assert.Equal(1, control.Refreshed)
+                Finally
+                    File.Delete(target)
+                End Try
+            End Sub)
+    End Sub
+
 End Class
