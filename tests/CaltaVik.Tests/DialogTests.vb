@@ -273,7 +273,18 @@ Public Class DialogTests
         Dim failures As New List(Of Exception)
         Dim record As Threading.ThreadExceptionEventHandler = Sub(sender, e) failures.Add(e.Exception)
         AddHandler Application.ThreadException, record
-        TestDatabase.WhenShown(Of ErrorForm)(Sub(f) failures.Add(New Exception(f.DetailTB.Text)))
+        ' an error form seen while the test runs is a failure; the watch ends with the test, so it takes no later test's form
+        Dim errors As New Timer() With {.Interval = 100}
+        AddHandler errors.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms
+                                        If TypeOf f Is ErrorForm Then
+                                            failures.Add(New Exception(CType(f, ErrorForm).DetailTB.Text))
+                                            f.Close()
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        errors.Start()
         Try
             main.Show()
             Dim screen As New CenterScreen(prefix)
@@ -282,6 +293,7 @@ Public Class DialogTests
             test(main, screen, ids.ToArray())
             Assert.Empty(failures)
         Finally
+            errors.Stop()
             RemoveHandler Application.ThreadException, record
             For Each child As Form In main.MdiChildren
                 child.Dispose()
