@@ -273,7 +273,18 @@ Public Class DialogTests
         Dim failures As New List(Of Exception)
         Dim record As Threading.ThreadExceptionEventHandler = Sub(sender, e) failures.Add(e.Exception)
         AddHandler Application.ThreadException, record
-        TestDatabase.WhenShown(Of ErrorForm)(Sub(f) failures.Add(New Exception(f.DetailTB.Text)))
+        ' an error form seen while the test runs is a failure; the watch ends with the test, so it takes no later test's form
+        Dim errors As New Timer() With {.Interval = 100}
+        AddHandler errors.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms
+                                        If TypeOf f Is ErrorForm Then
+                                            failures.Add(New Exception(CType(f, ErrorForm).DetailTB.Text))
+                                            f.Close()
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        errors.Start()
         Try
             main.Show()
             Dim screen As New CenterScreen(prefix)
@@ -282,6 +293,7 @@ Public Class DialogTests
             test(main, screen, ids.ToArray())
             Assert.Empty(failures)
         Finally
+            errors.Stop()
             RemoveHandler Application.ThreadException, record
             For Each child As Form In main.MdiChildren
                 child.Dispose()
@@ -335,6 +347,87 @@ Public Class DialogTests
                 End Using
                 Assert.Equal(New DialogResult() {DialogResult.Ignore, DialogResult.Cancel}, answers.ToArray())
                 Assert.Equal(ids(2), screen.CurrentId)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SearchResultFormMovesTheScreenToTheChosenRow()
+        DesktopStartTests.OnCenterScreen(
+            Sub(main, screen, prefix)
+                DesktopStartTests.Click(main, "Search_Command")
+                screen.c_center_Name.Text = "a"
+                DesktopStartTests.Click(main, "Ok_Command")
+                Dim results As SearchResultForm = main.MdiChildren.OfType(Of SearchResultForm)().Single()
+                Dim grid As DataGrid = Part(Of DataGrid)(results, "SearchResultGrid")
+                Assert.Equal(prefix & " Alfa", screen.CurrentName)
+                ' the user clicks the second row and double-clicks it
+                Dim cell As Rectangle = grid.GetCellBounds(1, 0)
+                Dim down As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 2, cell.Y + 2, 0)
+                GetType(DataGrid).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {down})
+                Application.DoEvents()
+                Assert.Equal(prefix & " Béta", screen.CurrentName)
+                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {System.EventArgs.Empty})
+                Application.DoEvents()
+                Assert.DoesNotContain(main.MdiChildren, Function(f) TypeOf f Is SearchResultForm)
+                Assert.Equal(prefix & " Béta", screen.CurrentName)
+            End Sub)
+    End Sub
+
+    ''' <summary>A blank form's control as a screen makes one: the print view of a passenger list, counting the refreshes after export.</summary>
+    Private Class PassengerBlankControl
+        Inherits BlankControl
+
+        Private ReadOnly fileName As String
+        Public Refreshed As Integer
+
+        Public Sub New(ByVal callForm As Form, ByVal fileName As String)
+            MyBase.New(callForm)
+            Me.fileName = fileName
+        End Sub
+
+        Protected Overrides Sub PrepareToPrint()
+            Dim ds As New DataSet()
+            ds.Tables.Add("Utasok").Columns.Add("utas_Name", GetType(String))
+            ds.Tables(0).Rows.Add("Kovács Anna")
+            printView = New isfPrintView("utaslap.rpt", ds, "", New String() {}, New String() {}, "", FileNameForSave:=fileName)
+        End Sub
+
+        Protected Overrides Sub SetRefreshAfterPrintDelegate()
+            printView.RefreshAfterExport = Sub() Refreshed += 1
+        End Sub
+
+        Public ReadOnly Property SaveDialog() As SaveFileDialog
+            Get
+                Return Part(Of SaveFileDialog)(printView, "SaveFileDialog")
+            End Get
+        End Property
+    End Class
+
+    <Fact>
+    Public Sub BlankControlExportWritesTheBlankFormsFile()
+        DesktopStartTests.WithStart(Nothing,
+            Sub(main)
+                File.WriteAllText(Path.Combine(Globals.MyDir, "Reports", "utaslap.rpt"), "")
+                Dim name As String = "utaslap-" & Guid.NewGuid().ToString("N")
+                Dim target As String = Path.Combine(Path.GetTempPath(), name & ".pdf")
+                Dim control As New PassengerBlankControl(main, name)
+                Dim saved As String = Nothing
+                WhenShownNamed("DialogForm",
+                    Sub(f)
+                        Dim field = Function(fieldName As String) GetType(FileDialog).GetField(fieldName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(control.SaveDialog)
+                        saved = CType(field("fileNameComboBox"), ComboBox).Text
+                        CType(field("fileNameComboBox"), ComboBox).Text = target
+                        CType(field("openSaveButton"), Button).PerformClick()
+                    End Sub)
+                WhenShownNamed("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+                Try
+                    control.Export()
+                    Assert.Equal(name, saved)
+                    Assert.Contains("Kovács Anna", File.ReadAllText(target))
+                    Assert.Equal(1, control.Refreshed)
+                Finally
+                    File.Delete(target)
+                End Try
             End Sub)
     End Sub
 
