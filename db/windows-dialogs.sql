@@ -52,11 +52,6 @@ CREATE TABLE IF NOT EXISTS istReservationDetailCont (
 );
 
 ALTER TABLE istReservationDetail ADD COLUMN IF NOT EXISTS resdet_progserv_UniId integer NOT NULL DEFAULT 0;
--- the web-shop script may have made these two tables first, without the columns the dialogs read
-ALTER TABLE istAccomodation ADD COLUMN IF NOT EXISTS accom_client_TechId integer NOT NULL DEFAULT 0;
-ALTER TABLE istTransportLine ADD COLUMN IF NOT EXISTS transline_Name varchar(100) NOT NULL DEFAULT '';
-ALTER TABLE istTransportLine ADD COLUMN IF NOT EXISTS transline_client_TechId integer NOT NULL DEFAULT 0;
-
 -- where the web-shop tables (webshop-b2x.sql) made these tables first, the dialogs' columns are added to them
 ALTER TABLE istProgramService ADD COLUMN IF NOT EXISTS progserv_client_TechId integer NOT NULL DEFAULT 0,
     ADD COLUMN IF NOT EXISTS progserv_accom_UniId integer NOT NULL DEFAULT 0;
