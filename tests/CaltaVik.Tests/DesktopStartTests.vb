@@ -7,25 +7,6 @@ Imports System.Windows.Forms
 ''' </summary>
 Public Class DesktopStartTests
 
-    Private Shared ReadOnly Database As New SqlConnectionStringBuilder(TestDatabase.ConnectionString)
-
-    Private Shared Function ConfigFile() As String
-        Dim ds As DataSet = New NuSQLConfigDS()
-        Dim config As New NuSQLConfig(ds)
-        config.SQLHostname = Database.DataSource.Split(","c)(0)
-        config.SQLPort = CInt(Database.DataSource.Split(","c)(1))
-        config.SQLDatabase = Database.InitialCatalog
-        config.SQLLogin = Database.UserID
-        config.SQLPassword = Database.Password
-        config.SQLEncryption = False
-        config.OfficeID = 1
-        config.MultiForm = 0
-        config.autologin_Login = "TESZT"
-        config.autologin_Password = "teszt"
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "caltavik-test-" & Guid.NewGuid().ToString("N") & ".cfg")
-        IO.File.WriteAllText(file, config.ToString())
-        Return file
-    End Function
 
     Private Shared Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
         Using connection As New SqlConnection(TestDatabase.ConnectionString)
@@ -40,7 +21,7 @@ Public Class DesktopStartTests
 
     ''' <summary>Runs Start and, after the test, ends the session and drops the forms.</summary>
     Friend Shared Sub WithStart(ByVal screen As String, ByVal test As Action(Of MainForm))
-        Dim args() As String = If(screen Is Nothing, New String() {ConfigFile()}, New String() {ConfigFile(), screen})
+        Dim args() As String = If(screen Is Nothing, New String() {TestDatabase.DesktopConfigFile()}, New String() {TestDatabase.DesktopConfigFile(), screen})
         Dim main As MainForm = Program.Start(args)
         Try
             Assert.NotNull(main)

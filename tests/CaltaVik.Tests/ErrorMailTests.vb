@@ -8,24 +8,6 @@ Imports System.Windows.Forms
 ''' </summary>
 Friend Module ScreenStart
 
-    Private Function ConfigFile() As String
-        Dim builder As New SqlConnectionStringBuilder(TestDatabase.ConnectionString)
-        Dim config As New NuSQLConfig(New NuSQLConfigDS())
-        config.SQLHostname = builder.DataSource.Split(","c)(0)
-        config.SQLPort = CInt(builder.DataSource.Split(","c)(1))
-        config.SQLDatabase = builder.InitialCatalog
-        config.SQLLogin = builder.UserID
-        config.SQLPassword = builder.Password
-        config.SQLEncryption = False
-        config.OfficeID = 1
-        config.MultiForm = 0
-        config.autologin_Login = "TESZT"
-        config.autologin_Password = "teszt"
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "caltavik-screen-" & Guid.NewGuid().ToString("N") & ".cfg")
-        IO.File.WriteAllText(file, config.ToString())
-        Return file
-    End Function
-
     Public Sub WithScreen(Of T As DataForm)(ByVal screen As String, ByVal test As Action(Of MainForm, T))
         Dim errors As New List(Of String)
         Dim watcher As New Timer() With {.Interval = 100}
@@ -39,7 +21,7 @@ Friend Module ScreenStart
                                      Next
                                  End Sub
         watcher.Start()
-        Dim args() As String = {ConfigFile(), screen}
+        Dim args() As String = {TestDatabase.DesktopConfigFile(), screen}
         Dim main As MainForm = Program.Start(args)
         Try
             Assert.NotNull(main)

@@ -41,4 +41,23 @@ Public Module TestDatabase
         timer.Start()
     End Sub
 
+    ''' <summary>A NUSQL config file of the desktop program for this database, logging in as TESZT.</summary>
+    Public Function DesktopConfigFile() As String
+        Dim builder As New SqlConnectionStringBuilder(ConnectionString)
+        Dim config As New CaltaVik.NuSQLConfig(New CaltaVik.NuSQLConfigDS())
+        config.SQLHostname = builder.DataSource.Split(","c)(0)
+        config.SQLPort = CInt(builder.DataSource.Split(","c)(1))
+        config.SQLDatabase = builder.InitialCatalog
+        config.SQLLogin = builder.UserID
+        config.SQLPassword = builder.Password
+        config.SQLEncryption = False
+        config.OfficeID = 1
+        config.MultiForm = 0
+        config.autologin_Login = "TESZT"
+        config.autologin_Password = "teszt"
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "caltavik-test-" & Guid.NewGuid().ToString("N") & ".cfg")
+        IO.File.WriteAllText(file, config.ToString())
+        Return file
+    End Function
+
 End Module
