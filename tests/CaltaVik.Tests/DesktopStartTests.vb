@@ -8,17 +8,6 @@ Imports System.Windows.Forms
 Public Class DesktopStartTests
 
 
-    Private Shared Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
-        Using connection As New SqlConnection(TestDatabase.ConnectionString)
-            connection.Open()
-            Dim cmd As New SqlCommand(sql, connection)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ''' <summary>Runs Start and, after the test, ends the session and drops the forms.</summary>
     Friend Shared Sub WithStart(ByVal screen As String, ByVal test As Action(Of MainForm))
         Dim args() As String = If(screen Is Nothing, New String() {TestDatabase.DesktopConfigFile()}, New String() {TestDatabase.DesktopConfigFile(), screen})

@@ -7,17 +7,6 @@ Public Class DialogTests
 
     Private ReadOnly conn As SqlConnection = TestDatabase.Connect()
 
-    Private Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
-        Using c As New SqlConnection(TestDatabase.ConnectionString)
-            c.Open()
-            Dim cmd As New SqlCommand(sql, c)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ''' <summary>Answers the next form whose type is named typeName (Mono's message box and file dialog are internal).</summary>
     Private Shared Sub WhenShownNamed(ByVal typeName As String, ByVal answer As Action(Of Form))
         Dim timer As New Timer() With {.Interval = 100}

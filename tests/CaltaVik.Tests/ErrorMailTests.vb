@@ -51,17 +51,6 @@ Friend Module ScreenStart
         Return CType(form.Controls.Find(name, True)(0), C)
     End Function
 
-    Public Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
-        Using connection As New SqlConnection(TestDatabase.ConnectionString)
-            connection.Open()
-            Dim cmd As New SqlCommand(sql, connection)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
 End Module
 
 ''' <summary>

@@ -22,20 +22,6 @@ Public Class ObtevioTests
 
     Private Shared ReadOnly ServersDir As String = Env("CALTAVIK_SERVERS_DIR", "/tmp/caltavik-servers")
 
-    Private Shared Function Execute(ByVal conn As SqlConnection, ByVal sql As String, ParamArray values() As Object) As Object
-        Using cmd As New SqlCommand(sql, conn)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            conn.Open()
-            Try
-                Return cmd.ExecuteScalar()
-            Finally
-                conn.Close()
-            End Try
-        End Using
-    End Function
-
     ''' <summary>
     ''' The centre's Obtevio settings (broker code 1234, partner P001, test mode) and the insurer's stand-in
     ''' with the same partner and product 801 (the delivery code of istInsuranceProduct 1): 150 a person and

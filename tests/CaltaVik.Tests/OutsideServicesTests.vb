@@ -28,20 +28,6 @@ Public Class OutsideServicesTests
         Return New SqlConnection(cs)
     End Function
 
-    Private Shared Function Execute(ByVal conn As SqlConnection, ByVal sql As String, ParamArray values() As Object) As Object
-        Using cmd As New SqlCommand(sql, conn)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            conn.Open()
-            Try
-                Return cmd.ExecuteScalar()
-            Finally
-                conn.Close()
-            End Try
-        End Using
-    End Function
-
     <Fact>
     Public Sub AMailWithCcAndAnAttachmentArrivesAtTheSmtpServer()
         Dim conn As SqlConnection = Connect()

@@ -16,17 +16,6 @@ Public Class PrintViewTests
         Return If(String.IsNullOrEmpty(value), fallback, value)
     End Function
 
-    Private Shared Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
-        Using connection As New SqlConnection(TestDatabase.ConnectionString)
-            connection.Open()
-            Dim cmd As New SqlCommand(sql, connection)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     Private Shared Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
         For Each c As Control In parent.Controls
             If TypeOf c Is T AndAlso (name Is Nothing OrElse c.Name = name) Then Return CType(c, T)

@@ -60,4 +60,24 @@ Public Module TestDatabase
         Return file
     End Function
 
+    ''' <summary>Runs one statement with its values as @p0, @p1, … on a connection of its own; the first column of the first row.</summary>
+    Public Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
+        Return Execute(New SqlConnection(ConnectionString), sql, values)
+    End Function
+
+    ''' <summary>Runs one statement with its values as @p0, @p1, … on the given connection, opened and closed again.</summary>
+    Public Function Execute(ByVal conn As SqlConnection, ByVal sql As String, ParamArray values() As Object) As Object
+        Using cmd As New SqlCommand(sql, conn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            conn.Open()
+            Try
+                Return cmd.ExecuteScalar()
+            Finally
+                conn.Close()
+            End Try
+        End Using
+    End Function
+
 End Module

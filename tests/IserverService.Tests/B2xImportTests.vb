@@ -10,16 +10,6 @@ Imports System.Text
 ''' </summary>
 Public Class B2xImportTests
 
-    Private Shared Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
-        Using conn As SqlConnection = TestDatabase.Connect(), cmd As New SqlCommand(sql, conn)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            conn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ''' <summary>A travel agency with its client; returns the agency's id.</summary>
     Private Shared Function NewPartner(ByVal name As String) As Integer
         Dim trag As Integer = CInt(Scalar("INSERT INTO istTravelAgency (trag_UID, trag_Name) VALUES (@p0, @p0) RETURNING trag_UniId", name))
