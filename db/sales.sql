@@ -273,10 +273,11 @@ LANGUAGE sql STABLE AS $$
                                             WHERE i.inv_res_TechId = $1 AND i.inv_invtype_UniId = 1 AND i.inv_inv_UniId_Storno = 0), 0)
 $$;
 
--- an agent job's name, last run and value by its code; a NULL last run keeps the one stored
+-- an agent job's name and, by its code, its last run where one is given, else its value
 CREATE OR REPLACE FUNCTION istAgentJobSP_Update(job_name varchar, job_code varchar, job_lastrun timestamp, job_value integer) RETURNS void
 LANGUAGE sql AS $$
     INSERT INTO istAgentJob (job_Name, job_Code, job_LastRun, job_Value) VALUES ($1, $2, $3, $4)
     ON CONFLICT (job_Code) DO UPDATE SET job_Name = EXCLUDED.job_Name,
-        job_LastRun = COALESCE(EXCLUDED.job_LastRun, istAgentJob.job_LastRun), job_Value = EXCLUDED.job_Value
+        job_LastRun = COALESCE(EXCLUDED.job_LastRun, istAgentJob.job_LastRun),
+        job_Value = CASE WHEN EXCLUDED.job_LastRun IS NULL THEN EXCLUDED.job_Value ELSE istAgentJob.job_Value END
 $$;

@@ -47,15 +47,7 @@ Public Class AgentService
         Dim execPath As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
         Dim config As New CaltaVik.iAgentConfig(New iAgentConfigDS())
         config.FromString(IO.File.ReadAllText(IO.Path.Combine(execPath, AGENT_CONFIG_FILE)))
-        Dim csb As New SqlConnectionStringBuilder()
-        csb.DataSource = config.SQLHostname
-        csb.InitialCatalog = config.SQLDatabase
-        csb.UserID = config.SQLLogin
-        csb.Password = config.GetSQLpassword()
-        csb.Encrypt = config.SQLEncryption
-        If config.SQLTimeOut > 0 Then csb.ConnectTimeout = config.SQLTimeOut
-        If config.SQLPacketSize > 0 Then csb.PacketSize = config.SQLPacketSize
-        Globals.ConnectionString = csb.ConnectionString
+        Globals.ConnectionString = ConnectionStringOf(config)
         conn = New SqlConnection(Globals.ConnectionString)
 
         Dim centerDS As New CenterDS()
@@ -81,6 +73,23 @@ Public Class AgentService
         nutra.DownloadTimer()
         jobTimer.Start()
     End Sub
+
+    ''' <summary>
+    ''' The database connection the config names. The password stays in the string once a connection is open,
+    ''' because the jobs make new connections from an open connection's ConnectionString.
+    ''' </summary>
+    Public Shared Function ConnectionStringOf(ByVal config As CaltaVik.iAgentConfig) As String
+        Dim csb As New SqlConnectionStringBuilder()
+        csb.DataSource = config.SQLHostname
+        csb.InitialCatalog = config.SQLDatabase
+        csb.UserID = config.SQLLogin
+        csb.Password = config.GetSQLpassword()
+        csb.Encrypt = config.SQLEncryption
+        csb.PersistSecurityInfo = True
+        If config.SQLTimeOut > 0 Then csb.ConnectTimeout = config.SQLTimeOut
+        If config.SQLPacketSize > 0 Then csb.PacketSize = config.SQLPacketSize
+        Return csb.ConnectionString
+    End Function
 
     Protected Overrides Sub OnStop()
         updateTimer.Stop()

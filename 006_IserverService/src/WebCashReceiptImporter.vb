@@ -8,8 +8,8 @@ Public Class WebCashReceiptImporter
 
     Private Const SQL_SELECT_RESIMPORTSETTINGS As String = "SELECT center_WebReservationReceiveURL, center_WebReservationAnswerURL, center_WebTLS12 FROM istCenterSettings "
 
-    ' The web id of the last reservation imported; the portal is asked for the later ones only.
-    Private Shared lastid As Integer = 0
+    ' The agent job whose value keeps the web id of the last reservation imported; the portal is asked for the later ones only.
+    Private Const JOB_WEBRESERVATIONIMPORT As String = "WebReservationImport"
 
     Private conn As SqlConnection
     Private logger As AgentLogger
@@ -62,10 +62,12 @@ Public Class WebCashReceiptImporter
         Dim settings As DataRow = CaltaVik.Globals.ExecuteReader(SQL_SELECT_RESIMPORTSETTINGS, conn, Nothing, False, Nothing, -1).Rows(0)
         isTLS12 = CType(settings("center_WebTLS12"), Boolean)
         Try
+            Dim lastid As Integer = CaltaVik.AgentJob.GetAgentJobValue(conn, JOB_WEBRESERVATIONIMPORT)
             Dim urlParam As New StringDictionary
             urlParam.Add("lastid", lastid.ToString())
             Dim xml As String = New WebClientForXml(CStr(settings("center_WebReservationReceiveURL")), isTLS12).Receive(urlParam)
             Call New WebReservationControl(xml, conn, settings("center_WebReservationAnswerURL").ToString(), logger.eLog, isTLS12).Import(lastid)
+            CaltaVik.AgentJob.UpdateAgentJobValue(conn, JOB_WEBRESERVATIONIMPORT, JOB_WEBRESERVATIONIMPORT, lastid)
         Catch ex As Exception
             ReservationInterface.ResLogger.Log(ReservationInterface.ReservationInterfaceEventType.ReservationError, Nothing, "WebReservationImport: " & ex.ToString, logger.eLog)
         End Try

@@ -207,6 +207,9 @@ Public Class RecordTests
 
         Assert.Equal(lastRun, AgentJob.GetAgentJobLastRun(conn, code))
         Assert.Equal(42, AgentJob.GetAgentJobValue(conn, code))
+        ' a later run keeps the value
+        AgentJob.UpdateAgentJobLastRun(conn, "Árfolyam import", code, lastRun.AddDays(1))
+        Assert.Equal(42, AgentJob.GetAgentJobValue(conn, code))
     End Sub
 
     <Fact>

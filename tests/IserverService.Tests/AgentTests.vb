@@ -87,6 +87,18 @@ Public Class AgentTests
         Return nutra
     End Function
 
+    ''' <summary>The agent's config (iAgent.cfg) for the test database.</summary>
+    Public Shared Function AgentConfig() As CaltaVik.iAgentConfig
+        Dim config As New CaltaVik.iAgentConfig(New iAgentConfigDS())
+        Dim csb As New SqlConnectionStringBuilder(TestDatabase.ConnectionString)
+        config.SQLHostname = csb.DataSource
+        config.SQLDatabase = csb.InitialCatalog
+        config.SQLLogin = csb.UserID
+        config.SQLPassword = csb.Password
+        config.SQLEncryption = False
+        Return config
+    End Function
+
     Private Shared Function Events(ByVal store As String) As String()
         Dim file As String = Path.Combine(store, "received", "events.txt")
         Return If(IO.File.Exists(file), IO.File.ReadAllLines(file), New String() {})
@@ -99,14 +111,7 @@ Public Class AgentTests
     <Fact>
     Public Sub TheServiceStartsLogsInToNutraWritesItsEventLogAndStops()
         Dim store As String = NewStore()
-        Dim config As New CaltaVik.iAgentConfig(New iAgentConfigDS())
-        Dim csb As New SqlConnectionStringBuilder(TestDatabase.ConnectionString)
-        config.SQLHostname = csb.DataSource
-        config.SQLDatabase = csb.InitialCatalog
-        config.SQLLogin = csb.UserID
-        config.SQLPassword = csb.Password
-        config.SQLEncryption = False
-        File.WriteAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, AgentService.AGENT_CONFIG_FILE), config.ToString())
+        File.WriteAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, AgentService.AGENT_CONFIG_FILE), AgentConfig().ToString())
         Dim before As Integer = LogMessages().Count
 
         Using StartNutra(store, NewFolder("agent-updates"))

@@ -71,8 +71,8 @@ Public Class BookkeepingTests
     <Fact>
     Public Sub InvoicesAndCashReceiptArriveWithLinesAndClientAndAreMarkedDelivered()
         ' the agent runs the job when the active centre's travel agency has Libra sending switched on
-        Exec("DELETE FROM istTravelAgency WHERE trag_UniId = (SELECT center_trag_UniId FROM istCenter WHERE center_SysActive = 1)")
-        Exec("INSERT INTO istTravelAgency (trag_UniId, trag_Name, trag_IsLibraSending) SELECT center_trag_UniId, 'Libra test', 1 FROM istCenter WHERE center_SysActive = 1")
+        Exec("UPDATE istCenter SET center_trag_UniId = @id WHERE center_SysActive = 1", "@id",
+             Scalar("INSERT INTO istTravelAgency (trag_Name, trag_IsLibraSending) VALUES ('Libra test', 1) RETURNING trag_UniId"))
         Assert.True(CaltaVik.Globals.IsLibraBookkeepingEnabledByTravelAgency())
         Dim client As Integer = NewClient("Utazó Kft", "12345678-2-42")
         Dim inv1 As Integer = NewInvoice(client, Date.Today, 0, {1000D, 1270D}, {500D, 500D})

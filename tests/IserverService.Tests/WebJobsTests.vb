@@ -153,9 +153,8 @@ Public Class WebJobsTests
         Next
     End Sub
 
-    <Fact>
-    Public Sub TheAgentImportsAReservationThePortalHoldsAndAnswersIt()
-        Dim webid As String = NewWebId()
+    ''' <summary>A reservation the portal holds under webid, with one package service (type 2) of 30000.</summary>
+    Private Sub PortalReservation(ByVal webid As String)
         portal.Handle("POST", "/reservations", Nothing, "<Reservations><BusinessCase><Web_Record_ID>" & webid & "</Web_Record_ID><ExportDate>12/01/2026 10:11:12</ExportDate>" &
             "<Web_Reservation_Number>W-" & webid & "</Web_Reservation_Number><Reservation_System_ID>WEB</Reservation_System_ID><NU3_Reservation_Number></NU3_Reservation_Number>" &
             "<NU3_Record_ID></NU3_Record_ID><Position_Number></Position_Number><Program>Balaton</Program><DestinationCountryCode>HU</DestinationCountryCode>" &
@@ -165,13 +164,34 @@ Public Class WebJobsTests
             "<ClientPhone></ClientPhone><ClientMobile></ClientMobile><ClientMail>anna@example.com</ClientMail><ClientTaxNumber></ClientTaxNumber><Services>" &
             "<Service><Name>Szállás</Name><Price>30000</Price><Brokerage>0</Brokerage><Person>1</Person><Amount>1</Amount><Amount_code>1</Amount_code><Service_Type_Code>2</Service_Type_Code></Service>" &
             "</Services><Passengers><Passenger BookingID=""p1""><Name>Kiss Anna</Name><DateOfBirth>01/02/1980</DateOfBirth></Passenger></Passengers></BusinessCase></Reservations>")
+    End Sub
 
-        Call New WebCashReceiptImporter(conn, logger).WebReservationImport()
+    <Fact>
+    Public Sub TheAgentImportsAReservationThePortalHoldsAndAnswersIt()
+        Dim webid As String = NewWebId()
+        PortalReservation(webid)
+
+        ' on the connection the agent's start makes from its config
+        Call New WebCashReceiptImporter(New SqlConnection(AgentService.ConnectionStringOf(AgentTests.AgentConfig())), logger).WebReservationImport()
 
         Dim answer As XElement = Answers("/reservations/answer", "Web_Record_ID", webid).Single()
         Assert.Equal("1", CStr(answer.Element("Status")))
         Assert.Equal(1, Scalar("SELECT COUNT(*) FROM istReservation WHERE res_SysActive = 1 AND res_WebReservationId = '" & webid & "' AND res_Number = '" &
                                CStr(answer.Element("NU3_Reservation_Number")) & "' AND res_Price = 30000"))
+    End Sub
+
+    <Fact>
+    Public Sub AfterARestartThePortalIsAskedOnlyForTheReservationsAfterTheLastImported()
+        Dim webid As String = NewWebId()
+        PortalReservation(webid)
+        Call New WebCashReceiptImporter(conn, logger).WebReservationImport()
+        Assert.Equal(CInt(webid), CaltaVik.AgentJob.GetAgentJobValue(conn, "WebReservationImport"))
+
+        ' the next start: the value outlives the process, a last-run update keeps it
+        CaltaVik.AgentJob.UpdateAgentJobLastRun(conn, "WebReservationImport", "WebReservationImport", Now)
+        Call New WebCashReceiptImporter(conn, logger).WebReservationImport()
+
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM istReservation WHERE res_WebReservationId = '" & webid & "'"))
     End Sub
 
 End Class
