@@ -116,10 +116,11 @@ Public Class GalileoParser
                 shead = ie.Current
             End While
 
-            While shead.Length > 0 AndAlso ie.MoveNext
+            ' The line held when the buffer runs out is the block's last.
+            While shead.Length > 0
                 lines(linenum) = shead
                 linenum = linenum + 1
-                shead = ie.Current
+                shead = If(ie.MoveNext, ie.Current, "")
             End While
 
             If linenum = 0 Then
@@ -194,11 +195,11 @@ Public Class GalileoParser
                         ' A blank amount in columns 10-21 of the A27 line falls back to characters
                         ' 2-9 of the OB: line.
                         If eq_Tartomany <> "" Then
-                            ' Replacing the point with a comma assumes the current culture uses a
-                            ' comma as its decimal separator; "1234.50" becomes "1234,50".
-                            Return Convert.ToDouble(eq_Tartomany.Replace(".", ","))
+                            ' The amount has a point as its decimal separator whatever the culture:
+                            ' "1234.50" is 1234,50.
+                            Return Convert.ToDouble(eq_Tartomany, Globalization.CultureInfo.InvariantCulture)
                         Else
-                            Return Convert.ToDouble(eq_Oszlop.Replace(".", ","))
+                            Return Convert.ToDouble(eq_Oszlop, Globalization.CultureInfo.InvariantCulture)
                         End If
                     End If
                 End If
@@ -406,9 +407,8 @@ Public Class GalileoParser
                     ElseIf sor_od_egy_tag.StartsWith(sor_rg) Then
                         reservation_data.currency = sor_od_egy_tag.Substring(sor_rg.Length, 3)
                         ' RG- is followed by a three-letter currency and then the amount;
-                        ' "RG-EUR120.50" gives EUR and 120,50, parsed with a comma as decimal
-                        ' separator.
-                        reservation_data.pricegross = Decimal.Parse(sor_od_egy_tag.Substring(sor_rg.Length + 3).Replace(".", ","))
+                        ' "RG-EUR120.50" gives EUR and 120,50, whatever the culture.
+                        reservation_data.pricegross = Decimal.Parse(sor_od_egy_tag.Substring(sor_rg.Length + 3), Globalization.CultureInfo.InvariantCulture)
                     End If
                 Next
             End If
@@ -463,7 +463,7 @@ Public Class GalileoParser
                         ' "AT-EUR41.50-X" gives EUR and 41,50.
                         Dim egyaltalan_arral_foglalkozo As String = ar_es_maradek.Split("-")(0)
                         reservation_data.currency = egyaltalan_arral_foglalkozo.Substring(0, 3)
-                        reservation_data.pricesum = Decimal.Parse(egyaltalan_arral_foglalkozo.Substring(3).Replace(".", ","))
+                        reservation_data.pricesum = Decimal.Parse(egyaltalan_arral_foglalkozo.Substring(3), Globalization.CultureInfo.InvariantCulture)
                     End If
                 Next
             End If

@@ -56,11 +56,8 @@ Public Class FlightTicketTests
 
     Private Function WriteFile(ByVal name As String, ByVal ParamArray sections()() As String) As String
         Dim fn As String = Path.Combine(folder, name)
-        Dim text As String = ""
-        For Each section As String() In sections
-            text &= String.Join(vbCrLf, section) & vbCrLf & vbCrLf
-        Next
-        File.WriteAllText(fn, text)
+        ' the sections apart by an empty line; the file ends with its last line, no empty line after it
+        File.WriteAllText(fn, String.Join(vbCrLf & vbCrLf, sections.Select(Function(section) String.Join(vbCrLf, section))) & vbCrLf)
         Return fn
     End Function
 
@@ -273,7 +270,7 @@ Public Class FlightTicketTests
         ReservationSettings()
         Dim fn As String = WriteMir("0003.mir",
             {"A16A" & "01" & "15MAR27" & "001234" & "HI" & "FRA " & "   " & "18" & "MAR" & "003" & "HOLIDAY INN FRA".PadRight(20),
-             "OD-HOTEL/NM-DOE JOHNMR/RG-EUR120"})
+             "OD-HOTEL/NM-DOE JOHNMR/RG-EUR145.50"})
 
         controller.ImportTickets()
 
@@ -284,7 +281,7 @@ Public Class FlightTicketTests
         Assert.Equal(New Date(2027, 3, 18), CDate(res("res_DateTo")))
         Dim det As DataRow = Assert.Single(Table("SELECT * FROM istReservationDetail WHERE resdet_res_TechId=" & res("res_TechId").ToString()).Rows)
         Assert.Equal("HOLIDAY INN FRA", det("resdet_Name"))
-        Assert.Equal(360D, CDec(det("resdet_PriceSum")))
+        Assert.Equal(436.5D, CDec(det("resdet_PriceSum")))
         Assert.Equal("Doe John", Table("SELECT respass_Name FROM istReservationPassenger WHERE respass_res_TechId=" & res("res_TechId").ToString()).Rows(0)(0))
     End Sub
 
