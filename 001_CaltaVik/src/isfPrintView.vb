@@ -403,7 +403,9 @@ Partial Public Class isfPrintView
         Dim ddd As New PrintDialog(ReportDocument)
         ' The status update and the callbacks run only when the dialog returns OK. Cancelling
         ' leaves the database untouched.
-        If ddd.ShowDialog = DialogResult.OK Then
+        Dim result As DialogResult = ddd.ShowDialog
+        ddd.Dispose()
+        If result = DialogResult.OK Then
             UpdateTable()
         End If
     End Sub
@@ -630,7 +632,9 @@ Partial Public Class isfPrintView
             BlankEmailSender.ExportPath = tmpPath
 
             ' The callback runs only when the send form returns Yes.
-            If BlankEmailSender.ShowDialog = DialogResult.Yes Then
+            Dim result As DialogResult = BlankEmailSender.ShowDialog
+            BlankEmailSender.Dispose()
+            If result = DialogResult.Yes Then
                 If Not RefreshAfterMailSent Is Nothing Then
                     RefreshAfterMailSent()
                 End If

@@ -43,7 +43,7 @@ Public Class NutraTests
         Return folder
     End Function
 
-    ''' <summary>Starts the stand-in on a free port and points the active centre at it with the given password.</summary>
+    ''' <summary>Starts the stand-in on a free port and points the active centre (its proxy columns as db/ leaves them) at it with the given password.</summary>
     Private Shared Function StartNutra(ByVal store As String, ByVal centrePassword As String) As Nutra.NutraServer
         Dim probe As New TcpListener(IPAddress.Loopback, 0)
         probe.Start()
@@ -52,8 +52,7 @@ Public Class NutraTests
         Dim server As New Nutra.NutraServer(port, store)
         server.Start()
         Dim conn As SqlConnection = TestDatabase.Connect()
-        Execute(conn, "UPDATE istCenter SET center_NUraIP = @p0, center_NALogin = @p1, center_NAPassword = @p2, " &
-                "center_ProxyHost = '', center_ProxyPort = 0 WHERE center_SysActive = 1",
+        Execute(conn, "UPDATE istCenter SET center_NUraIP = @p0, center_NALogin = @p1, center_NAPassword = @p2 WHERE center_SysActive = 1",
                 server.Url, Encoding.Unicode.GetBytes(Login), Encoding.Unicode.GetBytes(centrePassword))
         Return server
     End Function
@@ -63,7 +62,9 @@ Public Class NutraTests
         Dim store As String = NewStore()
         Using StartNutra(store, Password)
             Dim nutra As New NutraComm()
+            Dim window As Form = CType(GetType(NutraComm).GetField("NutraCommForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(nutra), Form)
             Assert.True(nutra.Login())
+            Assert.Equal("Bejelentkezés a Nutrára...", window.Controls.Find("MessageLabel", True)(0).Text)
 
             Dim programs As DataTable = nutra.GetCatalogProgram().Tables("nutProgram")
             Assert.Equal(1, programs.Rows.Count)
@@ -84,6 +85,9 @@ Public Class NutraTests
             Dim kept As New DataSet()
             kept.ReadXml(Path.Combine(store, "received", "reservations", answer("res_UniId").ToString() & ".xml"))
             Assert.Equal("Kovács Anna", kept.Tables("istReservation").Rows(0)("res_ClientName"))
+
+            Assert.Equal(New String() {"Kijelentkezés a Nutráról megtörtént."}, PrintViewTests.Answering(Sub() nutra.Logout()).ToArray())
+            Assert.Equal("Kijelentkezés a Nutráról...", window.Controls.Find("MessageLabel", True)(0).Text)
         End Using
     End Sub
 

@@ -31,7 +31,7 @@ Public Class PrintViewTests
     End Function
 
     ''' <summary>Closes each message box the action shows and gives back their texts.</summary>
-    Private Shared Function Answering(ByVal action As Action) As List(Of String)
+    Friend Shared Function Answering(ByVal action As Action) As List(Of String)
         Dim shown As New List(Of String)
         Dim timer As New Timer() With {.Interval = 100}
         AddHandler timer.Tick, Sub()
@@ -148,11 +148,20 @@ Public Class PrintViewTests
                 view.tbTo.Text = "utas@example.com"
                 Find(Of CheckBox)(view, "cbMeToo").Checked = True
                 Dim shown As List(Of String) = Nothing
-                TestDatabase.WhenShown(Of BlankEmailSenderForm)(Sub(f) shown = Answering(Sub() Find(Of Button)(f, "btSend").PerformClick()))
+                Dim dialog As Form = Nothing
+                TestDatabase.WhenShown(Of BlankEmailSenderForm)(Sub(f)
+                                                                    dialog = f
+                                                                    shown = Answering(Sub() Find(Of Button)(f, "btSend").PerformClick())
+                                                                End Sub)
                 Find(Of Button)(view, "btSend").PerformClick()
                 Assert.Equal(New String() {"Emailküldés sikeres!"}, shown.ToArray())
                 Assert.True(sent)
                 Assert.False(File.Exists(Path.Combine(Path.GetTempPath(), "szamla-" & token & ".pdf")))
+                ' the send form goes with its return; no finalizer lays it out once the view is gone
+                Assert.True(dialog.IsDisposed)
+                view.Close()
+                GC.Collect()
+                GC.WaitForPendingFinalizers()
             End Sub)
         Dim received As String = Directory.GetFiles(Path.Combine(Env("CALTAVIK_SERVERS_DIR", "/tmp/caltavik-servers"), "maildir", "new")).
             Select(Function(f) File.ReadAllText(f)).Single(Function(m) m.Contains(token))
@@ -210,11 +219,14 @@ Public Class PrintViewTests
                 main.FormBirth(view, Nothing)
                 Application.DoEvents()
                 ' two copies on the printer of .ci/start-printer
+                Dim dialog As Form = Nothing
                 TestDatabase.WhenShown(Of PrintDialog)(Sub(f)
+                                                           dialog = f
                                                            Find(Of NumericUpDown)(f, "Issues").Value = 2
                                                            Find(Of Button)(f, "OKBTN").PerformClick()
                                                        End Sub)
                 DesktopStartTests.Click(main, "Print_Command")
+                Assert.True(dialog.IsDisposed)
             End Sub)
         Assert.True(CBool(Scalar("SELECT inv_Printed FROM istInvoice WHERE inv_UniId = @p0", id)))
         Dim report As String = Text.Encoding.UTF8.GetString(CType(Scalar("SELECT inv_Report FROM istInvoice WHERE inv_UniId = @p0", id), Byte()))
