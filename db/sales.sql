@@ -1,4 +1,4 @@
--- 001's record classes (issue 12): invoices with their lines, VAT rows and correction, cash receipts'
+-- 001's record classes: invoices with their lines, VAT rows and correction, cash receipts'
 -- invoice and supplier links, suppliers, insurance invoices, the reservation functions, VAT look-ups,
 -- agent jobs, template texts and languages. Loaded after the base schema and reservation.sql (whose
 -- istReservation, istCashReceipt, istCashRegister, istVAT, istCurrency and istPositionNumberOption

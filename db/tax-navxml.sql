@@ -1,4 +1,4 @@
--- The online-invoice reporting of 008_NavXmlSender (issue 21): the centre's technical-user settings,
+-- The online-invoice reporting of 008_NavXmlSender: the centre's technical-user settings,
 -- the invoices waiting to be sent with their lines and VAT rows (isvNavXmlInvoiceSend, -Detail, -Vat),
 -- each invoice's last reported status (istNavXmlInvoice) and the log (istNavXmlLog) that the LogNavXml
 -- procedure writes and LogNavXml_Purge thins out. Its name sorts after sales.sql and reservation.sql,

@@ -1,4 +1,4 @@
--- The flight-ticket import (issue 16): what 006's FlightTicketController reads and writes. Airlines by their
+-- The flight-ticket import: what 006's FlightTicketController reads and writes. Airlines by their
 -- CRS code, airports with their city, region and country, the tickets with their segments, taxes and payments,
 -- and the low-cost (fapad) bookings with their segments, fares and passengers. Loaded after reservation.sql and
 -- sales.sql (istCountry, istClient, istCurrency, istInvoice). A procedure is a function of the same name whose

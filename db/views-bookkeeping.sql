@@ -1,4 +1,4 @@
--- Bookkeeping to Libra (issue 17): what 006's BookkeepingSender and 004's LibraSender read and write.
+-- Bookkeeping to Libra: what 006's BookkeepingSender and 004's LibraSender read and write.
 -- The invoices and cash receipts not yet delivered (isvBookkeeping_LibraInvoice, -CashReceipt) with their
 -- lines (…Detail), the delivery marks of istInvoice / istCashReceipt, the client's Libra code, the travel
 -- agency's switch that Globals.IsLibraBookkeepingEnabledByTravelAgency reads, and event 141.

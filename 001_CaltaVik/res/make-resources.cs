@@ -1,4 +1,4 @@
-// Makes the forms' .resources (the icons and images their designer code reads) that the first commit did not hold.
+// Makes the forms' .resources (the icons and images their designer code reads).
 // Mono cannot write an ImageListStreamer, so the image lists' streams are made here in the form it reads.
 // Run from this folder: mcs -r:System.Drawing -r:System.Windows.Forms make-resources.cs && mono make-resources.exe
 using System;

@@ -7,7 +7,7 @@ Imports System.Security.Cryptography
 Imports System.Text
 
 ''' <summary>
-''' The agent's own jobs (issue 15) against the database and the Nutra stand-in (stubs/Nutra), which each test
+''' The agent's own jobs against the database and the Nutra stand-in (stubs/Nutra), which each test
 ''' runs on a free port with a store of its own; the active centre's center_NUraIP points at it. The event log is
 ''' Mono's local store (MONO_EVENTLOG_TYPE), its source made as the installer makes it.
 ''' </summary>

@@ -4,7 +4,7 @@ Imports System.Net
 Imports System.Net.Sockets
 
 ''' <summary>
-''' The agent's bookkeeping job (issue 17): BookkeepingSender.SendBookkeeping sends the centre's invoices and
+''' The agent's bookkeeping job: BookkeepingSender.SendBookkeeping sends the centre's invoices and
 ''' cash receipts to the Libra stand-in (stubs/LibraServer, started here with mono on a free port) and marks
 ''' what was sent in the database.
 ''' </summary>
