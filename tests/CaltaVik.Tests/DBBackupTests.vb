@@ -19,31 +19,6 @@ Public Class DBBackupTests
         End Get
     End Property
 
-    ''' <summary>
-    ''' Answers the message boxes the call shows, in order, and gives back the text of each.
-    ''' </summary>
-    Private Shared Function Answering(ByVal answers() As DialogResult, ByVal action As Action) As List(Of String)
-        Dim shown As New List(Of String)
-        Dim timer As New Timer() With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
-                                           Dim text As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                                           shown.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
-                                           f.DialogResult = answers(Math.Min(shown.Count, answers.Length) - 1)
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Stop()
-        End Try
-        Return shown
-    End Function
-
     <Fact>
     Public Sub ABackupIntoANewFileMakesANonEmptyFileAndARecordOfIt()
         TestDatabase.Connect()

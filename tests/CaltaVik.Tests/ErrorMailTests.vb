@@ -21,23 +21,13 @@ Friend Module ScreenStart
                                      Next
                                  End Sub
         watcher.Start()
-        Dim args() As String = {TestDatabase.DesktopConfigFile(), screen}
-        Dim main As MainForm = Program.Start(args)
         Try
-            Assert.NotNull(main)
-            Application.DoEvents()
-            test(main, CType(Assert.Single(main.MdiChildren), T))
+            DesktopStartTests.WithStart(screen, Sub(main)
+                                                    Application.DoEvents()
+                                                    test(main, CType(Assert.Single(main.MdiChildren), T))
+                                                End Sub)
         Finally
-            If main IsNot Nothing Then
-                For Each child As Form In main.MdiChildren
-                    CType(child, DataForm).NoConfirmOnClose = True
-                Next
-                main.CloseAllChildForm()
-                Globals.Session.Kill()
-                main.Dispose()
-            End If
             watcher.Stop()
-            IO.File.Delete(args(0))
         End Try
         Assert.Empty(errors)
     End Sub

@@ -13,20 +13,6 @@ Public Class NutraTests
     Private Const Login As String = "nutra-iroda"
     Private Const Password As String = "titkos-jelszó"
 
-    Private Shared Sub Execute(ByVal conn As SqlConnection, ByVal sql As String, ParamArray values() As Object)
-        Using cmd As New SqlCommand(sql, conn)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            conn.Open()
-            Try
-                cmd.ExecuteNonQuery()
-            Finally
-                conn.Close()
-            End Try
-        End Using
-    End Sub
-
     ''' <summary>A store with centre 1's login and a catalogue of two programmes, one of them withdrawn.</summary>
     Private Shared Function NewStore() As String
         Dim folder As String = Path.Combine(Path.GetTempPath(), "nutra-" & Guid.NewGuid().ToString("N"))
@@ -86,7 +72,7 @@ Public Class NutraTests
             kept.ReadXml(Path.Combine(store, "received", "reservations", answer("res_UniId").ToString() & ".xml"))
             Assert.Equal("Kovács Anna", kept.Tables("istReservation").Rows(0)("res_ClientName"))
 
-            Assert.Equal(New String() {"Kijelentkezés a Nutráról megtörtént."}, PrintViewTests.Answering(Sub() nutra.Logout()).ToArray())
+            Assert.Equal(New String() {"Kijelentkezés a Nutráról megtörtént."}, TestDatabase.Answering({DialogResult.OK}, Sub() nutra.Logout()).ToArray())
             Assert.Equal("Kijelentkezés a Nutráról...", window.Controls.Find("MessageLabel", True)(0).Text)
         End Using
     End Sub

@@ -30,29 +30,6 @@ Public Class PrintViewTests
         Return Find(Of TextBox)(Find(Of CrystalDecisions.Windows.Forms.CrystalReportViewer)(view, "ReportViewer"), Nothing).Text.TrimEnd()
     End Function
 
-    ''' <summary>Closes each message box the action shows and gives back their texts.</summary>
-    Friend Shared Function Answering(ByVal action As Action) As List(Of String)
-        Dim shown As New List(Of String)
-        Dim timer As New Timer() With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
-                                           Dim text As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                                           shown.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
-                                           f.DialogResult = DialogResult.OK
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Stop()
-        End Try
-        Return shown
-    End Function
-
     ''' <summary>An invoice as the invoice screens hand it to the report: its row and its lines.</summary>
     Private Shared Function InvoiceData(ByVal id As Integer, ByVal lines As Integer) As DataSet
         Dim ds As New DataSet()
@@ -151,7 +128,7 @@ Public Class PrintViewTests
                 Dim dialog As Form = Nothing
                 TestDatabase.WhenShown(Of BlankEmailSenderForm)(Sub(f)
                                                                     dialog = f
-                                                                    shown = Answering(Sub() Find(Of Button)(f, "btSend").PerformClick())
+                                                                    shown = Answering({DialogResult.OK}, Sub() Find(Of Button)(f, "btSend").PerformClick())
                                                                 End Sub)
                 Find(Of Button)(view, "btSend").PerformClick()
                 Assert.Equal(New String() {"Emailküldés sikeres!"}, shown.ToArray())
@@ -188,7 +165,7 @@ Public Class PrintViewTests
                     Application.DoEvents()
                     view.tbTo.Text = "utas@example.com"
                     Dim shown As List(Of String) = Nothing
-                    TestDatabase.WhenShown(Of BlankEmailSenderForm)(Sub(f) shown = Answering(Sub() Find(Of Button)(f, "btSend").PerformClick()))
+                    TestDatabase.WhenShown(Of BlankEmailSenderForm)(Sub(f) shown = Answering({DialogResult.OK}, Sub() Find(Of Button)(f, "btSend").PerformClick()))
                     Find(Of Button)(view, "btSend").PerformClick()
                     Assert.Equal(New String() {"Email küldés sikertelen! " & vbCrLf & " További információkat az eseménynaplóban talál."}, shown.ToArray())
                     Assert.False(sent)
@@ -253,7 +230,7 @@ Public Class PrintViewTests
                 view.RefreshAfterPrintFunc = Function() InvoiceData(id, 3)
                 main.FormBirth(view, Nothing)
                 Application.DoEvents()
-                Dim shown As List(Of String) = Answering(Sub() DesktopStartTests.Click(main, "Print_Command"))
+                Dim shown As List(Of String) = Answering({DialogResult.OK}, Sub() DesktopStartTests.Click(main, "Print_Command"))
                 Assert.Equal(New String() {"A számlát időközben más módosította!" & vbCrLf & "Kérem, nyissa meg újra a számlát!"}, shown.ToArray())
                 Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is PrintDialog)
             End Sub)
