@@ -234,7 +234,7 @@ namespace MailSender
             string smtp_password = "";
             bool smtp_ssl;
 
-            if (Convert.ToString(dtSmtpOwn.Rows[0]["center_SMTPHost"]) != "")
+            if (dtSmtpOwn.Rows.Count > 0 && Convert.ToString(dtSmtpOwn.Rows[0]["center_SMTPHost"]) != "")
             {
                 smtp_host = Convert.ToString(dtSmtpOwn.Rows[0]["center_SMTPHost"]);
                 smtp_port = Convert.ToInt32(dtSmtpOwn.Rows[0]["center_SMTPPort"]);
