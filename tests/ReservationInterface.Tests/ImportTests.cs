@@ -28,7 +28,7 @@ namespace ReservationInterface.Tests
             return Interlocked.Increment(ref nextId).ToString();
         }
 
-        private static string ReservationXml(string webid, string secondPassenger, string clientName = "<ClientName>Kiss Anna</ClientName>")
+        private static string ReservationXml(string webid, string secondPassenger, string clientName = "<ClientName>Kiss Anna</ClientName>", string clientAddress = "Fő utca 1.")
         {
             return "<Reservations><BusinessCase><Web_Record_ID>" + webid + "</Web_Record_ID><ExportDate>03/07/2024 10:11:12</ExportDate>"
                 + "<Web_Reservation_Number>W-" + webid + "</Web_Reservation_Number><Reservation_System_ID>WEB</Reservation_System_ID>"
@@ -36,7 +36,7 @@ namespace ReservationInterface.Tests
                 + "<Program>Balaton</Program><DestinationCountryCode>HU</DestinationCountryCode><DateFrom>07/01/2024</DateFrom><DateTo>07/08/2024</DateTo>"
                 + "<ConditionalDate></ConditionalDate><DeadlineDate>06/20/2024</DeadlineDate><Accomodation>Hotel</Accomodation><Comment></Comment>"
                 + "<Adult>2</Adult><Child>0</Child><Infant>0</Infant><Currency>HUF</Currency><Sales_id></Sales_id>" + clientName
-                + "<ClientPostCode>1011</ClientPostCode><ClientCity>Budapest</ClientCity><ClientAddress>Fő utca 1.</ClientAddress><ClientCountryCode>HU</ClientCountryCode>"
+                + "<ClientPostCode>1011</ClientPostCode><ClientCity>Budapest</ClientCity><ClientAddress>" + clientAddress + "</ClientAddress><ClientCountryCode>HU</ClientCountryCode>"
                 + "<ClientPhone></ClientPhone><ClientMobile></ClientMobile><ClientMail>anna@example.com</ClientMail><ClientTaxNumber></ClientTaxNumber>"
                 + "<Services>"
                 + "<Service><Name>Szállás</Name><Price>12700.50</Price><Brokerage>100</Brokerage><Person>2</Person><Amount>1</Amount><Amount_code>1</Amount_code><Service_Type_Code>2</Service_Type_Code></Service>"
@@ -129,6 +129,17 @@ namespace ReservationInterface.Tests
             Assert.Equal(2, db.Scalar("SELECT COUNT(*) FROM istReservationDetail WHERE resdet_SysActive = 1 AND resdet_res_TechId = " + techId));
             Assert.Equal(1, db.Scalar("SELECT COUNT(*) FROM istEventLog WHERE eventlog_eventtype_UniId = " + (int)ReservationInterfaceEventType.ReservationModifySuccess
                 + " AND eventlog_Param1 = '" + number + "/02'"));
+        }
+
+        [Fact]
+        public void AddressWithACommaBeforeTheDashKeepsWhatFollowsTheDash()
+        {
+            string webid = NewWebId();
+
+            Import(ReservationXml(webid, "Kiss Béla", clientAddress: "Budapest, 1011 - Fő utca 1."));
+
+            Assert.Equal("1", (string)Answer("/reservations/answer", "Web_Record_ID", webid).Element("Status"));
+            Assert.Equal("Fő utca 1.", (string)Reservation(webid)["res_ClientAddress"]);
         }
 
         [Fact]

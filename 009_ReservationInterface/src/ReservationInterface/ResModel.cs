@@ -197,7 +197,7 @@ namespace ReservationInterface
 		{
 			string info = clientaddress;
 			int idx1 = info.IndexOf(beginstr) > -1 ? info.IndexOf(beginstr) + beginstr.Length : 0;
-			int idx2 = info.IndexOf(endstr) > -1 ? info.IndexOf(endstr) : info.Length;
+			int idx2 = info.IndexOf(endstr, idx1) > -1 ? info.IndexOf(endstr, idx1) : info.Length;
 			int siz = idx2 - idx1;
 			return info.Substring(idx1, siz).Trim();
 		}
