@@ -77,7 +77,7 @@ Public Class EmailSender
 
         ' A NULL host converts to "" here, so both a missing and an empty host fall back to the
         ' defaults.
-        If Convert.ToString(CenterMailTable.Rows(0)("center_SMTPHost")) <> "" Then
+        If CenterMailTable.Rows.Count > 0 AndAlso Convert.ToString(CenterMailTable.Rows(0)("center_SMTPHost")) <> "" Then
             SMTPHost = Convert.ToString(CenterMailTable.Rows(0)("center_SMTPHost"))
             ' The remaining office columns are converted without NULL checks once a host is
             ' present.
