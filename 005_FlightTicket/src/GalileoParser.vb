@@ -380,10 +380,10 @@ Public Class GalileoParser
 
         reservation_data.datefrom = CreateA16Date(year_line, month_line, day_line)
 
-        Dim year_line2 As String = lines(from_index).Substring(30, 3)
-        Dim month_line2 As String = lines(from_index).Substring(28, 2)
+        Dim month_line2 As String = lines(from_index).Substring(30, 3)
+        Dim day_line2 As String = lines(from_index).Substring(28, 2)
 
-        reservation_data.dateto = CreateA16Date(year_line, year_line2, month_line2)
+        reservation_data.dateto = CreateA16Date(year_line, month_line2, day_line2)
         reservation_data.unitamount = CInt(lines(from_index).Substring(33, 3))
         reservation_data.servicename = lines(from_index).Substring(36, 20).Trim()
         reservation_data.hotelchaincode = lines(from_index).Substring(19, 2).Trim()
@@ -425,10 +425,10 @@ Public Class GalileoParser
 
         reservation_data.datefrom = CreateA16Date(year_line, month_line, day_line)
 
-        Dim year_line2 As String = lines(from_index).Substring(29, 3)
-        Dim month_line2 As String = lines(from_index).Substring(27, 2)
+        Dim month_line2 As String = lines(from_index).Substring(29, 3)
+        Dim day_line2 As String = lines(from_index).Substring(27, 2)
 
-        reservation_data.dateto = CreateA16Date(year_line, year_line2, month_line2)
+        reservation_data.dateto = CreateA16Date(year_line, month_line2, day_line2)
         ' Rental days count both ends, so from the 1st to the 3rd gives 3.
         reservation_data.unitamount = DateDiff(DateInterval.Day, reservation_data.datefrom, reservation_data.dateto) + 1
         reservation_data.servicename = lines(from_index).Substring(13, 12).Trim()
