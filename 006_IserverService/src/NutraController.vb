@@ -99,19 +99,19 @@ Public Class NutraController
     End Function
 
     Public Function DownloadTimer() As Boolean
-        Dim updateinminutes As Integer
+        Dim updateinseconds As Integer
         Dim bAllOk As Boolean = False
 
         Try
             UpdateTimer.Enabled = False
 
-            updateinminutes = s.UpdateTimer()
+            updateinseconds = s.UpdateTimer()
 
-            If updateinminutes <= 0 Then
+            If updateinseconds <= 0 Then
                 If InitiateLogin() Then
-                    updateinminutes = s.UpdateTimer()
+                    updateinseconds = s.UpdateTimer()
 
-                    If updateinminutes > 0 Then
+                    If updateinseconds > 0 Then
                         bAllOk = True
                     End If
                 End If
@@ -125,14 +125,14 @@ Public Class NutraController
         End Try
 
         If bAllOk = False Then ' if agent was unable to configure itself, continue operating with a hardcoded value
-            updateinminutes = 1800
+            updateinseconds = 1800
             Logger.log("Cannot update timer, falling back to hardcoded value.", "DownloadTimer", EventLogEntryType.Warning)
         End If
 
-        UpdateTimer.Interval = 1000 * updateinminutes
+        UpdateTimer.Interval = 1000 * updateinseconds
 
         NutraCommOccured()
-        Logger.log("Timer updated: " + (updateinminutes / 60).ToString() + " min.", "DownloadTimer", EventLogEntryType.Information)
+        Logger.log("Timer updated: " + (updateinseconds / 60).ToString() + " min.", "DownloadTimer", EventLogEntryType.Information)
 
         Return bAllOk
     End Function
