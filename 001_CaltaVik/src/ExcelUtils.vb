@@ -93,35 +93,35 @@ Public Class DataSetToExcelWriterCOM
     ByVal writeheader As Boolean, _
     ByVal captions As Hashtable, ByVal startrow As Integer) As String
 
-        Dim iColumn As Integer
         Dim iRow As Integer
+        Dim iColumn As Integer
         Dim c As Hashtable
-        Dim skipped As Integer
+        Dim written As Integer
 
         'write the title row
 
-        iColumn = startRow
+        iRow = startRow
         ' captions maps a table name to a Hashtable of column name to caption, and must not be
         ' Nothing. When a table has an entry, only the listed columns are written, in both the
         ' header and the data.
         c = CType(captions(DT_DataTable.TableName), Hashtable)
 
-        ' Despite its name, iColumn holds the Excel row number. Excel cells are 1-based.
+        ' Excel cells are 1-based.
         If writeheader = True Then
-            iColumn += 1
+            iRow += 1
 
             If c Is Nothing Then
-                For iRow = 0 To DT_DataTable.Columns.Count - 1
-                    objCells(iColumn, iRow + 1) = DT_DataTable.Columns(iRow).ToString
+                For iColumn = 0 To DT_DataTable.Columns.Count - 1
+                    objCells(iRow, iColumn + 1) = DT_DataTable.Columns(iColumn).ToString
                 Next
             Else
-                skipped = 0
-                For iRow = 0 To DT_DataTable.Columns.Count - 1
-                    If c.Contains(DT_DataTable.Columns(iRow).ToString) Then
-                        ' skipped counts the columns written so far, so kept columns are
+                written = 0
+                For iColumn = 0 To DT_DataTable.Columns.Count - 1
+                    If c.Contains(DT_DataTable.Columns(iColumn).ToString) Then
+                        ' written counts the columns written so far, so kept columns are
                         ' packed to the left with no gaps.
-                        objCells(iColumn, skipped + 1) = c(DT_DataTable.Columns(iRow).ToString)
-                        skipped += 1
+                        objCells(iRow, written + 1) = c(DT_DataTable.Columns(iColumn).ToString)
+                        written += 1
                     End If
                 Next
             End If
@@ -129,11 +129,11 @@ Public Class DataSetToExcelWriterCOM
 
         ' Data starts below the header. With startrow 0: header in row 1, data from row 2.
         ' Without a header, data starts in row 1.
-        iColumn += 1
+        iRow += 1
 
         For iRowDataTable As Integer = 0 To DT_DataTable.Rows.Count - 1
 
-            skipped = 0
+            written = 0
             For iColumnDataTable As Integer = 0 To DT_DataTable.Columns.Count - 1
                 ' Uses the same filter as the header, so each value lines up under its
                 ' caption.
@@ -141,9 +141,9 @@ Public Class DataSetToExcelWriterCOM
 
                 'Write a row in Excel Worksheet. 
 
-                objCells(iRowDataTable + iColumn, skipped + 1) = DT_DataTable.Rows(iRowDataTable).Item(iColumnDataTable)
+                objCells(iRowDataTable + iRow, written + 1) = DT_DataTable.Rows(iRowDataTable).Item(iColumnDataTable)
 
-                skipped += 1
+                written += 1
             Next
         Next
     End Function
