@@ -447,10 +447,10 @@ Public Class Globals
     ''' </summary>
     Public Shared Function GetDate(ByVal connection As SqlClient.SqlConnection) As Date
         Dim scalar As New SqlClient.SqlCommand("SELECT dbo.GetDateOnly(GETDATE())", connection)
-        Dim conn As ConnectionState = connection.State
+        Dim previousState As ConnectionState = connection.State
         If connection.State = ConnectionState.Closed Then connection.Open()
         GetDate = CType(scalar.ExecuteScalar, Date)
-        If conn = ConnectionState.Closed Then connection.Close()
+        If previousState = ConnectionState.Closed Then connection.Close()
     End Function
 
     ''' <summary>
@@ -884,7 +884,7 @@ Public Class Globals
             Dim seged2 As Short
             Dim Onesm As String() = {"", "egy", "kettő", "három", "négy", "öt", "hat", "hét", "nyolc", "kilenc"}
             Dim Tensm As String() = {"", "tizen", "huszon", "harminc", "negyven", "ötven", "hatvan", "hetven", "nyolcvan", "kilencven"}
-            Dim Ones As String() = {"", "tíz", "húsz", "harminc", "negyven", "ötven", "hatvan", "hetven", "nyolcvan", "kilencven"}
+            Dim Tens As String() = {"", "tíz", "húsz", "harminc", "negyven", "ötven", "hatvan", "hetven", "nyolcvan", "kilencven"}
             'Ezrek, milliók, milliárdok tagolása
             Dim Batyuk As String() = {"", "ezer-", "millió-", "milliárd-"}
             Dim Levonas As Boolean = False
@@ -899,7 +899,7 @@ Public Class Globals
                 If (i Mod 3 = 1) Then
                     'Ha egyes számjegye is nulla, akkor a szám HUSZ, stb-re végződik, s nincs mit hozzáEGYEZTETNI.
                     If Number.Substring(Number.Length - i, 1) = "0" Then
-                        ConvertWord += Ones(Number.Substring(Number.Length - (i + 1)) \ (10 ^ i))
+                        ConvertWord += Tens(Number.Substring(Number.Length - (i + 1)) \ (10 ^ i))
                     Else
                         'Ha viszont nem nulla, akkor: TIZEN-valahány.
                         ConvertWord += Tensm(Number.Substring(Number.Length - (i + 1)) \ (10 ^ i))
@@ -990,7 +990,7 @@ Public Class Globals
         t = New String() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "Ö", "Ü", "Ó", "Q", "W", "E", "R", "T", "Z", "U", "I", "O", "P", "Ő", "Ú", "A", "S", "D", "F", "G", "H", "J", "K", "L", "É", "Á", "Ű", "Í", "Y", "X", "C", "V", "B", "N", "M"}
         NonAccentChars = New String() {"0", "1", "2", "3", "4", "5", "6", "7", "8", "9", "O", "U", "O", "Q", "W", "E", "R", "T", "Z", "U", "I", "O", "P", "O", "U", "A", "S", "D", "F", "G", "H", "J", "K", "L", "E", "A", "U", "I", "Y", "X", "C", "V", "B", "N", "M"}
         Name = Name.ToUpper
-        For i = CInt(0) To CInt(Name.Length - 1)
+        For i = 0 To Name.Length - 1
             If (System.Array.IndexOf(Of String)(t, Name.Substring(i, 1))) > -1 Then
                 Name = Name.Replace(t(Array.IndexOf(t, Name.Substring(i, 1))), NonAccentChars(Array.IndexOf(t, Name.Substring(i, 1))))
             Else
@@ -1120,11 +1120,11 @@ Public Class Globals
     ''' limits input to 32767 characters.
     ''' </summary>
     Public Shared Function WithoutAccent(ByVal Str As String) As String
-        Dim NonAccentChars() As String = New String() {"Ö", "Ü", "Ó", "Ő", "Ú", "É", "Á", "Ű", "Í", "ö", "ü", "ó", "ő", "ú", "é", "á", "ű", "í"}
-        Dim AccentChars() As String = New String() {"O", "U", "O", "O", "U", "E", "A", "U", "I", "o", "u", "o", "o", "u", "e", "a", "u", "i"}
+        Dim AccentChars() As String = New String() {"Ö", "Ü", "Ó", "Ő", "Ú", "É", "Á", "Ű", "Í", "ö", "ü", "ó", "ő", "ú", "é", "á", "ű", "í"}
+        Dim NonAccentChars() As String = New String() {"O", "U", "O", "O", "U", "E", "A", "U", "I", "o", "u", "o", "o", "u", "e", "a", "u", "i"}
         For i As Int16 = 0 To (Str.Length - 1)
-            If (System.Array.IndexOf(Of String)(NonAccentChars, Str.Substring(i, 1))) > -1 Then
-                Str = Str.Replace(Str.Substring(i, 1), AccentChars(System.Array.IndexOf(Of String)(NonAccentChars, Str.Substring(i, 1))))
+            If (System.Array.IndexOf(Of String)(AccentChars, Str.Substring(i, 1))) > -1 Then
+                Str = Str.Replace(Str.Substring(i, 1), NonAccentChars(System.Array.IndexOf(Of String)(AccentChars, Str.Substring(i, 1))))
             End If
         Next
         Return Str
@@ -1470,7 +1470,7 @@ Public Class Globals
     ''' </summary>
     Public Shared Function SetUpNutraService(ByVal CenterRow As DataRow) As CaltaVik.hu.caltavik.nutra.NutraService
         Dim ns As New CaltaVik.hu.caltavik.nutra.NutraService
-        Dim csp As New System.Net.CookieContainer
+        Dim cookies As New System.Net.CookieContainer
 
         ns.Url = CenterRow.Item("center_NUraIP")
         Dim ProxyHost As String
@@ -1497,7 +1497,7 @@ Public Class Globals
         End If
 
         ' The cookie container keeps server cookies across all calls made with this instance.
-        ns.CookieContainer = csp
+        ns.CookieContainer = cookies
         ' The limit is 300000 ms, five minutes per call.
         ns.Timeout = 300000
         Return ns
