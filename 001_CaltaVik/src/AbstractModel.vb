@@ -738,19 +738,19 @@ Public MustInherit Class AbstractModel
 
         'Töltse fel a fő select parancs Where- záradékmintáját a fő
         'Select parancs korrigált Where-záradékával
-        Dim FirstIdName As String = SQL_PAGING_FILTER_PATTERN
-        Dim middleString As String = ""
+        Dim pagingFilter As String = SQL_PAGING_FILTER_PATTERN
+        Dim uniIdList As String = ""
         Dim index As Integer = -1
 
         Dim tempDataRow As DataRow
         For Each tempDataRow In tempDataTable.Rows
-            middleString = middleString & CStr(tempDataRow(0)) & ","
+            uniIdList = uniIdList & CStr(tempDataRow(0)) & ","
             index += 1
         Next 'tempDataRow
 
-        middleString = middleString.TrimEnd(CType(",", Char))
-        FirstIdName = FirstIdName.Replace("@uniid_name", Me.DbCommandInitializer.IdColumn.ColumnName)
-        FirstIdName = FirstIdName.Replace("@uniid_list", middleString)
+        uniIdList = uniIdList.TrimEnd(CType(",", Char))
+        pagingFilter = pagingFilter.Replace("@uniid_name", Me.DbCommandInitializer.IdColumn.ColumnName)
+        pagingFilter = pagingFilter.Replace("@uniid_list", uniIdList)
 
         Select Case pos
             Case EPosition.FIRST, EPosition.NEXT
@@ -765,7 +765,7 @@ Public MustInherit Class AbstractModel
             child.Table.Clear()
         Next
 
-        Me.FilteredLoad(FirstIdName)
+        Me.FilteredLoad(pagingFilter)
 
         Me.DbCommandInitializer.FilterExpr = filterExpr
         Me.DbCommandInitializer.SortExpr = sortExpr
@@ -793,8 +793,7 @@ Public MustInherit Class AbstractModel
 
     ''' <summary>Visszaadja az utolsó lap lapszámát</summary>
     Private Function LastPageNumber() As Integer
-        Dim rowsCount As Integer = Me.GetRowsCount()
-        Return CType(Math.Ceiling(rowsCount / Me._rowsInPage), Integer)
+        Return CType(Math.Ceiling(Me.GetRowsCount() / Me._rowsInPage), Integer)
     End Function
 
 

@@ -1003,13 +1003,13 @@ Public Class DataForm
 
 
                 Case NavigatorButtons.SearchRunBTN
-                    Dim NewLayer As String = GenCmd(Me)
-                    If NewLayer <> "" Then
-                        NewLayer = Strings.Right(NewLayer, NewLayer.Length - 1)
+                    Dim searchSql As String = GenCmd(Me)
+                    If searchSql <> "" Then
+                        searchSql = Strings.Right(searchSql, searchSql.Length - 1)
 
 
-                        NewLayer = "SELECT * FROM " & ParentView.Table.TableName & _
-                            " WHERE" & NewLayer. _
+                        searchSql = "SELECT * FROM " & ParentView.Table.TableName & _
+                            " WHERE" & searchSql. _
                             Replace("@", ""). _
                             Replace("= '", "LIKE '%"). _
                             Replace("',", "%' AND"). _
@@ -1017,22 +1017,21 @@ Public Class DataForm
 
 
                         'Ha a végén idézőjel szerepel, akkor azt is LIKE-ra alakítja
-                        If Strings.Right(NewLayer, 1) = "'" Then
-                            NewLayer = Strings.Left(NewLayer, NewLayer.Length - 1) & "%'"
+                        If Strings.Right(searchSql, 1) = "'" Then
+                            searchSql = Strings.Left(searchSql, searchSql.Length - 1) & "%'"
                         End If
 
-                        NewLayer = NewLayer & _
+                        searchSql = searchSql & _
                         IIf(SysActive, " AND " & ColumnPrefix & "_SysActive = 1", "") & _
                         IIf(ParentTableFilter.Length > 0, " AND " & ParentTableFilter, "") & _
                         " ORDER BY " & IIf(ParentTableSort.Length > 0, ParentTableSort, ColumnPrefix & "_UniId")
 
                         SearchResult.Rows.Clear()
-                        ExecuteReader(NewLayer, Connection, SearchResult, False, Nothing, -1)
+                        ExecuteReader(searchSql, Connection, SearchResult, False, Nothing, -1)
 
                         FormState = Enums.FormStates.Browse
 
-                        Dim i As Integer = SearchResult.Rows.Count
-                        Select Case i
+                        Select Case SearchResult.Rows.Count
                             Case 0
                                 ID = _ID
                                 MsgBox("A keresésnek nincs eredménye!", MsgBoxStyle.Information, Me.Name)
