@@ -69,8 +69,8 @@ Public Class SessionModel
     ''' </summary>
     Private Sub InsertUserSessionRow()
         Dim sqlNow As DateTime
-        Dim madamSession As SessionDS = CType(Table.DataSet, SessionDS)
-        Dim newSessionRow As SessionDS.istSessionRow = madamSession.istSession.NewistSessionRow
+        Dim sessionData As SessionDS = CType(Table.DataSet, SessionDS)
+        Dim newSessionRow As SessionDS.istSessionRow = sessionData.istSession.NewistSessionRow
 
         newSessionRow.BeginEdit()
         newSessionRow.session_user_TechId = UserTechId

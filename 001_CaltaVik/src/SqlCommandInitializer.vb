@@ -248,63 +248,63 @@ Public Class SqlCommandInitializer
 
   Protected Overridable Sub CreateSelectPageQuery()
 
-    Dim sort As String = SQL_PAGE_SELECT
-    sort = sort.Replace("@rowsinpage", RowsInPage.ToString)
-    sort = sort.Replace("@pagecount", PageCount.ToString)
-    sort = sort.Replace("@table", Table.TableName)
-    sort = sort.Replace("@uniid", IdColumn.ColumnName)
+    Dim sql As String = SQL_PAGE_SELECT
+    sql = sql.Replace("@rowsinpage", RowsInPage.ToString)
+    sql = sql.Replace("@pagecount", PageCount.ToString)
+    sql = sql.Replace("@table", Table.TableName)
+    sql = sql.Replace("@uniid", IdColumn.ColumnName)
 
     Dim sysActiveField As String = Me.SysActiveFieldName()
     If sysActiveField = "" And FilterExpr = "" Then
-      sort = sort.Replace("@where", "")
-      sort = sort.Replace("@and", "")
+      sql = sql.Replace("@where", "")
+      sql = sql.Replace("@and", "")
     Else
-      sort = sort.Replace("@where", "WHERE")
-      sort = sort.Replace("@and", "AND")
+      sql = sql.Replace("@where", "WHERE")
+      sql = sql.Replace("@and", "AND")
     End If
     If sysActiveField <> "" And FilterExpr <> "" Then
-      sort = sort.Replace("@_and", "AND")
+      sql = sql.Replace("@_and", "AND")
     Else
-      sort = sort.Replace("@_and", "")
+      sql = sql.Replace("@_and", "")
     End If
     If sysActiveField <> "" Then
-      sort = sort.Replace("@sysactive", sysActiveField + " = 1")
+      sql = sql.Replace("@sysactive", sysActiveField + " = 1")
     Else
-      sort = sort.Replace("@sysactive", "")
+      sql = sql.Replace("@sysactive", "")
     End If
-    sort = sort.Replace("@filter", FilterExpr)
+    sql = sql.Replace("@filter", FilterExpr)
     If SortExpr = "" Then
-      sort = sort.Replace("@sort", IdColumn.ColumnName)
+      sql = sql.Replace("@sort", IdColumn.ColumnName)
     Else
-      sort = sort.Replace("@sort", SortExpr + ", " + IdColumn.ColumnName)
+      sql = sql.Replace("@sort", SortExpr + ", " + IdColumn.ColumnName)
     End If
 
-    CType(Me.SelectPageCommand, SqlClient.SqlCommand).CommandText = sort
+    CType(Me.SelectPageCommand, SqlClient.SqlCommand).CommandText = sql
   End Sub
 
   Protected Overridable Sub CreateSelectRowsCountCommand()
 
-    Dim sort As String = SQL_ROWS_COUNT
-    sort = sort.Replace("@table", Table.TableName)
+    Dim sql As String = SQL_ROWS_COUNT
+    sql = sql.Replace("@table", Table.TableName)
     Dim sysActiveField As String = Me.SysActiveFieldName()
     If sysActiveField = "" And FilterExpr = "" Then
-      sort = sort.Replace("@where", "")
+      sql = sql.Replace("@where", "")
     Else
-      sort = sort.Replace("@where", "WHERE")
+      sql = sql.Replace("@where", "WHERE")
     End If
     If sysActiveField <> "" And FilterExpr <> "" Then
-      sort = sort.Replace("@and", "AND")
+      sql = sql.Replace("@and", "AND")
     Else
-      sort = sort.Replace("@and", "")
+      sql = sql.Replace("@and", "")
     End If
     If sysActiveField <> "" Then
-      sort = sort.Replace("@sysactive", sysActiveField + " = 1")
+      sql = sql.Replace("@sysactive", sysActiveField + " = 1")
     Else
-      sort = sort.Replace("@sysactive", "")
+      sql = sql.Replace("@sysactive", "")
     End If
-    sort = sort.Replace("@filter", FilterExpr)
+    sql = sql.Replace("@filter", FilterExpr)
 
-    CType(Me.SelectRowsCountCommand, SqlClient.SqlCommand).CommandText = sort
+    CType(Me.SelectRowsCountCommand, SqlClient.SqlCommand).CommandText = sql
 
   End Sub
 
@@ -412,8 +412,7 @@ Public Class SqlCommandInitializer
 
   Public Function Clone() As Object Implements System.ICloneable.Clone
 
-    Dim initializer As New SqlCommandInitializer(Me.Table, Me.FilterExpr)
-    Return initializer
+    Return New SqlCommandInitializer(Me.Table, Me.FilterExpr)
 
   End Function
 

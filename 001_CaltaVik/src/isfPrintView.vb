@@ -400,11 +400,11 @@ Partial Public Class isfPrintView
     End Sub
 
     Public Sub Print()
-        Dim ddd As New PrintDialog(ReportDocument)
+        Dim printDlg As New PrintDialog(ReportDocument)
         ' The status update and the callbacks run only when the dialog returns OK. Cancelling
         ' leaves the database untouched.
-        Dim result As DialogResult = ddd.ShowDialog
-        ddd.Dispose()
+        Dim result As DialogResult = printDlg.ShowDialog
+        printDlg.Dispose()
         If result = DialogResult.OK Then
             UpdateTable()
         End If

@@ -35,9 +35,9 @@ Namespace Xml.Validator
                 If (absoluteUri.Scheme = RES_SCHEME) Then
                     Dim parts() As String = absoluteUri.Query.Split(".")
                     Dim assemblyName As String = parts(0).Replace("?", "")
-                    Dim ReadResourceEx As String = String.Format("{0}{1}", assemblyName, absoluteUri.Query.Replace(parts(0), ""))
+                    Dim resourceName As String = String.Format("{0}{1}", assemblyName, absoluteUri.Query.Replace(parts(0), ""))
                     Return Assembly.LoadWithPartialName(assemblyName). _
-                        GetManifestResourceStream(ReadResourceEx)
+                        GetManifestResourceStream(resourceName)
                 End If
 
                 Return MyBase.GetEntity(absoluteUri, role, ofObjectToReturn)
