@@ -75,7 +75,7 @@ Public Class AttachmentUserControl
                     If System.IO.File.Exists(newfilename) Then
                         Dim yesno As MsgBoxResult
                         yesno = MsgBox("A célkönyvtrában már van ilyen nevű fájl. Biztosan felülírja?", _
-                        CType(MsgBoxStyle.YesNo, Microsoft.VisualBasic.MsgBoxStyle), _
+                        MsgBoxStyle.YesNo, _
                         "Figyelmeztetés")
                         ' Answering No skips only this file, with no log entry, and the loop goes
                         ' on.
@@ -165,7 +165,7 @@ Public Class AttachmentUserControl
             If System.IO.File.Exists(fnev) Then
                 Dim Response As MsgBoxResult
                 Response = MsgBox("Biztosan törli a kiválasztott állományt?", _
-                     CType(MsgBoxStyle.YesNo, Microsoft.VisualBasic.MsgBoxStyle), _
+                     MsgBoxStyle.YesNo, _
                      "Figyelmeztetés")
                 If Response = MsgBoxResult.Yes Then
                     System.IO.File.Delete(fnev)

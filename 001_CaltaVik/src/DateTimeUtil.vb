@@ -2,9 +2,7 @@ Public Class DateTimeUtil
 
   Public Shared Function GetDateOnly(ByVal dateTimeValue As DateTime) As DateTime
     ' Time becomes midnight, and Kind becomes Unspecified whatever the input had.
-    Dim dateValue As DateTime = New DateTime(dateTimeValue.Year, dateTimeValue.Month, dateTimeValue.Day, 0, 0, 0)
-
-    Return dateValue
+    Return New DateTime(dateTimeValue.Year, dateTimeValue.Month, dateTimeValue.Day, 0, 0, 0)
   End Function
 
   Public Shared Function IsDateInInterval(ByVal startDate As DateTime, ByVal endDate As DateTime, _

@@ -1057,7 +1057,6 @@ Public Class Globals
     ''' gives "0x0AFF", and an empty array gives "0x".
     ''' </summary>
     Public Shared Function Hash2Str(ByVal inputhash() As Byte) As String
-        Dim OutputString As String
         ' Holds 2 + 2 * length characters: the "0x" prefix plus two per byte.
         Dim t(1 + inputhash.Length * 2) As Char
         Dim codevalue As String
@@ -1075,8 +1074,7 @@ Public Class Globals
             End If
             idx += 2
         Next
-        OutputString = CStr(t)
-        Return OutputString
+        Return CStr(t)
     End Function
 
     ''' <summary>
@@ -1135,8 +1133,7 @@ Public Class Globals
     ''' 9:5:0.040". The server must read the literal as month/day/year.
     ''' </summary>
     Public Shared Function DateTime2SQL(ByVal dt As DateTime) As String
-        Dim output As String = dt.Month.ToString & "/" & dt.Day.ToString & "/" & dt.Year.ToString & " " & dt.Hour.ToString & ":" & dt.Minute.ToString & ":" & dt.Second.ToString & "." & dt.Millisecond.ToString.PadLeft(3, "0"c)
-        Return output
+        Return dt.Month.ToString & "/" & dt.Day.ToString & "/" & dt.Year.ToString & " " & dt.Hour.ToString & ":" & dt.Minute.ToString & ":" & dt.Second.ToString & "." & dt.Millisecond.ToString.PadLeft(3, "0"c)
     End Function
 
     ''' <summary>
@@ -1381,8 +1378,7 @@ Public Class Globals
         line = line.Replace(Chr(34) + "," + Chr(34), Chr(34))
         If line.StartsWith(Chr(34)) Then line = line.Remove(0, 1)
         If line.EndsWith(Chr(34)) Then line = line.Remove(line.Length - 1, 1)
-        Dim args() As String = line.Split(CType(Chr(34), Char))
-        Return args
+        Return line.Split(Chr(34))
     End Function
 
     ''' <summary>
@@ -1456,11 +1452,7 @@ Public Class Globals
         Dim hostinfo As System.Net.IPHostEntry = _
         System.Net.Dns.GetHostByName(System.Net.Dns.GetHostName)
 
-        Dim ua As String
-
-        ua = hostinfo.AddressList(0).ToString()
-
-        Return ua
+        Return hostinfo.AddressList(0).ToString()
     End Function
 
     ''' <summary>
@@ -1484,8 +1476,7 @@ Public Class Globals
             ProxyPass = CenterRow.Item("center_ProxyPassword")
             Dim wp As New System.Net.WebProxy(ProxyHost, ProxyPort)
             If ProxyUser.Length > 0 Then
-                Dim nc As New System.Net.NetworkCredential(ProxyUser, ProxyPass)
-                wp.Credentials = nc
+                wp.Credentials = New System.Net.NetworkCredential(ProxyUser, ProxyPass)
             End If
             ns.Proxy = wp
         Else

@@ -49,7 +49,7 @@ Public Class NutraComm
         ' Stays Nothing when the service is not set up, so callers must handle a Nothing result.
         Dim ds As DataSet
         If Not IsNothing(NutraService) Then
-            ds = CType(NutraService.GetCatalogProgram(), DataSet)
+            ds = NutraService.GetCatalogProgram()
         End If
         Me.NutraCommForm.Hide()
         Return ds
@@ -63,12 +63,12 @@ Public Class NutraComm
         If Not IsNothing(NutraService) Then
             ' A key missing from args reads as Nothing, which CType turns into 0 or the default
             ' Date instead of failing.
-            ds = CType(NutraService.GetServices(CType(args("trag_UniId"), Integer),
+            ds = NutraService.GetServices(CType(args("trag_UniId"), Integer),
                         CType(args("DateFrom"), Date),
                         CType(args("DateTo"), Date),
                         CType(args("program_UniId"), Integer),
                         CType(args("ServiceFilterType"), Short),
-                        CType(args("DateFilterType"), Short)), DataSet)
+                        CType(args("DateFilterType"), Short))
         End If
         Me.NutraCommForm.Hide()
         Return ds
@@ -80,10 +80,10 @@ Public Class NutraComm
         Application.DoEvents()
         Dim ds As DataSet
         If Not IsNothing(NutraService) Then
-            ds = CType(NutraService.GetTransportStages(CType(args("trag_UniId"), Integer),
+            ds = NutraService.GetTransportStages(CType(args("trag_UniId"), Integer),
                         CType(args("TurnTransGroupId"), String()),
                         CType(args("OnlyTransport"), Boolean),
-                        CType(args("ReservationDS"), DataSet)), DataSet)
+                        CType(args("ReservationDS"), DataSet))
         End If
         Me.NutraCommForm.Hide()
         Return ds
@@ -95,10 +95,10 @@ Public Class NutraComm
         Application.DoEvents()
         Dim ds As DataSet
         If Not IsNothing(NutraService) Then
-            ds = CType(NutraService.GetAccomCont(CType(args("trag_UniId"), Integer),
+            ds = NutraService.GetAccomCont(CType(args("trag_UniId"), Integer),
                         CType(args("DateFrom"), Date),
                         CType(args("DateTo"), Date),
-                        CType(args("accomroomtype_UniId"), Integer)), DataSet)
+                        CType(args("accomroomtype_UniId"), Integer))
         End If
         Me.NutraCommForm.Hide()
         Return ds
@@ -110,8 +110,8 @@ Public Class NutraComm
         Application.DoEvents()
         Dim ds As DataSet
         If Not IsNothing(NutraService) Then
-            ds = CType(NutraService.ReservationSending(CType(args("trag_UniId"), Integer),
-                                               CType(args("ReservationXML"), String)), DataSet)
+            ds = NutraService.ReservationSending(CType(args("trag_UniId"), Integer),
+                                               CType(args("ReservationXML"), String))
         End If
         Me.NutraCommForm.Hide()
         Return ds

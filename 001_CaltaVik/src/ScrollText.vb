@@ -219,7 +219,7 @@ Public Class ScrollText
             ' Pending messages, including hover and paint, are handled between labels.
             Application.DoEvents()
 
-            T.Label.Text = _Text.Split(Chr(13))(Counter).ToString.Trim 'remove trailing and proceeding whitespaces
+            T.Label.Text = _Text.Split(Chr(13))(Counter).Trim 'remove trailing and proceeding whitespaces
 
             If Counter > UBound((_Text.Split(Chr(13)))) Then
                 Counter = 0

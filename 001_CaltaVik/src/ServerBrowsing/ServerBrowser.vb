@@ -84,7 +84,7 @@ Public Class ServerBrowser
         Dim DR As DataRow
         For Each DR In DT.Rows
             ' "C" becomes "C:", the root node text.
-            GetDrives.Add(CStr(DR("drive")) & CStr(":"))
+            GetDrives.Add(CStr(DR("drive")) & ":")
         Next
     End Function
 
