@@ -72,7 +72,7 @@ Public MustInherit Class BlankModel
     End Sub
 
     Public Sub New(ByVal connection As SqlConnection, ByVal res_TechId As Integer, ByVal reservationDS As DataSet)
-        Me.New(connection, res_TechId, reservationDS, 1) 'Default is hungarian (lang_UniId=1). Used for common doc.
+        Me.New(connection, res_TechId, reservationDS, Enums.Langs.Hungarian) 'Default is hungarian (lang_UniId=1). Used for common doc.
     End Sub
 #End Region
 

@@ -27,7 +27,7 @@ Public Class ObtevioPolicyBuilder
     Private SQL_SELECT_COUNTRY As String = _
             "SELECT * FROM istCountry ", _
             SQL_SELECT_INSURANCEPRODUCT As String = _
-            "SELECT * FROM istInsuranceProduct WHERE insprod_insco_TechId = " & 46
+            "SELECT * FROM istInsuranceProduct WHERE insprod_insco_TechId = " & CInt(Company.OBTEVIO)
 
     Public Sub New(ByVal _felhasz As String, _
                    ByVal _jelszo As String, _

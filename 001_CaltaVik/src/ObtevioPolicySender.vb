@@ -42,8 +42,8 @@ Public Class ObtevioPolicySender
         ' ServicePointManager settings are process-wide and affect every outgoing connection, not
         ' only this service.
         System.Net.ServicePointManager.SecurityProtocol = System.Net.SecurityProtocolType.Tls Or _
-                                                          CType(768, System.Net.SecurityProtocolType) Or _
-                                                          CType(3072, System.Net.SecurityProtocolType)
+                                                          System.Net.SecurityProtocolType.Tls11 Or _
+                                                          System.Net.SecurityProtocolType.Tls12
 
         ' POSTs go out without waiting for a 100-Continue reply, also process-wide.
         System.Net.ServicePointManager.Expect100Continue = False
@@ -68,10 +68,10 @@ Public Class ObtevioPolicySender
             End If
             'Kivételkezelés
         Catch ex As ObtevioProxyException
-            Globals.WriteToLog(142, "ObtevioSender", MSG_ERROR_PROXY_OBTEVIO & ex.ToString, "", "", "", Nothing)
+            Globals.WriteToLog(Globals.EVENTTYPE_UNIID_OBTEVIO, "ObtevioSender", MSG_ERROR_PROXY_OBTEVIO & ex.ToString, "", "", "", Nothing)
             Return False
         Catch ex As Exception
-            Globals.WriteToLog(142, "ObtevioSender", MSG_ERROR_NU_PROXY & ex.ToString, "", "", "", Nothing)
+            Globals.WriteToLog(Globals.EVENTTYPE_UNIID_OBTEVIO, "ObtevioSender", MSG_ERROR_NU_PROXY & ex.ToString, "", "", "", Nothing)
             Return False
         End Try
     End Function
@@ -101,7 +101,7 @@ Public Class ObtevioPolicySender
         If sendingtype = ObtevioSendingType.Elozetes Then
             Dim naresponse As TElozetesResponse = naservice.ObtevioElozetes(policy, isTest)
             If naresponse.ObtevioProxyHiba.Length = 0 Then
-                response.BiztDij = Decimal.Parse(naresponse.BiztDij.ToString)
+                response.BiztDij = naresponse.BiztDij
                 response.Kedvezmeny = naresponse.Kedvezmeny
                 response.Hiba = naresponse.Hiba
             Else

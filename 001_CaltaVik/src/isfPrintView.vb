@@ -236,7 +236,7 @@ Partial Public Class isfPrintView
         Try
             ReportViewer.Refresh()
             ' Starts in the whole-page view, the same factor used after every rebuild.
-            ReportViewer.Zoom(2)
+            ReportViewer.Zoom(Enums.ZoomFactors.WholePage)
         Catch ex As Exception
             Globals.Log(ex, "Hiba a kimutatás betöltése közben!", Me.GetType.ToString)
         End Try
@@ -515,7 +515,7 @@ Partial Public Class isfPrintView
                     _DataSet = NewDataSet
                     Initialize()
                     ReportViewer.Refresh()
-                    ReportViewer.Zoom(2)
+                    ReportViewer.Zoom(Enums.ZoomFactors.WholePage)
                     Dim BR As BinaryReader
                     Dim B() As Byte
                     ' Exports the filled report in the .rpt format, the same kind of file
@@ -569,7 +569,7 @@ Partial Public Class isfPrintView
         ReportViewer.Refresh()
         ' 2 is the whole-page factor used at load. Clicking from it jumps to 110%. Each click adds
         ' 10, and requests are capped at 410, for example 405 -> 400 -> 410.
-        If ZoomLevel = 2 Then ZoomLevel = 100
+        If ZoomLevel = Enums.ZoomFactors.WholePage Then ZoomLevel = 100
         If ZoomLevel > 400 Then ZoomLevel = 400
         ReportViewer.Zoom(ZoomLevel + 10)
     End Sub
@@ -626,7 +626,7 @@ Partial Public Class isfPrintView
             ' The report is rebuilt from the file and the current data before the PDF export, and
             ' closed afterwards.
             Initialize()
-            ReportViewer.Zoom(2)
+            ReportViewer.Zoom(Enums.ZoomFactors.WholePage)
             ReportDocument.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, tmpPath)
             ReportDocument.Close()
             BlankEmailSender.ExportPath = tmpPath
