@@ -189,35 +189,35 @@ Public Class nu3b2cParser
         oRESNEW.res_media_UniId = 0
         oRESNEW.res_StornoInsurance = res.res_CancInsPrice > 0
         oRESNEW.res_OnlyTransport = False
-        oRESNEW.res_RowState = 4
+        oRESNEW.res_RowState = DataRowState.Added
         oRESNEW.res_ta_UniId = res.res_ta_UniId
 
         'PositionNumber:
         oRESNEW.res_PositionNumber = ""
         For Each row As DataRow In dsB2CXML.istPositionNumberOption.Rows
             Select Case row("posnumop_UniId")
-                Case 1
+                Case CaltaVik.Enums.PositionNumberOptions.Organizer
                     oRESNEW.res_PositionNumber += ExecuteScalar("SELECT trag_UID FROM istClient, istTravelAgency WHERE trag_SysActive = 1 AND trag_UniId = client_trag_UniId AND client_SysActive = 1 AND client_TechId = " & oRESNEW.res_client_TechId_TourOperator.ToString, Nothing, False, -1) + "-"
-                Case 8
+                Case CaltaVik.Enums.PositionNumberOptions.Catalog
                     oRESNEW.res_PositionNumber += ExecuteScalar("SELECT catalog_Code FROM istCatalog WHERE catalog_UniId = " & oRESNEW.res_catalog_UniId.ToString, Nothing, False, -1) + "-"
-                Case 3
+                Case CaltaVik.Enums.PositionNumberOptions.Program
                     oRESNEW.res_PositionNumber += ExecuteScalar("SELECT prog_Code FROM istProgram WHERE prog_UniId = " & oRESNEW.res_program_UniId.ToString, Nothing, False, -1) + "-"
-                Case 6
+                Case CaltaVik.Enums.PositionNumberOptions.ReservationDateFrom
                     oRESNEW.res_PositionNumber += oRESNEW.res_DateFrom.Year.ToString.Substring(2, 2)
                     oRESNEW.res_PositionNumber += oRESNEW.res_DateFrom.Month.ToString.PadLeft(2, "0"c)
                     oRESNEW.res_PositionNumber += oRESNEW.res_DateFrom.Day.ToString.PadLeft(2, "0"c) & "-"
-                Case 7
+                Case CaltaVik.Enums.PositionNumberOptions.ReservationDateTo
                     oRESNEW.res_PositionNumber += oRESNEW.res_DateTo.Year.ToString.Substring(2, 2)
                     oRESNEW.res_PositionNumber += oRESNEW.res_DateTo.Month.ToString.PadLeft(2, "0"c)
                     oRESNEW.res_PositionNumber += oRESNEW.res_DateTo.Day.ToString.PadLeft(2, "0"c)
             End Select
         Next
-        oRESNEW.res_PositionNumber = oRESNEW.res_PositionNumber.ToString.Replace("--", "-")
-        If oRESNEW.res_PositionNumber.ToString.Substring(0, 1) = "-" Then
-            oRESNEW.res_PositionNumber = oRESNEW.res_PositionNumber.ToString.Substring(1)
+        oRESNEW.res_PositionNumber = oRESNEW.res_PositionNumber.Replace("--", "-")
+        If oRESNEW.res_PositionNumber.Substring(0, 1) = "-" Then
+            oRESNEW.res_PositionNumber = oRESNEW.res_PositionNumber.Substring(1)
         End If
-        If oRESNEW.res_PositionNumber.ToString.Substring(oRESNEW.res_PositionNumber.ToString.Length - 1) = "-" Then
-            oRESNEW.res_PositionNumber = oRESNEW.res_PositionNumber.ToString.Substring(0, oRESNEW.res_PositionNumber.ToString.Length - 1)
+        If oRESNEW.res_PositionNumber.Substring(oRESNEW.res_PositionNumber.Length - 1) = "-" Then
+            oRESNEW.res_PositionNumber = oRESNEW.res_PositionNumber.Substring(0, oRESNEW.res_PositionNumber.Length - 1)
         End If
 
         oRESNEW.res_XML = xmlStr
@@ -238,7 +238,7 @@ Public Class nu3b2cParser
         oRESTURN.resturn_HeadCount = 1
         oRESTURN.resturn_Name = "1. turnus"
         oRESTURN.resturn_res_TechId = dsReservation.istReservation.Rows(0)("res_UniId")
-        oRESTURN.resturn_RowState = 4
+        oRESTURN.resturn_RowState = DataRowState.Added
         oRESTURN.resturn_SysActive = True
 
         dsReservation.istReservationTurn.Rows.Add(oRESTURN)
@@ -298,7 +298,7 @@ Public Class nu3b2cParser
             ResDetRow.resdet_accomroomtype_UniId = ProgServRow.accomroomtype_UniId
             ResDetRow.resdet_supplycurr_UniId = ProgServRow.servprice_supplycurr_UniId
             ResDetRow.resdet_ForeignName = ""
-            ResDetRow.resdet_RowState = 4
+            ResDetRow.resdet_RowState = DataRowState.Added
             ResDetRow.servrule_UniId = ProgServRow.servrule_UniId
             ResDetRow.resdet_Person = Row.resdet_Person
             ResDetRow.resdet_Amount = Row.resdet_Amount
@@ -386,7 +386,7 @@ Public Class nu3b2cParser
             ResDetRow.resdet_Name = "Útlemondási biztosítás"
             ResDetRow.resdet_unittype_UniId = 2
             ResDetRow.resdet_Generated = True
-            ResDetRow.resdet_RowState = 4
+            ResDetRow.resdet_RowState = DataRowState.Added
 
             If ResDetRow.resdet_PriceGross > 0 Then dsReservation.istReservationDetail.Rows.Add(ResDetRow)
         End If
@@ -511,7 +511,7 @@ Public Class nu3b2cParser
                 resDetCont.resdetcont_SysActive = True
                 resDetCont.resdetcont_Requested = 0
                 resDetCont.resdetcont_Request = 0
-                resDetCont.resdetcont_RowState = 4
+                resDetCont.resdetcont_RowState = DataRowState.Added
                 resDetCont.resdetcont_headcont_UniId = 0
 
                 dsReservation.istReservationDetailCont.Rows.Add(resDetCont)
@@ -531,7 +531,7 @@ Public Class nu3b2cParser
                     resDetTransStageGroup.restransstagegroup_transcont_UniId = tempDr("transcont_UniId")
                     resDetTransStageGroup.restransstagegroup_transstage_UniId = tempDr("transstage_UniId")
                     resDetTransStageGroup.restransstagegroup_HeadCount = ReservationService.resdet_Person
-                    resDetTransStageGroup.restransstagegroup_RowState = 4
+                    resDetTransStageGroup.restransstagegroup_RowState = DataRowState.Added
                     dsReservation.istReservationTransportStageGroup.Rows.Add(resDetTransStageGroup)
                 End If
 
@@ -561,7 +561,7 @@ Public Class nu3b2cParser
             resPass.respass_mister_UniId = 0
             resPass.respass_pass_TechId = 0
             resPass.respass_res_TechId = dsReservation.istReservation.Rows(0).Item("res_UniId")
-            resPass.respass_RowState = 4
+            resPass.respass_RowState = DataRowState.Added
             resPass.respass_SysActive = True
             dsReservation.istReservationPassenger.Rows.Add(resPass)
         Next
@@ -582,7 +582,7 @@ Public Class nu3b2cParser
                 resPassTurn.respassturn_respass_UniId = ResPass.respass_UniId
                 resPassTurn.respassturn_resturn_UniId = res.resturn_UniId
                 resPassTurn.respassturn_roomtype_UniId = 0
-                resPassTurn.respassturn_RowState = 4
+                resPassTurn.respassturn_RowState = DataRowState.Added
                 resPassTurn.respassturn_supply_UniId = 0
                 resPassTurn.respassturn_SysActive = True
                 resPassTurn.respassturn_transtype_UniId = 0
