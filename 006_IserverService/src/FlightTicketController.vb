@@ -439,7 +439,7 @@ Public Class FlightTicketController
         sql_str &= "@ft_bookinguser_TechId=" & booker_user_TechId.ToString & ", "
         sql_str &= "@ft_bookingoffice_TechId=" & booker_office_TechId.ToString & ", "
         sql_str &= "@ft_MakeOutDate='" & CaltaVik.Globals.DateTime2SQL(repjegy.rogzites_datuma) & "', "
-        sql_str &= "@ft_Number='" & SqlText(repjegy.repjegy_szama.ToString) & "', "
+        sql_str &= "@ft_Number='" & SqlText(repjegy.repjegy_szama) & "', "
         sql_str &= "@ft_Price=" & repjegy.ar.ToString.Replace(","c, "."c) & ", "
         sql_str &= "@ft_Discount=" & (repjegy.ar * repjegy.arres_szazalekban / 100).ToString.Replace(",", ".") & ", "
         sql_str &= "@ft_DiscountPercent=" & repjegy.arres_szazalekban.ToString().Replace(",", ".") & ", "
@@ -710,10 +710,10 @@ Public Class FlightTicketController
                     Try
                         If Not IsNothing(repjegyek(x).repjegy_szama) AndAlso repjegyek(x).repjegy_szama.Length > 0 Then
                             If repjegyek(x).mir_tipus = TicketEnums.MIRType.DualMir Then
-                                sql_select_str = "SELECT ft_UniId FROM istFlightTicket WHERE ft_Number='" & SqlText(repjegyek(x).repjegy_szama.ToString()) & "'"
+                                sql_select_str = "SELECT ft_UniId FROM istFlightTicket WHERE ft_Number='" & SqlText(repjegyek(x).repjegy_szama) & "'"
                                 my_sqlc.CommandText = sql_select_str
                                 If my_sqlc.ExecuteScalar() <> 0 Then
-                                    Logger.log("Dual MIR detected (file:" & repjegyek(x).filename & ") (number:" & repjegyek(x).repjegy_szama.ToString & "), ignored.", "ImportTickets", EventLogEntryType.Information, False)
+                                    Logger.log("Dual MIR detected (file:" & repjegyek(x).filename & ") (number:" & repjegyek(x).repjegy_szama & "), ignored.", "ImportTickets", EventLogEntryType.Information, False)
                                     NusqlLog(94, repjegyek(x), "SaveTicketsSQL()", repjegyek(x).filename, repjegyek(x).repjegy_szama, repjegyek(x).utas_neve)
                                     Throw New CaltaVik.Exceptions.ContinueForException
                                 End If
@@ -737,7 +737,7 @@ Public Class FlightTicketController
                                     sql_select_str &= "N"
                             End Select
 
-                            sql_select_str &= "' AND ft_Number='" & SqlText(repjegyek(x).repjegy_szama.ToString) & "'"
+                            sql_select_str &= "' AND ft_Number='" & SqlText(repjegyek(x).repjegy_szama) & "'"
                             my_sqlc.CommandText = sql_select_str
                             existing_tickets_count = CInt(my_sqlc.ExecuteScalar)
                             If ActiveTicketExists Or existing_tickets_count = 0 Then
@@ -940,7 +940,7 @@ Public Class FlightTicketController
                             Else
                                 ' Ticket record already exists, and the received one is not a Refund, Cancelled Refund, Void or Spoiled one
                                 ' Probably the file already has been imported, will ignore and log into the log table
-                                Logger.log("Ticket already imported (file:" & repjegyek(x).filename & ") (type:" & repjegyek(x).mir_tipus.ToString & ",number:" & repjegyek(x).repjegy_szama.ToString & "), ignored.", "ImportTickets", EventLogEntryType.Information, False)
+                                Logger.log("Ticket already imported (file:" & repjegyek(x).filename & ") (type:" & repjegyek(x).mir_tipus.ToString & ",number:" & repjegyek(x).repjegy_szama & "), ignored.", "ImportTickets", EventLogEntryType.Information, False)
                                 repjegyek(x).ignored = True
                                 NusqlLog(93, repjegyek(x), "SaveTicketsSQL()", repjegyek(x).filename, repjegyek(x).repjegy_szama, repjegyek(x).utas_neve)
                             End If

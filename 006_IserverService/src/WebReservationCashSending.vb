@@ -51,9 +51,7 @@ Public Class WebReservationCashSending
         For Each dataRowView As DataRowView In dataView
             Try
                 'KÜLDÉS
-                Dim cashRecXmlDoc As New XmlDocument
-                cashRecXmlDoc = CashSendXmlBuild(dataRowView)
-                Dim xmlAnswer As String = CashSendSending(cashRecXmlDoc)
+                Dim xmlAnswer As String = CashSendSending(CashSendXmlBuild(dataRowView))
 
                 ' An empty answer means the portal reported exactly one payment imported. Only
                 ' then is the receipt flagged delivered. Any other answer becomes the
@@ -191,13 +189,10 @@ Public Class WebReservationCashSending
     End Function
 
     Private Function CashSendSending(ByVal sendXml As XmlDocument) As String
-        Dim xmlAnswer As String = ""
         Dim client As WebClientForXml = Nothing
 
         client = New WebClientForXml(sendUrl, isTLS12)
-        xmlAnswer = Me.GetPaymentsImportedCount(client.Send(sendXml.OuterXml, New StringDictionary))
-
-        Return xmlAnswer
+        Return Me.GetPaymentsImportedCount(client.Send(sendXml.OuterXml, New StringDictionary))
     End Function
 
     Private Function GetPaymentsImportedCount(ByVal str As String) As String
