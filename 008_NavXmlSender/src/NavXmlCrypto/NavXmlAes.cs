@@ -19,11 +19,11 @@ namespace NavXmlSender.NavXmlCrypto
                 aes.Key = key;
                 aes.Mode = CipherMode.ECB;
                 aes.Padding = PaddingMode.None;
-                using (var encryptor = aes.CreateDecryptor())
+                using (var decryptor = aes.CreateDecryptor())
                 {
                     // The key length sets the AES variant; 16 bytes gives AES-128. With no padding
                     // mode, the input length must be a multiple of 16 or the transform throws.
-                    string retval = NavXmlConfig.GetEncodingDefault().GetString(encryptor.TransformFinalBlock(message, 0, message.Length));
+                    string retval = NavXmlConfig.GetEncodingDefault().GetString(decryptor.TransformFinalBlock(message, 0, message.Length));
                     // If the last character's code is 16 or less, it is treated as a padding byte
                     // and all trailing copies of it are trimmed. Throws on an empty result.
                     byte lc = (byte)retval[retval.Length - 1];

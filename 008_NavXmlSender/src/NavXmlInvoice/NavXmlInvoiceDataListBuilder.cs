@@ -74,8 +74,8 @@ namespace NavXmlSender.NavXmlInvoice
             {
                 try
                 {
-                    NavXmlValidator niad = new NavXmlValidator();
-                    niad.ValidateNavXml(invoicedata.InvoiceXml);
+                    NavXmlValidator validator = new NavXmlValidator();
+                    validator.ValidateNavXml(invoicedata.InvoiceXml);
                 }
                 catch (NavXmlException.NavXmlInvoiceXmlValidationException ex)
                 {
