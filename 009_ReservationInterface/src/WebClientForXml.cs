@@ -9,7 +9,7 @@ using System.Web;
 public class WebClientForXml
 {
     //address
-    private string uRl;
+    private string baseUrl;
     //additional url parameters
     private string urlAdd;
     
@@ -19,7 +19,7 @@ public class WebClientForXml
 
     public WebClientForXml(string url, bool tls12)
     {
-        uRl = url;
+        baseUrl = url;
         isTLS12 = tls12;
 
     }
@@ -64,7 +64,7 @@ public class WebClientForXml
             byte[] xmlBytes = System.Text.Encoding.UTF8.GetBytes(xmlData);
 
             // The XML is sent as raw UTF-8 bytes in the POST body.
-            byte[] retBytes = wCli.UploadData(uRl + urlAdd, "POST", xmlBytes);
+            byte[] retBytes = wCli.UploadData(baseUrl + urlAdd, "POST", xmlBytes);
 
             return System.Text.Encoding.UTF8.GetString(retBytes);
         }
@@ -98,7 +98,7 @@ public class WebClientForXml
             ServicePointManager.Expect100Continue = false;
             ServicePointManager.CertificatePolicy = new AcceptAllServerPolicy();
 
-            byte[] retBytes = wCli.DownloadData(uRl + urlAdd);
+            byte[] retBytes = wCli.DownloadData(baseUrl + urlAdd);
 
             return System.Text.Encoding.UTF8.GetString(retBytes);
         }

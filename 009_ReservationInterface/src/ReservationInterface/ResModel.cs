@@ -97,9 +97,8 @@ namespace ReservationInterface
         #region Pozíciószám, Program, Pénznem, Iroda
         private string GetTragUIDForPositionNumber()
         {
-            int traguniid = defaultTragUniId;
             DataTable dt = new DataTable();
-            string sql = SQL_GETTRAGUID.Replace("@trag_UniId", Convert.ToString(traguniid));
+            string sql = SQL_GETTRAGUID.Replace("@trag_UniId", Convert.ToString(defaultTragUniId));
             Globals.ExecuteReader(sql, Connection, dt, true);
             if (dt.Rows.Count > 0)
             {

@@ -88,22 +88,22 @@ namespace ReservationInterface
 
             //utas rowok lekérése
             ReservationDS.istReservationPassengerRow respassrow;
-            DataRow[] resrows = resPassModel.TableCurrentRows;
+            DataRow[] passengerrows = resPassModel.TableCurrentRows;
 
             //turnus rowok lekérése
             ReservationDS.istReservationTurnRow resturnrow;
-            DataRow[] respassrows;
+            DataRow[] turnrows;
 
             //végigmegy az utaslistán
-            for (int i = 0; i < resrows.Length; i++)
+            for (int i = 0; i < passengerrows.Length; i++)
             {
-                respassrow = (ReservationDS.istReservationPassengerRow)resrows[i];
+                respassrow = (ReservationDS.istReservationPassengerRow)passengerrows[i];
 
                 //végigmegy az utasturnus listán
-                respassrows = resTurnModel.TableCurrentRows;
-                for (int j = 0; j < respassrows.Length; j++)
+                turnrows = resTurnModel.TableCurrentRows;
+                for (int j = 0; j < turnrows.Length; j++)
                 {
-                    resturnrow = (ReservationDS.istReservationTurnRow)respassrows[j];
+                    resturnrow = (ReservationDS.istReservationTurnRow)turnrows[j];
 
                     respassturntemprow = respassturntemptable.NewistReservationPassengerTurnRow();
                     respassturntemprow.respassturn_SysActive = true;

@@ -100,9 +100,9 @@ namespace ReservationInterface
 			else
 				datarow["res_DeadLineDate"] = DBNull.Value;
 
-			datarow["res_Accomodation"] = (string) xmlelement["Accomodation"].InnerText;
+			datarow["res_Accomodation"] = xmlelement["Accomodation"].InnerText;
 
-            datarow["res_Comment"] = (string) xmlelement["Comment"].InnerText;
+            datarow["res_Comment"] = xmlelement["Comment"].InnerText;
             datarow["res_Adult"] = Convert.ToInt32(xmlelement["Adult"].InnerText);
             // An adult count of zero is raised to 1; a reservation always records at least one
             // adult.
@@ -111,23 +111,23 @@ namespace ReservationInterface
                 datarow["res_Adult"] = 1;
             }
 
-            datarow["res_Child"] = (string) xmlelement["Child"].InnerText;
-            datarow["res_Infant"] = (string) xmlelement["Infant"].InnerText;
-            datarow["res_ClientName"] = (string) xmlelement["ClientName"].InnerText;
-            datarow["res_ClientPostCode"] = (string) xmlelement["ClientPostCode"].InnerText;
-            datarow["res_ClientCity"] = (string) xmlelement["ClientCity"].InnerText;
-            datarow["res_ClientAddress"] = (string) xmlelement["ClientAddress"].InnerText;
-            datarow["res_ClientMobile"] = (string) xmlelement["ClientMobile"].InnerText;
-            datarow["res_ClientPhone"] = (string) xmlelement["ClientPhone"].InnerText;
-            datarow["res_ClientMail"] = (string) xmlelement["ClientMail"].InnerText;
-            datarow["res_ClientTaxNumber"] = (string)xmlelement["ClientTaxNumber"].InnerText;
-            datarow["res_WebReservationNumber"] = (string) xmlelement["Web_Reservation_Number"].InnerText;
-            datarow["res_WebReservationId"] = (string) xmlelement["Web_Record_ID"].InnerText;
+            datarow["res_Child"] = xmlelement["Child"].InnerText;
+            datarow["res_Infant"] = xmlelement["Infant"].InnerText;
+            datarow["res_ClientName"] = xmlelement["ClientName"].InnerText;
+            datarow["res_ClientPostCode"] = xmlelement["ClientPostCode"].InnerText;
+            datarow["res_ClientCity"] = xmlelement["ClientCity"].InnerText;
+            datarow["res_ClientAddress"] = xmlelement["ClientAddress"].InnerText;
+            datarow["res_ClientMobile"] = xmlelement["ClientMobile"].InnerText;
+            datarow["res_ClientPhone"] = xmlelement["ClientPhone"].InnerText;
+            datarow["res_ClientMail"] = xmlelement["ClientMail"].InnerText;
+            datarow["res_ClientTaxNumber"] = xmlelement["ClientTaxNumber"].InnerText;
+            datarow["res_WebReservationNumber"] = xmlelement["Web_Reservation_Number"].InnerText;
+            datarow["res_WebReservationId"] = xmlelement["Web_Record_ID"].InnerText;
 
-			datarow["_res_Currencyname"] = (string) xmlelement["Currency"].InnerText;
-			datarow["_res_ClientCountryname"] = (string) xmlelement["ClientCountryCode"].InnerText;
-			datarow["_res_Programname"] = (string) xmlelement["Program"].InnerText;
-			datarow["_res_ProgramCountryCode"] = (string) xmlelement["DestinationCountryCode"].InnerText;
+			datarow["_res_Currencyname"] = xmlelement["Currency"].InnerText;
+			datarow["_res_ClientCountryname"] = xmlelement["ClientCountryCode"].InnerText;
+			datarow["_res_Programname"] = xmlelement["Program"].InnerText;
+			datarow["_res_ProgramCountryCode"] = xmlelement["DestinationCountryCode"].InnerText;
 			
 			string Sales_id = xmlelement["Sales_id"].InnerText;
 			// An empty Sales_id is stored as 0; any other text must be a valid integer.
