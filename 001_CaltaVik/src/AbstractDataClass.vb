@@ -96,7 +96,7 @@ Public MustInherit Class AbstractDataClass
             Try
                 ' After Commit this Rollback throws InvalidOperationException, which is swallowed.
                 ' That lets one block serve both the success and the failure path.
-                sql_trans.Rollback()
+                If (sql_trans IsNot Nothing) Then sql_trans.Rollback()
             Catch ex As InvalidOperationException
             End Try
             If (sql_conn.State <> ConnectionState.Closed) Then
