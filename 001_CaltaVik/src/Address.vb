@@ -22,7 +22,7 @@ Public Class Address
             ' The first listed type found wins, so the array order decides. Example: "Petőfi tér"
             ' gives "Petőfi". When no type is found, the full address comes back unchanged.
             For Each str As String In addressTypes
-                If FullAddress.IndexOf(str) >= 0 Then
+                If FullAddress.IndexOf(" " & str) >= 0 Then
                     Return FullAddress.Replace(" " & str, "")
                 End If
             Next
