@@ -34,7 +34,7 @@ Public Class ClientDialog
 
         Dim DT As New DataTable
         If CBool(ExecuteScalar("SELECT res_Several FROM istReservation WHERE res_sysactive=1 AND res_TechId=" & Reservation_TechId.ToString, Nothing, False, -1)) Then
-            ExecuteReader("SELECT DISTINCT client_TechId, REPLACE(REPLACE(client_Name, CHAR(13), ''), CHAR(10),'') AS client_Name, /*0 AS*/ resdet_UniId FROM istReservationDetail, istClient WHERE client_TechId=resdet_client_TechId AND client_SysActive=1 AND resdet_res_TechId=" & Reservation_TechId.ToString, Nothing, DT, False, Nothing, -1)
+            ExecuteReader("SELECT DISTINCT client_TechId, REPLACE(REPLACE(client_Name, CHAR(13), ''), CHAR(10),'') AS client_Name, /*0 AS*/ resdet_UniId FROM istReservationDetail, istClient WHERE client_TechId=resdet_client_TechId AND client_SysActive=1 AND resdet_SysActive=1 AND resdet_res_TechId=" & Reservation_TechId.ToString, Nothing, DT, False, Nothing, -1)
         Else
             'Reservation types with services (flight, transfer, program, etc.)
             ExecuteReader("SELECT DISTINCT client_TechId, REPLACE(REPLACE(client_Name, CHAR(13), ''), CHAR(10),'') AS client_Name, resdet_UniId FROM istReservationDetail,istProgramService, istClient WHERE resdet_progserv_UniId=progserv_UniId AND client_TechId=progserv_client_TechId AND client_SysActive=1 AND resdet_SysActive=1 AND resdet_res_TechId=" & Reservation_TechId.ToString, Nothing, DT, False, Nothing, -1)
