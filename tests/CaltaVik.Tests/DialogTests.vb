@@ -128,6 +128,8 @@ Public Class DialogTests
             Assert.Equal("1234567,5", money.Value)
             money.Value = "-1500"
             Assert.Equal("- 1 500,00", money.Text)
+            money.Value = "123456"
+            Assert.Equal("123 456,00", money.Text)
 
             Dim amount As New Controls.TextBox() With {.FormatType = TextBoxTypes.Decimal, .DecimalPlaces = 1}
             amount.Value = ""

@@ -247,6 +247,9 @@ Public Class TextBox
                             For decCount = 1 To _DecimalPlaces - decLen
                                 ValueString = ValueString & "0"
                             Next
+                            If decLen > _DecimalPlaces Then
+                                ValueString = ValueString.Remove(ValueString.Length - decLen + _DecimalPlaces)
+                            End If
                         Else
                             ValueString = ValueString & ","
                             For decCount = 1 To _DecimalPlaces
@@ -257,7 +260,7 @@ Public Class TextBox
 
                     If _FormatType = TextBoxTypes.Money Then
                         intPart = CShort(ValueString.Split(","c)(0).Length)
-                        For sepCount = 1 To (intPart \ 3)
+                        For sepCount = 1 To ((intPart - 1) \ 3)
                             puffer = CShort(sepCount * 3)
                             ValueString = ValueString.Insert(CShort(intPart - puffer), " ")
                         Next
@@ -295,7 +298,8 @@ Public Class TextBox
 
             End Select
         Catch ex As Exception
-            MsgBox(ex.ToString)
+            MsgBox(ex.Message)
+            Return Text
         End Try
     End Function
 
@@ -315,7 +319,8 @@ Public Class TextBox
                     Return Text.Trim
             End Select
         Catch ex As Exception
-            MsgBox(ex.ToString)
+            MsgBox(ex.Message)
+            Return Text
         End Try
     End Function
 
