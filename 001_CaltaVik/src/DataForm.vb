@@ -366,7 +366,7 @@ Public Class DataForm
         If CommandText <> "" Then
             ExecuteReader(CommandText, Connection, DataTable, False, Nothing, -1)
         End If
-        If Not IsNothing(Columns) Then
+        If Not IsNothing(Columns) AndAlso Columns.Length > 0 Then
             Dim NewRow As DataRow = DataTable.NewRow
             For DataColumn As Integer = 0 To DataTable.Columns.Count - 1
                 NewRow(DataColumn) = Columns(DataColumn)
@@ -895,6 +895,7 @@ Public Class DataForm
 
                             If Not e6.Cancel Then
                                 Tran.Commit()
+                                Tran = Nothing
 
                                 RaiseEvent _AfterCommit()
 
@@ -904,8 +905,9 @@ Public Class DataForm
                                 End If
 
                                 If Not e6.Cancel Then
+                                    Dim WasAddNew As Boolean = (_FormState = Enums.FormStates.AddNew)
                                     FormState = Enums.FormStates.Browse
-                                    If MaxRowsInPage = 1 And _FormState = Enums.FormStates.AddNew Then
+                                    If MaxRowsInPage = 1 And WasAddNew Then
                                         ParentTableCM.RemoveAt(0)
                                         ParentView.Table.AcceptChanges()
                                     End If
@@ -1033,7 +1035,7 @@ Public Class DataForm
 
                         Select Case SearchResult.Rows.Count
                             Case 0
-                                ID = _ID
+                                ID = IdBack
                                 MsgBox("A keresésnek nincs eredménye!", MsgBoxStyle.Information, Me.Name)
                             Case 1
                                 ID = SearchResult.Rows(0).Item(ColumnPrefix & "_UniId")

@@ -218,6 +218,13 @@ Public Class DesktopStartTests
                 Click(main, "Ok_Command")
                 Assert.Equal(prefix & " Gamma", screen.CurrentName)
                 Assert.Equal(2, screen.Position)
+                ' a search with no match tells so and keeps the record it was on
+                Dim found As Integer = screen.ID
+                Click(main, "Search_Command")
+                screen.c_center_Name.Text = "Nincs ilyen"
+                Assert.Equal(New String() {"A keresésnek nincs eredménye!"}, Answering({DialogResult.OK}, Sub() Click(main, "Ok_Command")).ToArray())
+                Assert.Equal(found, screen.ID)
+                Assert.Equal(prefix & " Gamma", screen.CurrentName)
             End Sub)
     End Sub
 
