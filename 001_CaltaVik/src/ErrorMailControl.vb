@@ -46,6 +46,7 @@ Public Class ErrorMailControl
             View.Show()
         End If
 
+        Return baseResult
     End Function
 
 End Class
