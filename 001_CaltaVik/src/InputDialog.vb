@@ -41,14 +41,15 @@ Public Class InputDialog
             ByVal inputPrompt As String, ByVal text As String, _
             ByVal inputText As String, ByVal owner As System.Windows.Forms.Form) _
             As String
-        Dim inputDlg As New InputDialog()
-        inputDlg.Text = text
-        inputDlg.InputPrompt = inputPrompt
-        inputDlg.InputText = inputText
+        Using inputDlg As New InputDialog()
+            inputDlg.Text = text
+            inputDlg.InputPrompt = inputPrompt
+            inputDlg.InputText = inputText
 
-        If inputDlg.ShowDialog(owner) = Windows.Forms.DialogResult.OK Then
-            Return inputDlg.InputText
-        End If
+            If inputDlg.ShowDialog(owner) = Windows.Forms.DialogResult.OK Then
+                Return inputDlg.InputText
+            End If
+        End Using
 
         ' Cancel and closing both return an empty string. OK needs non-empty text, so callers can
         ' read an empty result as not confirmed.
