@@ -191,7 +191,7 @@ BEGIN
 END $$;
 
 -- the lines of one invoice copied to another with their prices negated (the "original" lines of a
--- correction): the lines the T-SQL condition names (" AND invdet_UniId=n AND invdet_UniId=m"), or all
+-- correction): the lines the T-SQL condition names (" AND (invdet_UniId=n OR invdet_UniId=m)"), or all
 -- of them when it names none
 CREATE OR REPLACE FUNCTION istInvoiceDetailSP_Duplicate(inv_uniid_from integer, inv_uniid_to integer, condition text) RETURNS integer
 LANGUAGE plpgsql AS $$

@@ -597,7 +597,7 @@ BEGIN
         || 'inv_Price=0, inv_PriceHUF=0, inv_CommentHeader='''', inv_CommentFooter=' || quote_literal('Helyesbített számla sorszáma: ' || src.inv_Number) || ', '
         || 'inv_Printed=0, inv_PrintCount=0, inv_StornoDate=NULL, inv_Delivered=0, inv_DeliveredDate=NULL, inv_Generated=1, inv_Report=NULL');
     UPDATE istInvoice SET inv_inv_UniId_Correction = new_id WHERE inv_UniId = inv_uniid_src;
-    PERFORM istInvoiceDetailSP_Duplicate(inv_uniid_src, new_id, (SELECT string_agg(' AND invdet_UniId=' || l, '') FROM unnest(lines) l));
+    PERFORM istInvoiceDetailSP_Duplicate(inv_uniid_src, new_id, (SELECT ' AND (' || string_agg('invdet_UniId=' || l, ' OR ') || ')' FROM unnest(lines) l));
     INSERT INTO istInvoiceDetail (invdet_inv_UniId, invdet_stock_UniId, invdet_realserv_UniId, invdet_vat_UniId, invdet_ft_UniId, invdet_Name,
         invdet_Amount, invdet_NetPrice, invdet_NetPriceHUF, invdet_GrossPrice, invdet_GrossPriceHUF)
     SELECT new_id, d.invdet_stock_UniId, d.invdet_realserv_UniId, d.invdet_vat_UniId, ft_uniid_new, d.invdet_Name, 1, v.amount, v.amount, v.amount, v.amount

@@ -229,12 +229,19 @@ Public Class InvoiceClass
             SqlCom.ExecuteNonQuery()
 
             ResString = " "
-            ' Builds one " AND invdet_UniId=n" per correction row. An empty table passes a single
-            ' space.
+            ' Builds " AND (invdet_UniId=n OR invdet_UniId=m ...)" from the correction rows. An
+            ' empty table passes a single space.
             For rowI = 0 To CorrectionTable.Rows.Count - 1
                 row = CorrectionTable.Rows(rowI)
-                ResString += " AND invdet_UniId=" + row("invdet_UniId").ToString
+                If rowI = 0 Then
+                    ResString += " AND (invdet_UniId=" + row("invdet_UniId").ToString
+                Else
+                    ResString += " OR invdet_UniId=" + row("invdet_UniId").ToString
+                End If
             Next
+            If CorrectionTable.Rows.Count > 0 Then
+                ResString += ")"
+            End If
             SqlText = "EXEC [dbo].[istInvoiceDetailSP_Duplicate] " + Me.MyID.ToString + ", " + NewInvoiceID.ToString + ", '" + ResString + "'"
             SqlCom.CommandText = SqlText
             SqlCom.ExecuteNonQuery()
