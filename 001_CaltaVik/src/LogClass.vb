@@ -20,6 +20,7 @@ Public Class LogClass
         ef.DetailTB.Text = ex.ToString
         ' ShowDialog blocks the caller until the user closes the form.
         ef.ShowDialog()
+        ef.Dispose()
     End Sub
 
     Public Sub Log(ByVal ex As Exception, ByVal afrm As String, ByVal sql As String)
@@ -33,6 +34,7 @@ Public Class LogClass
         ef.MsgL.Text = Ex2Msg(ex)
         ef.DetailTB.Text = sql & Environment.NewLine & ex.ToString
         ef.ShowDialog()
+        ef.Dispose()
     End Sub
 
     Public Sub Log(ByVal ex As Exception, ByVal afrm As String)
@@ -44,6 +46,7 @@ Public Class LogClass
         ef.MsgL.Text = "Hiba történt!"
         ef.DetailTB.Text = Environment.NewLine & ex.ToString
         ef.ShowDialog()
+        ef.Dispose()
     End Sub
 
     Public Sub Log(ByVal ex As Exception)
@@ -55,6 +58,7 @@ Public Class LogClass
         ef.MsgL.Text = "Hiba történt!"
         ef.DetailTB.Text = Environment.NewLine & ex.ToString
         ef.ShowDialog()
+        ef.Dispose()
     End Sub
 
     Public Sub New()
