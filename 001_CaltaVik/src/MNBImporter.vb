@@ -108,8 +108,11 @@ Public Class MNBImporter
                 ' connection the caller opened stays open.
                 Dim currentState As ConnectionState = Me.connection.State
                 If Me.connection.State = ConnectionState.Closed Then Me.connection.Open()
-                currencyRateCheckSpCommand.ExecuteNonQuery()
-                If currentState = ConnectionState.Closed Then Me.connection.Close()
+                Try
+                    currencyRateCheckSpCommand.ExecuteNonQuery()
+                Finally
+                    If currentState = ConnectionState.Closed Then Me.connection.Close()
+                End Try
                 existsUpdatedCurrencyRate = True
             End If
             i = i + 1
