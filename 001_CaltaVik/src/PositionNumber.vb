@@ -13,9 +13,8 @@ Public Class PositionNumber
     End Sub
 
     Public Function Generate(ByVal trag_UID As String, ByVal catalog_Code As String, ByVal center_IndividualCatalogCode As String, ByVal prog_Code As String, ByVal res_DateFrom As Date, ByVal res_DateTo As Date, ByVal catalog_UniId As Integer, ByVal country_Code As String) As String
-        ' PNBuilder starts as Nothing; with no option rows loaded it stays Nothing and the Replace
-        ' call below throws.
-        Dim PNBuilder As String
+        ' PNBuilder starts empty; with no option rows loaded the result is an empty string.
+        Dim PNBuilder As String = ""
         Dim sep As String = "-"
 
         ' Parts are appended in posnumop_Number order, so renumbering options reorders the result,
@@ -45,12 +44,14 @@ Public Class PositionNumber
                     ' Dates become yyMMdd with zero padding, so 5 March 2016 gives "160305".
                     PNBuilder = PNBuilder & res_DateFrom.Year.ToString.Substring(2, 2) & IIf(res_DateFrom.Month.ToString.Length = 1, "0", "") & res_DateFrom.Month.ToString & IIf(res_DateFrom.Day.ToString.Length = 1, "0", "") & res_DateFrom.Day.ToString & sep
                 Case CaltaVik.Enums.PositionNumberOptions.ReservationDateTo
-                    PNBuilder = PNBuilder & res_DateTo.Year.ToString.Substring(2, 2) & IIf(res_DateTo.Month.ToString.Length = 1, "0", "") & res_DateTo.Month.ToString & IIf(res_DateTo.Day.ToString.Length = 1, "0", "") & res_DateTo.Day.ToString
+                    PNBuilder = PNBuilder & res_DateTo.Year.ToString.Substring(2, 2) & IIf(res_DateTo.Month.ToString.Length = 1, "0", "") & res_DateTo.Month.ToString & IIf(res_DateTo.Day.ToString.Length = 1, "0", "") & res_DateTo.Day.ToString & sep
             End Select
         Next
 
         '''''replace All double sep 
-        PNBuilder = PNBuilder.Replace(sep & sep, sep)
+        Do While PNBuilder.Contains(sep & sep)
+            PNBuilder = PNBuilder.Replace(sep & sep, sep)
+        Loop
 
         ' An empty part leaves a doubled separator that the Replace above collapses; Trim then
         ' drops leading and trailing ones.
