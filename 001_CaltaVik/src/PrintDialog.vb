@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 Imports CrystalDecisions.CrystalReports.Engine
 
 Public Class PrintDialog
-    Private ReportDocument As New ReportDocument
+    Private ReportDocument As ReportDocument
     Private objPrint As New PrinterSettings
     ''' <summary>
     ''' Both defaults are read from objPrint before any selection changes its PrinterName, so they
@@ -68,7 +68,7 @@ Public Class PrintDialog
             ' is left as it was.
             For Each papSource As PaperSource In objPrint.PaperSources
                 If papSource.SourceName = SourcesCB.Text Then
-                    ReportDocument.PrintOptions.PaperSource = papSource.Kind
+                    ReportDocument.PrintOptions.PaperSource = papSource.RawKind
                     Exit For
                 End If
             Next

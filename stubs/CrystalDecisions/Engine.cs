@@ -99,7 +99,7 @@ namespace CrystalDecisions.CrystalReports.Engine
                 document.PrinterSettings.Collate = collated;
                 foreach (PaperSource source in document.PrinterSettings.PaperSources)
                 {
-                    if (source.Kind == PrintOptions.PaperSource)
+                    if (source.RawKind == (int)PrintOptions.PaperSource)
                     {
                         document.DefaultPageSettings.PaperSource = source;
                         break;
