@@ -90,7 +90,7 @@ Partial Public NotInheritable Class SearchResultForm
         If CurrentRow <> SearchResultGrid.CurrentRowIndex Then
             ' The key column is the prefix plus "_UniId", for example prefix "Cust" reads
             ' "Cust_UniId".
-            ParentDataForm.ID = ParentDataForm.SearchResult.Rows(SearchResultGrid.CurrentRowIndex).Item(ParentDataForm.ColumnPrefix & "_UniId")
+            ParentDataForm.ID = Me.ParentView(SearchResultGrid.CurrentRowIndex).Item(ParentDataForm.ColumnPrefix & "_UniId")
             CurrentRow = SearchResultGrid.CurrentRowIndex
         End If
     End Sub
