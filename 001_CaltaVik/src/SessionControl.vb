@@ -66,22 +66,22 @@ Public Class SessionControl
         ' Only the first four chunks are logged; text beyond 800 characters is dropped. A
         ' 500-character message fills m7, m6 and m5, and m4 stays empty.
         If length > 800 Then
-            m4 = ex.Substring(600, 199)
-            m5 = ex.Substring(400, 199)
-            m6 = ex.Substring(200, 199)
-            m7 = ex.Substring(0, 199)
+            m4 = ex.Substring(600, 200)
+            m5 = ex.Substring(400, 200)
+            m6 = ex.Substring(200, 200)
+            m7 = ex.Substring(0, 200)
         ElseIf length > 600 Then
             m4 = ex.Substring(600, length - 600)
-            m5 = ex.Substring(400, 199)
-            m6 = ex.Substring(200, 199)
-            m7 = ex.Substring(0, 199)
+            m5 = ex.Substring(400, 200)
+            m6 = ex.Substring(200, 200)
+            m7 = ex.Substring(0, 200)
         ElseIf length > 400 Then
             m5 = ex.Substring(400, length - 400)
-            m6 = ex.Substring(200, 199)
-            m7 = ex.Substring(0, 199)
+            m6 = ex.Substring(200, 200)
+            m7 = ex.Substring(0, 200)
         ElseIf length > 200 Then
             m6 = ex.Substring(200, length - 200)
-            m7 = ex.Substring(0, 199)
+            m7 = ex.Substring(0, 200)
         Else
             m7 = ex.Substring(0, length)
         End If
