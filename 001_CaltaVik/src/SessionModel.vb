@@ -85,11 +85,10 @@ Public Class SessionModel
         BeginTransaction()
         Try
             Save()
+            Commit()
         Catch
             Rollback()
             Throw
-        Finally
-            Commit()
         End Try
     End Sub
 
@@ -140,7 +139,8 @@ Public Class SessionModel
         sessionRow.session_user_TechId = UserTechId
         ' Backdating to midnight ends the session. It falls outside Timeout for both AllowToLogin
         ' and the active count.
-        sessionRow.session_TimeStamp = New DateTime(Now.Year, Now.Month, Now.Day)
+        Dim sqlNow As DateTime = Globals.SqlGetdate()
+        sessionRow.session_TimeStamp = New DateTime(sqlNow.Year, sqlNow.Month, sqlNow.Day)
         sessionRow.EndEdit()
 
         'zu sql
