@@ -126,9 +126,11 @@ Public Class SupplierClass
 
     'A szállítóhoz kapcsolódó foglalás objektum előállítása, ha létezik foglalás
     If MyDataTable.Rows(0).Item("supp_res_TechId") > 0 Then
-      ' Shares this object's connection. When the id is not positive, the field keeps its
-      ' previous value (Nothing on first load).
+      ' Shares this object's connection. When the id is not positive, the field is set to
+      ' Nothing.
       _Reservation = New ReservationClass(MyDataTable.Rows(0).Item("supp_res_TechId"), SqlConn)
+    Else
+      _Reservation = Nothing
     End If
   End Sub
 End Class
