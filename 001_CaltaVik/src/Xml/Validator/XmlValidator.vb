@@ -64,8 +64,12 @@ Namespace Xml.Validator
                 Dim reader2 As New XmlTextReader(_EL.nsuri)
                 ' The resolver is set before the first read, so opening nsuri itself goes through
                 ' the resource resolver.
-                reader2.XmlResolver = New XmlResourceResolver
-                xmlValidatingReader.Schemas.Add(_EL.nsname, reader2)
+                Try
+                    reader2.XmlResolver = New XmlResourceResolver
+                    xmlValidatingReader.Schemas.Add(_EL.nsname, reader2)
+                Finally
+                    reader2.Close()
+                End Try
             Loop
 
             ' With a handler attached, schema errors are collected instead of thrown. Malformed
