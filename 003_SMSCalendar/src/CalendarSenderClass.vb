@@ -46,8 +46,8 @@ Public Class SMSSender
             Catch ex As Exception
                 Throw
             Finally
-                sw.Close()
-                fs.Close()
+                If sw IsNot Nothing Then sw.Close()
+                If fs IsNot Nothing Then fs.Close()
             End Try
 
             'call SMSSender
@@ -206,8 +206,8 @@ Public Class CalendarFileParam
         Catch ex As Exception
             Throw ex
         Finally
-            sr.Close()
-            fs.Close()
+            If sr IsNot Nothing Then sr.Close()
+            If fs IsNot Nothing Then fs.Close()
             ' The file is deleted after each read, so every later read needs a newly written file.
             System.IO.File.Delete(paramfilefullpath)
         End Try
@@ -240,8 +240,8 @@ Public Class CalendarFileParam
         Catch ex As Exception
             Throw ex
         Finally
-            sw.Close()
-            fs.Close()
+            If sw IsNot Nothing Then sw.Close()
+            If fs IsNot Nothing Then fs.Close()
 
         End Try
 
