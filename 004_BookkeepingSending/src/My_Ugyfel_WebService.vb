@@ -8,9 +8,10 @@ Public Class My_Ugyfel_WebService : Inherits Ugyfel_WebService.IL3sInterfaceSOAP
     Protected Overrides Function GetWebResponse(request As System.Net.WebRequest) As System.Net.WebResponse
         Dim webResponse As HttpWebResponse = MyBase.GetWebResponse(request)
 
-        ' The match is case-sensitive, so a Content-Type without lower-case "utf-8" in it
+        ' The match ignores case, and a Content-Type without "utf-8" in it
         ' makes the call fail with this exception.
-        If (webResponse.ContentType.IndexOf("utf-8") < 0) Then
+        If (webResponse.ContentType.IndexOf("utf-8", System.StringComparison.OrdinalIgnoreCase) < 0) Then
+            webResponse.Close()
             Throw New WebserviceContenttypeException("Ugyfel webservice charset error!")
         End If
 
