@@ -57,21 +57,22 @@ Public Class AgentUpdater
                     Logger.log("(" + dr("update_Desc") + ") Executing AgentUpgrade.bat ... Try:" + (dr("update_AgentTried") + 1).ToString, "AgentUpdater.CheckForUpdates", EventLogEntryType.Information)
                     Logger.Log2Nutra(105, dr("update_Desc"))
 
-                    Dim aProcess As New Process()
-                    Dim aProcessStartInfo As New ProcessStartInfo(sAppPath)
-                    aProcessStartInfo.CreateNoWindow = True
-                    aProcessStartInfo.UseShellExecute = True
-                    aProcess.StartInfo = aProcessStartInfo
-                    ' The relative script name resolves against the process-wide current
-                    ' directory.
-                    IO.Directory.SetCurrentDirectory(ExecutingPath)
-                    aProcess.Start()
-                    ' A script still running after 30 seconds is killed.
-                    If Not aProcess.WaitForExit(30000) Then
-                        Logger.log("(" + dr("update_Desc") + ") AgentGrade.bat haven't finished for 30 seconds, terminated.", "AgentUpdater.CheckForUpdates", EventLogEntryType.Warning)
-                        Logger.Log2Nutra(104, dr("update_Desc"))
-                        aProcess.Kill()
-                    End If
+                    Using aProcess As New Process()
+                        Dim aProcessStartInfo As New ProcessStartInfo(sAppPath)
+                        aProcessStartInfo.CreateNoWindow = True
+                        aProcessStartInfo.UseShellExecute = True
+                        aProcess.StartInfo = aProcessStartInfo
+                        ' The relative script name resolves against the process-wide current
+                        ' directory.
+                        IO.Directory.SetCurrentDirectory(ExecutingPath)
+                        aProcess.Start()
+                        ' A script still running after 30 seconds is killed.
+                        If Not aProcess.WaitForExit(30000) Then
+                            Logger.log("(" + dr("update_Desc") + ") AgentGrade.bat haven't finished for 30 seconds, terminated.", "AgentUpdater.CheckForUpdates", EventLogEntryType.Warning)
+                            Logger.Log2Nutra(104, dr("update_Desc"))
+                            aProcess.Kill()
+                        End If
+                    End Using
                 ElseIf dr("update_AgentTried") = 3 Then
                     'don't try anymore
                     Logger.log("(" + dr("update_Desc") + ") AgentGrade.bat failed too many times, giving up.", "AgentUpdater.CheckForUpdates", EventLogEntryType.Warning)
