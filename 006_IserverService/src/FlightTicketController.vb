@@ -64,6 +64,8 @@ Public Class FlightTicketController
                 'last file not found, ignore
             Catch ex As Exception
                 Logger.log(ex.ToString, "ImportTickets", EventLogEntryType.Warning, False)
+                'last file unknown, treat MIR files as incomplete for now
+                lastfile = ""
             Finally
                 If Not IsNothing(sr) Then sr.Close()
                 If Not IsNothing(fs) Then fs.Close()
@@ -219,8 +221,8 @@ Public Class FlightTicketController
                         inv_UniId.ToString & ", " & _
                         ft_UniIdOriginal.ToString & ", " & _
                         ft_UniIdNew.ToString & ", " & _
-                        ft_PriceFlightTicket.ToString & ", " & _
-                        ft_PriceTax.ToString
+                        ft_PriceFlightTicket.ToString.Replace(",", ".") & ", " & _
+                        ft_PriceTax.ToString.Replace(",", ".")
             Logger.log(sql, "InvoiceCorrection", EventLogEntryType.Information, True)
 
             my_sqlc.CommandText = sql
@@ -608,7 +610,7 @@ Public Class FlightTicketController
                 If Not IsNothing(_t) Then
                     sql_str = "EXEC istFlightTicketTaxSP_Insert " & ft_UniId.ToString & ", "
                     sql_str &= "'" & SqlText(_t.type) & "', "
-                    sql_str &= _t.amount.ToString
+                    sql_str &= _t.amount.ToString.Replace(",", ".")
                     my_sqlc.CommandText = sql_str
                     my_sqlc.ExecuteNonQuery()
                 End If
@@ -834,7 +836,8 @@ Public Class FlightTicketController
                                                 sql_select_str = "SELECT ft_Price FROM istFlightTicket WHERE ft_UniId = " & existing_ft_uniid.ToString
                                                 my_sqlc.CommandText = sql_select_str
                                                 Dim new_ft_price As Decimal = CDec(my_sqlc.ExecuteScalar())
-                                                Dim new_ft_priceHUF As Decimal = CDec(CDbl(new_ft_price) * (CDbl(searcher("ft_PriceHUF")) / CDbl(searcher("ft_Price"))))
+                                                Dim new_ft_priceHUF As Decimal = 0
+                                                If CDbl(searcher("ft_Price")) <> 0 Then new_ft_priceHUF = CDec(CDbl(new_ft_price) * (CDbl(searcher("ft_PriceHUF")) / CDbl(searcher("ft_Price"))))
 
                                                 If searcher("ft_inv_UniId") > 0 Then
                                                     Select Case crs
@@ -966,8 +969,10 @@ Public Class FlightTicketController
             If ex.Message.StartsWith("CorrectionNullStringError") Then
                 Logger.log("Invoice correction error by ticket number " & repjegyek(x).repjegy_szama, "SaveTicketsSQL", EventLogEntryType.Warning, False)
             End If
-            Logger.log("SQL: " & my_sqlc.CommandText & Environment.NewLine & ex.ToString, "SaveTicketsSQL", EventLogEntryType.Warning, False)
-            Logger.Log2Nutra(112, "SQL: " & my_sqlc.CommandText & Environment.NewLine & ex.ToString)
+            Dim sql_text As String = ""
+            If Not IsNothing(my_sqlc) Then sql_text = my_sqlc.CommandText
+            Logger.log("SQL: " & sql_text & Environment.NewLine & ex.ToString, "SaveTicketsSQL", EventLogEntryType.Warning, False)
+            Logger.Log2Nutra(112, "SQL: " & sql_text & Environment.NewLine & ex.ToString)
             Return False
         Catch ex As Exception
             Try

@@ -177,6 +177,23 @@ Public Class FlightTicketTests
     End Sub
 
     <Fact>
+    Public Sub FractionalTaxIsStoredUnderTheHungarianCulture()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("hu-HU")
+        Try
+            WriteMir("0001.mir",
+                {Segment("01", "1335", "15MAR", "0640", "0825", "BUD", "FRA")},
+                {"A07" & "01" & "EUR" & "      350.00" & "HUF" & "   135000.00" & "HUF" & "   112000.00" & "T1:" & "   80.50" & "YQ"})
+            controller.ImportTickets()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+
+        Dim id As String = Assert.Single(Tickets().Rows)("ft_UniId").ToString()
+        Assert.Equal(80.5D, CDec(Table("SELECT fttax_Amount FROM istFlightTicketTax WHERE fttax_ft_UniId=" & id).Rows(0)(0)))
+    End Sub
+
+    <Fact>
     Public Sub RefundMirOfAnImportedTicketIsStoredAsItsRefund()
         Settings(True, False)
         Dim ticketFile As String = WriteRegularMir("0001.mir")
