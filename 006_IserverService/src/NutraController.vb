@@ -228,7 +228,7 @@ Public Class NutraController
                         myummary += 1
                     Else
                         If dr.Item("update_ProgramVersion").length > 0 Then
-                            Dim filename As String = update_dir + dr.Item("update_ProgramURL")
+                            Dim filename As String = IO.Path.Combine(update_dir, dr.Item("update_ProgramURL").ToString)
                             If IsInsideFolder(update_dir, filename) Then
                                 File.Delete(filename)
                             Else
@@ -350,7 +350,7 @@ Public Class NutraController
             End Try
 
             Logger.log(ex.ToString, "GetObjAvail", EventLogEntryType.Warning)
-            Return True
+            Return False
         End Try
     End Function
 
@@ -403,9 +403,10 @@ Public Class NutraController
         Else
             Logger.Log2Nutra(45, filename)
             Logger.log("(" & desc & ") " & destfile & ": CRC OK", "GetUpdates", EventLogEntryType.Information)
-            Dim w As IO.FileStream = New IO.FileStream(destfile, IO.FileMode.Create)
-            w.Write(bytes, 0, bytes.Length)
-            w.Close()
+            Using w As IO.FileStream = New IO.FileStream(destfile, IO.FileMode.Create)
+                w.Write(bytes, 0, bytes.Length)
+                w.Close()
+            End Using
             Return True
         End If
     End Function
@@ -577,7 +578,7 @@ Public Class NutraController
 
             s.SyncTableEnd(t_nut, False, insertedcount + updatedcount + deletecount, "Error: " + ex.ToString)
 
-            Return True
+            Return False
         Finally
             If Not myconnection.State = ConnectionState.Closed Then
                 myconnection.Close()
@@ -743,9 +744,10 @@ Public Class NutraController
             Logger.log("(" & tablename & ") Nutra has " & nut_UniIds.Tables("nut" & tablename).Rows.Count.ToString & " record(s).", "UploadTable", EventLogEntryType.Information, True)
 
             query = "EXEC istNutraSynchronizeSP_Update '" & t_ist & "', 1, 0"
-            prev_st_update = ExecuteScalar(query)
+            Dim prev_st_obj As Object = ExecuteScalar(query)
 
-            If Not IsNothing(prev_st_update) Then
+            If Not IsNothing(prev_st_obj) AndAlso Not Convert.IsDBNull(prev_st_obj) Then
+                prev_st_update = CDate(prev_st_obj)
                 query = "SELECT " & tabledr("utable_Select") & " FROM " & t_ist & " WHERE " & local_prefix & "_ts > '" + DateTime2SQL(prev_st_update) + "'"
 
                 Logger.log("(" & tablename & ") Executing SQL: " & query, "UploadTable", EventLogEntryType.Information, True)
