@@ -34,7 +34,7 @@ Public Class b2xReservationImport
             Else
                 succesful = 0
             End If
-            If succesful And SaveResTransStageGroup() Then
+            If succesful = 1 AndAlso SaveResTransStageGroup() Then
                 sqlTran.Commit()
             Else
                 sqlTran.Rollback()
@@ -42,7 +42,7 @@ Public Class b2xReservationImport
                 Return 1
             End If
         Catch
-            sqlTran.Rollback()
+            If sqlTran IsNot Nothing Then sqlTran.Rollback()
             Throw
         Finally
             If sqlConn.State <> ConnectionState.Closed Then sqlConn.Close()
@@ -128,7 +128,7 @@ Public Class b2xReservationImport
             resTechId = sqlCmd.ExecuteScalar
             sqlCmd.CommandText = "INSERT INTO istImportedReservationXML (impresxml_res_TechId, impresxml_String) VALUES (" & resTechId.ToString & " ,'" & SqlEscape(resRow.res_XML) & "')"
             sqlCmd.ExecuteNonQuery()
-            If Not ResIdMap.Contains(resRow.res_UniId) Then ResIdMap.Add(resRow.res_TechId, resTechId)
+            If Not ResIdMap.Contains(resRow.res_TechId) Then ResIdMap.Add(resRow.res_TechId, resTechId)
         Next
         Return True
     End Function
