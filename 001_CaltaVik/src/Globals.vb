@@ -169,6 +169,7 @@ Public Class Globals
         form.MsgL.Text = ex.UserMessage
         form.DetailTB.Text = ex.ToString
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     ''' <summary>
@@ -196,6 +197,7 @@ Public Class Globals
         form.TopMost = True
         form.Focus()
         form.ShowDialog()
+        form.Dispose()
     End Sub
 
     Public Shared Sub Log(ByVal ex As System.Exception, ByVal errmsg As String, ByVal affected_form As String)
