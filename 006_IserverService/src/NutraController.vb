@@ -405,7 +405,6 @@ Public Class NutraController
             Logger.log("(" & desc & ") " & destfile & ": CRC OK", "GetUpdates", EventLogEntryType.Information)
             Using w As IO.FileStream = New IO.FileStream(destfile, IO.FileMode.Create)
                 w.Write(bytes, 0, bytes.Length)
-                w.Close()
             End Using
             Return True
         End If
