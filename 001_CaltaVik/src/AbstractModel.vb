@@ -297,11 +297,11 @@ Public MustInherit Class AbstractModel
         Me._userTechId = userTechId
         Me._generateWhereForFilter = True
         Me.DataAdapter.SelectCommand = connection.CreateCommand()
-        Me.DataAdapter.SelectCommand.Connection = connection
+        Me.DataAdapter.SelectCommand.Connection = Me.Connection
 
         Me._filterDataAdapter = New SqlDataAdapter
         Me.FilterDataAdapter.SelectCommand = connection.CreateCommand()
-        Me.FilterDataAdapter.SelectCommand.Connection = connection
+        Me.FilterDataAdapter.SelectCommand.Connection = Me.Connection
 
         Me.GenerateSqlCommands = False
 
@@ -504,15 +504,15 @@ Public MustInherit Class AbstractModel
         Try
             Me.DataAdapter.Update(Me.Table)
         Catch ex As SqlException
-            Me.Transaction.Rollback()
+            Me.Rollback()
             Throw
         Finally
             'Le kell puccolni a create-gombal létrehozott sort, mivel eddig a dataview-ba is be lett töltve
             Me.createdRow = Nothing
-            Me.SetForeignKeys()
-            Me.SaveChildren()
-            Me.SetOriginalIds()
         End Try
+        Me.SetForeignKeys()
+        Me.SaveChildren()
+        Me.SetOriginalIds()
     End Sub
 
     Public Overridable Sub Revert()
@@ -546,26 +546,27 @@ Public MustInherit Class AbstractModel
         End If
 
         If Not Me.DataAdapter.InsertCommand Is Nothing Then
-            Me.DataAdapter.InsertCommand.Transaction = transaction
+            Me.DataAdapter.InsertCommand.Transaction = Me.Transaction
         End If
         If Not Me.DataAdapter.UpdateCommand Is Nothing Then
-            Me.DataAdapter.UpdateCommand.Transaction = transaction
+            Me.DataAdapter.UpdateCommand.Transaction = Me.Transaction
         End If
         If Not Me.DataAdapter.DeleteCommand Is Nothing Then
-            Me.DataAdapter.DeleteCommand.Transaction = transaction
+            Me.DataAdapter.DeleteCommand.Transaction = Me.Transaction
         End If
 
         If Not Me.DataAdapter.SelectCommand Is Nothing Then
-            Me.DataAdapter.SelectCommand.Transaction = transaction
+            Me.DataAdapter.SelectCommand.Transaction = Me.Transaction
         End If
         If Not Me.FilterDataAdapter.SelectCommand Is Nothing Then
-            Me.FilterDataAdapter.SelectCommand.Transaction = transaction
+            Me.FilterDataAdapter.SelectCommand.Transaction = Me.Transaction
         End If
     End Sub
 
     Public Sub Commit()
         Me.Transaction.Commit()
         Me.Transaction.Dispose()
+        If Me.ShareTransaction Then AbstractModel._sharedTransaction = Nothing Else Me._transaction = Nothing
 
         'Le kell puccolni a create-gombal létrehozott sort, mivel eddig a dataview-ba is be lett töltve
         Me.createdRow = Nothing
@@ -574,6 +575,7 @@ Public MustInherit Class AbstractModel
     Public Sub Rollback()
         Me.Transaction.Rollback()
         Me.Transaction.Dispose()
+        If Me.ShareTransaction Then AbstractModel._sharedTransaction = Nothing Else Me._transaction = Nothing
 
         'Le kell puccolni a create-gombal létrehozott sort, mivel eddig a dataview-ba is be lett töltve
         Me.createdRow = Nothing

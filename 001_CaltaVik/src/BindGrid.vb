@@ -79,9 +79,9 @@ Public Class DataGridComboBoxColumn
     Protected Overrides Function Commit(ByVal dataSource As CurrencyManager, ByVal rowNum As Integer) As Boolean
         ' Empty bounds move the combo off the cell without changing Visible.
         myCombo.Bounds = Rectangle.Empty
-        AddHandler myCombo.SelectedValueChanged, AddressOf ComboBoxValueChanged
-        AddHandler myCombo.KeyPress, AddressOf ComboBoxKeyPress
-        AddHandler myCombo.DropDown, AddressOf ComboBoxDropDown
+        RemoveHandler myCombo.SelectedValueChanged, AddressOf ComboBoxValueChanged
+        RemoveHandler myCombo.KeyPress, AddressOf ComboBoxKeyPress
+        RemoveHandler myCombo.DropDown, AddressOf ComboBoxDropDown
         ' With no value change or key press since Edit, nothing is written.
         If Not Me.isEditing Then
             Return True
@@ -102,6 +102,7 @@ Public Class DataGridComboBoxColumn
                 SetColumnValueAtRow(dataSource, rowNum, xVal)
             End If
         Catch
+            Return False
         End Try
         Invalidate()
         Return True
@@ -202,9 +203,10 @@ Public Class DataGridComboBoxColumn
             If Not IsDisplayAndValueMemberAreSame Then
                 ' Finds the display text by filtering the DataTable on ValueMember and taking the
                 ' first row, so DataSource must be a DataTable here. Example: ValueMember "Id" and
-                ' a cell value of 7 give the filter "Id=7". With no matching row the indexing
-                ' throws.
-                xDispVal = CType(myCombo.DataSource, DataTable).Select(myCombo.ValueMember & "=" & setValue.ToString)(0)(myCombo.DisplayMember)
+                ' a cell value of 7 give the filter "Id='7'". With no matching row the stored
+                ' value is drawn as is.
+                Dim found() As DataRow = CType(myCombo.DataSource, DataTable).Select(myCombo.ValueMember & "='" & setValue.ToString.Replace("'", "''") & "'")
+                xDispVal = If(found.Length > 0, found(0)(myCombo.DisplayMember), setValue.ToString)
             Else
                 xDispVal = GetColumnValueAtRow(source, rowNum)
             End If
@@ -303,7 +305,7 @@ Public Class DataGridTimePickerColumn
 
     Protected Overrides Function Commit(ByVal dataSource As System.Windows.Forms.CurrencyManager, ByVal rowNum As Integer) As Boolean
         timePicker.Bounds = Rectangle.Empty
-        AddHandler timePicker.ValueChanged, AddressOf Me.TimePickerValueChanged
+        RemoveHandler timePicker.ValueChanged, AddressOf Me.TimePickerValueChanged
         ' Unlike the combo column, the picker is hidden here as well as given empty bounds.
         timePicker.Visible = False
         If Not Me.isEditing Then

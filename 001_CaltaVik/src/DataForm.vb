@@ -1007,15 +1007,14 @@ Public Class DataForm
                 Case NavigatorButtons.SearchRunBTN
                     Dim searchSql As String = GenCmd(Me)
                     If searchSql <> "" Then
-                        searchSql = Strings.Right(searchSql, searchSql.Length - 1)
+                        searchSql = Strings.Right(searchSql, searchSql.Length - 3)
 
 
                         searchSql = "SELECT * FROM " & ParentView.Table.TableName & _
-                            " WHERE" & searchSql. _
-                            Replace("@", ""). _
-                            Replace("= '", "LIKE '%"). _
-                            Replace("',", "%' AND"). _
-                            Replace(",", " AND")
+                            " WHERE " & searchSql. _
+                            Replace("', @", "%' AND "). _
+                            Replace(", @", " AND "). _
+                            Replace("= '", "LIKE '%")
 
 
                         'Ha a végén idézőjel szerepel, akkor azt is LIKE-ra alakítja

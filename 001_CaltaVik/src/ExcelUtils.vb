@@ -157,9 +157,9 @@ Public Class ExcelExporter
         For i As Integer = 0 To dt.Columns.Count - 1
             Dim cell As NPOI.HSSF.UserModel.HSSFCell = row.CreateCell(i)
             Dim colName As String = dt.Columns(i).ToString()
-            ' The header uses the alias for each column; every column is exported whether or
-            ' not it has an alias.
-            cell.SetCellValue(columnaliases(colName))
+            ' The header uses the alias for each column, or its own name where it has none;
+            ' every column is exported whether or not it has an alias.
+            cell.SetCellValue(If(columnaliases(colName), colName))
         Next
         For j As Integer = 0 To dt.Rows.Count - 1
             Dim row1 As NPOI.HSSF.UserModel.HSSFRow = sheet.CreateRow(j + 1)

@@ -740,9 +740,9 @@ Public Class Globals
                 End If
             Case "ComboBox"
                 If (Control.SelectedIndex = -1) Or (Control.SelectedIndex = 0) Then
-                    IsEmpty = False
-                Else
                     IsEmpty = True
+                Else
+                    IsEmpty = False
                 End If
             Case "DateTimePicker"
                 ' This is a text comparison, so it depends on the picker's display format.
@@ -1562,7 +1562,7 @@ Public Class Globals
         ' DISTINCT returns a company only once, even when several of its card ranges match.
         sql = "select distinct insco_TechId, insco_Name, insco_CompanyName " & _
               "from istInsuranceCompany, istInsuranceCardRange " & _
-              "where insco_SysActive=1 and inscardrange_SysActive=1 and insco_TechId=inscardrange_insco_TechId and ((inscardrange_DateFrom<=GETDATE() or inscardrange_DateFrom is null) or (GETDATE()<=inscardrange_DateTo or inscardrange_DateTo IS NULL))"
+              "where insco_SysActive=1 and inscardrange_SysActive=1 and insco_TechId=inscardrange_insco_TechId and ((inscardrange_DateFrom<=GETDATE() or inscardrange_DateFrom is null) and (GETDATE()<=inscardrange_DateTo or inscardrange_DateTo IS NULL))"
 
         Return Globals.ExecuteReader(sql)
     End Function

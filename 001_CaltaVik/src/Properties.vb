@@ -56,7 +56,7 @@ Public Class Properties
     Public Sub WriteToFile(ByVal FileName As String)
         Dim File As System.IO.StreamWriter
         Dim Key As String, Value As String
-        File = New StreamWriter(FileName)
+        File = New StreamWriter(FileName, False, Text.Encoding.Default)
 
         For Each Key In Coll.Keys
             Value = Coll(Key)

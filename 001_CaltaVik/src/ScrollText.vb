@@ -35,9 +35,9 @@ Public Class ScrollText
     End Sub
     Protected Sub ScrollingText_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Panel.Dock = DockStyle.Fill
-        ' Load replaces any text set earlier through SetText. Lines are split on Chr(13)
+        ' Load fills in this text unless SetText gave one earlier. Lines are split on Chr(13)
         ' alone.
-        _Text = "Közreműködtek:" & Chr(13) & Chr(13) & _
+        If _Text Is Nothing Then _Text = "Közreműködtek:" & Chr(13) & Chr(13) & _
                 "Példa Gergely" & Chr(13) & _
                 "Minta Katalin" & Chr(13) & _
                 "Teszt Bence" & Chr(13) & _

@@ -78,8 +78,11 @@ Public Class SqlCommandInitializer
     ElseIf column.DataType Is GetType(Decimal) Then
       Return SqlDbType.Decimal
 
-    ElseIf column.DataType Is GetType(Single) Then
+    ElseIf column.DataType Is GetType(Single) OrElse column.DataType Is GetType(Double) Then
       Return SqlDbType.Float
+
+    ElseIf column.DataType Is GetType(Guid) Then
+      Return SqlDbType.UniqueIdentifier
 
     ElseIf column.DataType Is GetType(Object) Then
       Return SqlDbType.Binary

@@ -312,11 +312,11 @@ Partial Public Class isfPrintView
             If Not IsNothing(_DataSet.Tables("istInvoice")) Then
                 Dim subreportdir As String
                 If _ReportFileName.IndexOf("_") > -1 Then
-                    ' Cuts the last 10 characters, the length of "Szamla.rpt", to get the
-                    ' subreport prefix. For example, "X_Szamla.rpt" gives "X_", so the subreport
-                    ' looked up is "X_Szamlaelemek.rpt". A name shorter than 10 characters throws
-                    ' here.
-                    subreportdir = _ReportFileName.Substring(0, _ReportFileName.Length - 10)
+                    ' Cuts the last 10 characters, the length of "Szamla.rpt" (15 for
+                    ' "SzamlaCsekk.rpt"), to get the subreport prefix. For example, "X_Szamla.rpt"
+                    ' gives "X_", so the subreport looked up is "X_Szamlaelemek.rpt". A name
+                    ' shorter than that throws here.
+                    subreportdir = _ReportFileName.Substring(0, _ReportFileName.Length - IIf(_ReportFileName.EndsWith("SzamlaCsekk.rpt"), 15, 10))
                 Else
                     subreportdir = ""
                 End If
@@ -624,11 +624,12 @@ Partial Public Class isfPrintView
 
             Dim tmpPath As String = System.IO.Path.GetTempPath & _FileNameForSave & ".pdf"
             ' The report is rebuilt from the file and the current data before the PDF export, and
-            ' closed afterwards.
+            ' closed afterwards; the viewer then gets it rebuilt again for printing and saving.
             Initialize()
             ReportViewer.Zoom(Enums.ZoomFactors.WholePage)
             ReportDocument.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, tmpPath)
             ReportDocument.Close()
+            Initialize()
             BlankEmailSender.ExportPath = tmpPath
 
             ' The callback runs only when the send form returns Yes.

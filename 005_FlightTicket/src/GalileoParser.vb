@@ -189,11 +189,11 @@ Public Class GalileoParser
                         If lines(i + 1).Substring(0, 3) <> "OB:" Then
                             Exit For
                         Else
-                            eq_Oszlop = lines(i + 1).Substring(2, 8).Trim()
+                            eq_Oszlop = lines(i + 1).Substring(3, 8).Trim()
                         End If
 
                         ' A blank amount in columns 10-21 of the A27 line falls back to characters
-                        ' 2-9 of the OB: line.
+                        ' 3-10 of the OB: line, after its label.
                         If eq_Tartomany <> "" Then
                             ' The amount has a point as its decimal separator whatever the culture:
                             ' "1234.50" is 1234,50.

@@ -254,7 +254,7 @@ Public Class nu3b2cParser
             ResDet_Dr.servrule_UniId = dsB2CXML.isvReservationService_B2C.Select("servprice_UniId = " & ResDet_Dr.resdet_servprice_UniId.ToString)(0)("servrule_UniId")
         Next
 
-        Dim dvResDet As New DataView(Me.dsB2CXML.istReservationDetail, "", "", DataViewRowState.CurrentRows)
+        Dim dvResDet As New DataView(Me.dsB2CXML.istReservationDetail, "", "servrule_UniId", DataViewRowState.CurrentRows)
         Dim Row As XmlSender.B2CXML.istReservationDetailRow
         Dim ProgServRow As XmlSender.B2CXML.isvReservationService_B2CRow
         Dim ResDetRow As XmlSender.ReservationXML.istReservationDetailRow

@@ -75,4 +75,53 @@ Public Class DatabaseTests
         Assert.Equal(9, Globals.ExecuteScalar("SELECT center_TransDayDiff FROM nutCenter WHERE center_UniId = " & ids(0)))
     End Sub
 
+    <Fact>
+    Public Sub ModelSaveStartsItsOwnTransactionEachTime()
+        Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim ds As New ErrorMailDS()
+        Dim model As New ErrorMailCenter(conn)
+        model.DbCommandInitializer = New SqlCommandInitializer(ds.nutCenter)
+        model.Table = ds.nutCenter
+        model.Init()
+        For i As Integer = 1 To 2
+            model.Create()
+            model.CurrentRow("center_Name") = tag & " " & i
+            model.CurrentRow("center_SysActive") = True
+            model.Save()
+            model.Commit()
+        Next
+        Assert.Equal(2, CInt(Globals.ExecuteScalar("SELECT COUNT(*) FROM nutCenter WHERE center_Name LIKE '" & tag & "%'")))
+    End Sub
+
+    <Fact>
+    Public Sub AFailedParentSaveSavesNoChildRows()
+        Dim marker As Integer = New Random().Next(100000, 900000)
+        Dim ds As New ErrorMailDS()
+        ' a column that the database lacks: it refuses the settings row
+        ds.nutErrorMailSettings.Columns.Add("ems_Nincs", GetType(String))
+        Dim model As New ErrorMailSettingsModel(conn)
+        model.DbCommandInitializer = New SqlCommandInitializer(ds.nutErrorMailSettings)
+        model.Table = ds.nutErrorMailSettings
+        model.Init()
+        model.Create()
+        model.CurrentRow("ems_SmtpServer") = "127.0.0.1"
+        model.CurrentRow("ems_name") = "hiba@example.com"
+        ds.nutErrorMailCenter.Rows.Add(Nothing, model.CurrentRow("ems_UniId"), marker)
+
+        Assert.Throws(Of SqlException)(Sub() SaveAsTheScreensDo(model))
+        Assert.Equal(0, CInt(Globals.ExecuteScalar("SELECT COUNT(*) FROM nutErrorMailCenter WHERE emc_center_UniId = " & marker)))
+    End Sub
+
+    <Fact>
+    Public Sub AModelWithItsOwnConnectionLoadsInsideItsTransaction()
+        Dim model As New SessionModel(conn, 1)
+        model.Table = New SessionDS().istSession
+        model.DbCommandInitializer = New SqlCommandInitializer(model.Table)
+        model.Init()
+        model.BeginTransaction()
+        model.FilteredLoad()
+        model.Rollback()
+        Assert.Equal(CInt(Globals.ExecuteScalar("SELECT COUNT(*) FROM istSession")), model.Table.Rows.Count)
+    End Sub
+
 End Class

@@ -225,6 +225,13 @@ Public Class DesktopStartTests
                 Assert.Equal(New String() {"A keresésnek nincs eredménye!"}, Answering({DialogResult.OK}, Sub() Click(main, "Ok_Command")).ToArray())
                 Assert.Equal(found, screen.ID)
                 Assert.Equal(prefix & " Gamma", screen.CurrentName)
+                ' a comma and an at sign are searched as written
+                Scalar("UPDATE nutCenter SET center_Name = @p0 WHERE center_UniId = @p1", prefix & " Gamma, gamma@example.com", found)
+                Click(main, "Top_Command")
+                Click(main, "Search_Command")
+                screen.c_center_Name.Text = "Gamma, gamma@"
+                Assert.Empty(Answering({DialogResult.OK}, Sub() Click(main, "Ok_Command")))
+                Assert.Equal(found, screen.ID)
             End Sub)
     End Sub
 

@@ -73,6 +73,12 @@ Public Class PrintViewTests
                 Assert.EndsWith("1 / 3", PageText(view))
                 DesktopStartTests.Click(main, "Bottom_Command")
                 Assert.EndsWith("3 / 3", PageText(view))
+
+                File.WriteAllText(Path.Combine(Globals.MyDir, "Reports", "HU_SzamlaCsekk.rpt"), "")
+                Dim cheque As New isfPrintView("HU_SzamlaCsekk.rpt", InvoiceData(5, 1), "{istInvoice.inv_UniId}=5", New String() {"Nyelv"}, New String() {"HU"}, "")
+                main.FormBirth(cheque, Nothing)
+                Application.DoEvents()
+                Assert.Contains("Parameter HU_Szamlaelemek.rpt/Csomagos: True", PageText(cheque))
             End Sub)
     End Sub
 
@@ -136,6 +142,11 @@ Public Class PrintViewTests
                 Assert.False(File.Exists(Path.Combine(Path.GetTempPath(), "szamla-" & token & ".pdf")))
                 ' the send form goes with its return; no finalizer lays it out once the view is gone
                 Assert.True(dialog.IsDisposed)
+                ' the preview still saves the invoice after the send
+                view.Export(New ExportFileInfo() With {.DirectoryName = Path.GetTempPath(), .Extension = ".pdf"})
+                Dim saved As String = Path.Combine(Path.GetTempPath(), "szamla-" & token & ".pdf")
+                Assert.Contains("Tétel 3", File.ReadAllText(saved))
+                File.Delete(saved)
                 view.Close()
                 GC.Collect()
                 GC.WaitForPendingFinalizers()

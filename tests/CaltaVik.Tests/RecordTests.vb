@@ -175,9 +175,12 @@ Public Class RecordTests
     <Fact>
     Public Sub ExcelExportThroughNpoiReadsBack()
         Dim file As String = Path.Combine(Path.GetTempPath(), "records-npoi.xls")
-        Call New ExcelExporter().ExportToExcel(Travellers(), "Utasok", file, New Hashtable From {{"Name", "Név"}, {"Age", "Kor"}})
+        ' Age has no alias: its header is its own name
+        Call New ExcelExporter().ExportToExcel(Travellers(), "Utasok", file, New Hashtable From {{"Name", "Név"}})
         Using stream As New FileStream(file, FileMode.Open, FileAccess.Read)
-            AssertSheet(New NPOI.HSSF.UserModel.HSSFWorkbook(stream).GetSheet("Utasok"), "Név")
+            Dim sheet = New NPOI.HSSF.UserModel.HSSFWorkbook(stream).GetSheet("Utasok")
+            AssertSheet(sheet, "Név")
+            Assert.Equal("Age", sheet.GetRow(0).GetCell(1).ToString())
         End Using
     End Sub
 

@@ -31,6 +31,19 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub InitializerTypesFractionAndGuidParametersAsTheirColumns()
+        Dim table As DataTable = TestTable()
+        table.Columns.Add("test_Rate", GetType(Double))
+        table.Columns.Add("test_Guid", GetType(Guid))
+        Dim init As New SqlCommandInitializer(table)
+        init.Init()
+
+        Dim insert As SqlCommand = CType(init.InsertCommand, SqlCommand)
+        Assert.Equal(SqlDbType.Float, insert.Parameters("@test_Rate").SqlDbType)
+        Assert.Equal(SqlDbType.UniqueIdentifier, insert.Parameters("@test_Guid").SqlDbType)
+    End Sub
+
+    <Fact>
     Public Sub InitializerPagesAndCountsOnlyActiveFilteredRows()
         Dim init As New SqlCommandInitializer(TestTable(), "test_Name LIKE 'A%'", "test_Name", 3, 10)
         init.Init()
@@ -60,11 +73,18 @@ Public Class RuleTests
             form.Controls.Add(New System.Windows.Forms.TextBox() With {.Name = "n_price", .Tag = "SEARCH", .Text = "1,5"})
             form.Controls.Add(New System.Windows.Forms.TextBox() With {.Name = "c_empty", .Tag = "SEARCH", .Text = ""})
             form.Controls.Add(New System.Windows.Forms.TextBox() With {.Name = "c_city", .Tag = "", .Text = "Pécs"})
+            Dim level As New ComboBox() With {.Name = "i_level", .Tag = "SEARCH"}
+            level.Items.AddRange(New Object() {"", "alap", "emelt"})
+            level.SelectedIndex = 2
+            form.Controls.Add(level)
+            Dim unset As New ComboBox() With {.Name = "i_kind", .Tag = "SEARCH"}
+            unset.Items.AddRange(New Object() {"", "belföldi"})
+            form.Controls.Add(unset)
             Dim box As New Panel() With {.Tag = "CONTAINER"}
             box.Controls.Add(New CheckBox() With {.Name = "active", .Tag = "SEARCH", .Checked = True})
             form.Controls.Add(box)
 
-            Assert.Equal(", @name = 'O''Neil', @price = 1.5, @active = True", Globals.GenCmd(form))
+            Assert.Equal(", @name = 'O''Neil', @price = 1.5, @level = 2, @active = True", Globals.GenCmd(form))
         End Using
     End Sub
 

@@ -48,7 +48,8 @@ Public Class ParserTests
             {"A07" & "01" & "EUR" & "      350.00" & "HUF" & "   135000.00" & "HUF" & "   112000.00" & "T1:" & "    8000" & "YQ" & "T2:" & "   15000" & "HU"},
             {"A08" & "01" & "01" & "YOWHU   ", "A08" & "01" & "02" & "YOWHU   "},
             {"A11" & "CC" & "   135000.00" & " " & "VI" & "4111111111111111".PadRight(20) & "0528" & "A1234567"},
-            {"A14FT-CC-DE", "A14FT-B1-SALES"})
+            {"A14FT-CC-DE", "A14FT-B1-SALES"},
+            {"A27" & "Y" & " " & "01" & "".PadRight(15), "OB:" & " 1500.00"})
 
         Dim importer As Globals.TicketParser = New GalileoParser(fn, False, False, Nothing, False)
         Dim tickets As Globals.Ticket() = importer.StartParse()
@@ -79,6 +80,7 @@ Public Class ParserTests
         Assert.Equal(135000.0, p.amount)
         Assert.Equal("DE", t.A14CountryCode)
         Assert.Equal("SALES", t.Break1)
+        Assert.Equal(1500.0, t.jegykdij)
     End Sub
 
     <Fact>

@@ -200,6 +200,34 @@ Public Class B2xImportTests
     End Sub
 
     <Fact>
+    Public Sub AnOptionPricedAsAShareOfItsRoomIsPricedEvenWhenTheShopListsItFirst()
+        Dim conn As SqlConnection = TestDatabase.Connect()
+        Dim code As String = "OPT" & Guid.NewGuid().ToString("N").Substring(0, 4)
+        Dim servprice As Integer = NewProgramme(code)
+        Scalar("INSERT INTO istServiceRule (servrule_UniId, servrule_Name) SELECT 5, 'Opció' WHERE NOT EXISTS (SELECT 1 FROM istServiceRule WHERE servrule_UniId = 5)")
+        Dim progserv As Object = Scalar("SELECT servprice_progserv_UniId FROM istServicePrice WHERE servprice_UniId = @p0", servprice)
+        Dim optionService As Object = Scalar("INSERT INTO istProgramService (progserv_prog_UniId, progserv_Name, progserv_servrule_UniId, progserv_unittype_UniId, progserv_servtype_UniId) " &
+                                             "SELECT progserv_prog_UniId, 'Kedvezményes szoba', 5, 1, 1 FROM istProgramService WHERE progserv_UniId = @p0 RETURNING progserv_UniId", progserv)
+        ' 10 per cent off the room's price
+        Dim optionPrice As Object = Scalar("INSERT INTO istServicePrice (servprice_progserv_UniId, servprice_DateFrom, servprice_DateTo, servprice_PricePercentBit, servprice_PricePercent, servprice_pricecurr_UniId) " &
+                                           "VALUES (@p0, '2027-07-01', '2027-07-04', 1, 10, 1) RETURNING servprice_UniId", optionService)
+        Dim optionDetail As String = "<istReservationDetail><resdet_progserv_UniId>" & progserv.ToString() & "</resdet_progserv_UniId><resdet_servprice_UniId>" & optionPrice.ToString() &
+               "</resdet_servprice_UniId><resdet_accom_UniId>0</resdet_accom_UniId><resdet_transcont_UniId>0</resdet_transcont_UniId>" &
+               "<resdet_transcontback_UniId>0</resdet_transcontback_UniId><resdet_client_TechId>0</resdet_client_TechId><resdet_unittype_UniId>1</resdet_unittype_UniId>" &
+               "<resdet_Room>0</resdet_Room><resdet_DateFrom>2027-07-01</resdet_DateFrom><resdet_DateTo>2027-07-04</resdet_DateTo><resdet_Price>0</resdet_Price>" &
+               "<resdet_PriceSum>0</resdet_PriceSum><resdet_Amount>1</resdet_Amount><resdet_Person>1</resdet_Person><resdet_Name>Kedvezményes szoba</resdet_Name>" &
+               "<servrule_UniId>5</servrule_UniId></istReservationDetail>"
+        Dim xml As String = B2CXml(servprice, "kiss.peter@example.com")
+        Dim first As Integer = xml.IndexOf("<istReservationDetail>")
+
+        Dim ds As DataSet = New nu3b2cParser(xml.Insert(first, optionDetail), conn).StartParse()
+        Assert.Equal(0, New b2xReservationImport(ds, conn, Nothing).Save())
+
+        Dim resId As Integer = CInt(Scalar("SELECT res_TechId FROM istReservation WHERE res_PositionNumber LIKE @p0", "%-" & code & "-%"))
+        Assert.Equal(45000D, CDec(Scalar("SELECT resdet_PriceGross FROM istReservationDetail WHERE resdet_res_TechId = @p0 AND resdet_Name = 'Kedvezményes szoba'", resId)))
+    End Sub
+
+    <Fact>
     Public Sub APartnersOrderFromTheShopGetsTheCommissionOfItsZone()
         Dim conn As SqlConnection = TestDatabase.Connect()
         Dim servprice As Integer = NewProgramme("JUT" & Guid.NewGuid().ToString("N").Substring(0, 4))
