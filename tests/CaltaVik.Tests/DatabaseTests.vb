@@ -73,24 +73,12 @@ Public Class DatabaseTests
         row("center_TransDayDiff") = 9
         SaveAsTheScreensDo(model)
         Assert.Equal(9, Globals.ExecuteScalar("SELECT center_TransDayDiff FROM nutCenter WHERE center_UniId = " & ids(0)))
-    End Sub
 
-    <Fact>
-    Public Sub ModelSaveStartsItsOwnTransactionEachTime()
-        Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim ds As New ErrorMailDS()
-        Dim model As New ErrorMailCenter(conn)
-        model.DbCommandInitializer = New SqlCommandInitializer(ds.nutCenter)
-        model.Table = ds.nutCenter
-        model.Init()
-        For i As Integer = 1 To 2
-            model.Create()
-            model.CurrentRow("center_Name") = tag & " " & i
-            model.CurrentRow("center_SysActive") = True
-            model.Save()
-            model.Commit()
-        Next
-        Assert.Equal(2, CInt(Globals.ExecuteScalar("SELECT COUNT(*) FROM nutCenter WHERE center_Name LIKE '" & tag & "%'")))
+        ' Save with no transaction begun starts its own, also after the Commit above
+        row("center_TransDayDiff") = 8
+        model.Save()
+        model.Commit()
+        Assert.Equal(8, Globals.ExecuteScalar("SELECT center_TransDayDiff FROM nutCenter WHERE center_UniId = " & ids(0)))
     End Sub
 
     <Fact>
