@@ -419,6 +419,7 @@ Public MustInherit Class AbstractModel
 
     Public Overridable Sub FilteredLoad(ByVal filterExpr As String, ByVal sortExpr As String, ByVal columns As ArrayList)
         If Not Me.FilterDataAdapter.SelectCommand Is Nothing Then
+            Me.Table.Clear()
 
             'megmentjük az eredeti SELECT parancsszöveget
             Dim selectCommandString As String
@@ -453,7 +454,8 @@ Public MustInherit Class AbstractModel
                 End If
             ElseIf Me.FilterDataAdapter.SelectCommand.CommandType = CommandType.StoredProcedure Then
                 Me.FilterDataAdapter.SelectCommand.Parameters.Clear()
-                Me.FilterDataAdapter.SelectCommand.Parameters.Add("@columns", CObj(columns))
+                'az oszlopnevek vesszővel elválasztva, mint a szöveges parancsban
+                Me.FilterDataAdapter.SelectCommand.Parameters.Add("@columns", CObj(If(columns Is Nothing, Nothing, String.Join(", ", columns.ToArray()))))
                 Me.FilterDataAdapter.SelectCommand.Parameters.Add("@filters", CObj(filterExpr))
                 Me.FilterDataAdapter.SelectCommand.Parameters.Add("@sort", CObj(sortExpr))
             End If

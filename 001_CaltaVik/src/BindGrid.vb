@@ -118,32 +118,35 @@ Public Class DataGridComboBoxColumn
 
 
         Dim setValue As Object
-        ' Edit does nothing for a DBNull cell, so the combo is never shown on an empty cell.
+        ' A DBNull cell is passed to the combo as DBNull, so an empty cell shows the combo with
+        ' nothing chosen.
         If Not IsDBNull(GetColumnValueAtRow(source, rowNum)) Then
             setValue = GetColumnValueAtRow(source, rowNum)
-            If cellIsVisible Then
-                ' The control is inset 2 pixels on every side. Example: bounds at (10,5) sized
-                ' 100x20 give (12,7) sized 96x16.
-                myCombo.Bounds = New Rectangle(bounds.X + 2, bounds.Y + 2, bounds.Width - 4, bounds.Height - 4)
-                myCombo.SelectedValue = setValue
-                myCombo.Visible = True
-                ' Even rows take the table's BackColor and odd rows the alternating color, e.g.
-                ' row 0 uses BackColor and row 1 AlternatingBackColor.
-                If rowNum Mod 2 = 0 Then
-                    myCombo.BackColor = Me.DataGridTableStyle.BackColor
-                Else
-                    myCombo.BackColor = Me.DataGridTableStyle.AlternatingBackColor
-                End If
-                AddHandler myCombo.SelectedValueChanged, AddressOf ComboBoxValueChanged
-                AddHandler myCombo.KeyPress, AddressOf ComboBoxKeyPress
-                AddHandler myCombo.DropDown, AddressOf ComboBoxDropDown
+        Else
+            setValue = DBNull.Value
+        End If
+        If cellIsVisible Then
+            ' The control is inset 2 pixels on every side. Example: bounds at (10,5) sized
+            ' 100x20 give (12,7) sized 96x16.
+            myCombo.Bounds = New Rectangle(bounds.X + 2, bounds.Y + 2, bounds.Width - 4, bounds.Height - 4)
+            myCombo.SelectedValue = setValue
+            myCombo.Visible = True
+            ' Even rows take the table's BackColor and odd rows the alternating color, e.g.
+            ' row 0 uses BackColor and row 1 AlternatingBackColor.
+            If rowNum Mod 2 = 0 Then
+                myCombo.BackColor = Me.DataGridTableStyle.BackColor
             Else
-                myCombo.SelectedValue = setValue
-                myCombo.Visible = False
+                myCombo.BackColor = Me.DataGridTableStyle.AlternatingBackColor
             End If
-            If myCombo.Visible Then
-                Me.DataGridTableStyle.DataGrid.Invalidate(bounds)
-            End If
+            AddHandler myCombo.SelectedValueChanged, AddressOf ComboBoxValueChanged
+            AddHandler myCombo.KeyPress, AddressOf ComboBoxKeyPress
+            AddHandler myCombo.DropDown, AddressOf ComboBoxDropDown
+        Else
+            myCombo.SelectedValue = setValue
+            myCombo.Visible = False
+        End If
+        If myCombo.Visible Then
+            Me.DataGridTableStyle.DataGrid.Invalidate(bounds)
         End If
     End Sub
 

@@ -52,7 +52,7 @@ Public Class DataSetToExcelWriterCOM
                 WriteData(CurrentDataTable, SheetRange.Cells, writeheader, captions, startrow)
                 ' Autofits columns A through the column named by lastcolumn; columns beyond it
                 ' keep their default width.
-                ActiveWorksheet("A1", lastcolumn).EntireColumn.AutoFit()
+                ActiveWorksheet.Range("A1", lastcolumn).EntireColumn.AutoFit()
                 ' Saved after every table, so the file holds all tables written so far.
                 ActiveWorksheet.SaveAs(strFileName, Missing.Value, Missing.Value, Missing.Value, Missing.Value, Missing.Value, Missing.Value, Missing.Value, Missing.Value, Missing.Value)
                 tCount += 1

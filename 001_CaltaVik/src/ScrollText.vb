@@ -69,7 +69,11 @@ Public Class ScrollText
             MaxUBOund = MaxLines
         End If
 
-        ' ReDim without Preserve drops the earlier entries.
+        ' ReDim without Preserve drops the earlier entries, so their labels are disposed first,
+        ' which takes them out of the panel.
+        For Each T As Lines In TextToScroll
+            If T.Label IsNot Nothing Then T.Label.Dispose()
+        Next
         ReDim TextToScroll(MaxUBOund)
 
         For i = 0 To MaxUBOund

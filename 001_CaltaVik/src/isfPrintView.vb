@@ -204,7 +204,8 @@ Partial Public Class isfPrintView
     End Sub
     Private Sub SetMargins(Optional ByVal TopMargin As Integer = 0, Optional ByVal BottomMargin As Integer = 0, Optional ByVal LeftMargin As Integer = 0, Optional ByVal RightMargin As Integer = 0)
         ' A zero argument keeps the margin already in the loaded report. Only non-zero sides are
-        ' changed.
+        ' changed. With no report loaded (missing or failed to load) nothing is changed.
+        If Not ReportDocument.IsLoaded Then Exit Sub
         Dim rptdocmargins = ReportDocument.PrintOptions.PageMargins
         If TopMargin <> 0 Then rptdocmargins.topMargin = TopMargin
         If BottomMargin <> 0 Then rptdocmargins.bottomMargin = BottomMargin
@@ -439,10 +440,10 @@ Partial Public Class isfPrintView
         End If
         If result = DialogResult.OK Then
             Try
-                ' Only the last three characters are compared, and case matters. Only lower-case
-                ' pdf, doc, xls and rtf match an export format. A file name shorter than three
-                ' characters throws and is logged.
-                Dim _extension As String = SaveFileDialog.FileName.Substring(SaveFileDialog.FileName.Length - 3, 3)
+                ' Only the last three characters are compared, in any case: pdf, doc, xls and rtf
+                ' match an export format. Any other name, or one shorter than three characters,
+                ' throws and is logged.
+                Dim _extension As String = SaveFileDialog.FileName.Substring(SaveFileDialog.FileName.Length - 3, 3).ToLower
                 If _extension = "pdf" Then
                     ReportDocument.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, SaveFileDialog.FileName)
                 ElseIf _extension = "doc" Then
@@ -451,6 +452,8 @@ Partial Public Class isfPrintView
                     ReportDocument.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.Excel, SaveFileDialog.FileName)
                 ElseIf _extension = "rtf" Then
                     ReportDocument.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.RichText, SaveFileDialog.FileName)
+                Else
+                    Throw New NotSupportedException(SaveFileDialog.FileName)
                 End If
                 If Not exportfile Is Nothing Then
                     If exportfile.DirectoryName = "" Then

@@ -22,6 +22,7 @@ namespace CrystalDecisions.CrystalReports.Engine
 
         private object _dataSource;
         private string _loadedListing;
+        private PrintOptions _printOptions;
 
         public ReportDocument()
         {
@@ -30,7 +31,17 @@ namespace CrystalDecisions.CrystalReports.Engine
 
         public string FileName { get; private set; }
         public string RecordSelectionFormula { get; set; }
-        public PrintOptions PrintOptions { get; private set; }
+        public bool IsLoaded { get { return FileName != null; } }
+
+        /// <summary>The print options of the loaded report; before a report is loaded there are none.</summary>
+        public PrintOptions PrintOptions
+        {
+            get
+            {
+                if (!IsLoaded) throw new InvalidOperationException("Load report failed: no report is loaded.");
+                return _printOptions;
+            }
+        }
         public DataDefinition DataDefinition { get; private set; }
         public Database Database { get; private set; }
 
@@ -160,7 +171,7 @@ namespace CrystalDecisions.CrystalReports.Engine
                 string values = string.Join("; ", p.Field.CurrentValues.OfType<ParameterDiscreteValue>().Select(v => Format(v.Value)).ToArray());
                 sb.AppendLine("Parameter " + (p.ReportName.Length > 0 ? p.ReportName + "/" : "") + p.Name + ": " + values);
             }
-            PageMargins m = PrintOptions.PageMargins;
+            PageMargins m = _printOptions.PageMargins;
             sb.AppendLine(string.Format(CultureInfo.InvariantCulture, "Margins (twips): top {0}, bottom {1}, left {2}, right {3}", m.topMargin, m.bottomMargin, m.leftMargin, m.rightMargin));
 
             var tables = new List<DataTable>();
@@ -196,7 +207,7 @@ namespace CrystalDecisions.CrystalReports.Engine
             _dataSource = null;
             _loadedListing = null;
             RecordSelectionFormula = "";
-            PrintOptions = new PrintOptions();
+            _printOptions = new PrintOptions();
             DataDefinition = new DataDefinition();
             Database = new Database();
         }

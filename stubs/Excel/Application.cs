@@ -160,16 +160,13 @@ namespace Microsoft.Office.Interop.Excel
         public Range Cells { get { return new Range(this, 1, 1, 65536, 256); } }
 
         /// <summary>The range between two cell references such as "A1" and "H1".</summary>
-        public Range this[object Cell1, object Cell2 = null]
+        public Range Range(object Cell1, object Cell2 = null)
         {
-            get
-            {
-                int r1, c1, r2, c2;
-                ParseReference(Convert.ToString(Cell1), out r1, out c1);
-                if (Cell2 == null) { r2 = r1; c2 = c1; }
-                else ParseReference(Convert.ToString(Cell2), out r2, out c2);
-                return new Range(this, Math.Min(r1, r2), Math.Min(c1, c2), Math.Max(r1, r2), Math.Max(c1, c2));
-            }
+            int r1, c1, r2, c2;
+            ParseReference(Convert.ToString(Cell1), out r1, out c1);
+            if (Cell2 == null) { r2 = r1; c2 = c1; }
+            else ParseReference(Convert.ToString(Cell2), out r2, out c2);
+            return new Range(this, Math.Min(r1, r2), Math.Min(c1, c2), Math.Max(r1, r2), Math.Max(c1, c2));
         }
 
         /// <summary>Saves the workbook the sheet belongs to.</summary>

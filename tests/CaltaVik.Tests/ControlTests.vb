@@ -54,11 +54,18 @@ Public Class ControlTests
         table.Columns.Add("utas_Kind", GetType(String))
         table.Rows.Add(1, "B")
         table.Rows.Add(2, "Z")
+        table.Rows.Add(3, DBNull.Value)
         Using form As New Form()
             Dim column As New ComboColumn() With {.DataSource = kinds, .ValueMember = "kind_Code", .DisplayMember = "kind_Name"}
             Dim cm As CurrencyManager = Grid(form, table, column)
             column.Draw(cm, 0)
             column.Draw(cm, 1)
+            ' an empty cell is given a value from the list
+            column.Enter(cm, 2)
+            Dim combo As ComboBox = form.Controls(0).Controls.OfType(Of ComboBox)().Single()
+            combo.SelectedValue = "B"
+            Assert.True(column.Leave(cm, 2))
+            Assert.Equal("B", table.Rows(2)("utas_Kind"))
         End Using
 
         ' text typed into a number column
@@ -107,6 +114,10 @@ Public Class ControlTests
             form.Show()
             Application.DoEvents()
             Assert.Equal("Utazás" & Chr(13) & "Iroda", credits.SetText)
+            ' a new text scrolled again takes the place of the old labels
+            credits.SetText = "Utazás" & Chr(13) & "Iroda" & Chr(13) & "Budapest"
+            credits.scroll()
+            Assert.Equal(3, credits.Controls(0).Controls.Count)
         End Using
     End Sub
 

@@ -79,6 +79,13 @@ Public Class PrintViewTests
                 main.FormBirth(cheque, Nothing)
                 Application.DoEvents()
                 Assert.Contains("Parameter HU_Szamlaelemek.rpt/Csomagos: True", PageText(cheque))
+
+                ' a missing report is told, and its view still opens
+                Dim missing As isfPrintView = Nothing
+                Dim told As List(Of String) = Answering({DialogResult.OK}, Sub() missing = New isfPrintView("Nincs.rpt", InvoiceData(5, 1), "", New String() {}, New String() {}, ""))
+                Assert.Equal(New String() {"Nem találom a következő nyomtatványt: Nincs.rpt"}, told.ToArray())
+                main.FormBirth(missing, Nothing)
+                Application.DoEvents()
             End Sub)
     End Sub
 
@@ -98,7 +105,7 @@ Public Class PrintViewTests
                 main.FormBirth(view, Nothing)
                 Application.DoEvents()
                 Dim dir As String = Path.GetTempPath()
-                For Each ext As String In New String() {"pdf", "doc", "xls", "rtf"}
+                For Each ext As String In New String() {"pdf", "doc", "xls", "rtf", "PDF"}
                     Dim info As New ExportFileInfo() With {.DirectoryName = dir, .Extension = "." & ext}
                     view.Export(info)
                     Dim file As String = Path.Combine(dir, "utaslista-" & token & "." & ext)
@@ -110,6 +117,13 @@ Public Class PrintViewTests
                     Assert.Contains("top 720,", text)
                     Assert.True(text.IndexOf("Aladár") < text.IndexOf("Zoltán"))
                 Next
+                ' a name of no export format is told as a failure and not counted
+                Dim other As New ExportFileInfo() With {.DirectoryName = dir, .Extension = ".txt"}
+                Dim told As String = Nothing
+                TestDatabase.WhenShown(Of ErrorForm)(Sub(f) told = f.MsgL.Text)
+                view.Export(other)
+                Assert.Equal("A mentés sikertelen.", told)
+                Assert.Equal(0, other.ExportedCount)
             End Sub)
     End Sub
 

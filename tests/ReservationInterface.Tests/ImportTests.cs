@@ -129,6 +129,17 @@ namespace ReservationInterface.Tests
             Assert.Equal(2, db.Scalar("SELECT COUNT(*) FROM istReservationDetail WHERE resdet_SysActive = 1 AND resdet_res_TechId = " + techId));
             Assert.Equal(1, db.Scalar("SELECT COUNT(*) FROM istEventLog WHERE eventlog_eventtype_UniId = " + (int)ReservationInterfaceEventType.ReservationModifySuccess
                 + " AND eventlog_Param1 = '" + number + "/02'"));
+
+            // a second load holds only what it finds
+            using (var conn = new SqlConnection(db.ConnectionString))
+            {
+                var model = new ResModel(conn, new ReservationDS());
+                model.Init();
+                model.FilteredLoad("res_TechId = " + techId, "", null);
+                Assert.Single(model.Table.Rows);
+                model.FilteredLoad("res_TechId = 0", "", null);
+                Assert.Empty(model.Table.Rows);
+            }
         }
 
         [Fact]
