@@ -120,11 +120,7 @@ Public Class DataGridComboBoxColumn
         Dim setValue As Object
         ' A DBNull cell is passed to the combo as DBNull, so an empty cell shows the combo with
         ' nothing chosen.
-        If Not IsDBNull(GetColumnValueAtRow(source, rowNum)) Then
-            setValue = GetColumnValueAtRow(source, rowNum)
-        Else
-            setValue = DBNull.Value
-        End If
+        setValue = GetColumnValueAtRow(source, rowNum)
         If cellIsVisible Then
             ' The control is inset 2 pixels on every side. Example: bounds at (10,5) sized
             ' 100x20 give (12,7) sized 96x16.
